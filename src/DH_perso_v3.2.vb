@@ -1,0 +1,4 @@
+Partial Class DH_perso_v3
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class DW_perso
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,120 @@
+Option Compare Text
+Partial Public Class outils_cartes_et_arch
+    Inherits System.Windows.Forms.Form
+
+#Region "Variables Globales"
+
+    Structure persos
+        Dim index As Integer
+        Dim nom As String
+        Dim jeu As String
+        Dim carrière As String
+        Dim monde As String
+        Dim héritage As String
+        Dim appel_espace As String
+        Dim épreuve As String
+        Dim motivation As String
+    End Structure
+
+#End Region
+
+    Public Function recalcul_deplacement_arch()
+        Dim multiplicateur As Integer = 0
+        Dim i As Integer = 0
+        Dim variable_subdivisée_1(), variable_subdivisée_2() As String
+
+        ' Agility divided by ten and rounded down gives the base value, for example 34 gives 3.
+        ' Empty or zero agility leaves it at 0.
+        If textbox_ag.Text <> "" AndAlso CDbl(textbox_ag.Text) <> 0 Then
+            multiplicateur = CInt(Math.Floor(CInt(textbox_ag.Text) / 10))
+        End If
+        For i = 0 To liste_traits_arch.Count - 1 Step 1
+            ' Only the first trait containing "taille" is applied, because every case leaves the
+            ' loop. The size word matches without regard to case because of Option Compare Text.
+            If liste_traits_arch(i).Contains("taille") = True Then
+                variable_subdivisée_1 = Split(liste_traits_arch(i), "taille ")
+                Select Case variable_subdivisée_1(1)
+                    Case Is = "minuscule"
+                        multiplicateur -= 3
+                        Exit For
+                    Case Is = "très petite"
+                        multiplicateur -= 2
+                        Exit For
+                    Case Is = "petite"
+                        multiplicateur -= 1
+                        Exit For
+                    Case Is = "moyenne"
+                        Exit For
+                    Case Is = "grande"
+                        multiplicateur += 1
+                        Exit For
+                    Case Is = "imposante"
+                        multiplicateur += 2
+                        Exit For
+                    Case Is = "impressionnante"
+                        multiplicateur += 3
+                        Exit For
+                    Case Else
+                        Exit For
+                End Select
+            End If
+        Next
+        ' The order of traits matters here. "quadrupède" doubles the value and stops the loop, so
+        ' later traits are ignored. "actions limitées" sets the value to 0, and later
+        ' multiplications keep it at 0.
+        For i = 0 To liste_traits_arch.Count - 1 Step 1
+            If liste_traits_arch(i).Contains("quadrupède") = True Then
+                multiplicateur *= 2
+                Exit For
+            ElseIf liste_traits_arch(i).Contains("actions limitées") = True Then
+                multiplicateur = 0
+            ElseIf liste_traits_arch(i).Contains("vitesse surnaturelle") = True Then
+                variable_subdivisée_2 = Split(liste_traits_arch(i), "vitesse surnaturelle ")
+                Dim variable_subdivisée As Integer
+                ' The text after "vitesse surnaturelle " must be an integer, or CInt throws.
+                variable_subdivisée = CInt(variable_subdivisée_2(1))
+                multiplicateur *= variable_subdivisée
+            End If
+        Next
+        ' For example, a value of 3 shows as "3/6/9/18".
+        label_valeur_deplacements.Text = multiplicateur & "/" & multiplicateur * 2 & "/" & multiplicateur * 3 & "/" & multiplicateur * 6
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Weapons are separated by "/", alternatives by "||", and fields by ";". Each alternative
+    ''' needs at least four fields, or indexing throws. Empty input is returned unchanged.
+    ''' </summary>
+    Public Function affichage_arme(ByVal texte)
+        Dim i As Integer
+        Dim variable_echappée As String
+        Dim variable_subdivisée_1(), variable_subdivisée_2(), variable_subdivisée_3() As String
+
+        If Not texte.Equals("") Then
+            variable_subdivisée_1 = Split(CStr(texte), "/")
+            texte = ""
+            For i = 0 To variable_subdivisée_1.Count - 1 Step 1
+                If i > 0 Then
+                    texte &= ", "
+                End If
+                variable_subdivisée_2 = Split(variable_subdivisée_1(i), "||")
+                Dim j As Integer
+                For j = 0 To variable_subdivisée_2.Count - 1 Step 1
+                    If j > 0 Then
+                        texte &= " ou "
+                    End If
+                    variable_subdivisée_3 = Split(variable_subdivisée_2(j), ";")
+                    If Not variable_subdivisée_3(3).Equals("") Then
+                        variable_subdivisée_3(3) = " " & Replace(variable_subdivisée_3(3), "*", " ")
+                    End If
+                    variable_echappée = CStr(recalcul_degats_arch(variable_subdivisée_3(1), variable_subdivisée_3(2), variable_subdivisée_3(3)))
+                    texte &= variable_subdivisée_3(0) & variable_subdivisée_3(3) & " (" & variable_echappée & ")"
+
+                Next
+            Next
+            ' This capitalises every word, including the damage text.
+            texte = StrConv(CStr(texte), VbStrConv.ProperCase)
+        End If
+        Return texte
+    End Function
+End Class

@@ -1,0 +1,56 @@
+Partial Class outils_equipement
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBox_choix_arme As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_genre_arme As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_type_arme As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_groupe_arme As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox_mode_fa_arme As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mode_sa_arme As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_score_degats_arme As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox_signe_degats_arme As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_type_des_degats_arme As System.Windows.Forms.ComboBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_penetration_arme As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_autonomie_arme As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_rechargement_arme As System.Windows.Forms.ComboBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_poids_arme As System.Windows.Forms.TextBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_prix_arme As System.Windows.Forms.TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_modèle_arme As System.Windows.Forms.TextBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ListBox_attributs_arme As System.Windows.Forms.ListBox
+    Friend WithEvents bouton_ote_attribut As System.Windows.Forms.Button
+    Friend WithEvents bouton_ajout_attribut As System.Windows.Forms.Button
+    Friend WithEvents ComboBox_modif_bf_arme As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_mode_c As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox_filtres As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox_filtre_distance As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_cac As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_tronçonneuse As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_primitive As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_plasma As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_ms As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_laser As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_lanceur As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_lf As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_grenade As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_fusion As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_exotique As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_énergétique As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_décharge As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_bolt As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_tous As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_filtre_type_force As System.Windows.Forms.CheckBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents LineShape1 As Microsoft.VisualBasic.PowerPacks.LineShape
+End Class
