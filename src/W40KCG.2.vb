@@ -66,8 +66,8 @@ Partial Public Class W40KCG
         dico_jeu.Add("BC", "Black Crusade")
         dico_jeu.Add("OW", "Only War")
         Dim xmlpref As New XmlDocument
-        If File.Exists("Data\prefs.xml") Then
-            xmlpref.Load("Data\prefs.xml")
+        If File.Exists("Data/prefs.xml") Then
+            xmlpref.Load("Data/prefs.xml")
             Dim node_version As XmlNode = xmlpref.SelectSingleNode("//version")
             ' The minimum prefs version is 1. An older file only shows a warning, and loading goes
             ' on.
@@ -89,7 +89,7 @@ Partial Public Class W40KCG
 
                 ' Each game code maps to a folder, for example "Data\DH". A missing folder throws,
                 ' which ends the whole scan; extensions already added stay in the list.
-                Dim fichiers_xml As String() = System.IO.Directory.GetFileSystemEntries("Data\" & dico_jeu.Keys(j), "*.xml")
+                Dim fichiers_xml As String() = System.IO.Directory.GetFileSystemEntries("Data/" & dico_jeu.Keys(j), "*.xml")
                 For Each chemin As String In fichiers_xml
                     Dim xmld As New XmlDocument
                     xmld.Load(chemin)
@@ -363,7 +363,7 @@ Partial Public Class W40KCG
         liste_promotions_roguetrader.Clear()
         liste_talents_roguetrader.Clear()
         liste_techniques_psy_roguetrader.Clear()
-        liste_traits_darkheresy.Clear()
+        liste_traits_roguetrader.Clear()
         liste_trésors_familiaux_roguetrader.Clear()
         liste_troubles_roguetrader.Clear()
         liste_types_nom_roguetrader.Clear()
@@ -381,8 +381,8 @@ Partial Public Class W40KCG
         options_v3.Clear()
 
         Dim pref As New XmlDocument
-        If File.Exists("Data\prefs.xml") Then
-            pref.Load("Data\prefs.xml")
+        If File.Exists("Data/prefs.xml") Then
+            pref.Load("Data/prefs.xml")
             ' The element name comes from the lowercased game code, so "RT" reads option_rt
             ' elements.
             Dim nodes_options As XmlNodeList = pref.SelectNodes("//options/option_" & StrConv(params.jeu, VbStrConv.Lowercase))
@@ -399,7 +399,7 @@ Partial Public Class W40KCG
         Try
             ' If the game folder is missing or the worker is still busy, the exception is caught
             ' and no loading starts.
-            bgw_progressbar.RunWorkerAsync(System.IO.Directory.GetFileSystemEntries("Data\" & params.jeu & "\", "*.xml"))
+            bgw_progressbar.RunWorkerAsync(System.IO.Directory.GetFileSystemEntries("Data/" & params.jeu & "/", "*.xml"))
         Catch ex As Exception
 
         End Try

@@ -6,7 +6,7 @@ Partial Public Class W40KCG
 #Region "Chargement des fichiers xml"
 
     ''' <summary>
-    ''' Loads one data file into the lists of the current game (parametres.jeu). pourcent is the
+    ''' Loads one data file into the lists of the current game (params.jeu). pourcent is the
     ''' progress already reached before this file, and nb_fichiers_à_charger is the total number
     ''' of files, used to size this file's share of the bar. Returns True only when the whole
     ''' file was read. On False, entries added before the error stay in the lists.
@@ -22,7 +22,7 @@ Partial Public Class W40KCG
 
             Dim tab_temp() As String
 
-            tab_temp = Split(chemin_fichier, "\")
+            tab_temp = Split(chemin_fichier, "/")
             ' The file name is the part after the last backslash, or the whole path if there
             ' is none. It is used in messages and to build the provenance.
             nom_fichier = tab_temp(tab_temp.Count - 1)
@@ -69,7 +69,7 @@ Partial Public Class W40KCG
                                     ' of the category also reaches the "not found" message at
                                     ' the end. A game code not listed here leaves the class
                                     ' empty in the same way.
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             nom_classe = "W40KCG.accessoires_armes_darkheresy"
                                         Case "RT"
@@ -79,7 +79,7 @@ Partial Public Class W40KCG
                                         Case "BC"
                                             nom_classe = "W40KCG.base_avec_effet"
                                         Case "OW"
-                                            MsgBox("Liste des accessoires d'armes manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des accessoires d'armes manquante dans " & params.jeu)
                                     End Select
                                     ' One list is shared by all games for this category. It is
                                     ' assigned even when no class was chosen.
@@ -89,7 +89,7 @@ Partial Public Class W40KCG
                                     liste_à_remplir = liste_accessoires_de_chapitre_deathwatch
                                 Case "améliorations"
                                     nom_classe = "W40KCG.base_amélioration"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             liste_à_remplir = liste_améliorations_darkheresy
                                         Case "RT"
@@ -103,7 +103,7 @@ Partial Public Class W40KCG
                                             ' The same order holds for competences and talents.
                                             nom_classe = "W40KCG.améliorations_blackcrusade"
                                         Case "OW"
-                                            MsgBox("Liste des améliorations manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des améliorations manquante dans " & params.jeu)
                                     End Select
                                 Case "améliorations_armure"
                                     nom_classe = "W40KCG.améliorations_armure_blackcrusade"
@@ -112,7 +112,7 @@ Partial Public Class W40KCG
                                     nom_classe = "W40KCG.base_effet_index_roguetrader"
                                     liste_à_remplir = liste_appels_espace_roguetrader
                                 Case "archétypes"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "BC"
                                             nom_classe = "W40KCG.base_avec_effet_et_condition"
                                             liste_à_remplir = liste_archétypes_blackcrusade
@@ -121,7 +121,7 @@ Partial Public Class W40KCG
                                             liste_à_remplir = liste_archétypes_darkheresy
                                     End Select
                                 Case "armes"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             nom_classe = "W40KCG.armes_darkheresy"
                                             liste_à_remplir = liste_armes_darkheresy
@@ -135,10 +135,10 @@ Partial Public Class W40KCG
                                             nom_classe = "W40KCG.armes_blackcrusade"
                                             liste_à_remplir = liste_armes_blackcrusade
                                         Case "OW"
-                                            MsgBox("Liste des armes manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des armes manquante dans " & params.jeu)
                                     End Select
                                 Case "armures"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             nom_classe = "W40KCG.armures_darkheresy"
                                             liste_à_remplir = liste_armures_darkheresy
@@ -152,7 +152,7 @@ Partial Public Class W40KCG
                                             nom_classe = "W40KCG.armures_blackcrusade"
                                             liste_à_remplir = liste_armures_blackcrusade
                                         Case "OW"
-                                            MsgBox("Liste des armures manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des armures manquante dans " & params.jeu)
                                     End Select
                                 Case "assermentations"
                                     nom_classe = "W40KCG.base_effet_et_seuils"
@@ -168,7 +168,7 @@ Partial Public Class W40KCG
                                     liste_à_remplir = liste_branches_psychiques_roguetrader
                                 Case "capacités", "capacités_spéciales"
                                     nom_classe = "W40KCG.base_avec_effet"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "BC"
                                             liste_à_remplir = liste_capacités_blackcrusade
                                         Case "DW"
@@ -184,10 +184,10 @@ Partial Public Class W40KCG
                                     ' Compare Text only governs the Select Case and operator
                                     ' comparisons, so this test, and the .Equals tests further
                                     ' down, match the exact spelling only.
-                                    If parametres.jeu.Equals("DH") Then
+                                    If params.jeu.Equals("DH") Then
                                         nom_classe = "W40KCG.carrières_darkheresy"
                                         liste_à_remplir = liste_carrières_darkheresy
-                                    ElseIf parametres.jeu.Equals("RT") Then
+                                    ElseIf params.jeu.Equals("RT") Then
                                         nom_classe = "W40KCG.carrières_roguetrader"
                                         liste_à_remplir = liste_carrières_roguetrader
                                     End If
@@ -208,7 +208,7 @@ Partial Public Class W40KCG
                                     liste_à_remplir = liste_codes_de_conduite_personnel_deathwatch
                                 Case "competences"
                                     nom_classe = "W40KCG.base_competences"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             liste_à_remplir = liste_compétences_darkheresy
                                         Case "RT"
@@ -219,7 +219,7 @@ Partial Public Class W40KCG
                                             nom_classe = "W40KCG.base_competences_blackcrusade"
                                             liste_à_remplir = liste_compétences_blackcrusade
                                         Case "OW"
-                                            MsgBox("Liste des compétences manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des compétences manquante dans " & params.jeu)
                                     End Select
                                 Case "coordonnées"
                                     nom_classe = "W40KCG.coordonnées"
@@ -231,7 +231,7 @@ Partial Public Class W40KCG
                                     nom_classe = "W40KCG.base_avec_effet"
                                     liste_à_remplir = liste_defauts_armes_blackcrusade
                                 Case "disciplines"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             nom_classe = "W40KCG.base"
                                             liste_à_remplir = liste_disciplines_darkheresy
@@ -258,7 +258,7 @@ Partial Public Class W40KCG
                                     nom_classe = "W40KCG.base_effet_index_roguetrader"
                                     liste_à_remplir = liste_épreuves_roguetrader
                                 Case "equipements"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             nom_classe = "W40KCG.équipement_darkheresy"
                                             liste_à_remplir = liste_équipements_darkheresy
@@ -272,7 +272,7 @@ Partial Public Class W40KCG
                                             nom_classe = "W40KCG.équipement_blackcrusade"
                                             liste_à_remplir = liste_équipements_blackcrusade
                                         Case "OW"
-                                            MsgBox("Liste des équipements manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des équipements manquante dans " & params.jeu)
                                     End Select
                                 Case "extensions"
                                     ' Setting a class name keeps extensions entries out of the
@@ -300,7 +300,7 @@ Partial Public Class W40KCG
                                     liste_à_remplir = liste_honneurs_deathwatch
                                 Case "implants"
                                     nom_classe = "W40KCG.base_avec_effet"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             liste_à_remplir = liste_implants_darkheresy
                                         Case "RT"
@@ -310,7 +310,7 @@ Partial Public Class W40KCG
                                         Case "BC"
                                             liste_à_remplir = liste_implants_blackcrusade
                                         Case "OW"
-                                            MsgBox("Liste des implants manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des implants manquante dans " & params.jeu)
                                     End Select
                                 Case "klans_orks"
                                     nom_classe = "W40KCG.base_avec_effet"
@@ -340,7 +340,7 @@ Partial Public Class W40KCG
                                     nom_classe = "W40KCG.base_avec_effet_et_condition"
                                     liste_à_remplir = liste_modes_solo_deathwatch
                                 Case "mondes"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             nom_classe = "W40KCG.mondes_darkheresy"
                                             liste_à_remplir = liste_mondes_darkheresy
@@ -349,7 +349,7 @@ Partial Public Class W40KCG
                                             liste_à_remplir = liste_mondes_roguetrader
                                     End Select
                                 Case "motivations"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "BC"
                                             nom_classe = "W40KCG.base_avec_effet"
                                             liste_à_remplir = liste_motivations_blackcrusade
@@ -358,7 +358,7 @@ Partial Public Class W40KCG
                                             liste_à_remplir = liste_motivations_roguetrader
                                     End Select
                                 Case "mutations"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             nom_classe = "W40KCG.mutations_darkheresy"
                                             liste_à_remplir = liste_mutations_darkheresy
@@ -385,7 +385,7 @@ Partial Public Class W40KCG
                                     nom_classe = "W40KCG.postes_équipages_roguetrader"
                                     liste_à_remplir = liste_postes_équipages_roguetrader
                                 Case "pouvoirs", "techniques_psy"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             nom_classe = "W40KCG.pouvoirs_darkheresy"
                                             liste_à_remplir = liste_pouvoirs_darkheresy
@@ -399,21 +399,21 @@ Partial Public Class W40KCG
                                             nom_classe = "W40KCG.pouvoirs_blackcrusade"
                                             liste_à_remplir = liste_pouvoirs_blackcrusade
                                         Case "OW"
-                                            MsgBox("Liste des pouvoirs manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des pouvoirs manquante dans " & params.jeu)
                                     End Select
                                 Case "pouvoirs_exaltés"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             nom_classe = "W40KCG.pouvoirs_exaltés_darkheresy"
                                             liste_à_remplir = liste_pouvoirs_exaltés_darkheresy
                                         Case Else
-                                            MsgBox("Liste des pouvoirs exaltés manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des pouvoirs exaltés manquante dans " & params.jeu)
                                     End Select
                                 Case "pouvoirs_navigators"
                                     nom_classe = "W40KCG.Pouvoirs_navigators_roguetrader"
                                     liste_à_remplir = liste_pouvoirs_navigators_roguetrader
                                 Case "promotions"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             nom_classe = "W40KCG.promotions_personnage"
                                             liste_à_remplir = liste_promotions_darkheresy
@@ -444,7 +444,7 @@ Partial Public Class W40KCG
                                     liste_à_remplir = liste_systèmes_auxiliaires_armure_blackcrusade
                                 Case "talents"
                                     nom_classe = "W40KCG.base_talents"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             liste_à_remplir = liste_talents_darkheresy
                                         Case "RT"
@@ -455,7 +455,7 @@ Partial Public Class W40KCG
                                             nom_classe = "W40KCG.base_talents_blackcrusade"
                                             liste_à_remplir = liste_talents_blackcrusade
                                         Case "OW"
-                                            MsgBox("Liste des talents manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des talents manquante dans " & params.jeu)
                                     End Select
                                 Case "talents_de_foi"
                                     nom_classe = "W40KCG.talents_de_foi_darkheresy"
@@ -468,7 +468,7 @@ Partial Public Class W40KCG
                                     liste_à_remplir = liste_titres
                                 Case "traits"
                                     nom_classe = "W40KCG.base_traits"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             liste_à_remplir = liste_traits_darkheresy
                                         Case "RT"
@@ -478,7 +478,7 @@ Partial Public Class W40KCG
                                         Case "BC"
                                             liste_à_remplir = liste_traits_blackcrusade
                                         Case "OW"
-                                            MsgBox("Liste des traits manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des traits manquante dans " & params.jeu)
                                     End Select
                                 Case "transitions"
                                     nom_classe = "W40KCG.base_avec_effet_et_condition"
@@ -490,7 +490,7 @@ Partial Public Class W40KCG
                                     nom_classe = "W40KCG.base_effet_et_seuils"
                                     liste_à_remplir = liste_trésors_familiaux_roguetrader
                                 Case "troubles"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             nom_classe = "W40KCG.base_avec_effet"
                                             liste_à_remplir = liste_troubles_darkheresy
@@ -501,13 +501,13 @@ Partial Public Class W40KCG
                                             nom_classe = "W40KCG.base_avec_effet"
                                             liste_à_remplir = liste_troubles_roguetrader
                                         Case Else
-                                            MsgBox("Jeu manquant dans la liste des troubles : " & parametres.jeu)
+                                            MsgBox("Jeu manquant dans la liste des troubles : " & params.jeu)
                                     End Select
                                 Case "type_mondes"
                                     nom_classe = "W40KCG.type_mondes_darkheresy"
                                     liste_à_remplir = liste_type_mondes_darkheresy
                                 Case "types_nom"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             nom_classe = "W40KCG.types_nom_darkheresy"
                                             liste_à_remplir = liste_types_nom_darkheresy
@@ -518,9 +518,9 @@ Partial Public Class W40KCG
                                             nom_classe = "W40KCG.types_nom_deathwatch"
                                             liste_à_remplir = liste_types_nom_deathwatch
                                         Case "BC"
-                                            MsgBox("Liste des types de noms manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des types de noms manquante dans " & params.jeu)
                                         Case "OW"
-                                            MsgBox("Liste des types de noms manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des types de noms manquante dans " & params.jeu)
                                     End Select
                                 Case "types_vaisseaux"
                                     nom_classe = "W40KCG.types_vaisseaux"
@@ -529,7 +529,7 @@ Partial Public Class W40KCG
                                     nom_classe = "W40KCG.voie_origines_vaisseaux"
                                     liste_à_remplir = liste_voie_origines_vaisseaux
                                 Case "xp_vécues"
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
                                         Case "DH"
                                             nom_classe = "W40KCG.base_avec_effet_et_condition"
                                             liste_à_remplir = liste_xp_vécues_darkheresy
@@ -537,11 +537,11 @@ Partial Public Class W40KCG
                                             nom_classe = "W40KCG.base_avec_effet_et_condition"
                                             liste_à_remplir = liste_xp_vécues_roguetrader
                                         Case "DW"
-                                            MsgBox("Liste des expériences vécues manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des expériences vécues manquante dans " & params.jeu)
                                         Case "OW"
-                                            MsgBox("Liste des expériences vécues manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des expériences vécues manquante dans " & params.jeu)
                                         Case "OW"
-                                            MsgBox("Liste des expériences vécues manquante dans " & parametres.jeu)
+                                            MsgBox("Liste des expériences vécues manquante dans " & params.jeu)
                                     End Select
                                 ' An unmapped category leaves nom_classe empty. That sends it
                                 ' to the patch test below, and anything that is not "patch" is
@@ -594,7 +594,7 @@ Partial Public Class W40KCG
                                     ' example, "DH" and "Base - armes.xml" give "dhbase". A
                                     ' file name without " - " keeps its extension: "armes.xml"
                                     ' gives "dharmes.xml".
-                                    Dim dossier_fichier_xml As String = StrConv(parametres.jeu & tab_nom(0), vbLowerCase)
+                                    Dim dossier_fichier_xml As String = StrConv(params.jeu & tab_nom(0), vbLowerCase)
                                     Try
                                         ' provenance is set late bound, so a class without
                                         ' that member throws here. The local Try reports it
@@ -657,7 +657,7 @@ Partial Public Class W40KCG
                                     ' Patches are handled only for DH, and only for the three
                                     ' object types below. Anything else is reported and
                                     ' skipped.
-                                    Select Case parametres.jeu
+                                    Select Case params.jeu
 
                                         Case "DH"
 

@@ -18,7 +18,7 @@ Partial Public Class W40KCG
     ''' </summary>
     Dim reso_height As Integer = 0
     Dim reso_width As Integer = 0
-    Dim hauteur_max As Integer = 0
+    Public hauteur_max As Integer = 0
 
     Dim dico_jeu As New Dictionary(Of String, String)
     ''' <summary>
@@ -226,7 +226,7 @@ Partial Public Class W40KCG
 
     End Sub
 
-    Private Sub Blog_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Blog_Click(sender As System.Object, e As System.EventArgs) Handles blog.Click
         System.Diagnostics.Process.Start("http://projet-blog.example")
     End Sub
 
@@ -326,8 +326,8 @@ Partial Public Class W40KCG
     Private Sub GroupesDePJsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GroupesDePJsToolStripMenuItem.Click
         ' Same precondition as the other child tools: this form must be an MDI container before
         ' MdiParent is assigned.
-        outil_groupes.MdiParent = Me
-        outil_groupes.Show()
+        outils_voies_et_arch.MdiParent = Me
+        outils_voies_et_arch.Show()
     End Sub
 
     Private Sub ConversionDesPersosToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ConversionDesPersosToolStripMenuItem.Click

@@ -330,8 +330,8 @@ Public Class listes_v3
         Dim pdfTable As PdfPTable = Nothing
         Dim pdfTable2 As PdfPTable = Nothing
         ' Cells use 8 pt Helvetica; titles and headers use 10 pt bold.
-        Dim sousTitre As Font = New Font(iTextSharp.text.Font.FontFamily.HELVETICA, 8)
-        Dim leTitre As Font = New Font(iTextSharp.text.Font.FontFamily.HELVETICA, 10, iTextSharp.text.Font.BOLD)
+        Dim sousTitre As Font = New Font(iTextSharp.text.Font.HELVETICA, 8)
+        Dim leTitre As Font = New Font(iTextSharp.text.Font.HELVETICA, 10, iTextSharp.text.Font.BOLD)
         Dim droite_infos As iTextSharp.text.pdf.PdfPCell
 
         ' Ligne d'informations pour la liste    

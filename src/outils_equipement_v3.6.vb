@@ -82,11 +82,11 @@ Partial Public Class outils_equipement_v3
 
                         Dim condition = StrConv(ListBox_condition_armure.Items(i), VbStrConv.Lowercase)
                         ' REMPLACE " OU " PAR "||"
-                        condition = Replace(condition, " ou ", "||", , , 1)
+                        condition = Strings.Replace(condition, " ou ", "||", , , 1)
                         ' REMPLACE " ET " PAR "++"
-                        condition = Replace(condition, " et ", "++", , , 1)
+                        condition = Strings.Replace(condition, " et ", "++", , , 1)
 
-                        nouvelle_armure.condition &= Replace(condition, " : ", ";", , , 1)
+                        nouvelle_armure.condition &= Strings.Replace(condition, " : ", ";", , , 1)
                     Next
                 Case "BC"
                     nouvelle_armure.disponibilité = ComboBox_disponibilité_armure.Text
@@ -99,7 +99,7 @@ Partial Public Class outils_equipement_v3
                 Dim effet = StrConv(ListBox_effet_armure.Items(i), VbStrConv.Lowercase)
                 ' TRAITEMENT DES CARACTERISTIQUES NON-MULTPLIABLES
                 If effet.Contains("caractéristique non multipliable") Then
-                    effet = Replace(effet, "caractéristique non multipliable", "car;bonus_non_mult", , , 1)
+                    effet = Strings.Replace(effet, "caractéristique non multipliable", "car;bonus_non_mult", , , 1)
 
                     ' Displayed characteristic names (the values) are swapped for their keys, both
                     ' lowercased to match the lowercased effect.
@@ -107,31 +107,31 @@ Partial Public Class outils_equipement_v3
                         Dim carac As String = StrConv(kvp.Key, VbStrConv.Lowercase)
                         Dim carac_aff As String = StrConv(kvp.Value, VbStrConv.Lowercase)
                         If effet.Contains(carac_aff) Then
-                            effet = Replace(effet, carac_aff, carac, , , 1)
+                            effet = Strings.Replace(effet, carac_aff, carac, , , 1)
                         End If
                     Next
                     ' TRAITEMENT DES CARACTERISTIQUES MULTIPLIABLES
                 ElseIf effet.Contains("caractéristique") Then
-                    effet = Replace(effet, "caractéristique", "car", , , 1)
+                    effet = Strings.Replace(effet, "caractéristique", "car", , , 1)
                     ' Changement des caracs
                     For Each kvp As KeyValuePair(Of String, String) In W40KCG.dico_caractéristiques_testables
                         Dim carac As String = StrConv(kvp.Key, VbStrConv.Lowercase)
                         Dim carac_aff As String = StrConv(kvp.Value, VbStrConv.Lowercase)
                         If effet.Contains(carac_aff) Then
-                            effet = Replace(effet, carac_aff, carac, , , 1)
+                            effet = Strings.Replace(effet, carac_aff, carac, , , 1)
                         End If
                     Next
                 ElseIf effet.Contains("compétence") Then
-                    effet = Replace(effet, "compétence", "comp", , , 1)
+                    effet = Strings.Replace(effet, "compétence", "comp", , , 1)
                 End If
 
                 ' For a note, only "note : " becomes "note;" and any other " : " in the text stays
                 ' as typed. Other effects turn every " : " into ";", e.g. "comp esquive : 10"
                 ' becomes "comp esquive;10".
                 If effet.StartsWith("note :") Then
-                    nouvelle_armure.effet &= Replace(effet, "note : ", "note;", , , 1)
+                    nouvelle_armure.effet &= Strings.Replace(effet, "note : ", "note;", , , 1)
                 Else
-                    nouvelle_armure.effet &= Replace(effet, " : ", ";", , , 1)
+                    nouvelle_armure.effet &= Strings.Replace(effet, " : ", ";", , , 1)
                 End If
             Next
 
@@ -167,13 +167,13 @@ Partial Public Class outils_equipement_v3
                 Dim aliste_des_objets = Nothing
                 Select Case params.jeu
                     Case "DH"
-                        aliste_des_objets = liste_armures_darkheresy
+                        aliste_des_objets = W40KCG.liste_armures_darkheresy
                     Case "RT"
-                        aliste_des_objets = liste_armures_roguetrader
+                        aliste_des_objets = W40KCG.liste_armures_roguetrader
                     Case "DW"
-                        aliste_des_objets = liste_armures_deathwatch
+                        aliste_des_objets = W40KCG.liste_armures_deathwatch
                     Case "BC"
-                        aliste_des_objets = liste_armures_blackcrusade
+                        aliste_des_objets = W40KCG.liste_armures_blackcrusade
                     Case "OW"
 
                 End Select

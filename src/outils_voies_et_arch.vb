@@ -194,60 +194,60 @@ Public Class outils_voies_et_arch
 
         'pour la voie des origines, on va prendre toutes les données 
         'pour créer nos label
-        For i As Integer = 0 To W40KCG.tableau_monde.Count - 1
+        For i As Integer = 0 To W40KCG.liste_mondes_roguetrader.Count - 1
             ' The world index is used whole as the key suffix; the other categories split their
             ' index on ";".
-            If liste_des_labels_voie_origine.ContainsKey("monde-origine;" & CStr(W40KCG.tableau_monde(i).index_voie_origine)) Then
+            If liste_des_labels_voie_origine.ContainsKey("monde-origine;" & CStr(W40KCG.liste_mondes_roguetrader(i).index)) Then
                 ' Several entries can share a box. Their names are joined with "/", which is shown
                 ' as " ou " on the label.
-                liste_des_labels_voie_origine("monde-origine;" & W40KCG.tableau_monde(i).index_voie_origine) &= "/" & W40KCG.tableau_monde(i).nom
+                liste_des_labels_voie_origine("monde-origine;" & W40KCG.liste_mondes_roguetrader(i).index) &= "/" & W40KCG.liste_mondes_roguetrader(i).nom
             Else
-                liste_des_labels_voie_origine.Add("monde-origine;" & W40KCG.tableau_monde(i).index_voie_origine, W40KCG.tableau_monde(i).nom)
+                liste_des_labels_voie_origine.Add("monde-origine;" & W40KCG.liste_mondes_roguetrader(i).index, W40KCG.liste_mondes_roguetrader(i).nom)
             End If
         Next
 
-        For i As Integer = 0 To W40KCG.tableau_héritage.Count - 1
+        For i As Integer = 0 To W40KCG.liste_héritages_roguetrader.Count - 1
             ' One entry can sit in several columns. For example, an index of "2;3" puts its name
             ' in both "héritage;2" and "héritage;3".
-            Dim index_separe As String() = Split(W40KCG.tableau_héritage(i).index, ";")
+            Dim index_separe As String() = Split(W40KCG.liste_héritages_roguetrader(i).index, ";")
             For k As Integer = 0 To index_separe.Count - 1
                 If liste_des_labels_voie_origine.ContainsKey("héritage;" & index_separe(k)) Then
-                    liste_des_labels_voie_origine("héritage;" & index_separe(k)) &= "/" & W40KCG.tableau_héritage(i).nom
+                    liste_des_labels_voie_origine("héritage;" & index_separe(k)) &= "/" & W40KCG.liste_héritages_roguetrader(i).nom
                 Else
-                    liste_des_labels_voie_origine.Add("héritage;" & index_separe(k), W40KCG.tableau_héritage(i).nom)
+                    liste_des_labels_voie_origine.Add("héritage;" & index_separe(k), W40KCG.liste_héritages_roguetrader(i).nom)
                 End If
             Next
         Next
 
-        For i As Integer = 0 To W40KCG.tableau_appels_espace.Count - 1
-            Dim index_separe As String() = Split(W40KCG.tableau_appels_espace(i).index, ";")
+        For i As Integer = 0 To W40KCG.liste_appels_espace_roguetrader.Count - 1
+            Dim index_separe As String() = Split(W40KCG.liste_appels_espace_roguetrader(i).index, ";")
             For k As Integer = 0 To index_separe.Count - 1
                 If liste_des_labels_voie_origine.ContainsKey("appel_espace;" & index_separe(k)) Then
-                    liste_des_labels_voie_origine("appel_espace;" & index_separe(k)) &= "/" & W40KCG.tableau_appels_espace(i).nom
+                    liste_des_labels_voie_origine("appel_espace;" & index_separe(k)) &= "/" & W40KCG.liste_appels_espace_roguetrader(i).nom
                 Else
-                    liste_des_labels_voie_origine.Add("appel_espace;" & index_separe(k), W40KCG.tableau_appels_espace(i).nom)
+                    liste_des_labels_voie_origine.Add("appel_espace;" & index_separe(k), W40KCG.liste_appels_espace_roguetrader(i).nom)
                 End If
             Next
         Next
 
-        For i As Integer = 0 To W40KCG.tableau_épreuves.Count - 1
-            Dim index_separe As String() = Split(W40KCG.tableau_épreuves(i).index, ";")
+        For i As Integer = 0 To W40KCG.liste_épreuves_roguetrader.Count - 1
+            Dim index_separe As String() = Split(W40KCG.liste_épreuves_roguetrader(i).index, ";")
             For k As Integer = 0 To index_separe.Count - 1
                 If liste_des_labels_voie_origine.ContainsKey("épreuves;" & index_separe(k)) Then
-                    liste_des_labels_voie_origine("épreuves;" & index_separe(k)) &= "/" & W40KCG.tableau_épreuves(i).nom
+                    liste_des_labels_voie_origine("épreuves;" & index_separe(k)) &= "/" & W40KCG.liste_épreuves_roguetrader(i).nom
                 Else
-                    liste_des_labels_voie_origine.Add("épreuves;" & index_separe(k), W40KCG.tableau_épreuves(i).nom)
+                    liste_des_labels_voie_origine.Add("épreuves;" & index_separe(k), W40KCG.liste_épreuves_roguetrader(i).nom)
                 End If
             Next
         Next
 
-        For i As Integer = 0 To W40KCG.tableau_motivations.Count - 1
-            Dim index_separe As String() = Split(W40KCG.tableau_motivations(i).index, ";")
+        For i As Integer = 0 To W40KCG.liste_motivations_roguetrader.Count - 1
+            Dim index_separe As String() = Split(W40KCG.liste_motivations_roguetrader(i).index, ";")
             For k As Integer = 0 To index_separe.Count - 1
                 If liste_des_labels_voie_origine.ContainsKey("motivations;" & index_separe(k)) Then
-                    liste_des_labels_voie_origine("motivations;" & index_separe(k)) &= "/" & W40KCG.tableau_motivations(i).nom
+                    liste_des_labels_voie_origine("motivations;" & index_separe(k)) &= "/" & W40KCG.liste_motivations_roguetrader(i).nom
                 Else
-                    liste_des_labels_voie_origine.Add("motivations;" & index_separe(k), W40KCG.tableau_motivations(i).nom)
+                    liste_des_labels_voie_origine.Add("motivations;" & index_separe(k), W40KCG.liste_motivations_roguetrader(i).nom)
                 End If
             Next
         Next
@@ -345,7 +345,7 @@ Public Class outils_voies_et_arch
                 If Not liste_persos(perso).monde.Equals("?") Then
                     ' reverse_tableau_monde turns the saved name into a position in tableau_monde.
                     ' The colouring then covers every column listed in that entry's index.
-                    Dim cases_a_colorier As String() = Split(W40KCG.tableau_monde(W40KCG.reverse_tableau_monde(Me.liste_persos(perso).monde)).index_voie_origine, ";")
+                    Dim cases_a_colorier As String() = Split(Récupère_élément_par_param(W40KCG.liste_mondes_roguetrader, Me.liste_persos(perso).monde, "nom").index, ";")
                     For k As Integer = 0 To cases_a_colorier.Count - 1
                         Dim m As Integer = 0
                         ' On Exit For, m holds the position of the matching key, which is used
@@ -362,7 +362,7 @@ Public Class outils_voies_et_arch
 
                 'pour refaire le tableau d'héritage
                 If Not liste_persos(perso).héritage.Equals("?") Then
-                    Dim cases_a_colorier As String() = Split(W40KCG.tableau_héritage(W40KCG.reverse_tableau_héritage(Me.liste_persos(perso).héritage)).index, ";")
+                    Dim cases_a_colorier As String() = Split(Récupère_élément_par_param(W40KCG.liste_héritages_roguetrader, Me.liste_persos(perso).héritage, "nom").index, ";")
                     For k As Integer = 0 To cases_a_colorier.Count - 1
                         Dim m As Integer = 0
                         For m = 0 To Me.liste_des_labels_voie_origine.Count - 1
@@ -375,7 +375,7 @@ Public Class outils_voies_et_arch
                 End If
                 'pour refaire l'appel_de_l'espace
                 If Not liste_persos(perso).appel_espace.Equals("?") Then
-                    Dim cases_a_colorier As String() = Split(W40KCG.tableau_appels_espace(W40KCG.reverse_tableau_appels_espace(Me.liste_persos(perso).appel_espace)).index, ";")
+                    Dim cases_a_colorier As String() = Split(Récupère_élément_par_param(W40KCG.liste_appels_espace_roguetrader, Me.liste_persos(perso).appel_espace, "nom").index, ";")
                     For k As Integer = 0 To cases_a_colorier.Count - 1
                         Dim m As Integer = 0
                         For m = 0 To Me.liste_des_labels_voie_origine.Count - 1
@@ -388,7 +388,7 @@ Public Class outils_voies_et_arch
                 End If
                 'pour refaire les épreuves
                 If Not liste_persos(perso).épreuve.Equals("?") Then
-                    Dim cases_a_colorier As String() = Split(W40KCG.tableau_épreuves(W40KCG.reverse_tableau_épreuves(Me.liste_persos(perso).épreuve)).index, ";")
+                    Dim cases_a_colorier As String() = Split(Récupère_élément_par_param(W40KCG.liste_épreuves_roguetrader, Me.liste_persos(perso).épreuve, "nom").index, ";")
                     For k As Integer = 0 To cases_a_colorier.Count - 1
                         Dim m As Integer = 0
                         For m = 0 To Me.liste_des_labels_voie_origine.Count - 1
@@ -401,7 +401,7 @@ Public Class outils_voies_et_arch
                 End If
                 'pour refaire les motivations
                 If Not liste_persos(perso).motivation.Equals("?") Then
-                    Dim cases_a_colorier As String() = Split(W40KCG.tableau_motivations(W40KCG.reverse_tableau_motivations(Me.liste_persos(perso).motivation)).index, ";")
+                    Dim cases_a_colorier As String() = Split(Récupère_élément_par_param(W40KCG.liste_motivations_roguetrader, Me.liste_persos(perso).motivation, "nom").index, ";")
                     For k As Integer = 0 To cases_a_colorier.Count - 1
                         Dim m As Integer = 0
                         For m = 0 To Me.liste_des_labels_voie_origine.Count - 1
@@ -431,8 +431,8 @@ Public Class outils_voies_et_arch
                 Case "monde-origine"
                     'on recherche tous les mondes qui ont cet index_voie_origine et 
                     'l'index est contenu dans la case sender.name
-                    For i As Integer = 0 To W40KCG.tableau_monde.Count - 1
-                        Dim cases_monde As String() = Split(W40KCG.tableau_monde(i).index_voie_origine, ";")
+                    For i As Integer = 0 To W40KCG.liste_mondes_roguetrader.Count - 1
+                        Dim cases_monde As String() = Split(W40KCG.liste_mondes_roguetrader(i).index, ";")
                         For k As Integer = 0 To cases_monde.Count - 1
                             ' Both sides go through CInt, so the columns are compared as numbers,
                             ' not as text.
@@ -440,11 +440,11 @@ Public Class outils_voies_et_arch
                                 ' The tooltip lists each entry that shares this box, followed by
                                 ' the ticked characters who chose it, with a blank line between
                                 ' entries. An entry that nobody chose still appears.
-                                texte_recapitulatif = texte_recapitulatif & StrConv(W40KCG.tableau_monde(i).nom, vbProperCase) & vbNewLine
+                                texte_recapitulatif = texte_recapitulatif & StrConv(W40KCG.liste_mondes_roguetrader(i).nom, vbProperCase) & vbNewLine
                                 For j As Integer = 0 To Me.dico_persos_gardés.Count - 1
                                     'on vérifie que le perso est gardé et a bien cette réincarnation
                                     If Me.dico_persos_gardés.Values(j).Equals(True) _
-                                    AndAlso Me.liste_persos(Me.dico_persos_gardés.Keys(j)).monde.Equals(W40KCG.tableau_monde(i).nom) Then
+                                    AndAlso Me.liste_persos(Me.dico_persos_gardés.Keys(j)).monde.Equals(W40KCG.liste_mondes_roguetrader(i).nom) Then
                                         texte_recapitulatif = texte_recapitulatif & StrConv(Me.liste_persos(Me.dico_persos_gardés.Keys(j)).nom & ", " & liste_persos(Me.dico_persos_gardés.Keys(j)).carrière, vbProperCase) & vbNewLine
                                     End If
                                 Next
@@ -453,15 +453,15 @@ Public Class outils_voies_et_arch
                         Next
                     Next
                 Case "héritage"
-                    For i As Integer = 0 To W40KCG.tableau_héritage.Count - 1
-                        Dim cases_héritage As String() = Split(W40KCG.tableau_héritage(i).index, ";")
+                    For i As Integer = 0 To W40KCG.liste_héritages_roguetrader.Count - 1
+                        Dim cases_héritage As String() = Split(W40KCG.liste_héritages_roguetrader(i).index, ";")
                         For k As Integer = 0 To cases_héritage.Count - 1
                             If CInt(cases_héritage(k)).Equals(CInt(cases(1))) Then
-                                texte_recapitulatif = texte_recapitulatif & StrConv(W40KCG.tableau_héritage(i).nom, vbProperCase) & vbNewLine
+                                texte_recapitulatif = texte_recapitulatif & StrConv(W40KCG.liste_héritages_roguetrader(i).nom, vbProperCase) & vbNewLine
                                 For j As Integer = 0 To Me.dico_persos_gardés.Count - 1
                                     'on vérifie que le perso est gardé et a bien cet héritage
                                     If Me.dico_persos_gardés.Values(j).Equals(True) _
-                                    AndAlso Me.liste_persos(Me.dico_persos_gardés.Keys(j)).héritage.Equals(W40KCG.tableau_héritage(i).nom) Then
+                                    AndAlso Me.liste_persos(Me.dico_persos_gardés.Keys(j)).héritage.Equals(W40KCG.liste_héritages_roguetrader(i).nom) Then
                                         texte_recapitulatif = texte_recapitulatif & StrConv(Me.liste_persos(Me.dico_persos_gardés.Keys(j)).nom & ", " & liste_persos(Me.dico_persos_gardés.Keys(j)).carrière, vbProperCase) & vbNewLine
                                     End If
                                 Next
@@ -470,15 +470,15 @@ Public Class outils_voies_et_arch
                         Next
                     Next
                 Case "appel_espace"
-                    For i As Integer = 0 To W40KCG.tableau_appels_espace.Count - 1
-                        Dim cases_appels_espace As String() = Split(W40KCG.tableau_appels_espace(i).index, ";")
+                    For i As Integer = 0 To W40KCG.liste_appels_espace_roguetrader.Count - 1
+                        Dim cases_appels_espace As String() = Split(W40KCG.liste_appels_espace_roguetrader(i).index, ";")
                         For k As Integer = 0 To cases_appels_espace.Count - 1
                             If CInt(cases_appels_espace(k)).Equals(CInt(cases(1))) Then
-                                texte_recapitulatif = texte_recapitulatif & StrConv(W40KCG.tableau_appels_espace(i).nom, vbProperCase) & vbNewLine
+                                texte_recapitulatif = texte_recapitulatif & StrConv(W40KCG.liste_appels_espace_roguetrader(i).nom, vbProperCase) & vbNewLine
                                 For j As Integer = 0 To Me.dico_persos_gardés.Count - 1
                                     'on vérifie que le perso est gardé et a bien cet appel de l'espace
                                     If Me.dico_persos_gardés.Values(j).Equals(True) _
-                                    AndAlso Me.liste_persos(Me.dico_persos_gardés.Keys(j)).appel_espace.Equals(W40KCG.tableau_appels_espace(i).nom) Then
+                                    AndAlso Me.liste_persos(Me.dico_persos_gardés.Keys(j)).appel_espace.Equals(W40KCG.liste_appels_espace_roguetrader(i).nom) Then
                                         texte_recapitulatif = texte_recapitulatif & StrConv(Me.liste_persos(Me.dico_persos_gardés.Keys(j)).nom & ", " & liste_persos(Me.dico_persos_gardés.Keys(j)).carrière, vbProperCase) & vbNewLine
                                     End If
                                 Next
@@ -487,15 +487,15 @@ Public Class outils_voies_et_arch
                         Next
                     Next
                 Case "épreuves"
-                    For i As Integer = 0 To W40KCG.tableau_épreuves.Count - 1
-                        Dim cases_épreuves As String() = Split(W40KCG.tableau_épreuves(i).index, ";")
+                    For i As Integer = 0 To W40KCG.liste_épreuves_roguetrader.Count - 1
+                        Dim cases_épreuves As String() = Split(W40KCG.liste_épreuves_roguetrader(i).index, ";")
                         For k As Integer = 0 To cases_épreuves.Count - 1
                             If CInt(cases_épreuves(k)).Equals(CInt(cases(1))) Then
-                                texte_recapitulatif = texte_recapitulatif & StrConv(W40KCG.tableau_épreuves(i).nom, vbProperCase) & vbNewLine
+                                texte_recapitulatif = texte_recapitulatif & StrConv(W40KCG.liste_épreuves_roguetrader(i).nom, vbProperCase) & vbNewLine
                                 For j As Integer = 0 To Me.dico_persos_gardés.Count - 1
                                     'on vérifie que le perso est gardé et a bien cette épreuve
                                     If Me.dico_persos_gardés.Values(j).Equals(True) _
-                                    AndAlso Me.liste_persos(Me.dico_persos_gardés.Keys(j)).épreuve.Equals(W40KCG.tableau_épreuves(i).nom) Then
+                                    AndAlso Me.liste_persos(Me.dico_persos_gardés.Keys(j)).épreuve.Equals(W40KCG.liste_épreuves_roguetrader(i).nom) Then
                                         texte_recapitulatif = texte_recapitulatif & StrConv(Me.liste_persos(Me.dico_persos_gardés.Keys(j)).nom & ", " & liste_persos(Me.dico_persos_gardés.Keys(j)).carrière, vbProperCase) & vbNewLine
                                     End If
                                 Next
@@ -504,15 +504,15 @@ Public Class outils_voies_et_arch
                         Next
                     Next
                 Case "motivations"
-                    For i As Integer = 0 To W40KCG.tableau_motivations.Count - 1
-                        Dim cases_motivations As String() = Split(W40KCG.tableau_motivations(i).index, ";")
+                    For i As Integer = 0 To W40KCG.liste_motivations_roguetrader.Count - 1
+                        Dim cases_motivations As String() = Split(W40KCG.liste_motivations_roguetrader(i).index, ";")
                         For k As Integer = 0 To cases_motivations.Count - 1
                             If CInt(cases_motivations(k)).Equals(CInt(cases(1))) Then
-                                texte_recapitulatif = texte_recapitulatif & StrConv(W40KCG.tableau_motivations(i).nom, vbProperCase) & vbNewLine
+                                texte_recapitulatif = texte_recapitulatif & StrConv(W40KCG.liste_motivations_roguetrader(i).nom, vbProperCase) & vbNewLine
                                 For j As Integer = 0 To Me.dico_persos_gardés.Count - 1
                                     'on vérifie que le perso est gardé et a bien cette motivation
                                     If Me.dico_persos_gardés.Values(j).Equals(True) _
-                                    AndAlso Me.liste_persos(Me.dico_persos_gardés.Keys(j)).motivation.Equals(W40KCG.tableau_motivations(i).nom) Then
+                                    AndAlso Me.liste_persos(Me.dico_persos_gardés.Keys(j)).motivation.Equals(W40KCG.liste_motivations_roguetrader(i).nom) Then
                                         texte_recapitulatif = texte_recapitulatif & StrConv(Me.liste_persos(Me.dico_persos_gardés.Keys(j)).nom & ", " & liste_persos(Me.dico_persos_gardés.Keys(j)).carrière, vbProperCase) & vbNewLine
                                     End If
                                 Next
