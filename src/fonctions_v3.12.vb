@@ -269,6 +269,65 @@ Partial Module fonctions_v3
         MsgBox(String.Format("Personnage sauvegardé sous {0}", fichier_final))
     End Sub
 
+    ''' <summary>
+    ''' lit un personnage sauvegardé par Sauvegarder_perso : l'inverse de la sauvegarde
+    ''' </summary>
+    ''' <param name="fichier">chemin du fichier (Data/persos/nom.jeu)</param>
+    ''' <returns>un personnage de la classe du jeu en cours, avec les seules valeurs du fichier</returns>
+    Public Function Lire_perso(ByVal fichier As String) As Object
+        Dim classe As String = ""
+        Select Case params.jeu
+            Case "DH"
+                classe = "W40KCG.personnage_darkheresy"
+            Case "RT"
+                classe = "W40KCG.Personnage_roguetrader"
+            Case "DW"
+                classe = "W40KCG.personnage_deathwatch"
+            Case "BC"
+                classe = "W40KCG.personnage_blackcrusade"
+        End Select
+        Dim perso As Object = Reflection.Assembly.GetExecutingAssembly.CreateInstance(classe)
+        Dim xmlfile As New XmlDocument
+        xmlfile.Load(fichier)
+        For Each noeud As XmlElement In xmlfile.DocumentElement.ChildNodes.OfType(Of XmlElement)()
+            Remplir_propriété(perso, noeud)
+        Next
+        Return perso
+    End Function
+
+    ''' <summary>
+    ''' donne à la propriété nommée par le noeud (sans tenir compte de la casse, la sauvegarde
+    ''' l'écrit en minuscules) la valeur, la liste ou le dictionnaire que le noeud contient
+    ''' </summary>
+    Private Sub Remplir_propriété(ByVal objet As Object, ByVal noeud As XmlElement)
+        Dim prop As Reflection.PropertyInfo = objet.GetType.GetProperty(noeud.Name, Reflection.BindingFlags.IgnoreCase Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
+        If prop Is Nothing OrElse Not prop.CanWrite Then Exit Sub
+        Dim type_prop As Type = prop.PropertyType
+        If Not type_prop.IsGenericType Then
+            prop.SetValue(objet, Convert.ChangeType(noeud.GetAttribute("valeur"), type_prop), Nothing)
+            Exit Sub
+        End If
+        Dim valeur As Object = Activator.CreateInstance(type_prop)
+        Dim types() As Type = type_prop.GetGenericArguments
+        For Each élément As XmlElement In noeud.ChildNodes.OfType(Of XmlElement)()
+            If types.Count = 2 Then
+                valeur.Add(Convert.ChangeType(élément.GetAttribute("clef"), types(0)), Convert.ChangeType(élément.GetAttribute("valeur"), types(1)))
+            ElseIf types(0) Is GetType(String) Then
+                valeur.Add(élément.GetAttribute("valeur"))
+            Else
+                Dim item As Object = Activator.CreateInstance(types(0))
+                For Each attribut As XmlAttribute In élément.Attributes
+                    Dim prop_item As Reflection.PropertyInfo = types(0).GetProperty(attribut.Name, Reflection.BindingFlags.IgnoreCase Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
+                    If prop_item IsNot Nothing AndAlso prop_item.CanWrite Then prop_item.SetValue(item, Convert.ChangeType(attribut.Value, prop_item.PropertyType), Nothing)
+                Next
+                For Each sous_liste As XmlElement In élément.ChildNodes.OfType(Of XmlElement)()
+                    Remplir_propriété(item, sous_liste)
+                Next
+                valeur.Add(item)
+            End If
+        Next
+        prop.SetValue(objet, valeur, Nothing)
+    End Sub
 #End Region
 #Region " != OK   pas utile"
 
