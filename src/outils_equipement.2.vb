@@ -120,6 +120,9 @@ Partial Public Class outils_equipement
 
         'Vidage de la combobox
         choix.liste_choix.Clear()
+        For Each attribut_arme In W40KCG.liste_attributs_armes_v3
+            choix.liste_choix.Add("attribut;" & attribut_arme.nom)
+        Next
 
         ' The dialog is only shown when there is at least one entry to offer.
         If choix.liste_choix.Count > 0 Then
