@@ -117,6 +117,7 @@ Partial Public Class outils_equipement_v3
             Select Case params.jeu
                 Case "DH", "RT"
                     nouvelle_arme.disponibilité = ComboBox_disponibilité_arme.Text
+                    If params.jeu.Equals("DH") Then nouvelle_arme.prix = Val(TextBox_prix_arme.Text) Else nouvelle_arme.modèle = TextBox_modèle_arme.Text
                 Case "DW"
                     ' A non-numeric requisition is replaced by 0 in the box itself before
                     ' being stored.

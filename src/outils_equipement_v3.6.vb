@@ -60,6 +60,7 @@ Partial Public Class outils_equipement_v3
             Select Case params.jeu
                 Case "DH"
                     nouvelle_armure.disponibilité = ComboBox_disponibilité_armure.Text
+                    nouvelle_armure.prix = Val(TextBox_prix_armure.Text)
                 Case "RT"
                     nouvelle_armure.disponibilité = ComboBox_disponibilité_armure.Text
                 Case "DW"
