@@ -281,13 +281,19 @@ Partial Public Class W40KCG
     End Sub
 
     ''' <summary>
-    ''' One handler serves nine menu items. Each click creates a new non-modal listes_v3 that is not
+    ''' One handler serves fifteen menu items. Each click creates a new non-modal listes_v3 that is not
     ''' an MDI child, so several list windows can be open side by side.
     ''' </summary>
-    Private Sub ListesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ListeDesPromotionsToolStripMenuItem.Click, ListeDesExperiencesVécuesToolStripMenuItem.Click, ListeDesCarrieresToolStripMenuItem.Click, TalentsDeVirtuoseToolStripMenuItem.Click, PouvoirsPsychiquesExaltésToolStripMenuItem.Click, MaîtrisesDeCompétencesToolStripMenuItem.Click, HistoriquesToolStripMenuItem.Click, CarrièresExaltéesToolStripMenuItem.Click, ModesEscouadeToolStripMenuItem.Click
+    Private Sub ListesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ListeDesPromotionsToolStripMenuItem.Click, ListeDesExperiencesVécuesToolStripMenuItem.Click, ListeDesCarrieresToolStripMenuItem.Click, TalentsDeVirtuoseToolStripMenuItem.Click, PouvoirsPsychiquesExaltésToolStripMenuItem.Click, MaîtrisesDeCompétencesToolStripMenuItem.Click, HistoriquesToolStripMenuItem.Click, CarrièresExaltéesToolStripMenuItem.Click, ModesEscouadeToolStripMenuItem.Click, ListeDesTalentsToolStripMenuItem.Click, ListeDesCompetencesToolStripMenuItem.Click, PouvoirsPsychiquesToolStripMenuItem.Click, ListeDesTraitsToolStripMenuItem.Click, ArmesToolStripMenuItem.Click, ArmuresToolStripMenuItem.Click
 
         Dim tableau As New listes_v3(sender)
         tableau.Show()
+
+    End Sub
+
+    Private Sub AutresToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AutresToolStripMenuItem.Click
+
+        MsgBox("A venir ultérieurement")
 
     End Sub
 
