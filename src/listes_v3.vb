@@ -286,7 +286,8 @@ Public Class listes_v3
                 lecteurPDF_original = New PdfReader("Data/RT/RT_feuille_notes_officielle.pdf")
         End Select
         'Création du fichier temporaire (titre)
-        Dim sorTitre As New PdfStamper(lecteurPDF_original, New FileStream("Data/persos/liste_des_" & le_nom_fichier & "_temp.pdf", FileMode.Create, FileAccess.Write))
+        Dim fluxTitre As New FileStream("Data/persos/liste_des_" & le_nom_fichier & "_temp.pdf", FileMode.Create, FileAccess.Write)
+        Dim sorTitre As New PdfStamper(lecteurPDF_original, fluxTitre)
         Dim remplisseurTitre As AcroFields = sorTitre.AcroFields
         ' Fills the sheet's "titre" field, e.g. "Liste des talents". A sheet without that field
         ' gets no title.
@@ -297,6 +298,7 @@ Public Class listes_v3
         sorTitre.FormFlattening = True
         ' Closing writes the temp file; it must be complete before it is reopened below.
         sorTitre.Close()
+        fluxTitre.Close()
 
         'Lecture de la feuille de personnge originale
         lecteurPDF_original = New PdfReader("Data/persos/liste_des_" & le_nom_fichier & "_temp.pdf")
@@ -317,7 +319,8 @@ Public Class listes_v3
             Case "RT"
                 doc = New Document(lecteurPDF_original.GetPageSize(1), 25, 25, 75, 40)
         End Select
-        Dim pdfTableauWrite As PdfWriter = PdfWriter.GetInstance(doc, New FileStream("Data/persos/liste_des_" & le_nom_fichier & "_tableau.pdf", FileMode.Create, FileAccess.Write))
+        Dim fluxTableau As New FileStream("Data/persos/liste_des_" & le_nom_fichier & "_tableau.pdf", FileMode.Create, FileAccess.Write)
+        Dim pdfTableauWrite As PdfWriter = PdfWriter.GetInstance(doc, fluxTableau)
         doc.Open()
 
         'Ajout du template en fond
@@ -1095,13 +1098,15 @@ Public Class listes_v3
         End If
         ' Closing writes the table file; this must come before it is read back below.
         doc.Close()
+        fluxTableau.Close()
 
         'Création du fichier définitif
         Dim lecteurPDF_tableau As New PdfReader("Data/persos/liste_des_" & le_nom_fichier & "_tableau.pdf")
         ' Only direct-content templates are drawn into doc2, so these margins move nothing; only
         ' the page size matters.
         Dim doc2 As New Document(lecteurPDF_original.GetPageSize(1), 30, 30, 75, 10)
-        Dim sor As PdfWriter = PdfWriter.GetInstance(doc2, New FileStream("Data/persos/liste_des_" & le_nom_fichier & "_" & params.jeu & ".pdf", FileMode.Create, FileAccess.Write))
+        Dim flux As New FileStream("Data/persos/liste_des_" & le_nom_fichier & "_" & params.jeu & ".pdf", FileMode.Create, FileAccess.Write)
+        Dim sor As PdfWriter = PdfWriter.GetInstance(doc2, flux)
         doc2.Open()
 
 
@@ -1116,6 +1121,7 @@ Public Class listes_v3
         Next
 
         doc2.Close()
+        flux.Close()
 
         'Suppresion des fichiers temporaires
         File.Delete("Data/persos/liste_des_" & le_nom_fichier & "_temp.pdf")
