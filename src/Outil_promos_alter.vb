@@ -223,8 +223,6 @@ Public Class Outil_promos_alter
         ' The selected game decides which career list and which promotion list the window works
         ' on.
         Select Case params.jeu
-            Case "BC"
-
             Case "DH"
                 liste_carrières = W40KCG.liste_carrières_darkheresy
                 liste_promos_alter = W40KCG.liste_promotions_darkheresy
@@ -237,6 +235,7 @@ Public Class Outil_promos_alter
             Case Else
                 MsgBox("Le jeu " & params.jeu_long & " n'est pas encore géré dans ce module !")
                 Me.Close()
+                Exit Sub
         End Select
         ComboBox_carrière.Items.Clear()
         For Each Elément In liste_carrières

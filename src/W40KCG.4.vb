@@ -264,6 +264,28 @@ Partial Public Class W40KCG
 
     End Sub
 
+    Private Sub Paramètrages_Click(sender As System.Object, e As System.EventArgs) Handles OptionsToolStripMenuItem.Click, ChoixDesExtensionsToolStripMenuItem.Click
+
+        ' parametrages reads the menu chosen in its constructor
+        menu_choisi = If(sender Is OptionsToolStripMenuItem, "options", "extensions")
+        Dim fenêtre As New parametrages
+        fenêtre.ShowDialog()
+
+    End Sub
+
+    Private Sub AProposDeW40KCGToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AProposDeW40KCGToolStripMenuItem.Click
+
+        Dim fenêtre As New about
+        fenêtre.ShowDialog()
+
+    End Sub
+
+    Private Sub ConstructionDeVaisseauToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ConstructionDeVaisseauToolStripMenuItem.Click
+
+        MsgBox("A venir ultérieurement")
+
+    End Sub
+
     Private Sub ToolStrip_aide_Click(sender As System.Object, e As System.EventArgs) Handles ToolStrip_aide.Click
 
         System.Diagnostics.Process.Start("http://projet-blog.example")
@@ -342,6 +364,8 @@ Partial Public Class W40KCG
 
     Private Sub VisualisationDesPromosAlterToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles VisualisationDesPromosAlterToolStripMenuItem.Click
 
+        ' A game the tool refuses closes it while it is built.
+        If Outil_promos_alter.IsDisposed Then Exit Sub
         Outil_promos_alter.MdiParent = Me
         Outil_promos_alter.Show()
 

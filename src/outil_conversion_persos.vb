@@ -218,7 +218,7 @@ Public Class outil_conversion_persos
                             a.Value = 0
                             node.Attributes.SetNamedItem(a)
                         End If
-                        node.Attributes.Item("valeur").Value = CInt(node.Attributes.Item("valeur").Value) + CInt(data(1))
+                        node.Attributes.ItemOf("valeur").Value = CInt(node.Attributes.ItemOf("valeur").Value) + CInt(data(1))
                         doc.DocumentElement.AppendChild(node)
                     Case "extensions"
                         element = doc.CreateElement(data(0))
@@ -297,7 +297,7 @@ Public Class outil_conversion_persos
                         ' carrière element exists yet, nodecarr is Nothing and its attributes
                         ' cannot be read.
                         nodecarr = doc.SelectSingleNode("//carrière")
-                        Dim liste_carrieres As carrières_roguetrader = Récupère_élément_par_param(W40KCG.liste_carrières_roguetrader, nodecarr.Attributes.Item("valeur").Value, "nom")
+                        Dim liste_carrieres As carrières_roguetrader = Récupère_élément_par_param(W40KCG.liste_carrières_roguetrader, nodecarr.Attributes.ItemOf("valeur").Value, "nom")
                         If Not liste_carrieres Is Nothing Then
                             ' The career's effet is a '/'-separated list. Each entry starting with
                             ' capacité_spéciale is split on ';' and its second part is kept, so
@@ -401,7 +401,7 @@ Public Class outil_conversion_persos
                         Dim nodecarriere_amel As Xml.XmlNode
                         nodecarriere_amel = doc.SelectSingleNode("//carrière")
                         If Not IsNothing(nodecarriere_amel) Then
-                            a.Value = nodecarriere_amel.Attributes.Item("valeur").Value
+                            a.Value = nodecarriere_amel.Attributes.ItemOf("valeur").Value
                         Else
                             a.Value = ""
                         End If
@@ -1134,7 +1134,7 @@ Public Class outil_conversion_persos
             ' String.Equals is case-sensitive here despite Option Compare Text. Other careers get
             ' "-". A korsaire ork gets the clan from the first pair (...) talent found, or an
             ' empty value if none matches.
-            If nodecarriere.Attributes.Item("valeur").Value.Equals("korsaire ork") Then
+            If nodecarriere.Attributes.ItemOf("valeur").Value.Equals("korsaire ork") Then
                 Dim paath As Xml.XmlNode
                 paath = doc.SelectSingleNode("//talents/talent[@nom='pair (bad moons)']")
                 If Not IsNothing(paath) Then

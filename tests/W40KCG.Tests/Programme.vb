@@ -13,6 +13,10 @@ Public Module Programme
             dossier = Path.GetDirectoryName(dossier.TrimEnd("/"c))
         Loop
         Directory.SetCurrentDirectory(dossier)
+        ' as under Application.Run: the loader's progress comes back on this thread
+        If Not TypeOf Threading.SynchronizationContext.Current Is WindowsFormsSynchronizationContext Then
+            Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        End If
         Dim fenêtre = Global.W40KCG.My.MyProject.Forms.W40KCG
         If Not fenêtre.Visible Then fenêtre.Show()
         Attendre_chargement()
@@ -36,5 +40,30 @@ Public Module Programme
         Loop
         Application.DoEvents()
     End Sub
+
+    ''' <summary>
+    ''' Runs an action that shows message boxes, answering each with its default button
+    ''' (Return); gives back the texts shown.
+    ''' </summary>
+    Public Function Avec_messages(ByVal action As Action) As List(Of String)
+        Dim textes As New List(Of String)
+        Dim minuterie As New Timer With {.Interval = 50}
+        AddHandler minuterie.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                           If f.GetType.Name = "MessageBoxForm" Then
+                                               textes.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                               f.DialogResult = If(f.AcceptButton IsNot Nothing, f.AcceptButton.DialogResult, DialogResult.OK)
+                                               f.Close()
+                                           End If
+                                       Next
+                                   End Sub
+        minuterie.Start()
+        Try
+            action()
+        Finally
+            minuterie.Stop()
+        End Try
+        Return textes
+    End Function
 
 End Module
