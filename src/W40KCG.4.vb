@@ -280,6 +280,14 @@ Partial Public Class W40KCG
 
     End Sub
 
+    Private Sub CartographieToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CartographieToolStripMenuItem.Click
+
+        Dim carte As New cartes_v3
+        carte.MdiParent = Me
+        carte.Show()
+
+    End Sub
+
     Private Sub ConstructionDeVaisseauToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ConstructionDeVaisseauToolStripMenuItem.Click
 
         MsgBox("A venir ultérieurement")

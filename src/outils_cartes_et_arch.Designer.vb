@@ -41,40 +41,40 @@ Partial Class outils_cartes_et_arch
 
     Friend WithEvents checkbox As System.Windows.Forms.CheckBox
     Friend WithEvents cercle As Microsoft.VisualBasic.PowerPacks.OvalShape
-    Friend WithEvents combobox_choix As System.Windows.Forms.ComboBox
+    Friend WithEvents combobox_choix As New System.Windows.Forms.ComboBox
     Friend WithEvents combobox_type As System.Windows.Forms.ComboBox
-    Friend WithEvents carte As System.Windows.Forms.PictureBox
-    Friend WithEvents label_voie As System.Windows.Forms.Label
+    Friend WithEvents carte As New System.Windows.Forms.PictureBox
+    Friend WithEvents label_voie As New System.Windows.Forms.Label
     Private index_trait As Integer
     Private index_ident As Integer
 
-    Friend WithEvents combobox_choix_arch As System.Windows.Forms.ComboBox
-    Friend WithEvents textbox_nom_arch As System.Windows.Forms.TextBox
-    Friend WithEvents bouton_nouveau As System.Windows.Forms.Button
-    Friend WithEvents bouton_edit As System.Windows.Forms.Button
-    Friend WithEvents bouton_sauver As System.Windows.Forms.Button
-    Friend WithEvents bouton_cancel As System.Windows.Forms.Button
-    Friend WithEvents ajouter_trait As System.Windows.Forms.Button
-    Friend WithEvents textbox_f As System.Windows.Forms.TextBox
-    Friend WithEvents textbox_ag As System.Windows.Forms.TextBox
-    Friend WithEvents ajouter_competence As System.Windows.Forms.Button
-    Friend WithEvents ajouter_talent As System.Windows.Forms.Button
-    Friend WithEvents ajouter_pouvoir As System.Windows.Forms.Button
-    Friend WithEvents ajouter_armure As System.Windows.Forms.Button
-    Friend WithEvents ajouter_arme As System.Windows.Forms.Button
-    Friend WithEvents ajouter_equipement As System.Windows.Forms.Button
-    Friend WithEvents supprimer_trait As System.Windows.Forms.Button
-    Friend WithEvents supprimer_competence As System.Windows.Forms.Button
-    Friend WithEvents supprimer_talent As System.Windows.Forms.Button
-    Friend WithEvents supprimer_pouvoir As System.Windows.Forms.Button
-    Friend WithEvents supprimer_armure As System.Windows.Forms.Button
-    Friend WithEvents supprimer_arme As System.Windows.Forms.Button
-    Friend WithEvents supprimer_equipement As System.Windows.Forms.Button
-    Friend WithEvents ou_trait As System.Windows.Forms.Button
-    Friend WithEvents ou_competence As System.Windows.Forms.Button
-    Friend WithEvents ou_talent As System.Windows.Forms.Button
-    Friend WithEvents ou_pouvoir As System.Windows.Forms.Button
-    Friend WithEvents ou_arme As System.Windows.Forms.Button
-    Friend WithEvents ou_equipement As System.Windows.Forms.Button
-    Friend WithEvents argent As System.Windows.Forms.Button
+    Friend WithEvents combobox_choix_arch As New System.Windows.Forms.ComboBox
+    Friend WithEvents textbox_nom_arch As New System.Windows.Forms.TextBox
+    Friend WithEvents bouton_nouveau As New System.Windows.Forms.Button
+    Friend WithEvents bouton_edit As New System.Windows.Forms.Button
+    Friend WithEvents bouton_sauver As New System.Windows.Forms.Button
+    Friend WithEvents bouton_cancel As New System.Windows.Forms.Button
+    Friend WithEvents ajouter_trait As New System.Windows.Forms.Button
+    Friend WithEvents textbox_f As New System.Windows.Forms.TextBox
+    Friend WithEvents textbox_ag As New System.Windows.Forms.TextBox
+    Friend WithEvents ajouter_competence As New System.Windows.Forms.Button
+    Friend WithEvents ajouter_talent As New System.Windows.Forms.Button
+    Friend WithEvents ajouter_pouvoir As New System.Windows.Forms.Button
+    Friend WithEvents ajouter_armure As New System.Windows.Forms.Button
+    Friend WithEvents ajouter_arme As New System.Windows.Forms.Button
+    Friend WithEvents ajouter_equipement As New System.Windows.Forms.Button
+    Friend WithEvents supprimer_trait As New System.Windows.Forms.Button
+    Friend WithEvents supprimer_competence As New System.Windows.Forms.Button
+    Friend WithEvents supprimer_talent As New System.Windows.Forms.Button
+    Friend WithEvents supprimer_pouvoir As New System.Windows.Forms.Button
+    Friend WithEvents supprimer_armure As New System.Windows.Forms.Button
+    Friend WithEvents supprimer_arme As New System.Windows.Forms.Button
+    Friend WithEvents supprimer_equipement As New System.Windows.Forms.Button
+    Friend WithEvents ou_trait As New System.Windows.Forms.Button
+    Friend WithEvents ou_competence As New System.Windows.Forms.Button
+    Friend WithEvents ou_talent As New System.Windows.Forms.Button
+    Friend WithEvents ou_pouvoir As New System.Windows.Forms.Button
+    Friend WithEvents ou_arme As New System.Windows.Forms.Button
+    Friend WithEvents ou_equipement As New System.Windows.Forms.Button
+    Friend WithEvents argent As New System.Windows.Forms.Button
 End Class

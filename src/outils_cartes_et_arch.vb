@@ -10,7 +10,6 @@ Partial Public Class outils_cartes_et_arch
     ''' fields. textbox_provenance and textbox_description are shared between the map and archetype
     ''' layouts.
     ''' </summary>
-    Dim carte As New PictureBox
     'on parcours la liste des persos et on affiche un label avec le nom et la carrière pour chaque perso, ainsi qu'une checkbox pour garder ou non le perso.
     Dim liste_persos(0) As persos
     Dim groupbox_voie_origines As New GroupBox
@@ -22,7 +21,6 @@ Partial Public Class outils_cartes_et_arch
     ''' </summary>
     Dim dico_persos_gardés As New Dictionary(Of Integer, Boolean)
     Dim liste_des_labels_voie_origine As New SortedList(Of String, String)
-    Dim label_voie As New Label
     Dim dico_coordonnées As New Dictionary(Of String, String)
     Dim tooltip_voie As New ToolTip
     Dim x_départ As Integer = 300
@@ -38,35 +36,6 @@ Partial Public Class outils_cartes_et_arch
     Dim textbox_description As New TextBox
     Dim liste_derniers_clickés As New List(Of OvalShape)
     Dim fleche As New PictureBox
-    Dim combobox_choix_arch As New ComboBox
-    Dim textbox_nom_arch As New TextBox
-    Dim bouton_nouveau As New Button
-    Dim bouton_edit As New Button
-    Dim bouton_sauver As New Button
-    Dim bouton_cancel As New Button
-    Dim ajouter_trait As New Button
-    Dim textbox_f As New TextBox
-    Dim textbox_ag As New TextBox
-    Dim ajouter_competence As New Button
-    Dim ajouter_talent As New Button
-    Dim ajouter_pouvoir As New Button
-    Dim ajouter_armure As New Button
-    Dim ajouter_arme As New Button
-    Dim ajouter_equipement As New Button
-    Dim supprimer_trait As New Button
-    Dim supprimer_competence As New Button
-    Dim supprimer_talent As New Button
-    Dim supprimer_pouvoir As New Button
-    Dim supprimer_armure As New Button
-    Dim supprimer_arme As New Button
-    Dim supprimer_equipement As New Button
-    Dim ou_trait As New Button
-    Dim ou_competence As New Button
-    Dim ou_talent As New Button
-    Dim ou_pouvoir As New Button
-    Dim ou_arme As New Button
-    Dim ou_equipement As New Button
-    Dim argent As New Button
     Dim textbox_cc As New TextBox
     Dim textbox_ct As New TextBox
     Dim textbox_e As New TextBox
@@ -241,7 +210,6 @@ Partial Public Class outils_cartes_et_arch
             label_choix_par_monde.BorderStyle = BorderStyle.FixedSingle
             label_choix_par_monde.TextAlign = ContentAlignment.MiddleCenter
             groupbox_choix.Controls.Add(label_choix_par_monde)
-            Dim combobox_choix As New ComboBox
             combobox_choix.Size = New Point(140, 18)
             combobox_choix.Left = 5
             combobox_choix.Top = 34
@@ -430,7 +398,6 @@ Partial Public Class outils_cartes_et_arch
             Next
             'création des boutons
             'nouveau
-            Dim bouton_nouveau As New Button
             bouton_nouveau.Name = "bouton_nouveau"
             bouton_nouveau.AutoSize = False
             bouton_nouveau.Image = Image.FromFile("Data\images\icones\database_add.png")
@@ -441,7 +408,6 @@ Partial Public Class outils_cartes_et_arch
             AddHandler bouton_nouveau.Click, AddressOf bouton_nouveau_Click
             Me.Controls.Add(bouton_nouveau)
             'edit
-            Dim bouton_edit As New Button
             bouton_edit.Name = "bouton_edit"
             bouton_edit.AutoSize = False
             bouton_edit.Image = Image.FromFile("Data\images\icones\database_edit.png")
@@ -455,7 +421,6 @@ Partial Public Class outils_cartes_et_arch
             AddHandler bouton_edit.Click, AddressOf bouton_edit_Click
             Me.Controls.Add(bouton_edit)
             'sauver
-            Dim bouton_sauver As New Button
             bouton_sauver.Name = "bouton_sauver"
             bouton_sauver.AutoSize = False
             bouton_sauver.Image = Image.FromFile("Data\images\icones\disk.png")
@@ -467,7 +432,6 @@ Partial Public Class outils_cartes_et_arch
             AddHandler bouton_sauver.Click, AddressOf bouton_sauver_Click
             Me.Controls.Add(bouton_sauver)
             'cancel
-            Dim bouton_cancel As New Button
             bouton_cancel.Name = "bouton_cancel"
             bouton_cancel.AutoSize = False
             bouton_cancel.Image = Image.FromFile("Data\images\icones\cancel.png")
