@@ -53,7 +53,7 @@ Partial Module fonctions_v3
                             analysée = Join(détails, ";")
                         End If
                         'un talent ou un trait apporte aussi son propre effet
-                        If détails(0).Equals("talent") Or détails(0).Equals("trait") Then
+                        If (détails(0).Equals("talent") Or détails(0).Equals("trait")) And détails.Count > 1 Then
                             analysée &= Effet_propre(Liste_du_perso(perso, détails(0)), détails(1), "nom", perso)
                         End If
                     Case "id talent"

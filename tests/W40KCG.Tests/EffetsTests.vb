@@ -7,8 +7,9 @@ Imports W40KCG
 Public Class EffetsTests
 
     Private Function Nouveau_perso_dh() As personnage_darkheresy
-        Choisir_jeu("DH")
+        ' the game is loaded once: each load runs the main window's background loader again
         Dim fenêtre = Principal()
+        If Not Global.W40KCG.params.jeu.Equals("DH") Then Choisir_jeu("DH")
         Dim perso As New personnage_darkheresy
         perso.competences = fenêtre.liste_compétences_darkheresy.Select(Function(c) New competences_personnage With {.id = c.id, .nom = c.nom, .type = c.type}).ToList()
         perso.talents = fenêtre.liste_talents_darkheresy.Select(Function(t) New Talents_personnage With {.id = t.id, .nom = t.nom, .effet = t.effet}).ToList()
