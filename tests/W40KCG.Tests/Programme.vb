@@ -13,6 +13,7 @@ Public Module Programme
             dossier = Path.GetDirectoryName(dossier.TrimEnd("/"c))
         Loop
         Directory.SetCurrentDirectory(dossier)
+        If Not TypeOf Threading.SynchronizationContext.Current Is WindowsFormsSynchronizationContext Then Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Dim fenêtre = Global.W40KCG.My.MyProject.Forms.W40KCG
         If Not fenêtre.Visible Then fenêtre.Show()
         Attendre_chargement()
