@@ -71,10 +71,11 @@ Public Class EffetsTests
     <Fact>
     Public Sub Les_nombres_vont_à_la_caractéristique_aux_xp_et_à_largent_nommés()
         Dim perso = Nouveau_perso_dh()
-        Ajout_effet("car;cc;+5/car;destin;+2/car;base_ct;30/cout;200/argent;80/taille;+1", perso)
+        Ajout_effet("car;cc;+5/caractéristique;capacité de combat;1/car;destin;+2/car;base_ct;30/cout;200/argent;80/taille;+1", perso)
 
         Assert.Equal(5, perso.modif_cc)
-        Assert.Equal(5, perso.total_cc)
+        Assert.Equal(1, perso.amel_cc)
+        Assert.Equal(10, perso.total_cc)
         Assert.Equal(2, perso.points_destin)
         Assert.Equal(30, perso.total_ct)
         Assert.Equal(200, perso.xp_actuel)
