@@ -378,8 +378,12 @@ Partial Public Class W40KCG
 
     Private Sub VisualisationDesPromosAlterToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles VisualisationDesPromosAlterToolStripMenuItem.Click
 
-        ' A game the tool refuses closes it while it is built.
-        If Outil_promos_alter.IsDisposed Then Exit Sub
+        ' A game the tool refuses closes it while it is built, before its Closed handler can
+        ' give the game menu back.
+        If Outil_promos_alter.IsDisposed Then
+            ChoixDuJeuToolStripMenuItem.Enabled = True
+            Exit Sub
+        End If
         Outil_promos_alter.MdiParent = Me
         Outil_promos_alter.Show()
 

@@ -129,4 +129,18 @@ Public Class ParametragesTests
         gestion.Close()
     End Sub
 
+    <Fact>
+    Public Sub Les_promotions_alternatives_refusent_BC_et_rendent_le_choix_du_jeu()
+        Choisir_jeu("BC")
+        Try
+            Dim messages = Avec_messages(Sub() Principal().VisualisationDesPromosAlterToolStripMenuItem.PerformClick())
+            Assert.Equal(1, messages.Count)
+            Assert.Contains("Black Crusade", messages(0))
+            Assert.Empty(Principal().MdiChildren.OfType(Of Global.W40KCG.Outil_promos_alter))
+            Assert.True(Principal().ChoixDuJeuToolStripMenuItem.Enabled)
+        Finally
+            Choisir_jeu("DH")
+        End Try
+    End Sub
+
 End Class
