@@ -16,7 +16,73 @@ Partial Public Class outils_cartes_et_arch
         Dim motivation As String
     End Structure
 
+    ''' <summary>
+    ''' Un archétype de W40KCG.liste_archétypes_darkheresy sous la forme que lit l'outil : une
+    ''' caractéristique par champ, les listes sans le genre de leurs effets.
+    ''' </summary>
+    Structure archetype
+        Dim index, blessures As Integer
+        Dim nom, cc, ct, f, e, ag, int, per, fm, soc, deplacements, traits, competences, talents, pouvoirs_psychiques, armure, armes, equipement, niveau_de_menace, provenance, description As String
+    End Structure
+    Dim tableau_archetypes(-1) As archetype
+    Dim reverse_tableau_archetypes As New SortedDictionary(Of String, Integer)
+
 #End Region
+
+    ''' <summary>
+    ''' Remplit tableau_archetypes et reverse_tableau_archetypes avec les archétypes chargés.
+    ''' </summary>
+    Function initialise_tableau_archetypes()
+        For Each arch As archétypes_darkheresy In W40KCG.liste_archétypes_darkheresy
+            ' les caractéristiques sont écrites "cc;35/ct;25/..."
+            Dim caracs As New Dictionary(Of String, String)
+            For Each carac As String In Split(arch.caractéristiques, "/")
+                caracs.Add(Split(carac, ";")(0), Split(carac, ";")(1))
+            Next
+            Dim a As Integer = reverse_tableau_archetypes.Count
+            ReDim Preserve tableau_archetypes(a)
+            With tableau_archetypes(a)
+                .index = a
+                .nom = arch.nom
+                .cc = caracs("cc")
+                .ct = caracs("ct")
+                .f = caracs("f")
+                .e = caracs("e")
+                .ag = caracs("ag")
+                .int = caracs("int")
+                .per = caracs("per")
+                .fm = caracs("fm")
+                .soc = caracs("soc")
+                .deplacements = arch.mouvement
+                .blessures = arch.blessures
+                .traits = sans_genre(arch.traits)
+                .competences = sans_genre(arch.competences)
+                .talents = sans_genre(arch.talents)
+                .pouvoirs_psychiques = sans_genre(arch.pouvoirs)
+                .armure = sans_genre(arch.armures)
+                .armes = sans_genre(arch.armes)
+                .equipement = sans_genre(arch.equipement)
+                .niveau_de_menace = arch.menace
+                .provenance = Infos_extension(arch.provenance, "nom")
+                .description = arch.description
+            End With
+            reverse_tableau_archetypes.Add(arch.nom, a)
+        Next
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Les champs d'un archétype chargé sont des effets "genre;..." séparés par "/", ou "-" s'ils
+    ''' sont vides : l'outil lit les mêmes entrées sans leur genre ("comp_archetype;esquive;2"
+    ''' devient "esquive;2").
+    ''' </summary>
+    Function sans_genre(ByVal texte As String)
+        If texte.Equals("-") Then Return ""
+        For Each genre As String In {"comp_archetype;", "pouvoir_archetype;", "armure_archetype;", "arme_archetype;", "trait;", "talent;", "equipement;"}
+            texte = Replace(texte, genre, "")
+        Next
+        Return texte
+    End Function
 
     Public Function recalcul_deplacement_arch()
         Dim multiplicateur As Integer = 0

@@ -129,17 +129,17 @@ Partial Public Class outils_cartes_et_arch
                     Dim split_donnees() As String = Split(split_arme(j), " (", Compare:=CompareMethod.Text)
                     Dim split_nom() As String = Split(split_donnees(0), " ", Compare:=CompareMethod.Text)
                     Dim liste_acc_nom_ind As String = ""
-                    For k As Integer = 0 To W40KCG.accessoires_armes.Count - 1
-                        Dim t As String = W40KCG.accessoires_armes(k)
+                    For k As Integer = 0 To W40KCG.liste_accessoires_armes_v3.Count - 1
+                        Dim t As String = W40KCG.liste_accessoires_armes_v3(k).nom
                         ' Contains here is ordinal, while Replace compares as text. An accessory
                         ' is therefore only detected with its exact case, and it is removed only
                         ' when preceded by a space.
-                        If split_donnees(0).Contains(W40KCG.accessoires_armes(k)) Then
-                            split_donnees(0) = Replace(split_donnees(0), " " & W40KCG.accessoires_armes(k), "", Compare:=CompareMethod.Text)
+                        If split_donnees(0).Contains(W40KCG.liste_accessoires_armes_v3(k).nom) Then
+                            split_donnees(0) = Replace(split_donnees(0), " " & W40KCG.liste_accessoires_armes_v3(k).nom, "", Compare:=CompareMethod.Text)
                             If Not liste_acc_nom_ind.Equals("") Then
                                 liste_acc_nom_ind &= "*"
                             End If
-                            liste_acc_nom_ind &= W40KCG.accessoires_armes(k)
+                            liste_acc_nom_ind &= W40KCG.liste_accessoires_armes_v3(k).nom
                         End If
                     Next k
                     ' Removes a single trailing space left before " (" so the name matches the
@@ -158,7 +158,7 @@ Partial Public Class outils_cartes_et_arch
                         End If
                     Next k
                     If Not present Then
-                        split_arme(j) = split_donnees(0) & ";" & W40KCG.dico_armes_dégats(W40KCG.dico_armes(split_donnees(0))) & ";" & W40KCG.dico_armes_genre(W40KCG.dico_armes(split_donnees(0))) & ";" & liste_acc_nom_ind
+                        split_arme(j) = split_donnees(0) & ";" & Récupère_élément_par_param(W40KCG.liste_armes_darkheresy, split_donnees(0), "nom").dégâts & ";" & Récupère_élément_par_param(W40KCG.liste_armes_darkheresy, split_donnees(0), "nom").genre & ";" & liste_acc_nom_ind
                     End If
 
                     If Not j.Equals(0) Then liste_arme_arch(i) &= "||"
@@ -291,7 +291,7 @@ Partial Public Class outils_cartes_et_arch
     Public Function initialise_liste_persos()
         Dim file_name As String
 
-        Dim folder As String = "Data\persos\"
+        Dim folder As String = "Data/persos/"
         Dim nbr_persos As Integer = Directory.GetFileSystemEntries(folder, "*.perso").Count
         For i As Integer = 0 To nbr_persos - 1
             ' The array grows by one element per file while keeping earlier entries.

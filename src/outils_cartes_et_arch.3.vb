@@ -18,58 +18,58 @@ Partial Public Class outils_cartes_et_arch
             .Text = "Voie des Origines"
         End With
 
-        For i = 0 To W40KCG.tableau_monde.Count - 1
+        For i = 0 To W40KCG.liste_mondes_roguetrader.Count - 1
             ' Keys are "row;column". Entries that share a column share one box, with their names
             ' joined by "/".
-            If liste_des_labels_voie_origine.ContainsKey("monde-origine;" & W40KCG.tableau_monde(i).index_voie_origine) Then
-                liste_des_labels_voie_origine("monde-origine;" & W40KCG.tableau_monde(i).index_voie_origine) += "/" & W40KCG.tableau_monde(i).nom
+            If liste_des_labels_voie_origine.ContainsKey("monde-origine;" & W40KCG.liste_mondes_roguetrader(i).index) Then
+                liste_des_labels_voie_origine("monde-origine;" & W40KCG.liste_mondes_roguetrader(i).index) += "/" & W40KCG.liste_mondes_roguetrader(i).nom
             Else
-                liste_des_labels_voie_origine.Add("monde-origine;" & W40KCG.tableau_monde(i).index_voie_origine, W40KCG.tableau_monde(i).nom)
+                liste_des_labels_voie_origine.Add("monde-origine;" & W40KCG.liste_mondes_roguetrader(i).index, W40KCG.liste_mondes_roguetrader(i).nom)
             End If
         Next
 
-        For i = 0 To W40KCG.tableau_héritage.Count - 1
+        For i = 0 To W40KCG.liste_héritages_roguetrader.Count - 1
             ' One entry may list several columns separated by ";", so it shows in each of them.
             ' Example: index "2;3" fills "héritage;2" and "héritage;3".
-            Dim tableau_héritage_2() As String = Split(W40KCG.tableau_héritage(i).index, ";")
+            Dim tableau_héritage_2() As String = Split(W40KCG.liste_héritages_roguetrader(i).index, ";")
             For j = 0 To tableau_héritage_2.Count - 1
                 If liste_des_labels_voie_origine.ContainsKey("héritage;" & tableau_héritage_2(j)) Then
-                    liste_des_labels_voie_origine("héritage;" & tableau_héritage_2(j)) += "/" & W40KCG.tableau_héritage(i).nom
+                    liste_des_labels_voie_origine("héritage;" & tableau_héritage_2(j)) += "/" & W40KCG.liste_héritages_roguetrader(i).nom
                 Else
-                    liste_des_labels_voie_origine.Add("héritage;" & tableau_héritage_2(j), W40KCG.tableau_héritage(i).nom)
+                    liste_des_labels_voie_origine.Add("héritage;" & tableau_héritage_2(j), W40KCG.liste_héritages_roguetrader(i).nom)
                 End If
             Next
         Next
 
-        For i = 0 To W40KCG.tableau_appels_espace.Count - 1
-            Dim tableau_appels_espace_2() As String = Split(W40KCG.tableau_appels_espace(i).index, ";")
+        For i = 0 To W40KCG.liste_appels_espace_roguetrader.Count - 1
+            Dim tableau_appels_espace_2() As String = Split(W40KCG.liste_appels_espace_roguetrader(i).index, ";")
             For j = 0 To tableau_appels_espace_2.Count - 1
                 If liste_des_labels_voie_origine.ContainsKey("appel_espace;" & tableau_appels_espace_2(j)) Then
-                    liste_des_labels_voie_origine("appel_espace;" & tableau_appels_espace_2(j)) += "/" & W40KCG.tableau_appels_espace(i).nom
+                    liste_des_labels_voie_origine("appel_espace;" & tableau_appels_espace_2(j)) += "/" & W40KCG.liste_appels_espace_roguetrader(i).nom
                 Else
-                    liste_des_labels_voie_origine.Add("appel_espace;" & tableau_appels_espace_2(j), W40KCG.tableau_appels_espace(i).nom)
+                    liste_des_labels_voie_origine.Add("appel_espace;" & tableau_appels_espace_2(j), W40KCG.liste_appels_espace_roguetrader(i).nom)
                 End If
             Next
         Next
 
-        For i = 0 To W40KCG.tableau_épreuves.Count - 1
-            Dim tableau_épreuve_2() As String = Split(W40KCG.tableau_épreuves(i).index, ";")
+        For i = 0 To W40KCG.liste_épreuves_roguetrader.Count - 1
+            Dim tableau_épreuve_2() As String = Split(W40KCG.liste_épreuves_roguetrader(i).index, ";")
             For j = 0 To tableau_épreuve_2.Count - 1
                 If liste_des_labels_voie_origine.ContainsKey("épreuves;" & tableau_épreuve_2(j)) Then
-                    liste_des_labels_voie_origine("épreuves;" & tableau_épreuve_2(j)) += "/" & W40KCG.tableau_épreuves(i).nom
+                    liste_des_labels_voie_origine("épreuves;" & tableau_épreuve_2(j)) += "/" & W40KCG.liste_épreuves_roguetrader(i).nom
                 Else
-                    liste_des_labels_voie_origine.Add("épreuves;" & tableau_épreuve_2(j), W40KCG.tableau_épreuves(i).nom)
+                    liste_des_labels_voie_origine.Add("épreuves;" & tableau_épreuve_2(j), W40KCG.liste_épreuves_roguetrader(i).nom)
                 End If
             Next
         Next
 
-        For i = 0 To W40KCG.tableau_motivations.Count - 1
-            Dim tableau_motivations_2() As String = Split(W40KCG.tableau_motivations(i).index, ";")
+        For i = 0 To W40KCG.liste_motivations_roguetrader.Count - 1
+            Dim tableau_motivations_2() As String = Split(W40KCG.liste_motivations_roguetrader(i).index, ";")
             For j = 0 To tableau_motivations_2.Count - 1
                 If liste_des_labels_voie_origine.ContainsKey("motivations;" & tableau_motivations_2(j)) Then
-                    liste_des_labels_voie_origine("motivations;" & tableau_motivations_2(j)) += "/" & W40KCG.tableau_motivations(i).nom
+                    liste_des_labels_voie_origine("motivations;" & tableau_motivations_2(j)) += "/" & W40KCG.liste_motivations_roguetrader(i).nom
                 Else
-                    liste_des_labels_voie_origine.Add("motivations;" & tableau_motivations_2(j), W40KCG.tableau_motivations(i).nom)
+                    liste_des_labels_voie_origine.Add("motivations;" & tableau_motivations_2(j), W40KCG.liste_motivations_roguetrader(i).nom)
                 End If
             Next
         Next
@@ -164,7 +164,7 @@ Partial Public Class outils_cartes_et_arch
                 Dim case_à_colorer As Integer = dico_persos_gardés.Keys(i)
                 ' "?" marks a step not yet chosen, which gets no highlight.
                 If Not liste_persos(case_à_colorer).monde.Equals("?") Then
-                    Dim tableau_origine_monde_2() As String = Split(W40KCG.tableau_monde(W40KCG.reverse_tableau_monde(liste_persos(case_à_colorer).monde)).index_voie_origine, ";")
+                    Dim tableau_origine_monde_2() As String = Split(Récupère_élément_par_param(W40KCG.liste_mondes_roguetrader, liste_persos(case_à_colorer).monde, "nom").index, ";")
                     For j = 0 To tableau_origine_monde_2.Count - 1
                         ' Each index of the choice needs a label built by
                         ' initialise_voie_origines. When no key matches, k leaves the loop equal
@@ -182,7 +182,7 @@ Partial Public Class outils_cartes_et_arch
                     Next
                 End If
                 If Not liste_persos(case_à_colorer).héritage.Equals("?") Then
-                    Dim tableau_héritage_2() As String = Split(W40KCG.tableau_héritage(W40KCG.reverse_tableau_héritage(liste_persos(case_à_colorer).héritage)).index, ";")
+                    Dim tableau_héritage_2() As String = Split(Récupère_élément_par_param(W40KCG.liste_héritages_roguetrader, liste_persos(case_à_colorer).héritage, "nom").index, ";")
                     For j = 0 To tableau_héritage_2.Count - 1
                         Dim k As Integer = 0
                         For k = 0 To liste_des_labels_voie_origine.Count - 1
@@ -195,7 +195,7 @@ Partial Public Class outils_cartes_et_arch
                     Next
                 End If
                 If Not liste_persos(case_à_colorer).appel_espace.Equals("?") Then
-                    Dim tableau_appel_espace_2() As String = Split(W40KCG.tableau_appels_espace(W40KCG.reverse_tableau_appels_espace(liste_persos(case_à_colorer).appel_espace)).index, ";")
+                    Dim tableau_appel_espace_2() As String = Split(Récupère_élément_par_param(W40KCG.liste_appels_espace_roguetrader, liste_persos(case_à_colorer).appel_espace, "nom").index, ";")
                     For j = 0 To tableau_appel_espace_2.Count - 1
                         Dim k As Integer = 0
                         For k = 0 To liste_des_labels_voie_origine.Count - 1
@@ -208,7 +208,7 @@ Partial Public Class outils_cartes_et_arch
                     Next
                 End If
                 If Not liste_persos(case_à_colorer).épreuve.Equals("?") Then
-                    Dim tableau_épreuves_2() As String = Split(W40KCG.tableau_épreuves(W40KCG.reverse_tableau_épreuves(liste_persos(case_à_colorer).épreuve)).index, ";")
+                    Dim tableau_épreuves_2() As String = Split(Récupère_élément_par_param(W40KCG.liste_épreuves_roguetrader, liste_persos(case_à_colorer).épreuve, "nom").index, ";")
                     For j = 0 To tableau_épreuves_2.Count - 1
                         Dim k As Integer = 0
                         For k = 0 To liste_des_labels_voie_origine.Count - 1
@@ -221,7 +221,7 @@ Partial Public Class outils_cartes_et_arch
                     Next
                 End If
                 If Not liste_persos(case_à_colorer).motivation.Equals("?") Then
-                    Dim tableau_motivations_2() As String = Split(W40KCG.tableau_motivations(W40KCG.reverse_tableau_motivations(liste_persos(case_à_colorer).motivation)).index, ";")
+                    Dim tableau_motivations_2() As String = Split(Récupère_élément_par_param(W40KCG.liste_motivations_roguetrader, liste_persos(case_à_colorer).motivation, "nom").index, ";")
                     For j = 0 To tableau_motivations_2.Count - 1
                         Dim k As Integer = 0
                         For k = 0 To liste_des_labels_voie_origine.Count - 1

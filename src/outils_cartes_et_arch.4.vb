@@ -14,15 +14,15 @@ Partial Public Class outils_cartes_et_arch
             Dim array_temp() As String = Split(sender.name, ";")
             Select Case array_temp(0)
                 Case "monde-origine"
-                    For i = 0 To W40KCG.tableau_monde.Count - 1
+                    For i = 0 To W40KCG.liste_mondes_roguetrader.Count - 1
                         ' index_voie_origine is a ";"-separated list of integers, such as "1;3".
                         ' Every item must be numeric. A world is listed once for each item equal
                         ' to the label's number, so a number repeated in the list adds the world
                         ' twice.
-                        Dim array_temp_2() As String = Split(W40KCG.tableau_monde(i).index_voie_origine, ";")
+                        Dim array_temp_2() As String = Split(W40KCG.liste_mondes_roguetrader(i).index, ";")
                         For j = 0 To array_temp_2.Count - 1
                             If CInt(array_temp_2(j)).Equals(CInt(array_temp(1))) Then
-                                chaine_tooltip &= StrConv(W40KCG.tableau_monde(i).nom, VbStrConv.ProperCase) & vbNewLine
+                                chaine_tooltip &= StrConv(W40KCG.liste_mondes_roguetrader(i).nom, VbStrConv.ProperCase) & vbNewLine
                                 ' Values(l) and Keys(l) read the dictionary by position, so each
                                 ' key is read with its own value. Each key is an index into
                                 ' liste_persos and must be in range. Only characters marked True
@@ -31,7 +31,7 @@ Partial Public Class outils_cartes_et_arch
                                     ' String.Equals compares case-sensitively even under Option
                                     ' Compare Text, so the character's world must match the table
                                     ' name exactly, letter case included.
-                                    If dico_persos_gardés.Values(l).Equals(True) AndAlso liste_persos(dico_persos_gardés.Keys(l)).monde.Equals(W40KCG.tableau_monde(i).nom) Then
+                                    If dico_persos_gardés.Values(l).Equals(True) AndAlso liste_persos(dico_persos_gardés.Keys(l)).monde.Equals(W40KCG.liste_mondes_roguetrader(i).nom) Then
                                         chaine_tooltip &= StrConv(liste_persos(dico_persos_gardés.Keys(l)).nom & ", " & liste_persos(dico_persos_gardés.Keys(l)).carrière, VbStrConv.ProperCase) & vbNewLine
                                     End If
                                 Next
@@ -42,13 +42,13 @@ Partial Public Class outils_cartes_et_arch
                         Next
                     Next
                 Case "héritage"
-                    For i = 0 To W40KCG.tableau_héritage.Count - 1
-                        Dim array_temp_2() As String = Split(W40KCG.tableau_héritage(i).index, ";")
+                    For i = 0 To W40KCG.liste_héritages_roguetrader.Count - 1
+                        Dim array_temp_2() As String = Split(W40KCG.liste_héritages_roguetrader(i).index, ";")
                         For j = 0 To array_temp_2.Count - 1
                             If CInt(array_temp_2(j)).Equals(CInt(array_temp(1))) Then
-                                chaine_tooltip &= StrConv(W40KCG.tableau_héritage(i).nom, VbStrConv.ProperCase) & vbNewLine
+                                chaine_tooltip &= StrConv(W40KCG.liste_héritages_roguetrader(i).nom, VbStrConv.ProperCase) & vbNewLine
                                 For l = 0 To dico_persos_gardés.Count - 1
-                                    If dico_persos_gardés.Values(l).Equals(True) AndAlso liste_persos(dico_persos_gardés.Keys(l)).héritage.Equals(W40KCG.tableau_héritage(i).nom) Then
+                                    If dico_persos_gardés.Values(l).Equals(True) AndAlso liste_persos(dico_persos_gardés.Keys(l)).héritage.Equals(W40KCG.liste_héritages_roguetrader(i).nom) Then
                                         chaine_tooltip &= StrConv(liste_persos(dico_persos_gardés.Keys(l)).nom & ", " & liste_persos(dico_persos_gardés.Keys(l)).carrière, VbStrConv.ProperCase) & vbNewLine
                                     End If
                                 Next
@@ -57,13 +57,13 @@ Partial Public Class outils_cartes_et_arch
                         Next
                     Next
                 Case "appel_espace"
-                    For i = 0 To W40KCG.tableau_appels_espace.Count - 1
-                        Dim array_temp_2() As String = Split(W40KCG.tableau_appels_espace(i).index, ";")
+                    For i = 0 To W40KCG.liste_appels_espace_roguetrader.Count - 1
+                        Dim array_temp_2() As String = Split(W40KCG.liste_appels_espace_roguetrader(i).index, ";")
                         For j = 0 To array_temp_2.Count - 1
                             If CInt(array_temp_2(j)).Equals(CInt(array_temp(1))) Then
-                                chaine_tooltip &= StrConv(W40KCG.tableau_appels_espace(i).nom, VbStrConv.ProperCase) & vbNewLine
+                                chaine_tooltip &= StrConv(W40KCG.liste_appels_espace_roguetrader(i).nom, VbStrConv.ProperCase) & vbNewLine
                                 For l = 0 To dico_persos_gardés.Count - 1
-                                    If dico_persos_gardés.Values(l).Equals(True) AndAlso liste_persos(dico_persos_gardés.Keys(l)).appel_espace.Equals(W40KCG.tableau_appels_espace(i).nom) Then
+                                    If dico_persos_gardés.Values(l).Equals(True) AndAlso liste_persos(dico_persos_gardés.Keys(l)).appel_espace.Equals(W40KCG.liste_appels_espace_roguetrader(i).nom) Then
                                         chaine_tooltip &= StrConv(liste_persos(dico_persos_gardés.Keys(l)).nom & ", " & liste_persos(dico_persos_gardés.Keys(l)).carrière, VbStrConv.ProperCase) & vbNewLine
                                     End If
                                 Next
@@ -72,13 +72,13 @@ Partial Public Class outils_cartes_et_arch
                         Next
                     Next
                 Case "épreuves"
-                    For i = 0 To W40KCG.tableau_épreuves.Count - 1
-                        Dim array_temp_2() As String = Split(W40KCG.tableau_épreuves(i).index, ";")
+                    For i = 0 To W40KCG.liste_épreuves_roguetrader.Count - 1
+                        Dim array_temp_2() As String = Split(W40KCG.liste_épreuves_roguetrader(i).index, ";")
                         For j = 0 To array_temp_2.Count - 1
                             If CInt(array_temp_2(j)).Equals(CInt(array_temp(1))) Then
-                                chaine_tooltip &= StrConv(W40KCG.tableau_épreuves(i).nom, VbStrConv.ProperCase) & vbNewLine
+                                chaine_tooltip &= StrConv(W40KCG.liste_épreuves_roguetrader(i).nom, VbStrConv.ProperCase) & vbNewLine
                                 For l = 0 To dico_persos_gardés.Count - 1
-                                    If dico_persos_gardés.Values(l).Equals(True) AndAlso liste_persos(dico_persos_gardés.Keys(l)).épreuve.Equals(W40KCG.tableau_épreuves(i).nom) Then
+                                    If dico_persos_gardés.Values(l).Equals(True) AndAlso liste_persos(dico_persos_gardés.Keys(l)).épreuve.Equals(W40KCG.liste_épreuves_roguetrader(i).nom) Then
                                         chaine_tooltip &= StrConv(liste_persos(dico_persos_gardés.Keys(l)).nom & ", " & liste_persos(dico_persos_gardés.Keys(l)).carrière, VbStrConv.ProperCase) & vbNewLine
                                     End If
                                 Next
@@ -87,13 +87,13 @@ Partial Public Class outils_cartes_et_arch
                         Next
                     Next
                 Case "motivations"
-                    For i = 0 To W40KCG.tableau_motivations.Count - 1
-                        Dim array_temp_2() As String = Split(W40KCG.tableau_motivations(i).index, ";")
+                    For i = 0 To W40KCG.liste_motivations_roguetrader.Count - 1
+                        Dim array_temp_2() As String = Split(W40KCG.liste_motivations_roguetrader(i).index, ";")
                         For j = 0 To array_temp_2.Count - 1
                             If CInt(array_temp_2(j)).Equals(CInt(array_temp(1))) Then
-                                chaine_tooltip &= StrConv(W40KCG.tableau_motivations(i).nom, VbStrConv.ProperCase) & vbNewLine
+                                chaine_tooltip &= StrConv(W40KCG.liste_motivations_roguetrader(i).nom, VbStrConv.ProperCase) & vbNewLine
                                 For l = 0 To dico_persos_gardés.Count - 1
-                                    If dico_persos_gardés.Values(l).Equals(True) AndAlso liste_persos(dico_persos_gardés.Keys(l)).motivation.Equals(W40KCG.tableau_motivations(i).nom) Then
+                                    If dico_persos_gardés.Values(l).Equals(True) AndAlso liste_persos(dico_persos_gardés.Keys(l)).motivation.Equals(W40KCG.liste_motivations_roguetrader(i).nom) Then
                                         chaine_tooltip &= StrConv(liste_persos(dico_persos_gardés.Keys(l)).nom & ", " & liste_persos(dico_persos_gardés.Keys(l)).carrière, VbStrConv.ProperCase) & vbNewLine
                                     End If
                                 Next
@@ -116,11 +116,11 @@ Partial Public Class outils_cartes_et_arch
 
         ' The clicked marker's name must be a key of mondes_carto, or the lookup throws.
         Dim choix As Integer = mondes_carto(sender.name)
-        textbox_monde.Text = StrConv(W40KCG.tableau_mondes_cartographiés(choix).nom, VbStrConv.ProperCase)
-        textbox_provenance.Text = StrConv(W40KCG.extensions(trouve_index_extension(W40KCG.tableau_mondes_cartographiés(choix).provenance)).nom, VbStrConv.ProperCase)
-        textbox_type.Text = StrConv(W40KCG.tableau_mondes_cartographiés(choix).type, VbStrConv.ProperCase)
-        textbox_sous_secteur.Text = StrConv(W40KCG.tableau_mondes_cartographiés(choix).sous_secteur, VbStrConv.ProperCase)
-        textbox_description.Text = W40KCG.tableau_mondes_cartographiés(choix).description
+        textbox_monde.Text = StrConv(W40KCG.liste_coordonnées(choix).nom, VbStrConv.ProperCase)
+        textbox_provenance.Text = StrConv(Infos_extension(W40KCG.liste_coordonnées(choix).provenance, "nom"), VbStrConv.ProperCase)
+        textbox_type.Text = StrConv(W40KCG.liste_coordonnées(choix).type, VbStrConv.ProperCase)
+        textbox_sous_secteur.Text = StrConv(W40KCG.liste_coordonnées(choix).sous_secteur, VbStrConv.ProperCase)
+        textbox_description.Text = W40KCG.liste_coordonnées(choix).description
 
         ' All previously highlighted markers go back to a red, 1-pixel border before the new one
         ' is marked. The list can hold several markers after a type filter.
@@ -142,11 +142,11 @@ Partial Public Class outils_cartes_et_arch
         Dim choix As String = "carte_" & StrConv(Replace(sender.SelectedItem, " ", "_"), VbStrConv.Lowercase) ' le nom utilisé pour retrouver le bon shapecontainer. J'entre la clef pour avoir la valeur
 
         Dim index As Integer = mondes_carto(choix)
-        textbox_monde.Text = StrConv(W40KCG.tableau_mondes_cartographiés(index).nom, VbStrConv.ProperCase)
-        textbox_provenance.Text = StrConv(W40KCG.extensions(trouve_index_extension(W40KCG.tableau_mondes_cartographiés(index).provenance)).nom, VbStrConv.ProperCase)
-        textbox_type.Text = StrConv(W40KCG.tableau_mondes_cartographiés(index).type, VbStrConv.ProperCase)
-        textbox_sous_secteur.Text = StrConv(W40KCG.tableau_mondes_cartographiés(index).sous_secteur, VbStrConv.ProperCase)
-        textbox_description.Text = W40KCG.tableau_mondes_cartographiés(index).description
+        textbox_monde.Text = StrConv(W40KCG.liste_coordonnées(index).nom, VbStrConv.ProperCase)
+        textbox_provenance.Text = StrConv(Infos_extension(W40KCG.liste_coordonnées(index).provenance, "nom"), VbStrConv.ProperCase)
+        textbox_type.Text = StrConv(W40KCG.liste_coordonnées(index).type, VbStrConv.ProperCase)
+        textbox_sous_secteur.Text = StrConv(W40KCG.liste_coordonnées(index).sous_secteur, VbStrConv.ProperCase)
+        textbox_description.Text = W40KCG.liste_coordonnées(index).description
 
         ' décolorie le dernier 
         For i = 0 To liste_derniers_clickés.Count - 1
@@ -164,9 +164,9 @@ Partial Public Class outils_cartes_et_arch
         liste_derniers_clickés.Clear()
         liste_derniers_clickés.Add(container_shape.Shapes.Cast(Of Object)()(0))
         fleche.Visible = False
-        fleche.Top = W40KCG.tableau_mondes_cartographiés(index).coord_y
+        fleche.Top = W40KCG.liste_coordonnées(index).coord_y
         ' The arrow sits 16 pixels right of the world. For coord_x 200 its Left is 216.
-        fleche.Left = W40KCG.tableau_mondes_cartographiés(index).coord_x + 16
+        fleche.Left = W40KCG.liste_coordonnées(index).coord_x + 16
 
         fleche.Visible = True
     End Sub
@@ -208,14 +208,14 @@ Partial Public Class outils_cartes_et_arch
         ' The stored world types must be in lowercase, because Equals compares the lowercased
         ' choice case-sensitively.
         Dim choix As String = StrConv(sender.SelectedItem, VbStrConv.Lowercase)
-        For i = 0 To W40KCG.tableau_mondes_cartographiés.Count - 1
+        For i = 0 To W40KCG.liste_coordonnées.Count - 1
 
             ' Every world of the chosen type is highlighted and added to the list, so the next
             ' clear resets all of them.
-            If W40KCG.tableau_mondes_cartographiés(i).type.Equals(choix) Then
+            If W40KCG.liste_coordonnées(i).type.Equals(choix) Then
                 ' The world name is turned into its key the same way as in the world list: spaces
                 ' become "_", then lowercase.
-                Dim choix_temp As String = "carte_" & StrConv(Replace(W40KCG.tableau_mondes_cartographiés(i).nom, " ", "_"), VbStrConv.Lowercase) ' le nom utilisé pour retrouver le bon shapecontainer. J'entre la clef pour avoir la valeur
+                Dim choix_temp As String = "carte_" & StrConv(Replace(W40KCG.liste_coordonnées(i).nom, " ", "_"), VbStrConv.Lowercase) ' le nom utilisé pour retrouver le bon shapecontainer. J'entre la clef pour avoir la valeur
                 Dim index As Integer = mondes_carto(choix_temp)
 
                 Dim container_shape As Microsoft.VisualBasic.PowerPacks.ShapeContainer = carte.Controls.Item("canvas_" & index)

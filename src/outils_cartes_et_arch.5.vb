@@ -14,39 +14,39 @@ Partial Public Class outils_cartes_et_arch
         ' This local hides the field of the same name, so selecting an archetype never changes the
         ' field. The lookup key is the name in lower case, the same form used at the end of
         ' bouton_edit_Click.
-        Dim index_arch As Integer = My.Forms.W40KCG.reverse_tableau_archetypes.Item(CStr(StrConv(sender.SelectedItem, VbStrConv.Lowercase)))
+        Dim index_arch As Integer = reverse_tableau_archetypes.Item(CStr(StrConv(sender.SelectedItem, VbStrConv.Lowercase)))
 
-        textbox_cc.Text = affichage_carac(CStr(My.Forms.W40KCG.tableau_archetypes(index_arch).cc))
-        textbox_ct.Text = affichage_carac(CStr(My.Forms.W40KCG.tableau_archetypes(index_arch).ct))
-        textbox_f.Text = affichage_carac(CStr(My.Forms.W40KCG.tableau_archetypes(index_arch).f))
-        textbox_e.Text = affichage_carac(CStr(My.Forms.W40KCG.tableau_archetypes(index_arch).e))
-        textbox_ag.Text = affichage_carac(CStr(My.Forms.W40KCG.tableau_archetypes(index_arch).ag))
-        textbox_int.Text = affichage_carac(CStr(My.Forms.W40KCG.tableau_archetypes(index_arch).int))
-        textbox_per.Text = affichage_carac(CStr(My.Forms.W40KCG.tableau_archetypes(index_arch).per))
-        textbox_fm.Text = affichage_carac(CStr(My.Forms.W40KCG.tableau_archetypes(index_arch).fm))
-        textbox_soc.Text = affichage_carac(CStr(My.Forms.W40KCG.tableau_archetypes(index_arch).soc))
+        textbox_cc.Text = affichage_carac(CStr(tableau_archetypes(index_arch).cc))
+        textbox_ct.Text = affichage_carac(CStr(tableau_archetypes(index_arch).ct))
+        textbox_f.Text = affichage_carac(CStr(tableau_archetypes(index_arch).f))
+        textbox_e.Text = affichage_carac(CStr(tableau_archetypes(index_arch).e))
+        textbox_ag.Text = affichage_carac(CStr(tableau_archetypes(index_arch).ag))
+        textbox_int.Text = affichage_carac(CStr(tableau_archetypes(index_arch).int))
+        textbox_per.Text = affichage_carac(CStr(tableau_archetypes(index_arch).per))
+        textbox_fm.Text = affichage_carac(CStr(tableau_archetypes(index_arch).fm))
+        textbox_soc.Text = affichage_carac(CStr(tableau_archetypes(index_arch).soc))
 
-        label_valeur_deplacements.Text = My.Forms.W40KCG.tableau_archetypes(index_arch).deplacements
+        label_valeur_deplacements.Text = tableau_archetypes(index_arch).deplacements
 
-        textbox_blessures.Text = CStr(My.Forms.W40KCG.tableau_archetypes(index_arch).blessures)
+        textbox_blessures.Text = CStr(tableau_archetypes(index_arch).blessures)
 
-        textbox_traits.Text = affichage_trait(My.Forms.W40KCG.tableau_archetypes(index_arch).traits)
-        textbox_competences.Text = affichage_comp(My.Forms.W40KCG.tableau_archetypes(index_arch).competences)
-        textbox_talents.Text = affichage_comp(My.Forms.W40KCG.tableau_archetypes(index_arch).talents)
-        textbox_pouvoirs_psychiques.Text = affichage_comp(My.Forms.W40KCG.tableau_archetypes(index_arch).pouvoirs_psychiques)
-        textbox_armure.Text = affichage_armure(My.Forms.W40KCG.tableau_archetypes(index_arch).armure)
-        textbox_armes.Text = affichage_arme(My.Forms.W40KCG.tableau_archetypes(index_arch).armes)
-        textbox_equipement.Text = affichage_comp(My.Forms.W40KCG.tableau_archetypes(index_arch).equipement)
+        textbox_traits.Text = affichage_trait(tableau_archetypes(index_arch).traits)
+        textbox_competences.Text = affichage_comp(tableau_archetypes(index_arch).competences)
+        textbox_talents.Text = affichage_comp(tableau_archetypes(index_arch).talents)
+        textbox_pouvoirs_psychiques.Text = affichage_comp(tableau_archetypes(index_arch).pouvoirs_psychiques)
+        textbox_armure.Text = affichage_armure(tableau_archetypes(index_arch).armure)
+        textbox_armes.Text = affichage_arme(tableau_archetypes(index_arch).armes)
+        textbox_equipement.Text = affichage_comp(tableau_archetypes(index_arch).equipement)
         ' The threat level is only used for the "DH" game. For other games the combobox is left
         ' untouched.
         If params.jeu.Equals("DH") Then
-            combobox_niveau_de_menace.SelectedItem = StrConv(My.Forms.W40KCG.tableau_archetypes(index_arch).niveau_de_menace, VbStrConv.ProperCase)
+            combobox_niveau_de_menace.SelectedItem = StrConv(tableau_archetypes(index_arch).niveau_de_menace, VbStrConv.ProperCase)
         End If
-        textbox_provenance.Text = affichage_comp(My.Forms.W40KCG.tableau_archetypes(index_arch).provenance)
-        textbox_description.Text = majuscule(CStr(My.Forms.W40KCG.tableau_archetypes(index_arch).description), False) '// quand un archetype est sélectionné, on affiche sa description en premier bloc de la form.
+        textbox_provenance.Text = affichage_comp(tableau_archetypes(index_arch).provenance)
+        textbox_description.Text = majuscule(CStr(tableau_archetypes(index_arch).description), False) '// quand un archetype est sélectionné, on affiche sa description en premier bloc de la form.
 
         '// seults les archétype créés par l'utilisateur sont éditables.
-        If My.Forms.W40KCG.tableau_archetypes(index_arch).provenance.Equals("données perso") Then
+        If tableau_archetypes(index_arch).provenance.Equals("données perso") Then
             ' Me.Controls(name) only searches direct children of the form and returns Nothing when
             ' no control has that name. Moving a button into a panel would make this line throw.
             Me.Controls("bouton_edit").Enabled = True
@@ -318,7 +318,7 @@ Partial Public Class outils_cartes_et_arch
         ' The name was copied from the combobox earlier in this handler, so the user cannot have
         ' renamed it yet. index_arch therefore holds the row of the archetype being edited, not
         ' the row of the name typed later.
-        index_arch = My.Forms.W40KCG.reverse_tableau_archetypes.Item(StrConv(CStr(textbox_nom_arch.Text), vbLowerCase))
+        index_arch = reverse_tableau_archetypes.Item(StrConv(CStr(textbox_nom_arch.Text), vbLowerCase))
     End Sub
 
 

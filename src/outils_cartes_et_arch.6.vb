@@ -9,7 +9,7 @@ Partial Public Class outils_cartes_et_arch
         If textbox_nom_arch.Text.Equals("") Or textbox_nom_arch.Text.Equals("Entrez un nom") Then Exit Sub
         ' In creation mode this blocks a duplicate name. In edit mode a rename is checked later,
         ' against the name the entry had before.
-        If W40KCG.reverse_tableau_archetypes.ContainsKey(StrConv(textbox_nom_arch.Text, VbStrConv.Lowercase)) AndAlso ligne_éditée.Equals("") Then
+        If reverse_tableau_archetypes.ContainsKey(StrConv(textbox_nom_arch.Text, VbStrConv.Lowercase)) AndAlso ligne_éditée.Equals("") Then
             MessageBox.Show("Un enregistrement avec ce nom existe déjà, merci d'en choisir un autre.")
             Exit Sub
         End If
@@ -29,7 +29,7 @@ Partial Public Class outils_cartes_et_arch
         Dim ligne = composer_ligne_arch("creation")
         ' The whole file is lowercased here and written back at the end of the method, so every
         ' record in the file is stored in lowercase after a save.
-        Dim fichier = StrConv(System.IO.File.ReadAllText("Data\" & params.jeu & "\50 - perso.book", System.Text.Encoding.GetEncoding("ISO-8859-1")), VbStrConv.Lowercase)
+        Dim fichier = StrConv(System.IO.File.ReadAllText("Data/" & params.jeu & "/50 - perso.book", System.Text.Encoding.GetEncoding("ISO-8859-1")), VbStrConv.Lowercase)
 
         ' Runs of blank lines are only collapsed when four newlines occur in a row. Each run of
         ' three becomes one, so four newlines shrink to two, and a run of exactly three is left as
@@ -45,18 +45,18 @@ Partial Public Class outils_cartes_et_arch
             ' The new slot is the dictionary count, so the dictionary size must match the array
             ' length. Example: with 5 archetypes at 0..4, the new index is 5 and the array grows
             ' to 6 elements.
-            index_arch = W40KCG.reverse_tableau_archetypes.Count()
-            ReDim Preserve W40KCG.tableau_archetypes(index_arch) 'augmente la taille de l'array de 1
+            index_arch = reverse_tableau_archetypes.Count()
+            ReDim Preserve tableau_archetypes(index_arch) 'augmente la taille de l'array de 1
             combobox_choix_arch.Items.Add(StrConv(textbox_nom_arch.Text, VbStrConv.ProperCase))
-            W40KCG.reverse_tableau_archetypes.Add(StrConv(textbox_nom_arch.Text, VbStrConv.Lowercase), index_arch)
+            reverse_tableau_archetypes.Add(StrConv(textbox_nom_arch.Text, VbStrConv.Lowercase), index_arch)
         Else 'mode édition
             ' If the original line is missing from the file, nothing is written and the in-memory
             ' tables stay unchanged.
             If fichier.Contains(ligne_éditée) Then
                 fichier = Replace(fichier, ligne_éditée, ligne, , , CompareMethod.Text)
                 Dim currname = StrConv(textbox_nom_arch.Text, VbStrConv.Lowercase)
-                If Not W40KCG.tableau_archetypes(index_arch).nom.Equals(currname) Then
-                    If W40KCG.reverse_tableau_archetypes.ContainsKey(currname) Then
+                If Not tableau_archetypes(index_arch).nom.Equals(currname) Then
+                    If reverse_tableau_archetypes.ContainsKey(currname) Then
                         MessageBox.Show("Une entrée existe déjà avec ce nom")
                         ' Renaming onto an existing name aborts before the write, so the replaced
                         ' text in fichier is discarded.
@@ -65,9 +65,9 @@ Partial Public Class outils_cartes_et_arch
                     Else
                         ' Combo items are stored in ProperCase, so the removal must use the same
                         ' conversion that was used when the item was added.
-                        W40KCG.reverse_tableau_archetypes.Remove(W40KCG.tableau_archetypes(index_arch).nom)
-                        W40KCG.reverse_tableau_archetypes.Add(currname, index_arch)
-                        combobox_choix_arch.Items.Remove(StrConv(W40KCG.tableau_archetypes(index_arch).nom, VbStrConv.ProperCase))
+                        reverse_tableau_archetypes.Remove(tableau_archetypes(index_arch).nom)
+                        reverse_tableau_archetypes.Add(currname, index_arch)
+                        combobox_choix_arch.Items.Remove(StrConv(tableau_archetypes(index_arch).nom, VbStrConv.ProperCase))
                         combobox_choix_arch.Items.Add(StrConv(currname, VbStrConv.ProperCase))
                     End If
                 End If
@@ -79,7 +79,7 @@ Partial Public Class outils_cartes_et_arch
             ligne_éditée = ""
         End If
 
-        W40KCG.tableau_archetypes(index_arch).nom = StrConv(textbox_nom_arch.Text, VbStrConv.Lowercase)
+        tableau_archetypes(index_arch).nom = StrConv(textbox_nom_arch.Text, VbStrConv.Lowercase)
         If Not IsNumeric(textbox_cc.Text) Then textbox_cc.Text = 0
         If Not IsNumeric(textbox_ct.Text) Then textbox_ct.Text = 0
         If Not IsNumeric(textbox_f.Text) Then textbox_f.Text = 0
@@ -90,19 +90,19 @@ Partial Public Class outils_cartes_et_arch
         If Not IsNumeric(textbox_fm.Text) Then textbox_fm.Text = 0
         If Not IsNumeric(textbox_soc.Text) Then textbox_soc.Text = 0
 
-        W40KCG.tableau_archetypes(index_arch).cc = textbox_cc.Text
-        W40KCG.tableau_archetypes(index_arch).ct = textbox_ct.Text
-        W40KCG.tableau_archetypes(index_arch).f = textbox_f.Text
-        W40KCG.tableau_archetypes(index_arch).e = textbox_e.Text
-        W40KCG.tableau_archetypes(index_arch).ag = textbox_ag.Text
-        W40KCG.tableau_archetypes(index_arch).int = textbox_int.Text
-        W40KCG.tableau_archetypes(index_arch).per = textbox_per.Text
-        W40KCG.tableau_archetypes(index_arch).fm = textbox_fm.Text
-        W40KCG.tableau_archetypes(index_arch).soc = textbox_soc.Text
-        W40KCG.tableau_archetypes(index_arch).blessures = textbox_blessures.Text
-        W40KCG.tableau_archetypes(index_arch).deplacements = label_valeur_deplacements.Text
+        tableau_archetypes(index_arch).cc = textbox_cc.Text
+        tableau_archetypes(index_arch).ct = textbox_ct.Text
+        tableau_archetypes(index_arch).f = textbox_f.Text
+        tableau_archetypes(index_arch).e = textbox_e.Text
+        tableau_archetypes(index_arch).ag = textbox_ag.Text
+        tableau_archetypes(index_arch).int = textbox_int.Text
+        tableau_archetypes(index_arch).per = textbox_per.Text
+        tableau_archetypes(index_arch).fm = textbox_fm.Text
+        tableau_archetypes(index_arch).soc = textbox_soc.Text
+        tableau_archetypes(index_arch).blessures = textbox_blessures.Text
+        tableau_archetypes(index_arch).deplacements = label_valeur_deplacements.Text
 
-        W40KCG.tableau_archetypes(index_arch).provenance = "données perso"
+        tableau_archetypes(index_arch).provenance = "données perso"
 
         ' Each list is joined with "/" between entries, and an empty list gives "".
         Dim traits As String = ""
@@ -110,7 +110,7 @@ Partial Public Class outils_cartes_et_arch
             If Not i.Equals(0) Then traits += "/"
             traits += liste_traits_arch(i)
         Next
-        W40KCG.tableau_archetypes(index_arch).traits = traits
+        tableau_archetypes(index_arch).traits = traits
 
         Dim compétences As String = ""
         For i As Integer = 0 To liste_comp_arch.Count - 1
@@ -126,7 +126,7 @@ Partial Public Class outils_cartes_et_arch
             compétences += liste_comp_arch(i)
 
         Next
-        W40KCG.tableau_archetypes(index_arch).competences = compétences
+        tableau_archetypes(index_arch).competences = compétences
 
         Dim talents As String = ""
         ' Only the talent names are joined, in the dictionary's sorted key order; the integer
@@ -135,47 +135,47 @@ Partial Public Class outils_cartes_et_arch
             If Not i.Equals(0) Then talents += "/"
             talents += liste_tal_arch.Keys(i)
         Next
-        W40KCG.tableau_archetypes(index_arch).talents = talents
+        tableau_archetypes(index_arch).talents = talents
 
         Dim pouvoirs As String = ""
         For i As Integer = 0 To liste_pouvoir_arch.Count - 1
             If Not i.Equals(0) Then pouvoirs += "/"
             pouvoirs += liste_pouvoir_arch(i)
         Next
-        W40KCG.tableau_archetypes(index_arch).pouvoirs_psychiques = pouvoirs
+        tableau_archetypes(index_arch).pouvoirs_psychiques = pouvoirs
 
         Dim armures As String = ""
         For i As Integer = 0 To liste_armure_arch.Count - 1
             If Not i.Equals(0) Then armures += "/"
             armures += liste_armure_arch(i)
         Next
-        W40KCG.tableau_archetypes(index_arch).armure = armures
+        tableau_archetypes(index_arch).armure = armures
 
         Dim armes As String = ""
         For i As Integer = 0 To liste_arme_arch.Count - 1
             If Not i.Equals(0) Then armes += "/"
             armes += liste_arme_arch(i)
         Next
-        W40KCG.tableau_archetypes(index_arch).armes = armes
+        tableau_archetypes(index_arch).armes = armes
 
         Dim equipement As String = ""
         For i As Integer = 0 To liste_equip_arch.Count - 1
             If Not i.Equals(0) Then equipement += "/"
             equipement += liste_equip_arch(i)
         Next
-        W40KCG.tableau_archetypes(index_arch).equipement = equipement
+        tableau_archetypes(index_arch).equipement = equipement
 
-        W40KCG.tableau_archetypes(index_arch).index = index_arch
-        W40KCG.tableau_archetypes(index_arch).description = StrConv(textbox_description.Text, VbStrConv.Lowercase)
+        tableau_archetypes(index_arch).index = index_arch
+        tableau_archetypes(index_arch).description = StrConv(textbox_description.Text, VbStrConv.Lowercase)
         If params.jeu.Equals("DH") Then
-            W40KCG.tableau_archetypes(index_arch).niveau_de_menace = StrConv(combobox_niveau_de_menace.SelectedItem, VbStrConv.Lowercase)
+            tableau_archetypes(index_arch).niveau_de_menace = StrConv(combobox_niveau_de_menace.SelectedItem, VbStrConv.Lowercase)
         Else
-            W40KCG.tableau_archetypes(index_arch).niveau_de_menace = ""
+            tableau_archetypes(index_arch).niveau_de_menace = ""
         End If
 
         ' Passing False overwrites the file. WriteLine adds a newline at the end on every save,
         ' and those newlines are what the collapse step trims on the next read.
-        Dim objWriter As New System.IO.StreamWriter("Data\" & params.jeu & "\50 - perso.book", False, System.Text.Encoding.GetEncoding("ISO-8859-1"))
+        Dim objWriter As New System.IO.StreamWriter("Data/" & params.jeu & "/50 - perso.book", False, System.Text.Encoding.GetEncoding("ISO-8859-1"))
         objWriter.WriteLine(fichier)
         objWriter.Close()
 

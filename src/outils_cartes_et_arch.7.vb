@@ -27,13 +27,13 @@ Partial Public Class outils_cartes_et_arch
         Select Case sender.name
             Case "ajouter_trait"
                 'Ici on ajoute un trait à choisir
-                For i = 0 To W40KCG.reverse_tableau_traits_créatures.Count - 1
+                For i = 0 To W40KCG.liste_traits_darkheresy.Count - 1
                     'On rajoute des traits spécifiques
-                    If liste_traits_arch.Contains(W40KCG.tableau_traits_créatures(W40KCG.reverse_tableau_traits_créatures.Values(i)).nom) = False Then 'ce trait n'a pas été déjà rajouté, on le met dans le choix
+                    If liste_traits_arch.Contains(W40KCG.liste_traits_darkheresy(i).nom) = False Then 'ce trait n'a pas été déjà rajouté, on le met dans le choix
                         ' Stored traits are lowercase, and levelled ones carry their level, for
                         ' example "force surnaturelle 3". This check only hides traits stored
                         ' under their bare catalogue name.
-                        Choix.liste_choix.Add("trait;" + W40KCG.tableau_traits_créatures(W40KCG.reverse_tableau_traits_créatures.Values(i)).nom)
+                        Choix.liste_choix.Add("trait;" + W40KCG.liste_traits_darkheresy(i).nom)
                     End If
                 Next
                 For i = 0 To liste_trait_arch_suppl.Count - 1
@@ -246,8 +246,8 @@ Partial Public Class outils_cartes_et_arch
                 End If
             Case "ajouter_competence"
                 'Ici on ajoute une compétence à choisir dans les archetype
-                For i = 0 To W40KCG.tableau_competences.Count - 1
-                    Dim tabl() As String = Split(W40KCG.tableau_competences(i), "=")
+                For i = 0 To W40KCG.liste_compétences_darkheresy.Count - 1
+                    Dim tabl() As String = Split(W40KCG.liste_compétences_darkheresy(i).nom, "=")
                     ' A skill already taken at any level from 1 to 4 is not offered again, since
                     ' stored skills carry their level.
                     If liste_comp_arch.Contains(tabl(0) + ";1") = True Or liste_comp_arch.Contains(tabl(0) + ";2") = True Or liste_comp_arch.Contains(tabl(0) + ";3") = True Or liste_comp_arch.Contains(tabl(0) + ";4") = True Then
@@ -292,8 +292,8 @@ Partial Public Class outils_cartes_et_arch
 
             Case "ajouter_talent"
                 'Ici on ajoute un talent dans les archetype
-                For i = 0 To W40KCG.tableau_talents.Count - 1
-                    Dim tabl() As String = Split(W40KCG.tableau_talents(i), "=")
+                For i = 0 To W40KCG.liste_talents_darkheresy.Count - 1
+                    Dim tabl() As String = Split(W40KCG.liste_talents_darkheresy(i).nom, "=")
                     ' liste_tal_arch is keyed by lowercase talent name. The value stored by this
                     ' method is always 0.
                     If liste_tal_arch.ContainsKey(tabl(0)) = True Then
@@ -319,8 +319,8 @@ Partial Public Class outils_cartes_et_arch
                             liste_tal_arch.Add(StrConv(choix_taltr(1), VbStrConv.Lowercase), 0)
                         Else 'Si le talent choisi est talentueux alors il faut choisir la compétence associée
                             Choix.liste_choix.Clear()
-                            For i = 0 To W40KCG.tableau_competences.Count - 1
-                                Dim tabl() As String = Split(W40KCG.tableau_competences(i), "=")
+                            For i = 0 To W40KCG.liste_compétences_darkheresy.Count - 1
+                                Dim tabl() As String = Split(W40KCG.liste_compétences_darkheresy(i).nom, "=")
                                 ' Each talentueux is keyed per skill as "talentueux (skill)".
                                 ' Skills already paired with it are left out of the offers.
                                 If liste_tal_arch.ContainsKey("talentueux" + " " + "(" + tabl(0) + ")") = False Then
@@ -345,13 +345,13 @@ Partial Public Class outils_cartes_et_arch
             Case "ajouter_pouvoir"
                 'Ici on ajoute un pouvoir à choisir dans les archetype
 
-                For i = 0 To W40KCG.tableau_pouvoirs.Count - 1
-                    If liste_pouvoir_arch.Contains(W40KCG.tableau_pouvoirs(i).nom) = True Then
+                For i = 0 To W40KCG.liste_pouvoirs_darkheresy.Count - 1
+                    If liste_pouvoir_arch.Contains(W40KCG.liste_pouvoirs_darkheresy(i).nom) = True Then
 
                     Else
                         ' The discipline is shown in the choice only. Just the power name (field
                         ' 1) is kept.
-                        Choix.liste_choix.Add("pouvoir_archetype" + ";" + W40KCG.tableau_pouvoirs(i).nom + ";" + W40KCG.tableau_pouvoirs(i).discipline)
+                        Choix.liste_choix.Add("pouvoir_archetype" + ";" + W40KCG.liste_pouvoirs_darkheresy(i).nom + ";" + W40KCG.liste_pouvoirs_darkheresy(i).discipline)
                     End If
                 Next
                 For i = 0 To liste_pouvoirs_arch_suppl.Count - 1
@@ -372,18 +372,18 @@ Partial Public Class outils_cartes_et_arch
             Case "ajouter_armure"
                 'Ici on ajoute une armure à choisir dans les archetypes
 
-                For i = 0 To W40KCG.dico_armures.Count - 1
+                For i = 0 To W40KCG.liste_armures_darkheresy.Count - 1
 
 
-                    If liste_armure_arch.Contains(W40KCG.dico_armures.Keys(i)) = True Then
+                    If liste_armure_arch.Contains(W40KCG.liste_armures_darkheresy(i).nom) = True Then
 
                     Else
                         ' The four dico_armures_pa_* collections are read at the same index i as
                         ' dico_armures.Keys. Each position must describe the same armour, and all
                         ' four must hold at least as many items as the dictionary.
-                        Choix.liste_choix.Add("armure_archetype;" + W40KCG.dico_armures.Keys(i) + ";" + _
-                                              W40KCG.dico_armures_pa_tête(i) + ";" + W40KCG.dico_armures_pa_bras(i) + ";" + _
-                                              W40KCG.dico_armures_pa_corps(i) + ";" + W40KCG.dico_armures_pa_jambes(i))
+                        Choix.liste_choix.Add("armure_archetype;" + W40KCG.liste_armures_darkheresy(i).nom + ";" + _
+                                              W40KCG.liste_armures_darkheresy(i).pa_tête + ";" + W40KCG.liste_armures_darkheresy(i).pa_bras + ";" + _
+                                              W40KCG.liste_armures_darkheresy(i).pa_corps + ";" + W40KCG.liste_armures_darkheresy(i).pa_jambes)
                     End If
 
                 Next
@@ -410,13 +410,13 @@ Partial Public Class outils_cartes_et_arch
 
                 'Cette ligne est ajoutée de manière à gérer tous les traits et talents qui ajoutent une arme à tous les autres.
                 'Par exemple, sang du tyran ou arme de force ou sang pâle, sans cette ligne, l'arme est toujours ajoutée à la liste car elle résulte d'un trait.
-                For i = 0 To W40KCG.dico_armes.Count - 1
-                    If liste_arme_arch.Contains(W40KCG.dico_armes.Keys(i)) = True Then
+                For i = 0 To W40KCG.liste_armes_darkheresy.Count - 1
+                    If liste_arme_arch.Contains(W40KCG.liste_armes_darkheresy(i).nom) = True Then
 
                     Else
                         'Ici la difficulté vient du fait que la chaîne de caractère doit être comprise par les 
                         'les fonctions d'ajout d'arme qui sont faites pour des armes peuvant avoir plusieurs attaques par ex tas de ferraille.
-                        Choix.liste_choix.Add("arme_archetype;" + W40KCG.dico_armes.Keys(i) + ";" + W40KCG.dico_armes_dégats(i) + ";" + W40KCG.dico_armes_genre(i))
+                        Choix.liste_choix.Add("arme_archetype;" + W40KCG.liste_armes_darkheresy(i).nom + ";" + W40KCG.liste_armes_darkheresy(i).dégâts + ";" + W40KCG.liste_armes_darkheresy(i).genre)
                     End If
 
                 Next
@@ -442,7 +442,7 @@ Partial Public Class outils_cartes_et_arch
                         If reponse = vbYes Then
                             Choix.liste_choix.Clear()
                             ' Offers a count from 1 up to the number of known accessories.
-                            For i = 1 To W40KCG.accessoires_armes.Count
+                            For i = 1 To W40KCG.liste_accessoires_armes_v3.Count
                                 Choix.liste_choix.Add("nb_au_choix" + ";" + CStr(i))
                             Next
                             Choix.texte_choix = "Choisir le nombre d'accessoires"
@@ -450,8 +450,8 @@ Partial Public Class outils_cartes_et_arch
                             Dim nb_accessoires() As String = Split(Choix.effet_choisi, ";")
                             Choix.liste_choix.Clear()
                             For j = 1 To CInt(nb_accessoires(1))
-                                For i = 0 To W40KCG.accessoires_armes.Count - 1
-                                    Choix.liste_choix.Add("nb_au_choix" + ";" + W40KCG.accessoires_armes(i))
+                                For i = 0 To W40KCG.liste_accessoires_armes_v3.Count - 1
+                                    Choix.liste_choix.Add("nb_au_choix" + ";" + W40KCG.liste_accessoires_armes_v3(i).nom)
                                 Next
                                 Choix.texte_choix = "Choisir l'accessoire " + CStr(j)
                                 Choix.ShowDialog()
@@ -475,11 +475,11 @@ Partial Public Class outils_cartes_et_arch
 
             Case "ajouter_equipement"
                 'Ici on ajoute un équipement à choisir dans les archetypes
-                For i = 0 To W40KCG.tableau_equipement.Count - 1
-                    If liste_equip_arch.Contains(W40KCG.tableau_equipement(i).nom) = True Then
+                For i = 0 To W40KCG.liste_équipements_darkheresy.Count - 1
+                    If liste_equip_arch.Contains(W40KCG.liste_équipements_darkheresy(i).nom) = True Then
 
                     Else
-                        Choix.liste_choix.Add("equipement;" + W40KCG.tableau_equipement(i).nom)
+                        Choix.liste_choix.Add("equipement;" + W40KCG.liste_équipements_darkheresy(i).nom)
                     End If
                 Next
                 For i = 0 To liste_equip_arch_suppl.Count - 1

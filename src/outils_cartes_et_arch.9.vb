@@ -27,8 +27,8 @@ Partial Public Class outils_cartes_et_arch
             For i = 1 To CInt(message(1))
                 Choix.liste_choix.Clear()
                 If sender.name = "ou_trait" Then
-                    For ii = 0 To W40KCG.reverse_tableau_traits_créatures.Count - 1
-                        If Not liste_traits_arch.Contains(W40KCG.tableau_traits_créatures.Item(W40KCG.reverse_tableau_traits_créatures.Values(ii)).nom) Then Choix.liste_choix.Add("trait;" + W40KCG.tableau_traits_créatures.Item(W40KCG.reverse_tableau_traits_créatures.Values(ii)).nom)
+                    For ii = 0 To W40KCG.liste_traits_darkheresy.Count - 1
+                        If Not liste_traits_arch.Contains(W40KCG.liste_traits_darkheresy.Item(ii).nom) Then Choix.liste_choix.Add("trait;" + W40KCG.liste_traits_darkheresy.Item(ii).nom)
                     Next
                     For ii = 0 To liste_trait_arch_suppl.Count - 1
                         Choix.liste_choix.Add("trait;" + liste_trait_arch_suppl.Item(ii))
@@ -48,8 +48,8 @@ Partial Public Class outils_cartes_et_arch
                         End If
                     End If
                 ElseIf sender.name = "ou_competence" Then
-                    For ii = 0 To W40KCG.tableau_competences.Count - 1
-                        Dim texte() As String = Split(W40KCG.tableau_competences.Item(ii), "=")
+                    For ii = 0 To W40KCG.liste_compétences_darkheresy.Count - 1
+                        Dim texte() As String = Split(W40KCG.liste_compétences_darkheresy.Item(ii).nom, "=")
                         ' A skill already on the archetype at any level from 1 to 4 is left out of
                         ' the list.
                         If Not (liste_comp_arch.Contains(texte(0) & ";1") Or liste_comp_arch.Contains(texte(0) & ";2") Or liste_comp_arch.Contains(texte(0) & ";3") Or liste_comp_arch.Contains(texte(0) & ";4")) Then Choix.liste_choix.Add("comp_archetype;" & texte(0) & ";1")
@@ -78,8 +78,8 @@ Partial Public Class outils_cartes_et_arch
                         End If
                     End If
                 ElseIf sender.name = "ou_talent" Then
-                    For ii = 0 To W40KCG.tableau_talents.Count - 1
-                        Dim texte() As String = Split(W40KCG.tableau_talents.Item(ii), "=")
+                    For ii = 0 To W40KCG.liste_talents_darkheresy.Count - 1
+                        Dim texte() As String = Split(W40KCG.liste_talents_darkheresy.Item(ii).nom, "=")
                         If Not liste_tal_arch.ContainsKey(texte(0)) Then Choix.liste_choix.Add("talent;" & texte(0))
                     Next
                     For ii = 0 To liste_tal_arch_suppl.Count - 1
@@ -97,10 +97,10 @@ Partial Public Class outils_cartes_et_arch
                         End If
                     End If
                 ElseIf sender.name = "ou_pouvoir" Then
-                    For ii = 0 To W40KCG.tableau_pouvoirs.Count - 1
+                    For ii = 0 To W40KCG.liste_pouvoirs_darkheresy.Count - 1
                         ' The discipline is only shown in the list; just the name in field 1 is
                         ' kept.
-                        If Not liste_pouvoir_arch.Contains(W40KCG.tableau_pouvoirs(ii).nom) Then Choix.liste_choix.Add("pouvoir_archetype;" + W40KCG.tableau_pouvoirs(ii).nom + ";" + W40KCG.tableau_pouvoirs(ii).discipline)
+                        If Not liste_pouvoir_arch.Contains(W40KCG.liste_pouvoirs_darkheresy(ii).nom) Then Choix.liste_choix.Add("pouvoir_archetype;" + W40KCG.liste_pouvoirs_darkheresy(ii).nom + ";" + W40KCG.liste_pouvoirs_darkheresy(ii).discipline)
                     Next
                     For ii = 0 To liste_pouvoirs_arch_suppl.Count - 1
                         Choix.liste_choix.Add("pouvoir_archetype;" + liste_pouvoirs_arch_suppl.Item(ii))
@@ -117,10 +117,10 @@ Partial Public Class outils_cartes_et_arch
                         End If
                     End If
                 ElseIf sender.name = "ou_arme" Then
-                    For ii = 0 To W40KCG.dico_armes.Count - 1
+                    For ii = 0 To W40KCG.liste_armes_darkheresy.Count - 1
                         ' Keys(ii) is paired with dico_armes_dégats and dico_armes_genre by
                         ' position, so all three must list weapons in the same order.
-                        If Not liste_arme_arch.Contains(W40KCG.dico_armes.Keys(ii)) Then Choix.liste_choix.Add("arme_archetype;" & W40KCG.dico_armes.Keys(ii) & ";" & W40KCG.dico_armes_dégats.Item(ii) & ";" & W40KCG.dico_armes_genre.Item(ii))
+                        If Not liste_arme_arch.Contains(W40KCG.liste_armes_darkheresy(ii).nom) Then Choix.liste_choix.Add("arme_archetype;" & W40KCG.liste_armes_darkheresy(ii).nom & ";" & W40KCG.liste_armes_darkheresy(ii).dégâts & ";" & W40KCG.liste_armes_darkheresy(ii).genre)
                     Next
                     For ii = 0 To liste_arme_arch_suppl.Count - 1
                         Choix.liste_choix.Add("arme_archetype;" & liste_arme_arch_suppl.Item(ii))
@@ -136,7 +136,7 @@ Partial Public Class outils_cartes_et_arch
                             Dim liste_accessoires As String = ""
                             If reponse = MsgBoxResult.Yes Then
                                 Choix.liste_choix.Clear()
-                                For ii = 1 To W40KCG.accessoires_armes.Count
+                                For ii = 1 To W40KCG.liste_accessoires_armes_v3.Count
                                     Choix.liste_choix.Add("nb_au_choix;" & ii)
                                 Next
                                 Choix.texte_choix = ("Choisir le nombre d'accessoires")
@@ -145,10 +145,10 @@ Partial Public Class outils_cartes_et_arch
                                 Choix.liste_choix.Clear()
                                 For i2 = 1 To CInt(texte2(1))
                                     Choix.liste_choix.Clear()
-                                    For i3 = 0 To W40KCG.accessoires_armes.Count - 1
+                                    For i3 = 0 To W40KCG.liste_accessoires_armes_v3.Count - 1
                                         ' The "nb_au_choix;" prefix is reused only so the
                                         ' accessory name lands in field 1 of the split result.
-                                        Choix.liste_choix.Add("nb_au_choix;" & W40KCG.accessoires_armes(i3))
+                                        Choix.liste_choix.Add("nb_au_choix;" & W40KCG.liste_accessoires_armes_v3(i3).nom)
                                     Next
                                     Choix.texte_choix = ("Choisir l'accessoire " & i2)
                                     Choix.ShowDialog()
@@ -164,8 +164,8 @@ Partial Public Class outils_cartes_et_arch
                         End If
                     End If
                 ElseIf sender.name = "ou_equipement" Then
-                    For ii = 0 To W40KCG.tableau_equipement.Count - 1
-                        If Not liste_equip_arch.Contains(W40KCG.tableau_equipement.Item(ii).nom) Then Choix.liste_choix.Add("equipement;" & W40KCG.tableau_equipement.Item(ii).nom)
+                    For ii = 0 To W40KCG.liste_équipements_darkheresy.Count - 1
+                        If Not liste_equip_arch.Contains(W40KCG.liste_équipements_darkheresy.Item(ii).nom) Then Choix.liste_choix.Add("equipement;" & W40KCG.liste_équipements_darkheresy.Item(ii).nom)
                     Next
                     For ii = 0 To liste_equip_arch_suppl.Count - 1
                         Choix.liste_choix.Add("equipement;" & liste_equip_arch_suppl.Item(ii))

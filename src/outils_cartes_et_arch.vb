@@ -158,15 +158,15 @@ Partial Public Class outils_cartes_et_arch
                 Case "DH"
                     Me.Text = "Carte du Secteur Calixis"
                     'on charge l'image de la carte.
-                    carte.BackgroundImage = Image.FromFile("Data\images\carte_calixis.jpg")
+                    carte.BackgroundImage = Image.FromFile("Data/images/carte_calixis.jpg")
                 Case "RT"
                     Me.Text = "Carte des Etendues de Koronus"
                     'on charge l'image de la carte.
-                    carte.BackgroundImage = Image.FromFile("Data\images\carte_koronus.jpg")
+                    carte.BackgroundImage = Image.FromFile("Data/images/carte_koronus.jpg")
                 Case "DW"
                     Me.Text = "Carte de l'Etendue de Jéricho"
                     'on charge l'image de la carte.
-                    carte.BackgroundImage = Image.FromFile("Data\images\carte_jericho.jpg")
+                    carte.BackgroundImage = Image.FromFile("Data/images/carte_jericho.jpg")
                 Case Else
                     MsgBox("Impossible de trouver le jeu !")
             End Select
@@ -182,7 +182,7 @@ Partial Public Class outils_cartes_et_arch
 
             AddHandler carte.MouseClick, AddressOf carte_MouseClick
             'programmation de la flèche, pour désigner les mondes cliqués.
-            fleche.BackgroundImage = Image.FromFile("Data\images\icones\arrow_left.png")
+            fleche.BackgroundImage = Image.FromFile("Data/images/icones/arrow_left.png")
             fleche.BackgroundImageLayout = ImageLayout.Stretch
             fleche.Size = New Size(16, 16)
             ' Parenting the arrow to carte puts it in map coordinates. Its transparent background
@@ -192,7 +192,7 @@ Partial Public Class outils_cartes_et_arch
             fleche.BackColor = Color.Transparent
 
             'on crée un groupbox pour y mettre tous les controls de selection d'un monde
-            Dim groupbox_choix As New GroupBox With {.Text = "Choix d'un monde (" & CStr(W40KCG.tableau_mondes_cartographiés.Count) & ")"}
+            Dim groupbox_choix As New GroupBox With {.Text = "Choix d'un monde (" & CStr(W40KCG.liste_coordonnées.Count) & ")"}
             groupbox_choix.Left = 1250
             groupbox_choix.Top = 40
             ' The Point is converted to a Size, with X as width and Y as height. The same pattern
@@ -215,8 +215,8 @@ Partial Public Class outils_cartes_et_arch
             combobox_choix.Top = 34
             combobox_choix.DropDownStyle = ComboBoxStyle.DropDownList
             combobox_choix.Items.Clear()
-            For a As Integer = 0 To W40KCG.tableau_mondes_cartographiés.Count - 1
-                combobox_choix.Items.Add(StrConv(W40KCG.tableau_mondes_cartographiés(a).nom, VbStrConv.ProperCase))
+            For a As Integer = 0 To W40KCG.liste_coordonnées.Count - 1
+                combobox_choix.Items.Add(StrConv(W40KCG.liste_coordonnées(a).nom, VbStrConv.ProperCase))
             Next
             ' Setting Sorted after filling reorders the names alphabetically. An item's position
             ' then no longer matches its position in tableau_mondes_cartographiés.
@@ -240,20 +240,20 @@ Partial Public Class outils_cartes_et_arch
             combobox_choix_par_type.DropDownStyle = ComboBoxStyle.DropDownList
             AddHandler combobox_choix_par_type.SelectedIndexChanged, AddressOf combobox_type_SelectedIndexChanged
             groupbox_choix.Controls.Add(combobox_choix_par_type)
-            For a As Integer = 0 To W40KCG.tableau_mondes_cartographiés.Count - 1
+            For a As Integer = 0 To W40KCG.liste_coordonnées.Count - 1
                 ' Each world gets its own ShapeContainer, a child control of carte, so its
                 ' OvalShape draws over the map and receives clicks. The container's name carries
                 ' the world index.
                 Dim canvas_shape_mondes As New ShapeContainer
                 Dim circle_monde_cliqué As New OvalShape
                 canvas_shape_mondes.Parent = carte
-                canvas_shape_mondes.Name = "canvas_" & CStr(W40KCG.tableau_mondes_cartographiés(a).index)
+                canvas_shape_mondes.Name = "canvas_" & CStr(a)
                 circle_monde_cliqué.Parent = canvas_shape_mondes
                 ' coord_x and coord_y place the circle's top-left corner, not its centre, in
                 ' carte's 1235 by 800 surface. A DH world at (100, 200) with its 9-pixel circle is
                 ' centred at about (104.5, 204.5).
-                circle_monde_cliqué.Left = W40KCG.tableau_mondes_cartographiés(a).coord_x
-                circle_monde_cliqué.Top = W40KCG.tableau_mondes_cartographiés(a).coord_y
+                circle_monde_cliqué.Left = W40KCG.liste_coordonnées(a).coord_x
+                circle_monde_cliqué.Top = W40KCG.liste_coordonnées(a).coord_y
                 ' Circle size depends on the game: 9 pixels for DH, 11 for RT and DW. Any other
                 ' code leaves the OvalShape at its default size.
                 Select Case params.jeu
@@ -272,17 +272,17 @@ Partial Public Class outils_cartes_et_arch
                 ' Spaces become underscores and the whole name is lower-cased. Two world names
                 ' that differ only by case, or by a space against an underscore, therefore give
                 ' the same shape name.
-                circle_monde_cliqué.Name = StrConv("carte_" & Replace(W40KCG.tableau_mondes_cartographiés(a).nom, " ", "_"), VbStrConv.Lowercase)
+                circle_monde_cliqué.Name = StrConv("carte_" & Replace(W40KCG.liste_coordonnées(a).nom, " ", "_"), VbStrConv.Lowercase)
                 'on retrouve le monde grâce à l'index.
                 AddHandler circle_monde_cliqué.MouseClick, AddressOf cercle_mouseclicked
                 ' The key is the circle's name and the value is the world's own index field, not
                 ' its loop position. Two worlds whose names give the same lower-case, underscored
                 ' name make Add throw, which stops the constructor.
-                mondes_carto.Add(circle_monde_cliqué.Name, W40KCG.tableau_mondes_cartographiés(a).index)
+                mondes_carto.Add(circle_monde_cliqué.Name, a)
                 ' Types are compared after both sides are proper-cased, so types differing only by
                 ' case share one entry. The combo box is already sorted, so each new type is
                 ' inserted in alphabetical order.
-                If combobox_choix_par_type.Items.Contains(StrConv(W40KCG.tableau_mondes_cartographiés(a).type, VbStrConv.ProperCase)) = False Then combobox_choix_par_type.Items.Add(StrConv(W40KCG.tableau_mondes_cartographiés(a).type, VbStrConv.ProperCase))
+                If combobox_choix_par_type.Items.Contains(StrConv(W40KCG.liste_coordonnées(a).type, VbStrConv.ProperCase)) = False Then combobox_choix_par_type.Items.Add(StrConv(W40KCG.liste_coordonnées(a).type, VbStrConv.ProperCase))
             Next
 
             'programmation des infos d'un monde
@@ -389,18 +389,19 @@ Partial Public Class outils_cartes_et_arch
             combobox_choix_arch.DropDownStyle = ComboBoxStyle.DropDownList
             combobox_choix_arch.Sorted = True
             Me.Controls.Add(combobox_choix_arch)
+            initialise_tableau_archetypes()
             ' The values of reverse_tableau_archetypes are positions in tableau_archetypes. The
             ' combo box is sorted, so an item's position matches neither collection.
-            For a As Integer = 0 To W40KCG.reverse_tableau_archetypes.Count - 1
-                Dim index_tableau_archs As Integer = W40KCG.reverse_tableau_archetypes.Values(a)
+            For a As Integer = 0 To reverse_tableau_archetypes.Count - 1
+                Dim index_tableau_archs As Integer = reverse_tableau_archetypes.Values(a)
                 'on envoi le nom de l'arch dans la combobox
-                combobox_choix_arch.Items.Add(StrConv(W40KCG.tableau_archetypes(index_tableau_archs).nom, VbStrConv.ProperCase))
+                combobox_choix_arch.Items.Add(StrConv(tableau_archetypes(index_tableau_archs).nom, VbStrConv.ProperCase))
             Next
             'création des boutons
             'nouveau
             bouton_nouveau.Name = "bouton_nouveau"
             bouton_nouveau.AutoSize = False
-            bouton_nouveau.Image = Image.FromFile("Data\images\icones\database_add.png")
+            bouton_nouveau.Image = Image.FromFile("Data/images/icones/database_add.png")
             bouton_nouveau.Size = New Point(30, 30)
             bouton_nouveau.Text = ""
             bouton_nouveau.Left = 5
@@ -410,7 +411,7 @@ Partial Public Class outils_cartes_et_arch
             'edit
             bouton_edit.Name = "bouton_edit"
             bouton_edit.AutoSize = False
-            bouton_edit.Image = Image.FromFile("Data\images\icones\database_edit.png")
+            bouton_edit.Image = Image.FromFile("Data/images/icones/database_edit.png")
             bouton_edit.Size = New Point(30, 30)
             bouton_edit.Text = ""
             bouton_edit.Left = 45
@@ -423,7 +424,7 @@ Partial Public Class outils_cartes_et_arch
             'sauver
             bouton_sauver.Name = "bouton_sauver"
             bouton_sauver.AutoSize = False
-            bouton_sauver.Image = Image.FromFile("Data\images\icones\disk.png")
+            bouton_sauver.Image = Image.FromFile("Data/images/icones/disk.png")
             bouton_sauver.Size = New Point(30, 30)
             bouton_sauver.Text = ""
             bouton_sauver.Left = 85
@@ -434,7 +435,7 @@ Partial Public Class outils_cartes_et_arch
             'cancel
             bouton_cancel.Name = "bouton_cancel"
             bouton_cancel.AutoSize = False
-            bouton_cancel.Image = Image.FromFile("Data\images\icones\cancel.png")
+            bouton_cancel.Image = Image.FromFile("Data/images/icones/cancel.png")
             bouton_cancel.Size = New Point(30, 30)
             bouton_cancel.Text = ""
             bouton_cancel.Left = 125
