@@ -288,6 +288,15 @@ Partial Public Class W40KCG
 
     End Sub
 
+    Private Sub ArchétypesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ArchétypesToolStripMenuItem.Click
+
+        ' outils_cartes_et_arch builds the tool that choix_menu_liste names when it is created
+        choix_menu_liste = "archetypes"
+        outils_cartes_et_arch.MdiParent = Me
+        outils_cartes_et_arch.Show()
+
+    End Sub
+
     Private Sub ConstructionDeVaisseauToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ConstructionDeVaisseauToolStripMenuItem.Click
 
         MsgBox("A venir ultérieurement")
