@@ -371,6 +371,7 @@ Partial Public Class W40KCG
     Private Sub GroupesDePJsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GroupesDePJsToolStripMenuItem.Click
         ' Same precondition as the other child tools: this form must be an MDI container before
         ' MdiParent is assigned.
+        choix_menu_liste = "voie des origines"
         outils_voies_et_arch.MdiParent = Me
         outils_voies_et_arch.Show()
     End Sub

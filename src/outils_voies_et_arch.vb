@@ -264,6 +264,9 @@ Public Class outils_voies_et_arch
             label.Size = New Size(80, 30)
             label.BorderStyle = BorderStyle.FixedSingle
             label.TextAlign = ContentAlignment.MiddleCenter
+            ' Under Mono, AutoSize with GDI text rendering leaves the border out of the height, and
+            ' the text no longer fits to be drawn.
+            label.UseCompatibleTextRendering = True
             ' With AutoSize on and the width capped at 80, the text wraps onto up to ten label
             ' heights before the font is shrunk.
             label.MaximumSize = New Size(label.Width, label.Height * 10)
