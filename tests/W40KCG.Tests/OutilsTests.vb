@@ -1,0 +1,67 @@
+''' <summary>
+''' Outils menu: archetypes (outils_cartes_et_arch) and groups of player characters on the origin
+''' path (outils_voies_et_arch).
+''' </summary>
+Public Class OutilsTests
+
+    Private Shared Function Contrôles(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Contrôles(c)))
+    End Function
+
+    <Fact>
+    Public Sub Archétypes_liste_les_archétypes_DH_et_en_montre_un()
+        Choisir_jeu("DH")
+        Principal().ArchétypesToolStripMenuItem.PerformClick()
+        Dim fenêtre = Global.W40KCG.My.MyProject.Forms.outils_cartes_et_arch
+        Try
+            Assert.Equal({"Brute Des Ruches", "Cultiste"}, fenêtre.combobox_choix_arch.Items.Cast(Of String).ToArray)
+            fenêtre.combobox_choix_arch.SelectedItem = "Cultiste"
+            Dim textes = Contrôles(fenêtre).OfType(Of TextBox).ToDictionary(Function(t) t, Function(t) t.Text)
+            Assert.Equal("35", CType(fenêtre.Controls.Find("textbox_fm", True)(0), TextBox).Text)
+            Assert.Equal("30", fenêtre.textbox_ag.Text)
+            Assert.Contains("Esquive +10, Alphabétisation", textes.Values)
+            Assert.Contains("Formation Aux Armes De Poing (Laser)", textes.Values)
+            Assert.Contains("Murmure", textes.Values)
+            Assert.Contains("Pistolet Laser (1D10+2)", textes.Values)
+            Assert.Contains("Livre De Base", textes.Values)
+        Finally
+            fenêtre.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Groupes_de_PJs_colorie_les_choix_des_persos_cochés()
+        Choisir_jeu("RT")
+        Dim fichiers As String() = {"Data/persos/test groupe a.perso", "Data/persos/test groupe b.perso"}
+        File.WriteAllLines(fichiers(0), {"jeu=RT", "nom=test groupe a", "carriere=libre-marchand", "voie_des_origines_perso=monde_natal=monde-ruche", "voie_des_origines_perso=heritage=indigent", "voie_des_origines_perso=appel_espace=criminel", "voie_des_origines_perso=epreuves=cataclysme", "voie_des_origines_perso=motivations=fortune"})
+        File.WriteAllLines(fichiers(1), {"jeu=RT", "nom=test groupe b", "carriere=explorator", "voie_des_origines_perso=monde_natal=monde-forge", "voie_des_origines_perso=heritage=fils du credo", "voie_des_origines_perso=appel_espace=criminel", "voie_des_origines_perso=epreuves=mortelle vendetta", "voie_des_origines_perso=motivations="})
+        Dim fenêtre As Form = Nothing
+        Try
+            Principal().GroupesDePJsToolStripMenuItem.PerformClick()
+            fenêtre = Global.W40KCG.My.MyProject.Forms.outils_voies_et_arch
+            Dim voie As Control = fenêtre.Controls("GroupBox_voie_origines")
+            ' each character's tick box stands on its label's row; a click on it sets CheckState
+            Dim case_de = Function(nom As String) voie.Controls.OfType(Of CheckBox).Single(Function(c) c.Top = voie.Controls(nom).Top + 3)
+            Dim couleur = Function(clef As String) voie.Controls(clef).BackColor
+            Assert.Equal("Test Groupe A, libre-marchand", voie.Controls("label_test_groupe_a").Text)
+            case_de("label_test_groupe_a").CheckState = CheckState.Checked
+            For Each clef In {"monde-origine;1", "héritage;2", "appel_espace;1", "épreuves;1", "motivations;1"}
+                Assert.Equal(Color.IndianRed, couleur(clef))
+            Next
+            Assert.Equal(Color.Transparent, couleur("monde-origine;3"))
+            case_de("label_test_groupe_b").CheckState = CheckState.Checked
+            case_de("label_test_groupe_a").CheckState = CheckState.Unchecked
+            ' the call to adventure both chose stays coloured; b chose no motivation
+            Assert.Equal(Color.IndianRed, couleur("appel_espace;1"))
+            Assert.Equal(Color.IndianRed, couleur("monde-origine;3"))
+            Assert.Equal(Color.Transparent, couleur("monde-origine;1"))
+            Assert.Equal(Color.Transparent, couleur("motivations;1"))
+        Finally
+            If fenêtre IsNot Nothing Then fenêtre.Close()
+            For Each f In fichiers
+                File.Delete(f)
+            Next
+        End Try
+    End Sub
+
+End Class
