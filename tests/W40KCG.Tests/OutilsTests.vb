@@ -16,14 +16,14 @@ Public Class OutilsTests
         Try
             Assert.Equal({"Brute Des Ruches", "Cultiste"}, fenêtre.combobox_choix_arch.Items.Cast(Of String).ToArray)
             fenêtre.combobox_choix_arch.SelectedItem = "Cultiste"
-            Dim textes = Contrôles(fenêtre).OfType(Of TextBox).ToDictionary(Function(t) t, Function(t) t.Text)
+            Dim textes = Contrôles(fenêtre).OfType(Of TextBox).Select(Function(t) t.Text).ToList
             Assert.Equal("35", CType(fenêtre.Controls.Find("textbox_fm", True)(0), TextBox).Text)
             Assert.Equal("30", fenêtre.textbox_ag.Text)
-            Assert.Contains("Esquive +10, Alphabétisation", textes.Values)
-            Assert.Contains("Formation Aux Armes De Poing (Laser)", textes.Values)
-            Assert.Contains("Murmure", textes.Values)
-            Assert.Contains("Pistolet Laser (1D10+2)", textes.Values)
-            Assert.Contains("Livre De Base", textes.Values)
+            Assert.Contains("Esquive +10, Alphabétisation", textes)
+            Assert.Contains("Formation Aux Armes De Poing (Laser)", textes)
+            Assert.Contains("Murmure", textes)
+            Assert.Contains("Pistolet Laser (1D10+2)", textes)
+            Assert.Contains("Livre De Base", textes)
         Finally
             fenêtre.Close()
         End Try
