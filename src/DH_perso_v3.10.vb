@@ -924,4 +924,12 @@ Partial Public Class DH_perso_v3
 
     End Sub
 
+    'vérifie la version du fichier .perso avant sa conversion : un fichier écrit par une version plus récente du programme n'est converti que si le joueur le demande
+    Private Function mise_à_niveau_perso(ByVal fichier As String, ByVal version_perso As String) As Boolean
+        If version_perso > My.Application.Info.Version.ToString Then
+            Return MessageBox.Show("Le fichier " & fichier & " est d'une version supérieure à la version du programme." & vbCrLf & "Voulez-vous continuer la conversion ?", "Problème à la conversion", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes
+        End If
+        Return True
+    End Function
+
 End Class

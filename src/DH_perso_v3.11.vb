@@ -84,11 +84,25 @@ Partial Public Class DH_perso_v3
 
     End Sub
 
+    ''' <summary>
+    ''' Coût d'un rang de pouvoir exalté : il est divisé par deux (arrondi au supérieur) quand la
+    ''' discipline du pouvoir fait partie des disciplines du personnage. Reçoit et rend l'effet
+    ''' "pouvoir exalté;nom/cout;N".
+    ''' </summary>
+    Private Function Reduc_cout_pouvoir_psy_exalté(ByVal effet As String) As String
+        Dim parties() As String = Split(effet, "/cout;")
+        Dim pouv As pouvoirs_exaltés_darkheresy = Récupère_élément_par_param(W40KCG.liste_pouvoirs_exaltés_darkheresy, Replace(parties(0), "pouvoir exalté;", ""), "nom")
+        If pouv Is Nothing OrElse Not perso_dh.disciplines.Contains(pouv.discipline) Then Return effet
+        Return parties(0) & "/cout;" & Math.Ceiling(CInt(parties(1)) / 2)
+    End Function
+
 #End Region
 
     Private Sub DH_perso_v3_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         ' Height is capped at 920 and kept 50 below the maximum height. With a maximum of 800, it
         ' becomes 750.
+        ' Maximisée, la fenêtre MDI reprend sa taille maximale à chaque changement (Mono) : la hauteur ne se règle qu'hors maximisation.
+        If Me.WindowState = FormWindowState.Maximized Then Exit Sub
         Me.Height = Math.Min(W40KCG.hauteur_max - 50, 920)
         Me.AdjustFormScrollbars(Me.VScroll)
     End Sub

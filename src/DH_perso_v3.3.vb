@@ -14,6 +14,7 @@ Partial Public Class DH_perso_v3
         ' Ajoutez une initialisation quelconque après l'appel InitializeComponent().
         My.Forms.W40KCG.ChoixDuJeuToolStripMenuItem.Enabled = False
         ' The height is capped at 920 and at 50 less than hauteur_max, whichever is smaller.
+        Me.AutoSize = False
         Me.Height = Math.Min(My.Forms.W40KCG.hauteur_max - 50, 920)
         Me.Location = New Point(0, 0)
         Try

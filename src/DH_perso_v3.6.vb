@@ -311,6 +311,30 @@ Partial Public Class DH_perso_v3
 
     End Sub
 
+    'charge le personnage sauvegardé : les compétences, talents et traits lus (seuls ceux qui ont un rang sont sauvegardés) remplacent ceux des listes complètes créées à l'ouverture
+    Private Sub Charger_perso(ByVal fichier As String)
+        Dim perso_lu As personnage_darkheresy = Lire_perso(fichier)
+        perso_lu.competences = Fusion_liste(perso_dh.competences, perso_lu.competences)
+        perso_lu.talents = Fusion_liste(perso_dh.talents, perso_lu.talents)
+        perso_lu.traits = Fusion_liste(perso_dh.traits, perso_lu.traits)
+        If perso_lu.améliorations Is Nothing Then perso_lu.améliorations = perso_dh.améliorations
+        perso_dh = perso_lu
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Function Fusion_liste(Of T)(ByVal liste_complète As List(Of T), ByVal liste_lue As List(Of T)) As List(Of T)
+        If liste_lue Is Nothing Then Return liste_complète
+        For Each élément In liste_lue
+            Dim existant = Récupère_élément_par_param(liste_complète, CObj(élément).nom, "nom")
+            If existant IsNot Nothing Then
+                liste_complète(liste_complète.IndexOf(existant)) = élément
+            Else
+                liste_complète.Add(élément)
+            End If
+        Next
+        Return liste_complète
+    End Function
+
     'bouton de retour arrière
     'lorsque l'on appuye dessus cela annule la dernière action effectuée, et donc retire tous les effets
     'correspondant à cette action

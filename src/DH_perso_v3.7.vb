@@ -378,6 +378,13 @@ Partial Public Class DH_perso_v3
         End If
     End Sub
 
+    'on garde le pécule saisi par le joueur
+    Private Sub Textbox_Trones_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Textbox_Trones.TextChanged
+        If IsNumeric(Textbox_Trones.Text) Then
+            perso_dh.argent = Textbox_Trones.Text
+        End If
+    End Sub
+
     Private Sub Bouton_peau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bouton_peau.Click
         Dim tmd As type_mondes_darkheresy = Récupère_élément_par_param(W40KCG.liste_type_mondes_darkheresy, perso_dh.type_monde_origine, "id")
         Dim ran = aleat(100, "")

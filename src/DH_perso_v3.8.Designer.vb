@@ -5,7 +5,7 @@ Partial Class DH_perso_v3
     Friend WithEvents ToolStrip_bouton_sauvegarder As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents FeuilleOfficielle4pToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FeuilleParBriscoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FeuilleParBridenorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents Caracs As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
