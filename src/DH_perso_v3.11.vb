@@ -60,6 +60,19 @@ Partial Public Class DH_perso_v3
 
     End Sub
 
+    'achat de l'amélioration double-cliquée : son effet et son coût sont appliqués, son rang monte, et l'action est annulable
+    Private Sub ListBox_améliorations_DoubleClick(sender As Object, e As EventArgs) Handles ListBox_améliorations.DoubleClick, ListBox_améliorations_élite.DoubleClick, ListBox_améliorations_ascension.DoubleClick
+        If sender.SelectedItem Is Nothing Then Exit Sub
+        Dim amélioration As Améliorations_personnage = Récupère_élément_par_param(perso_dh.améliorations, sender.SelectedItem.id.ToString, "id")
+        Dim rang As String = If(amélioration.type.Equals("compétence"), CStr(amélioration.nb_max_ou_rang), "1")
+        effet_ajouté = Analyse_effet(amélioration.type & ";" & amélioration.nom & ";" & rang & "/cout;" & amélioration.cout, perso_dh)
+        Ajout_effet(effet_ajouté, perso_dh)
+        amélioration.rang += 1
+        Verif_passage_niveau()
+        Actions_annulables("dépense d'xp : " & sender.Text, effet_ajouté & "||--||" & amélioration.id, perso_dh.liste_des_actions_annulables)
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
     Private Sub Bouton_spé_compétence_Click(sender As Object, e As EventArgs) Handles bouton_spé_compétence.Click
         Choix.liste_choix.Clear()
         For Each comp In liste_comp_spécialisables

@@ -71,7 +71,7 @@ Partial Class DH_perso_v3
         Me.FlowLayoutPanel1.Location = New System.Drawing.Point(4, 19)
         Me.FlowLayoutPanel1.Margin = New System.Windows.Forms.Padding(4)
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
-        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(612, 480)
+        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(622, 480)
         Me.FlowLayoutPanel1.TabIndex = 5
         '
         'Label10

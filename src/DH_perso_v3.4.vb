@@ -1074,4 +1074,20 @@ Partial Class DH_perso_v3
         MsgBox("PDF sauvegardé dans Data/persos/" & nom_perso & ".pdf")
 
     End Sub
+    Private Sub FeuilleOfficielle4pToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FeuilleOfficielle4pToolStripMenuItem.Click
+        Générer_pdf("DH_feuille_officielle_4p.pdf")
+    End Sub
+
+    Private Sub FeuilleOfficielle2pToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FeuilleOfficielle2pToolStripMenuItem.Click
+        Générer_pdf("DH_feuille_officielle_2p.pdf")
+    End Sub
+
+    Private Sub FeuilleParBridenorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FeuilleParBridenorToolStripMenuItem.Click
+        Générer_pdf("DH_feuille_by_bridenor.pdf")
+    End Sub
+
+    Private Sub FeuilleOfficielleAscensionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FeuilleOfficielleAscensionToolStripMenuItem.Click
+        Générer_pdf("DH_feuille_officielle_ascension.pdf")
+    End Sub
+
 End Class

@@ -335,6 +335,18 @@ Partial Public Class DH_perso_v3
         Return liste_complète
     End Function
 
+    'à la fermeture, proposer la sauvegarde ; si la fiche se ferme, les menus du personnage reviennent
+    Private Sub DH_perso_v3_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Select Case MsgBox("Voulez-vous sauvegarder ?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question)
+            Case MsgBoxResult.Yes : ToolStrip_bouton_sauvegarder.PerformClick()
+            Case MsgBoxResult.Cancel : e.Cancel = True : Exit Sub
+        End Select
+        W40KCG.NouveauPersoToolStripMenuItem.Enabled = True
+        W40KCG.OuvrirPersoToolStripMenuItem.Enabled = True
+        W40KCG.FermerPersoToolStripMenuItem.Enabled = False
+        W40KCG.ChoixDuJeuToolStripMenuItem.Enabled = True
+    End Sub
+
     'bouton de retour arrière
     'lorsque l'on appuye dessus cela annule la dernière action effectuée, et donc retire tous les effets
     'correspondant à cette action

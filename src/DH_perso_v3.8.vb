@@ -253,4 +253,159 @@ Partial Class DH_perso_v3
         Traitement_de_réaffichage_et_de_recalcul()
     End Sub
 
+    'ajout d'une arme : le bouton porte le genre des armes proposées dans son Tag
+    Private Sub Bouton_ajout_arme_Click(sender As Object, e As System.EventArgs) Handles bouton_ajout_arme_cac.Click, bouton_ajout_arme_distance.Click
+        Choix.liste_choix.Clear()
+        For Each arme In W40KCG.liste_armes_darkheresy
+            If arme.genre.Equals(sender.Tag) Then Choix.liste_choix.Add("arme;" & arme.nom & ";moyenne")
+        Next
+        Choix.texte_choix = "Choisir une arme à ajouter"
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Not Choix.effet_choisi.Equals("annuler") Then Ajout_arme_v3(perso_dh, Split(Choix.effet_choisi, ";")(1), "moyenne")
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    'boutons de la grille des armes : accessoires, attributs et suppression
+    Private Sub DataGridView_armes_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_armes.CellClick
+        If e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
+        Dim arme As armes_darkheresy = Récupère_élément_par_param(perso_dh.armes, CStr(DataGridView_armes.Rows(e.RowIndex).Cells("index_arme").Value), "index")
+        Dim colonne As String = DataGridView_armes.Columns(e.ColumnIndex).Name
+        If arme Is Nothing Then Exit Sub
+        Choix.liste_choix.Clear()
+        Select Case colonne
+            Case "ajout_accessoire_arme"
+                For Each accessoire In W40KCG.liste_accessoires_armes_v3
+                    If Not arme.accessoires.Contains(accessoire.nom) Then Choix.liste_choix.Add("accessoire;" & accessoire.nom)
+                Next
+            Case "ajout_attribut_arme"
+                For Each attribut In W40KCG.liste_attributs_armes_v3
+                    If Not arme.attributs.Contains(attribut.nom) Then Choix.liste_choix.Add("attribut;" & attribut.nom)
+                Next
+            Case "suppr_accessoire_arme", "suppr_attribut_arme"
+                For Each élément In Split(If(colonne.Contains("accessoire"), arme.accessoires, arme.attributs), "/")
+                    If Not élément.Equals("") Then Choix.liste_choix.Add("texte;" & élément)
+                Next
+            Case "supprimer_arme"
+                perso_dh.armes.Remove(arme)
+                Traitement_de_réaffichage_et_de_recalcul()
+                Exit Sub
+            Case Else
+                Exit Sub
+        End Select
+        If Choix.liste_choix.Count.Equals(0) Then Exit Sub
+        Choix.texte_choix = "Faire un choix pour l'arme " & arme.nom
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Choix.effet_choisi.Equals("annuler") Then Exit Sub
+        Dim choisi As String = StrConv(Split(Choix.effet_choisi, ";")(1), VbStrConv.Lowercase)
+        Select Case colonne
+            Case "ajout_accessoire_arme" : arme.accessoires = If(arme.accessoires.Equals(""), choisi, arme.accessoires & "/" & choisi)
+            Case "ajout_attribut_arme" : arme.attributs = If(arme.attributs.Equals(""), choisi, arme.attributs & "/" & choisi)
+            Case "suppr_accessoire_arme" : arme.accessoires = Join(Split(arme.accessoires, "/").Where(Function(a) Not a.Equals(choisi)).ToArray, "/")
+            Case "suppr_attribut_arme" : arme.attributs = Join(Split(arme.attributs, "/").Where(Function(a) Not a.Equals(choisi)).ToArray, "/")
+        End Select
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub Bouton_ajout_armure_Click(sender As Object, e As System.EventArgs) Handles bouton_ajout_armure.Click
+        Choix.liste_choix.Clear()
+        For Each armure In W40KCG.liste_armures_darkheresy
+            Choix.liste_choix.Add("armure;" & armure.nom & ";moyenne")
+        Next
+        Choix.texte_choix = "Choisir une armure à ajouter"
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Not Choix.effet_choisi.Equals("annuler") Then Ajout_armure_v3(perso_dh, Split(Choix.effet_choisi, ";")(1), "moyenne")
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    'grille des armures : suppression et armure portée ou non
+    Private Sub DataGridView_armures_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_armures.CellClick
+        If e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
+        Dim armure As armures_darkheresy = Récupère_élément_par_param(perso_dh.armures, CStr(DataGridView_armures.Rows(e.RowIndex).Cells("index_armure").Value), "index")
+        If armure Is Nothing Then Exit Sub
+        Select Case DataGridView_armures.Columns(e.ColumnIndex).Name
+            Case "suppr_armure" : perso_dh.armures.Remove(armure)
+            Case "armure_portée" : armure.armure_portée = Not armure.armure_portée
+            Case Else : Exit Sub
+        End Select
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    'modification du nom, de la description ou de la qualité d'une armure
+    Private Sub DataGridView_armures_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_armures.CellEndEdit
+        Dim propriétés As New Dictionary(Of String, String) From {{"nom_armure", "nom"}, {"description_armure", "description_perso"}, {"qualité_armure", "qualité"}}
+        Dim colonne As String = DataGridView_armures.Columns(e.ColumnIndex).Name
+        If propriétés.ContainsKey(colonne) Then
+            Modif_propriété_armure(perso_dh, CStr(DataGridView_armures.Rows(e.RowIndex).Cells("index_armure").Value), propriétés(colonne), StrConv(DataGridView_armures.Rows(e.RowIndex).Cells(colonne).Value, VbStrConv.Lowercase))
+        End If
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    'ajout d'un équipement de la liste, ou d'un équipement libre tapé par le joueur
+    Private Sub Bouton_ajout_equipement_Click(sender As Object, e As System.EventArgs) Handles Bouton_ajout_equipement.Click, Bouton_ajout_equipement_libre.Click
+        Choix.liste_choix.Clear()
+        For Each équipement In W40KCG.liste_équipements_darkheresy
+            Choix.liste_choix.Add("équipement;" & équipement.nom)
+        Next
+        Choix.texte_choix = "Ajouter un équipement"
+        Choix.effet_choisi = If(sender Is Bouton_ajout_equipement_libre, "textbox", "annuler")
+        Choix.ShowDialog()
+        If Not Choix.effet_choisi.Equals("annuler") Then perso_dh.équipements.Add(Split(Choix.effet_choisi, ";").Last)
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub Bouton_suppr_equipement_Click(sender As Object, e As System.EventArgs) Handles Bouton_suppr_equipement.Click
+        Choix.liste_choix.Clear()
+        For Each équipement In perso_dh.équipements
+            Choix.liste_choix.Add("équipement;" & équipement)
+        Next
+        Choix.texte_choix = "Supprimer un équipement"
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Not Choix.effet_choisi.Equals("annuler") Then perso_dh.équipements.Remove(Split(Choix.effet_choisi, ";")(1))
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    'ajout d'un élément cybernétique : choix de l'élément puis de sa qualité
+    Private Sub Bouton_ajouter_cyber_Click(sender As Object, e As System.EventArgs) Handles bouton_ajouter_cyber.Click
+        Choix.liste_choix.Clear()
+        For Each cyber In W40KCG.liste_cybernétiques_v3
+            Choix.liste_choix.Add("texte;" & cyber.nom)
+        Next
+        Choix.texte_choix = "Choisir un élément cybernétique à ajouter"
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Choix.effet_choisi.Equals("annuler") Then Exit Sub
+        Dim nom_cyber As String = Split(Choix.effet_choisi, ";")(1)
+        Choix.liste_choix.Clear()
+        For Each qualité In {"médiocre", "moyenne", "bonne", "exceptionnelle"}
+            Choix.liste_choix.Add("cyber;" & nom_cyber & ";" & qualité)
+        Next
+        Choix.texte_choix = "Choisir la qualité de l'élément"
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Choix.effet_choisi.Equals("annuler") Then Exit Sub
+        Ajout_cyber(perso_dh, nom_cyber, Split(Choix.effet_choisi, ";")(2))
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    'suppression d'un élément cybernétique et de ses effets
+    Private Sub Bouton_supprimer_cyber_Click(sender As Object, e As System.EventArgs) Handles bouton_supprimer_cyber.Click
+        Choix.liste_choix.Clear()
+        For Each cyber In perso_dh.cybernétiques
+            Choix.liste_choix.Add("cyber;" & cyber.nom & ";" & cyber.qualité)
+        Next
+        Choix.texte_choix = "Choisir l'élément cybernétique à supprimer"
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Choix.effet_choisi.Equals("annuler") Then Exit Sub
+        Dim détails() As String = Split(Choix.effet_choisi, ";")
+        Dim cyber_suppr = perso_dh.cybernétiques.Find(Function(c) c.nom.Equals(détails(1)) And c.qualité.Equals(détails(2)))
+        Ote_effet(cyber_suppr.effet, perso_dh)
+        perso_dh.cybernétiques.Remove(cyber_suppr)
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
 End Class

@@ -525,4 +525,82 @@ Partial Public Class DH_perso_v3
 
 #End Region
 
+    'chaque liste déroulante de choix active son bouton de validation dès qu'un élément est choisi
+    Private Sub ComboBox_choix_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox_historique.SelectedIndexChanged, ComboBox_malignités_bonus.SelectedIndexChanged, ComboBox_maîtrises_comp_bonus.SelectedIndexChanged, ComboBox_talents_foi_bonus.SelectedIndexChanged, ComboBox_talents_virtuose_bonus.SelectedIndexChanged, ComboBox_troubles_mentaux_bonus.SelectedIndexChanged
+        Dim boutons As New Dictionary(Of Object, Button) From {{ComboBox_historique, bouton_valide_historique}, {ComboBox_malignités_bonus, Bouton_valider_malignités_bonus}, {ComboBox_maîtrises_comp_bonus, Bouton_valider_maîtrises_comps_bonus}, {ComboBox_talents_foi_bonus, Bouton_valider_talents_foi_bonus}, {ComboBox_talents_virtuose_bonus, Bouton_valider_talents_virtuose_bonus}, {ComboBox_troubles_mentaux_bonus, Bouton_valider_troubles_mentaux_bonus}}
+        boutons(sender).Enabled = sender.SelectedItem IsNot Nothing
+    End Sub
+
+    Private Sub Bouton_valider_maîtrises_comps_bonus_Click(sender As System.Object, e As System.EventArgs) Handles Bouton_valider_maîtrises_comps_bonus.Click
+        Dim maîtrise = Récupère_élément_par_param(W40KCG.liste_maitrises_compétences_darkheresy, StrConv(ComboBox_maîtrises_comp_bonus.SelectedItem, VbStrConv.Lowercase), "nom")
+        perso_dh.maîtrises_compétences.Add(maîtrise.id)
+        Actions_annulables("Bonus : ajout de la maîtrise de compétence " & maîtrise.nom, "compétence de maître;" & maîtrise.id, perso_dh.liste_des_actions_annulables)
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub Bouton_valider_talents_virtuose_bonus_Click(sender As System.Object, e As System.EventArgs) Handles Bouton_valider_talents_virtuose_bonus.Click
+        Dim virtuose = Récupère_élément_par_param(W40KCG.liste_talents_virtuose_darkheresy, StrConv(ComboBox_talents_virtuose_bonus.SelectedItem, VbStrConv.Lowercase), "nom")
+        effet_ajouté = Analyse_effet("id talent virtuose;" & virtuose.id, perso_dh)
+        Ajout_effet(effet_ajouté, perso_dh)
+        Actions_annulables("Bonus : ajout du talent de virtuose " & virtuose.nom, effet_ajouté, perso_dh.liste_des_actions_annulables)
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub Bouton_valider_talents_foi_bonus_Click(sender As System.Object, e As System.EventArgs) Handles Bouton_valider_talents_foi_bonus.Click
+        Dim talent_foi = Récupère_élément_par_param(W40KCG.liste_talents_de_foi_darkheresy, StrConv(ComboBox_talents_foi_bonus.SelectedItem, VbStrConv.Lowercase), "nom")
+        effet_ajouté = Analyse_effet("talent de foi;" & talent_foi.id & "/" & talent_foi.effet, perso_dh)
+        Ajout_effet(effet_ajouté, perso_dh)
+        Actions_annulables("Bonus : ajout du talent de foi " & talent_foi.nom, effet_ajouté, perso_dh.liste_des_actions_annulables)
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    'un trouble nouveau est mineur ; un trouble déjà pris passe au degré suivant (mineur, grave puis aigu)
+    Private Sub Bouton_valider_troubles_mentaux_bonus_Click(sender As System.Object, e As System.EventArgs) Handles Bouton_valider_troubles_mentaux_bonus.Click
+        Dim degrés() As String = {"mineur", "grave", "aigu"}
+        Dim nom_trouble As String = StrConv(ComboBox_troubles_mentaux_bonus.SelectedItem, VbStrConv.Lowercase)
+        Dim degré As String = "mineur"
+        If perso_dh.troubles.ContainsKey(nom_trouble) Then degré = degrés(Array.IndexOf(degrés, perso_dh.troubles(nom_trouble)) + 1)
+        Ajout_effet("trouble;" & nom_trouble & ";" & degré, perso_dh)
+        Actions_annulables("Bonus : ajout du trouble " & nom_trouble & " (" & degré & ")", "trouble;" & nom_trouble & ";" & degré, perso_dh.liste_des_actions_annulables)
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    'points de folie ou de corruption : le bouton porte "folie" ou "corruption" dans son Tag
+    Private Sub Bouton_ajout_folie_ou_corruption_Click(sender As System.Object, e As System.EventArgs) Handles bouton_ajout_folie.Click, bouton_ajout_corruption.Click
+        Dim effet As String = "car;" & sender.Tag & ";+" & Choisir_un_nombre(0, False, False, "points de " & sender.Tag & " à ajouter")
+        Ajout_effet(effet, perso_dh)
+        Actions_annulables("Ajout de points de " & sender.Tag, effet, perso_dh.liste_des_actions_annulables)
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub Bouton_diminuer_folie_ou_corruption_Click(sender As System.Object, e As System.EventArgs) Handles bouton_diminuer_folie.Click, bouton_diminuer_corruption.Click
+        Dim carac As String = If(sender Is bouton_diminuer_folie, "folie", "corruption")
+        Dim effet As String = "car;" & carac & ";-" & Choisir_un_nombre(If(sender Is bouton_diminuer_folie, perso_dh.points_folie, perso_dh.points_corruption), False, False, "points de " & carac & " à supprimer")
+        Ajout_effet(effet, perso_dh)
+        Actions_annulables("Suppression de points de " & carac, effet, perso_dh.liste_des_actions_annulables)
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    'ajout au plan de carrière, en tant qu'amélioration d'élite, d'une compétence, d'un talent ou d'un trait au coût choisi par le joueur
+    Private Sub Bouton_ajout_plan_carrière_Click(sender As System.Object, e As System.EventArgs) Handles bouton_ajout_plan_carrière.Click
+        Choix.liste_choix.Clear()
+        For Each compétence In perso_dh.competences
+            If compétence.rang < 3 Then Choix.liste_choix.Add("comp;" & compétence.nom & ";" & compétence.rang + 1)
+        Next
+        For Each talent In perso_dh.talents
+            If talent.rang.Equals(0) Or talent.multiple Then Choix.liste_choix.Add("talent;" & talent.nom)
+        Next
+        For Each trait In perso_dh.traits
+            If trait.rang.Equals(0) Or trait.multiple Then Choix.liste_choix.Add("trait;" & trait.nom)
+        Next
+        Choix.texte_choix = "Choisir l'élément à ajouter au plan de carrière"
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Choix.effet_choisi.Equals("annuler") Then Exit Sub
+        Dim élément() As String = Split(Choix.effet_choisi, ";")
+        perso_dh.améliorations.Add(New Améliorations_personnage With {.id = Nouvel_id("plan de carrière ", perso_dh.améliorations), .catégorie = "plan de carrière", .souscatégorie = "plan de carrière", .promotion = perso_dh.promotion, .élite = True,
+            .type = If(élément(0).Equals("comp"), "compétence", élément(0)), .nom = élément(1), .nb_max_ou_rang = If(élément.Count > 2, CInt(élément.Last), 1), .cout = Choisir_un_nombre(0, False, False, "coût de l'amélioration")})
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
 End Class

@@ -1015,7 +1015,7 @@ Partial Class DH_perso_v3
         Me.GroupBox2.Margin = New System.Windows.Forms.Padding(4)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Padding = New System.Windows.Forms.Padding(4)
-        Me.GroupBox2.Size = New System.Drawing.Size(625, 503)
+        Me.GroupBox2.Size = New System.Drawing.Size(629, 503)
         Me.GroupBox2.TabIndex = 1
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Caractéristiques"

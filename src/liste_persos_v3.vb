@@ -56,7 +56,6 @@ Public Class liste_persos_v3
 
         'initialisation des variables
         Dim myArray As New ArrayList
-        Me.Listbox_objets.DataSource = myArray
 
         'début
         Dim articleId = ""
@@ -83,6 +82,8 @@ Public Class liste_persos_v3
 
         Next
 
+        ' The list is bound once filled: Mono does not re-read an ArrayList bound while empty.
+        Me.Listbox_objets.DataSource = myArray
         ' Items display through their "texte" member; their id member holds the file path.
         Me.Listbox_objets.DisplayMember = "texte"
         ' The list starts with no selection, so OK stays disabled and the fields stay empty.
