@@ -102,7 +102,9 @@ Partial Class DH_perso_v3
         ' This is the total page count of the template. It is reduced further down when powers
         ' have their own page.
         Dim à_copier = lecteur_pdf.NumberOfPages
-        Dim rédacteur_pdf As iTextSharp.text.pdf.PdfStamper = New iTextSharp.text.pdf.PdfStamper(lecteur_pdf, New IO.FileStream("Data/persos/" & nom_perso & "_temp.pdf", IO.FileMode.Create, IO.FileAccess.Write))
+        ' The library leaves the streams it writes to open: each one is kept here and closed after its writer.
+        Dim flux_pdf As New IO.FileStream("Data/persos/" & nom_perso & "_temp.pdf", IO.FileMode.Create, IO.FileAccess.Write)
+        Dim rédacteur_pdf As iTextSharp.text.pdf.PdfStamper = New iTextSharp.text.pdf.PdfStamper(lecteur_pdf, flux_pdf)
         Dim champs = rédacteur_pdf.AcroFields
 
         'Remplissage des champs simples
@@ -866,6 +868,7 @@ Partial Class DH_perso_v3
         'Clore l'opération d'écriture
         rédacteur_pdf.FormFlattening = True
         rédacteur_pdf.Close()
+        flux_pdf.Close()
 
         ' Définir si une nouvelle page pour les pouvoirs est nécessaire ou non
         Dim besoin_page_suppl = False
@@ -878,7 +881,8 @@ Partial Class DH_perso_v3
 
             'Ouverture du lecteur et du rédacteur du pdf pour les pouvoirs
             lecteur_pdf = New iTextSharp.text.pdf.PdfReader("Data/" & params.jeu & "/" & modèle_pdf)
-            rédacteur_pdf = New iTextSharp.text.pdf.PdfStamper(lecteur_pdf, New IO.FileStream("Data/persos/" & nom_perso & "_pouvoirs" & cpt_cap_pou & ".pdf", IO.FileMode.Create, IO.FileAccess.Write))
+            flux_pdf = New IO.FileStream("Data/persos/" & nom_perso & "_pouvoirs" & cpt_cap_pou & ".pdf", IO.FileMode.Create, IO.FileAccess.Write)
+            rédacteur_pdf = New iTextSharp.text.pdf.PdfStamper(lecteur_pdf, flux_pdf)
             champs = rédacteur_pdf.AcroFields
             champs.SetField("niveau_psy", perso_dh.niveau_psy)
             champs.SetField("bonus_fm", perso_dh.bonus_fm)
@@ -893,12 +897,14 @@ Partial Class DH_perso_v3
                     'Clore l'opération d'écriture
                     rédacteur_pdf.FormFlattening = True
                     rédacteur_pdf.Close()
+                    flux_pdf.Close()
                     cpt_cap_pou += 1
                     cpt_pouvoir -= nb_powers_page
 
                     'Ouverture du lecteur et du rédacteur du pdf pour les pouvoirs
                     lecteur_pdf = New iTextSharp.text.pdf.PdfReader("Data/" & params.jeu & "/" & modèle_pdf)
-                    rédacteur_pdf = New iTextSharp.text.pdf.PdfStamper(lecteur_pdf, New IO.FileStream("Data/persos/" & nom_perso & "_pouvoirs" & cpt_cap_pou & ".pdf", IO.FileMode.Create, IO.FileAccess.Write))
+                    flux_pdf = New IO.FileStream("Data/persos/" & nom_perso & "_pouvoirs" & cpt_cap_pou & ".pdf", IO.FileMode.Create, IO.FileAccess.Write)
+                    rédacteur_pdf = New iTextSharp.text.pdf.PdfStamper(lecteur_pdf, flux_pdf)
                     champs = rédacteur_pdf.AcroFields
                     champs.SetField("niveau_psy", perso_dh.niveau_psy)
                     champs.SetField("bonus_fm", perso_dh.bonus_fm)
@@ -948,12 +954,14 @@ Partial Class DH_perso_v3
                     'Clore l'opération d'écriture
                     rédacteur_pdf.FormFlattening = True
                     rédacteur_pdf.Close()
+                    flux_pdf.Close()
                     cpt_cap_pou += 1
                     cpt_pouvoir -= nb_powers_page
 
                     'Ouverture du lecteur et du rédacteur du pdf pour les pouvoirs
                     lecteur_pdf = New iTextSharp.text.pdf.PdfReader("Data/" & params.jeu & "/" & modèle_pdf)
-                    rédacteur_pdf = New iTextSharp.text.pdf.PdfStamper(lecteur_pdf, New IO.FileStream("Data/persos/" & nom_perso & "_pouvoirs" & cpt_cap_pou & ".pdf", IO.FileMode.Create, IO.FileAccess.Write))
+                    flux_pdf = New IO.FileStream("Data/persos/" & nom_perso & "_pouvoirs" & cpt_cap_pou & ".pdf", IO.FileMode.Create, IO.FileAccess.Write)
+                    rédacteur_pdf = New iTextSharp.text.pdf.PdfStamper(lecteur_pdf, flux_pdf)
                     champs = rédacteur_pdf.AcroFields
                     champs.SetField("niveau_psy", perso_dh.niveau_psy)
                     champs.SetField("bonus_fm", perso_dh.bonus_fm)
@@ -976,6 +984,7 @@ Partial Class DH_perso_v3
             'Clore l'opération d'écriture
             rédacteur_pdf.FormFlattening = True
             rédacteur_pdf.Close()
+            flux_pdf.Close()
 
         End If
         Dim cpt_page_note = 0
@@ -988,7 +997,8 @@ Partial Class DH_perso_v3
             'Ecriture des notes dans le pdf
             'Ouverture du lecteur et du rédacteur du pdf pour les notes
             lecteur_pdf = New iTextSharp.text.pdf.PdfReader("Data/" & params.jeu & "/" & nom_feuille_notes)
-            rédacteur_pdf = New iTextSharp.text.pdf.PdfStamper(lecteur_pdf, New IO.FileStream("Data/persos/" & nom_perso & "_notes" & cpt_note & ".pdf", IO.FileMode.Create, IO.FileAccess.Write))
+            flux_pdf = New IO.FileStream("Data/persos/" & nom_perso & "_notes" & cpt_note & ".pdf", IO.FileMode.Create, IO.FileAccess.Write)
+            rédacteur_pdf = New iTextSharp.text.pdf.PdfStamper(lecteur_pdf, flux_pdf)
             champs = rédacteur_pdf.AcroFields
             'Ecriture des notes
             Dim notes_s_page As String = ""
@@ -1004,6 +1014,7 @@ Partial Class DH_perso_v3
             'Clore l'écriture dans le pdf
             rédacteur_pdf.FormFlattening = True
             rédacteur_pdf.Close()
+            flux_pdf.Close()
 
             cpt_page_note = 0
             cpt_note += 1
@@ -1015,7 +1026,8 @@ Partial Class DH_perso_v3
         Dim finalDoc As iTextSharp.text.Document = New iTextSharp.text.Document()
         ' This overwrites any existing output, which the lock check at the start made sure was not
         ' in use.
-        Dim pdf_complet As iTextSharp.text.pdf.PdfCopy = New iTextSharp.text.pdf.PdfCopy(finalDoc, New IO.FileStream("Data/persos/" & nom_perso & ".pdf", IO.FileMode.Create))
+        flux_pdf = New IO.FileStream("Data/persos/" & nom_perso & ".pdf", IO.FileMode.Create)
+        Dim pdf_complet As iTextSharp.text.pdf.PdfCopy = New iTextSharp.text.pdf.PdfCopy(finalDoc, flux_pdf)
         'Ouverture de la structure de compilation
         finalDoc.Open()
 
@@ -1059,6 +1071,7 @@ Partial Class DH_perso_v3
 
         'Fermeture de la création de fichier pdf
         finalDoc.Close()
+        flux_pdf.Close()
 
         'Suppression des fichiers temporaires
         IO.File.Delete("Data/persos/" & nom_perso & "_temp.pdf")
