@@ -3,7 +3,7 @@ Option Compare Text
 Partial Public Class RT_perso_v3
     Inherits System.Windows.Forms.Form
 
-    Private Sub RT_perso_v3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RT_perso_v3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If W40KCG.nom_perso_ouvert = "" Then
             'Si aucun perso n'est chargé : construction d'un nouveau pj
             Try
@@ -18,7 +18,7 @@ Partial Public Class RT_perso_v3
         End If
     End Sub
 
-    Private Sub Me_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Me_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The two button styles OR together to the value of YesNoCancel, so the answer is Yes, No
         ' or Cancel.
         Dim Msgbox_reponse As MsgBoxResult = MsgBox("Voulez-vous sauvegarder ?", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.OkCancel Or MsgBoxStyle.Question)
