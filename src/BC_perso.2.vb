@@ -417,5 +417,36 @@ Partial Public Class BC_perso
 
     End Sub
 
+    ''' <summary>
+    ''' Ouvre un personnage sauvegardé : les compétences, talents et traits lus (seuls ceux qui ont un
+    ''' rang sont dans le fichier) remplacent ceux de même nom dans les listes complètes de New(), les
+    ''' listes absentes du fichier restent celles de New().
+    ''' </summary>
+    Private Sub Charger_perso(ByVal fichier As String)
+        Dim perso_lu As personnage_blackcrusade = Lire_perso(fichier)
+        Fusionne_liste(perso_bc.competences, perso_lu.competences)
+        Fusionne_liste(perso_bc.talents, perso_lu.talents)
+        Fusionne_liste(perso_bc.traits, perso_lu.traits)
+        For Each propriété As Reflection.PropertyInfo In GetType(personnage_blackcrusade).GetProperties
+            If propriété.CanWrite AndAlso propriété.GetValue(perso_lu, Nothing) Is Nothing Then propriété.SetValue(perso_lu, propriété.GetValue(perso_bc, Nothing), Nothing)
+        Next
+        perso_lu.competences = perso_bc.competences
+        perso_lu.talents = perso_bc.talents
+        perso_lu.traits = perso_bc.traits
+        perso_bc = perso_lu
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub Fusionne_liste(ByVal liste_complète As Object, ByVal liste_lue As Object)
+        If liste_lue Is Nothing Then Exit Sub
+        For Each élément In liste_lue
+            Dim existant = Récupère_élément_par_param(liste_complète, élément.nom, "nom")
+            If existant IsNot Nothing Then
+                liste_complète(liste_complète.IndexOf(existant)) = élément
+            Else
+                liste_complète.Add(élément)
+            End If
+        Next
+    End Sub
 
 End Class
