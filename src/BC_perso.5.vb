@@ -160,6 +160,47 @@ Partial Public Class BC_perso
         Traitement_de_réaffichage_et_de_recalcul()
     End Sub
 
+    Private Sub Bouton_ajout_arme_Click(sender As Object, e As EventArgs) Handles bouton_ajout_arme_cac.Click, bouton_ajout_arme_distance.Click, bouton_ajout_arme_démon.Click
+        Choix.liste_choix.Clear()
+        Choix.effet_choisi = "annuler"
+        For Each arme In W40KCG.liste_armes_blackcrusade
+            ' les armes démons ont leur propre bouton, les autres sont séparées par genre
+            If sender Is bouton_ajout_arme_démon Then
+                If arme.arme_démon Then Choix.liste_choix.Add("texte;" & arme.nom)
+            ElseIf Not arme.arme_démon And (arme.genre.Equals("corps à corps") = (sender Is bouton_ajout_arme_cac)) Then
+                Choix.liste_choix.Add("texte;" & arme.nom)
+            End If
+        Next
+        Choix.texte_choix = "Choisir une arme à ajouter"
+        Choix.ShowDialog()
+        If Not (Choix.effet_choisi.Equals("annuler")) Then
+            Dim parti() As String = Split(Choix.effet_choisi, ";")
+            Ajout_arme_v3(perso_bc, StrConv(parti(1), VbStrConv.Lowercase), "moyenne")
+        End If
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub DataGridView_armes_CellEndEdit(sender As Object, e As EventArgs) Handles DataGridView_armes.CellEndEdit
+        Dim index_dgv As Integer = DataGridView_armes.CurrentCell.RowIndex
+        Dim arme_modif As Object = Récupère_élément_par_param(perso_bc.armes, CStr(DataGridView_armes.Rows(index_dgv).Cells("index_arme").Value), "index")
+        If Not arme_modif Is Nothing Then
+            Dim valeur As String = CStr(DataGridView_armes.CurrentCell.Value)
+            Select Case DataGridView_armes.Columns(DataGridView_armes.CurrentCell.ColumnIndex).Name
+                Case "nom_arme"
+                    Modif_nom_arme(perso_bc, arme_modif.index, valeur)
+                Case "description_arme"
+                    arme_modif.description_perso = valeur
+                Case "qualité_arme"
+                    arme_modif.qualité = StrConv(valeur, VbStrConv.Lowercase)
+                Case "defaut_arme"
+                    arme_modif.défaut = valeur
+            End Select
+        Else
+            MsgBox(String.Format("Impossible de récupérer l'arme d'index {0}", DataGridView_armes.Rows(index_dgv).Cells("index_arme").Value))
+        End If
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
 #End Region
 
 #Region "Gestion des armures"
@@ -185,6 +226,67 @@ Partial Public Class BC_perso
         Traitement_de_réaffichage_et_de_recalcul()
     End Sub
 
+    ''' <summary>
+    ''' Les boutons de la grille des armures : améliorations, systèmes auxiliaires, personnalisations,
+    ''' suppression, et la case "portée" qui bascule le port de l'armure.
+    ''' </summary>
+    Private Sub DataGridView_armures_CellClick(sender As Object, e As EventArgs) Handles DataGridView_armures.CellClick
+        If DataGridView_armures.CurrentCell Is Nothing Then Exit Sub
+        Dim index_dgv As Integer = DataGridView_armures.CurrentCell.RowIndex
+        Dim armure As Object = Récupère_élément_par_param(perso_bc.armures, CStr(DataGridView_armures.Rows(index_dgv).Cells("index_armure").Value), "index")
+        If armure Is Nothing Then Exit Sub
+        Select Case DataGridView_armures.Columns(DataGridView_armures.CurrentCell.ColumnIndex).Name
+            Case "ajout_amel_armure", "suppr_amel_armure"
+                Dim ajout As Boolean = DataGridView_armures.Columns(DataGridView_armures.CurrentCell.ColumnIndex).Name.Equals("ajout_amel_armure")
+                Dim ids As New List(Of String)(Split(armure.id_améliorations, "/"))
+                Choix.liste_choix.Clear()
+                For Each amel In W40KCG.liste_améliorations_armure_blackcrusade
+                    If ids.Contains(amel.id) <> ajout Then Choix.liste_choix.Add("texte;" & amel.nom & ";" & amel.id)
+                Next
+                If Choix.liste_choix.Count.Equals(0) Then
+                    MsgBox("Il n'y a rien à choisir !")
+                    Exit Sub
+                End If
+                Choix.texte_choix = If(ajout, "Choisir l'amélioration à ajouter", "Choisir l'amélioration à supprimer")
+                Choix.effet_choisi = "annuler"
+                Choix.ShowDialog()
+                If Choix.effet_choisi.Equals("annuler") Then Exit Sub
+                Dim id As String = Split(StrConv(Choix.effet_choisi, VbStrConv.Lowercase), ";")(2)
+                ids.Remove("")
+                If ajout Then ids.Add(id) Else ids.Remove(id)
+                armure.id_améliorations = Join(ids.ToArray, "/")
+            Case "ajout_sys_aux_armure"
+                Ajoute_element_armure("au choix", "systèmes auxiliaires", armure)
+            Case "suppr_sys_aux_armure"
+                Ote_element_armure("au choix", "systèmes auxiliaires", armure)
+            Case "ajout_person_armure"
+                Ajoute_element_armure("au choix", "personnalisation", armure)
+            Case "suppr_armure"
+                perso_bc.armures.Remove(armure)
+            Case "armure_portée"
+                armure.armure_portée = Not armure.armure_portée
+            Case Else
+                Exit Sub
+        End Select
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub DataGridView_armures_CellEndEdit(sender As Object, e As EventArgs) Handles DataGridView_armures.CellEndEdit
+        Dim index_dgv As Integer = DataGridView_armures.CurrentCell.RowIndex
+        Dim index_armure = DataGridView_armures.Rows(index_dgv).Cells("index_armure").Value
+        Dim valeur As String = CStr(DataGridView_armures.CurrentCell.Value)
+        Select Case DataGridView_armures.Columns(DataGridView_armures.CurrentCell.ColumnIndex).Name
+            Case "nom_armure"
+                Modif_propriété_armure(perso_bc, index_armure, "nom", valeur)
+            Case "qualité_armure"
+                Modif_propriété_armure(perso_bc, index_armure, "qualité", StrConv(valeur, VbStrConv.Lowercase))
+            Case "description_armure"
+                Modif_propriété_armure(perso_bc, index_armure, "description_perso", valeur)
+        End Select
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
 #End Region
+
 
 End Class

@@ -378,4 +378,248 @@ Partial Public Class BC_perso
         bouton_réinitialiser_laquais.Enabled = True
     End Sub
 
+#Region "Identité, sauvegarde, équipement"
+
+    Private Sub ToolStripButton_sauvegarder_Click(sender As Object, e As EventArgs) Handles ToolStripButton_sauvegarder.Click
+        Sauvegarder_perso(perso_bc)
+    End Sub
+
+    Private Sub TextBox_nom_TextChanged(sender As Object, e As EventArgs) Handles TextBox_nom.TextChanged
+        perso_bc.nom = TextBox_nom.Text
+    End Sub
+
+    Private Sub TextBox_age_TextChanged(sender As Object, e As EventArgs) Handles TextBox_age.TextChanged
+        If IsNumeric(TextBox_age.Text) Then perso_bc.age = TextBox_age.Text
+    End Sub
+
+    Private Sub TextBox_cheveux_TextChanged(sender As Object, e As EventArgs) Handles TextBox_cheveux.TextChanged
+        perso_bc.cheveux = TextBox_cheveux.Text
+    End Sub
+
+    Private Sub TextBox_yeux_TextChanged(sender As Object, e As EventArgs) Handles TextBox_yeux.TextChanged
+        perso_bc.yeux = TextBox_yeux.Text
+    End Sub
+
+    Private Sub TextBox_peau_TextChanged(sender As Object, e As EventArgs) Handles TextBox_peau.TextChanged
+        perso_bc.peau = TextBox_peau.Text
+    End Sub
+
+    Private Sub TextBox_score_taille_TextChanged(sender As Object, e As EventArgs) Handles TextBox_score_taille.TextChanged
+        perso_bc.score_taille = TextBox_score_taille.Text
+    End Sub
+
+    Private Sub TextBox_poids_TextChanged(sender As Object, e As EventArgs) Handles TextBox_poids.TextChanged
+        If IsNumeric(TextBox_poids.Text) Then perso_bc.poids = TextBox_poids.Text
+    End Sub
+
+    Private Sub Bouton_infamie_Click(sender As Object, e As EventArgs) Handles bouton_ajout_infamie.Click, bouton_suppr_infamie.Click
+        Choix.effet_choisi = "textbox"
+        While Not IsNumeric(Choix.effet_choisi) Or Choix.effet_choisi.StartsWith("-")
+            Choix.effet_choisi = "textbox"
+            Choix.texte_choix = If(sender Is bouton_ajout_infamie, "Choisir un nombre de points d'infamie à ajouter", "Choisir un nombre de points d'infamie à supprimer")
+            Choix.ShowDialog()
+        End While
+        Ajout_effet("car;infamie;" & If(sender Is bouton_ajout_infamie, "+", "-") & CInt(Choix.effet_choisi), perso_bc)
+
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub Bouton_ajout_trouble_Click(sender As Object, e As EventArgs) Handles bouton_ajout_trouble.Click
+        Choix.liste_choix.Clear()
+        For Each trouble In W40KCG.liste_troubles_blackcrusade
+            If Not perso_bc.id_troubles.Contains(trouble.id) Then Choix.liste_choix.Add("texte;" & trouble.nom & ";" & trouble.id)
+        Next
+        Choix.texte_choix = "Choisir le trouble mental à ajouter"
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Not Choix.effet_choisi.Equals("annuler") Then
+            Dim trouble As base_avec_effet_et_seuils_et_allegeance = Récupère_élément_par_param(W40KCG.liste_troubles_blackcrusade, Split(Choix.effet_choisi, ";")(2), "id")
+            perso_bc.id_troubles.Add(trouble.id)
+            Ajout_effet(Analyse_effet(trouble.effet, perso_bc), perso_bc)
+        End If
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub Bouton_ajout_équipement_Click(sender As Object, e As EventArgs) Handles bouton_ajout_équipement.Click, bouton_ajout_équipement_libre.Click
+        Choix.liste_choix.Clear()
+        If sender Is bouton_ajout_équipement Then
+            For Each équipement In W40KCG.liste_équipements_blackcrusade
+                Choix.liste_choix.Add("texte;" & équipement.nom)
+            Next
+            Choix.effet_choisi = "annuler"
+        Else
+            ' équipement libre : le joueur écrit son nom
+            Choix.effet_choisi = "textbox"
+        End If
+        Choix.texte_choix = "Ajouter un équipement"
+        Choix.ShowDialog()
+        If Not Choix.effet_choisi.Equals("annuler") And Not Choix.effet_choisi.Equals("") Then
+            If sender Is bouton_ajout_équipement Then
+                perso_bc.équipements.Add(Split(Choix.effet_choisi, ";")(1))
+            Else
+                perso_bc.équipements.Add(Choix.effet_choisi)
+            End If
+        End If
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub Bouton_suppr_équipement_Click(sender As Object, e As EventArgs) Handles bouton_suppr_équipement.Click
+        ' la liste affichée est triée : l'équipement est retrouvé par son nom affiché
+        If ListBox_équipements.SelectedItem IsNot Nothing Then
+            For Each équipement In perso_bc.équipements
+                If majuscule(équipement, False).Equals(ListBox_équipements.SelectedItem) Then
+                    perso_bc.équipements.Remove(équipement)
+                    Exit For
+                End If
+            Next
+        End If
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub Bouton_ajouter_cyber_Click(sender As Object, e As EventArgs) Handles bouton_ajouter_cyber.Click
+        Choix.liste_choix.Clear()
+        For Each cyber In W40KCG.liste_cybernétiques_v3
+            Choix.liste_choix.Add("texte;" & cyber.nom)
+        Next
+        Choix.texte_choix = "Choisir un élément cybernétique à ajouter"
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Not Choix.effet_choisi.Equals("annuler") Then
+            Dim nom_cyber As String = Split(Choix.effet_choisi, ";")(1)
+            Choix.liste_choix.Clear()
+            Choix.liste_choix.Add("texte;médiocre")
+            Choix.liste_choix.Add("texte;moyenne")
+            Choix.liste_choix.Add("texte;bonne")
+            Choix.liste_choix.Add("texte;exceptionnelle")
+            Choix.texte_choix = "Choisir la qualité de l'élément"
+            Choix.effet_choisi = "annuler"
+            Choix.ShowDialog()
+            If Not Choix.effet_choisi.Equals("annuler") Then
+                Ajout_cyber(perso_bc, nom_cyber, Split(Choix.effet_choisi, ";")(1))
+            End If
+        End If
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub Bouton_supprimer_cyber_Click(sender As Object, e As EventArgs) Handles bouton_supprimer_cyber.Click
+        ' la liste montre d'abord les implants, puis les cybernétiques
+        Dim index As Integer = ListBox_cyber.SelectedIndex
+        If index >= 0 And index < perso_bc.implants.Count Then
+            perso_bc.implants.RemoveAt(index)
+        ElseIf index >= perso_bc.implants.Count Then
+            Dim cyber As cyber_personnage_blackcrusade = perso_bc.cybernétiques(index - perso_bc.implants.Count)
+            Ote_effet(cyber.effet, perso_bc)
+            perso_bc.cybernétiques.Remove(cyber)
+        End If
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+#End Region
+
+#Region "Laquais"
+
+    Private Function Laquais_choisi() As laquais_blackcrusade
+        If ComboBox_laquais.SelectedItem Is Nothing Then Return Nothing
+        Return Récupère_élément_par_param(perso_bc.laquais, StrConv(ComboBox_laquais.SelectedItem.id.ToString, VbStrConv.Lowercase), "id")
+    End Function
+
+    Private Sub Label_carac_restant_laquais_TextChanged(sender As Object, e As EventArgs) Handles Label_carac_restant_laquais.TextChanged
+        ' des points de caractéristique dépensés en trop ressortent en rouge
+        If IsNumeric(Label_carac_restant_laquais.Text) AndAlso CInt(Label_carac_restant_laquais.Text) < 0 Then
+            Label_carac_restant_laquais.ForeColor = Color.Red
+        Else
+            Label_carac_restant_laquais.ForeColor = Color.Black
+        End If
+    End Sub
+
+    Private Sub Bouton_modifier_nom_laquais_Click(sender As Object, e As EventArgs) Handles bouton_modifier_nom_laquais.Click
+        Dim laquais As laquais_blackcrusade = Laquais_choisi()
+        If laquais Is Nothing Then Exit Sub
+        Choix.effet_choisi = "textbox||" & laquais.nom
+        Choix.texte_choix = "Nom du laquais"
+        Choix.ShowDialog()
+        If Not Choix.effet_choisi.Equals("") Then laquais.nom = Choix.effet_choisi
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub Bouton_réinitialiser_laquais_Click(sender As Object, e As EventArgs) Handles bouton_réinitialiser_laquais.Click
+        Dim laquais As laquais_blackcrusade = Laquais_choisi()
+        If laquais Is Nothing Then Exit Sub
+        ' le laquais garde son id, son nom et sa puissance, le reste revient aux valeurs de départ
+        perso_bc.laquais(perso_bc.laquais.IndexOf(laquais)) = New laquais_blackcrusade With {.id = laquais.id, .nom = laquais.nom, .puissance = laquais.puissance}
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub Bouton_supprimer_laquais_Click(sender As Object, e As EventArgs) Handles bouton_supprimer_laquais.Click
+        Dim laquais As laquais_blackcrusade = Laquais_choisi()
+        If laquais IsNot Nothing Then perso_bc.laquais.Remove(laquais)
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    ''' <summary>
+    ''' Ajoute au laquais choisi une compétence (un rang de plus si elle y est déjà), un talent ou un
+    ''' trait (pour les traits, seuls ceux qui ont un prix pour la puissance du laquais).
+    ''' </summary>
+    Private Sub Bouton_ajout_laquais_Click(sender As Object, e As EventArgs) Handles bouton_ajout_comp_laquais.Click, bouton_ajout_talent_laquais.Click, bouton_ajout_trait_laquais.Click
+        Dim laquais As laquais_blackcrusade = Laquais_choisi()
+        If laquais Is Nothing Then Exit Sub
+        Dim source As Object = W40KCG.liste_compétences_blackcrusade
+        Dim liste_laquais As Object = laquais.competences
+        If sender Is bouton_ajout_talent_laquais Then
+            source = W40KCG.liste_talents_blackcrusade
+            liste_laquais = laquais.talents
+        ElseIf sender Is bouton_ajout_trait_laquais Then
+            source = W40KCG.liste_traits_blackcrusade
+            liste_laquais = laquais.traits
+        End If
+        Dim liste_prix As Dictionary(Of String, Integer) = liste_traits_laquais_inferieur
+        If laquais.puissance.Equals("normal") Then liste_prix = liste_traits_laquais_normal
+        If laquais.puissance.Equals("grand") Then liste_prix = liste_traits_laquais_grand
+
+        Choix.liste_choix.Clear()
+        For Each élément In source
+            If Not (sender Is bouton_ajout_trait_laquais) OrElse liste_prix.ContainsKey(élément.id) Then Choix.liste_choix.Add("texte;" & élément.nom & ";" & élément.id)
+        Next
+        Choix.texte_choix = "Choisir l'élément à ajouter au laquais"
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Not Choix.effet_choisi.Equals("annuler") Then
+            Dim id As String = Split(Choix.effet_choisi, ";")(2)
+            Dim existant = Récupère_élément_par_param(liste_laquais, id, "id")
+            If existant Is Nothing Then
+                existant = Activator.CreateInstance(liste_laquais.GetType.GetGenericArguments(0))
+                Dim modèle = Récupère_élément_par_param(source, id, "id")
+                existant.id = modèle.id
+                existant.nom = modèle.nom
+                liste_laquais.Add(existant)
+            End If
+            existant.rang += 1
+        End If
+        Reaffiche_laquais(laquais)
+    End Sub
+
+    Private Sub Bouton_supprimer_laquais_élément_Click(sender As Object, e As EventArgs) Handles bouton_supprimer_comp_laquais.Click, bouton_supprimer_talent_laquais.Click, bouton_supprimer_trait_laquais.Click
+        Dim laquais As laquais_blackcrusade = Laquais_choisi()
+        If laquais Is Nothing Then Exit Sub
+        Dim liste_laquais As Object = laquais.competences
+        If sender Is bouton_supprimer_talent_laquais Then liste_laquais = laquais.talents
+        If sender Is bouton_supprimer_trait_laquais Then liste_laquais = laquais.traits
+        Choix.liste_choix.Clear()
+        For Each élément In liste_laquais
+            Choix.liste_choix.Add("texte;" & élément.nom & ";" & élément.id)
+        Next
+        Choix.texte_choix = "Choisir l'élément à retirer au laquais"
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Not Choix.effet_choisi.Equals("annuler") Then
+            ' un rang de moins, l'élément disparaît à zéro
+            Dim élément = Récupère_élément_par_param(liste_laquais, Split(Choix.effet_choisi, ";")(2), "id")
+            élément.rang -= 1
+            If élément.rang <= 0 Then liste_laquais.Remove(élément)
+        End If
+        Reaffiche_laquais(laquais)
+    End Sub
+
+#End Region
+
 End Class
