@@ -50,6 +50,7 @@ Public Class BCTests
         Assert.Equal("humain", fiche.perso_bc.origine)
         Assert.Equal(1000, fiche.perso_bc.xp_total)
         fiche.Dispose()
+        minuteur.Stop()
     End Sub
 
 End Class

@@ -27,8 +27,15 @@ Public Module Programme
     Public Sub Choisir_jeu(ByVal jeu As String)
         Dim fenêtre = Principal()
         Dim menus As New Dictionary(Of String, ToolStripMenuItem) From {{"DH", fenêtre.DarkHeresyToolStripMenuItem1}, {"RT", fenêtre.RogueTraderToolStripMenuItem1}, {"DW", fenêtre.DeathWatchToolStripMenuItem1}, {"BC", fenêtre.BlackCrusadeToolStripMenuItem}}
+        ' windows left open by a former test close first, as they hold the game menu
+        Avec_messages(Sub()
+                          For Each f As Form In fenêtre.MdiChildren
+                              f.Close()
+                          Next
+                      End Sub)
         menus(jeu).PerformClick()
         Attendre_chargement()
+        Assert.Equal(jeu, Global.W40KCG.params.jeu)
     End Sub
 
     Public Sub Attendre_chargement()
