@@ -38,7 +38,8 @@ Partial Public Class BC_perso
         Dim reader As New PdfReader("Data/" & params.jeu & "/BC_feuille_officielle.pdf")
         ' The official sheet is stamped into a temporary file that is merged and then deleted at
         ' the end.
-        Dim stamper As New PdfStamper(reader, New FileStream("Data/persos/" & nom_perso & "_temp.pdf", FileMode.Create, FileAccess.Write))
+        Dim flux As New FileStream("Data/persos/" & nom_perso & "_temp.pdf", FileMode.Create, FileAccess.Write)
+        Dim stamper As New PdfStamper(reader, flux)
         Dim fld As AcroFields = stamper.AcroFields
 
         fld.SetField("nom", StrConv(perso_bc.nom, VbStrConv.ProperCase))
@@ -517,6 +518,7 @@ Partial Public Class BC_perso
         ' values without live form fields.
         stamper.FormFlattening = True
         stamper.Close()
+        flux.Close()
 
 
         ' Création de la fiche notes
@@ -526,7 +528,8 @@ Partial Public Class BC_perso
         ' notes, and paquet ends at 3. With no notes, no note page is made.
         While paquet * 30 + ligne < perso_bc.notes.Count
             reader = New PdfReader("Data/" & params.jeu & "/BC_feuille_notes_officielle.pdf")
-            stamper = New PdfStamper(reader, New FileStream("Data/persos/" & nom_perso & "_notes" & paquet & ".pdf", FileMode.Create, FileAccess.Write))
+            flux = New FileStream("Data/persos/" & nom_perso & "_notes" & paquet & ".pdf", FileMode.Create, FileAccess.Write)
+            stamper = New PdfStamper(reader, flux)
             fld = stamper.AcroFields
 
             Dim texte_note As String = ""
@@ -543,6 +546,7 @@ Partial Public Class BC_perso
 
             stamper.FormFlattening = True
             stamper.Close()
+            flux.Close()
             paquet += 1
             ' The line index restarts for each page, and paquet * 30 + ligne stays the absolute
             ' index into perso_bc.notes.
@@ -553,7 +557,8 @@ Partial Public Class BC_perso
         Dim doc As New Document
         ' FileMode.Create replaces any previous PDF for this character. It is opened only after
         ' all temporary files exist.
-        Dim copy As New PdfCopy(doc, New FileStream("Data/persos/" & nom_perso & ".pdf", FileMode.Create))
+        flux = New FileStream("Data/persos/" & nom_perso & ".pdf", FileMode.Create)
+        Dim copy As New PdfCopy(doc, flux)
         doc.Open()
         ' Ajout feuille officielle
         reader = New PdfReader("Data/persos/" & nom_perso & "_temp.pdf")
@@ -572,6 +577,7 @@ Partial Public Class BC_perso
             copy.AddPage(page)
         Next
         doc.Close()
+        flux.Close()
 
         ' On supprime les fichiers inutiles
         File.Delete("Data/persos/" & nom_perso & "_temp.pdf")
