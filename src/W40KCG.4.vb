@@ -264,6 +264,45 @@ Partial Public Class W40KCG
 
     End Sub
 
+    Private Sub Paramètrages_Click(sender As System.Object, e As System.EventArgs) Handles OptionsToolStripMenuItem.Click, ChoixDesExtensionsToolStripMenuItem.Click
+
+        ' parametrages reads the menu chosen in its constructor
+        menu_choisi = If(sender Is OptionsToolStripMenuItem, "options", "extensions")
+        Dim fenêtre As New parametrages
+        fenêtre.ShowDialog()
+
+    End Sub
+
+    Private Sub AProposDeW40KCGToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AProposDeW40KCGToolStripMenuItem.Click
+
+        Dim fenêtre As New about
+        fenêtre.ShowDialog()
+
+    End Sub
+
+    Private Sub CartographieToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CartographieToolStripMenuItem.Click
+
+        Dim carte As New cartes_v3
+        carte.MdiParent = Me
+        carte.Show()
+
+    End Sub
+
+    Private Sub ArchétypesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ArchétypesToolStripMenuItem.Click
+
+        ' outils_cartes_et_arch builds the tool that choix_menu_liste names when it is created
+        choix_menu_liste = "archetypes"
+        outils_cartes_et_arch.MdiParent = Me
+        outils_cartes_et_arch.Show()
+
+    End Sub
+
+    Private Sub ConstructionDeVaisseauToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ConstructionDeVaisseauToolStripMenuItem.Click
+
+        MsgBox("A venir ultérieurement")
+
+    End Sub
+
     Private Sub ToolStrip_aide_Click(sender As System.Object, e As System.EventArgs) Handles ToolStrip_aide.Click
 
         System.Diagnostics.Process.Start("http://projet-blog.example")
@@ -281,13 +320,19 @@ Partial Public Class W40KCG
     End Sub
 
     ''' <summary>
-    ''' One handler serves nine menu items. Each click creates a new non-modal listes_v3 that is not
+    ''' One handler serves fifteen menu items. Each click creates a new non-modal listes_v3 that is not
     ''' an MDI child, so several list windows can be open side by side.
     ''' </summary>
-    Private Sub ListesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ListeDesPromotionsToolStripMenuItem.Click, ListeDesExperiencesVécuesToolStripMenuItem.Click, ListeDesCarrieresToolStripMenuItem.Click, TalentsDeVirtuoseToolStripMenuItem.Click, PouvoirsPsychiquesExaltésToolStripMenuItem.Click, MaîtrisesDeCompétencesToolStripMenuItem.Click, HistoriquesToolStripMenuItem.Click, CarrièresExaltéesToolStripMenuItem.Click, ModesEscouadeToolStripMenuItem.Click
+    Private Sub ListesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ListeDesPromotionsToolStripMenuItem.Click, ListeDesExperiencesVécuesToolStripMenuItem.Click, ListeDesCarrieresToolStripMenuItem.Click, TalentsDeVirtuoseToolStripMenuItem.Click, PouvoirsPsychiquesExaltésToolStripMenuItem.Click, MaîtrisesDeCompétencesToolStripMenuItem.Click, HistoriquesToolStripMenuItem.Click, CarrièresExaltéesToolStripMenuItem.Click, ModesEscouadeToolStripMenuItem.Click, ListeDesTalentsToolStripMenuItem.Click, ListeDesCompetencesToolStripMenuItem.Click, PouvoirsPsychiquesToolStripMenuItem.Click, ListeDesTraitsToolStripMenuItem.Click, ArmesToolStripMenuItem.Click, ArmuresToolStripMenuItem.Click
 
         Dim tableau As New listes_v3(sender)
         tableau.Show()
+
+    End Sub
+
+    Private Sub AutresToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AutresToolStripMenuItem.Click
+
+        MsgBox("A venir ultérieurement")
 
     End Sub
 
@@ -326,6 +371,7 @@ Partial Public Class W40KCG
     Private Sub GroupesDePJsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GroupesDePJsToolStripMenuItem.Click
         ' Same precondition as the other child tools: this form must be an MDI container before
         ' MdiParent is assigned.
+        choix_menu_liste = "voie des origines"
         outils_voies_et_arch.MdiParent = Me
         outils_voies_et_arch.Show()
     End Sub
@@ -342,6 +388,12 @@ Partial Public Class W40KCG
 
     Private Sub VisualisationDesPromosAlterToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles VisualisationDesPromosAlterToolStripMenuItem.Click
 
+        ' A game the tool refuses closes it while it is built, before its Closed handler can
+        ' give the game menu back.
+        If Outil_promos_alter.IsDisposed Then
+            ChoixDuJeuToolStripMenuItem.Enabled = True
+            Exit Sub
+        End If
         Outil_promos_alter.MdiParent = Me
         Outil_promos_alter.Show()
 

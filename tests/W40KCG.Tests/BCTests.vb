@@ -41,8 +41,6 @@ Public Class BCTests
     End Sub
 
     Private Shared Function Fiche(Optional fichier As String = "") As Global.W40KCG.BC_perso
-        ' the loading worker reports to the window's thread, not to the test runner's pool
-        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext)
         If Global.W40KCG.params.jeu <> "BC" Then Choisir_jeu("BC")
         Dim fenêtre = Principal()
         fenêtre.nom_perso_ouvert = fichier
