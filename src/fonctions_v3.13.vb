@@ -51,6 +51,14 @@ Partial Module fonctions_v3
                         If détails.Count > 1 AndAlso détails(1).Contains("(au choix)") Then
                             détails(1) = Choix_au_choix(Liste_du_perso(perso, détails(0)), détails(1))
                             analysée = Join(détails, ";")
+                        ElseIf détails.Count > 1 AndAlso détails(1) Like "*(# au choix)" Then
+                            'autant de choix que le nombre indiqué : "(2 au choix)" donne deux entrées
+                            Dim modèle As String = Left(détails(1), InStrRev(détails(1), "(")) & "au choix)"
+                            analysée = ""
+                            For n As Integer = 1 To CInt(Mid(détails(1), InStrRev(détails(1), "(") + 1, 1))
+                                détails(1) = Choix_au_choix(Liste_du_perso(perso, détails(0)), modèle)
+                                analysée &= If(n > 1, "/", "") & Join(détails, ";")
+                            Next
                         End If
                         'un talent ou un trait apporte aussi son propre effet
                         If (détails(0).Equals("talent") Or détails(0).Equals("trait")) And détails.Count > 1 Then
@@ -235,6 +243,13 @@ Partial Module fonctions_v3
                         Ajout_armure_v3(perso, valeur, If(détails.Count > 2, détails(2), "moyenne"))
                     Else
                         Modifie_liste(perso.armures, Dernier_par_nom(perso.armures, valeur), False)
+                    End If
+                Case "laquais"
+                    'un nouveau laquais de la puissance donnée ; l'ôter retire le dernier de cette puissance
+                    If ajout Then
+                        perso.laquais.Add(New laquais_blackcrusade With {.id = Nouvel_id("laquais", perso.laquais), .puissance = valeur})
+                    Else
+                        Modifie_liste(perso.laquais, Enumerable.LastOrDefault(Of laquais_blackcrusade)(perso.laquais, Function(l) l.puissance.Equals(valeur)), False)
                     End If
                 Case "cyber"
                     If ajout Then

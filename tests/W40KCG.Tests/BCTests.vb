@@ -165,6 +165,7 @@ Public Class BCTests
         Assert.Equal(avant.laquais.Single.puissance, après.laquais.Single.puissance)
         Assert.Equal("Test Bc", rouvert.TextBox_nom.Text)
         Fermer(rouvert)
+        File.Delete("Data/persos/test bc.bc")
     End Sub
 
     <Fact>
@@ -176,6 +177,20 @@ Public Class BCTests
         Assert.Equal(3 + Math.Ceiling(bc.perso_bc.notes.Count / 30), lecteur.NumberOfPages)
         lecteur.Close()
         Assert.False(File.Exists("Data/persos/test bc_temp.pdf"))
+        Fermer(bc)
+        File.Delete("Data/persos/test bc.pdf")
+    End Sub
+
+    <Fact>
+    Public Sub La_marque_du_chaos_est_donnée_une_fois_et_la_fiche_se_réaffiche()
+        Dim bc = Perso_créé()
+        Dim force As Integer = bc.perso_bc.total_f
+        bc.perso_bc.améliorations.First(Function(a) a.alignement = "khorne").rang = 20
+        Cliquer(bc.bouton_vérif_allégeance)
+        Assert.StartsWith("marque;01-marque01", bc.perso_bc.effet_de_marque)
+        Assert.Equal("khorne", bc.perso_bc.allégeance_marque)
+        Assert.Equal(force + 5, bc.perso_bc.total_f)
+        Assert.Equal("Marque du Chaos Khorne", bc.CheckBox_marque_chaos.Text)
         Fermer(bc)
     End Sub
 
