@@ -24,25 +24,6 @@ Public Class ListesTests
         Return Application.OpenForms.OfType(Of Global.W40KCG.listes_v3)().Except(avant).Single()
     End Function
 
-    ''' <summary>Runs an action that ends on a MsgBox, closes the box and returns how many were shown.</summary>
-    Private Shared Function Fermer_messages(ByVal action As Action) As Integer
-        Dim fermées As Integer = 0
-        Dim minuterie As New Timer With {.Interval = 100}
-        AddHandler minuterie.Tick, Sub()
-                                       For Each boîte In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
-                                           boîte.Close()
-                                           fermées += 1
-                                       Next
-                                   End Sub
-        minuterie.Start()
-        Try
-            action()
-        Finally
-            minuterie.Stop()
-        End Try
-        Return fermées
-    End Function
-
     ''' <summary>The text a PDF shows: the strings of its Tj operators in the order written, joined by spaces.</summary>
     Private Shared Function Texte_pdf(ByVal fichier As String) As String
         Dim lecteur As New PdfReader(fichier)
@@ -75,15 +56,17 @@ Public Class ListesTests
                 Dim nom As String = Replace(LCase(item.Key.Text), " ", "_")
                 Dim fichier As String = "Data/persos/liste_des_" & nom & "_" & jeu & ".pdf"
                 File.Delete(fichier)
+                Dim menu_jeu As Boolean = fenêtre.ChoixDuJeuToolStripMenuItem.Enabled
                 Dim liste = Ouvrir(item.Key)
                 Try
                     Assert.NotEmpty(attendue)
                     Assert.Equal(attendue.Count, liste.ListBox_element.Items.Count)
                     Assert.False(fenêtre.ChoixDuJeuToolStripMenuItem.Enabled)
-                    Assert.Equal(1, Fermer_messages(Sub() liste.bouton_générer_pdf.PerformClick()))
+                    Assert.Equal({"Fichier sauvegardé dans " & fichier}, Avec_messages(Sub() liste.bouton_générer_pdf.PerformClick()))
                 Finally
                     liste.Close()
                 End Try
+                Assert.Equal(menu_jeu, fenêtre.ChoixDuJeuToolStripMenuItem.Enabled)
                 Dim texte As String = Texte_pdf(fichier)
                 Assert.Contains("Liste des " & LCase(item.Key.Text), texte)
                 For Each entrée In attendue
@@ -91,8 +74,8 @@ Public Class ListesTests
                 Next
                 Assert.False(File.Exists("Data/persos/liste_des_" & nom & "_temp.pdf"))
                 Assert.False(File.Exists("Data/persos/liste_des_" & nom & "_tableau.pdf"))
+                File.Delete(fichier)
             Next
-            Assert.True(fenêtre.ChoixDuJeuToolStripMenuItem.Enabled)
         Next
     End Sub
 
@@ -117,7 +100,7 @@ Public Class ListesTests
     Public Sub Autres_n_ouvre_pas_de_liste()
         Dim fenêtre = Principal()
         Dim avant As Integer = Application.OpenForms.OfType(Of Global.W40KCG.listes_v3)().Count()
-        Assert.Equal(1, Fermer_messages(Sub() fenêtre.AutresToolStripMenuItem.PerformClick()))
+        Assert.Equal({"A venir ultérieurement"}, Avec_messages(Sub() fenêtre.AutresToolStripMenuItem.PerformClick()))
         Assert.Equal(avant, Application.OpenForms.OfType(Of Global.W40KCG.listes_v3)().Count())
     End Sub
 
