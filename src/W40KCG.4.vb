@@ -354,6 +354,13 @@ Partial Public Class W40KCG
 
     End Sub
 
+    Private Sub CréationDeChapitreToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CréationDeChapitreToolStripMenuItem.Click
+        ' The tool disposes itself when it closes, so each click opens a new one.
+        Dim outil As New outils_chapitre
+        outil.MdiParent = Me
+        outil.Show()
+    End Sub
+
     'Form remplace la méthode Dispose pour nettoyer la liste des composants.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -254,4 +254,70 @@ Partial Public Class outils_chapitre
         ComboBox_choix_chapitre.SelectedItem = Nothing
     End Sub
 
+    ''' <summary>
+    ''' Shows the chapter in the detail group boxes, or clears and hides them for Nothing. The
+    ''' change buttons are enabled only while a chapter is created, copied or edited (mode other
+    ''' than "lecture"). Upgrades and powers come from the form's lists, not from the chapter.
+    ''' </summary>
+    Private Sub réaffiche_détails_chapitre(ByVal chapitre As chapitres_deathwatch)
+        For Each liste As ListBox In {ListBox_effets, ListBox_passés, ListBox_accessoires_chapitre, ListBox_améliorations_chapitre, ListBox_pouvoirs}
+            liste.Items.Clear()
+            liste.DisplayMember = "texte"
+        Next
+        For Each étiquette As Label In {Label_nom_chapitre, Label_description, Label_progeniteur, Label_mode_solo, Label_mode_escouade_assaut, Label_mode_escouade_defense, Label_spés_interdites, Label_implant_non_fonctionnel, Label_code_conduite, Label_malediction_primarque_nom, Label_malediction_primarque_effet1, Label_malediction_primarque_effet2, Label_malediction_primarque_effet3}
+            étiquette.Text = ""
+        Next
+        For Each groupe As GroupBox In {GroupBox_nom_chapitre, GroupBox_description, GroupBox_effets_chapitre, GroupBox_passés, GroupBox_accessoires_chapire, GroupBox_améliorations_chapitre, GroupBox_pouvoirs_chapitre, GroupBox1, GroupBox_mode_solo_chapitre, GroupBox_mode_escouade_assaut, GroupBox_mode_escouade_défense, GroupBox_spécialités_interdites, GroupBox_implant_non_fonctionnel, GroupBox_malediction_primarque, GroupBox_code_de_conduite, GroupBox2}
+            groupe.Visible = chapitre IsNot Nothing
+            For Each bouton As Button In groupe.Controls.OfType(Of Button)()
+                bouton.Enabled = Not mode.Equals("lecture")
+            Next
+        Next
+        bouton_pas_a_pas.Enabled = Not mode.Equals("lecture")
+        ComboBox_choix_chapitre.Enabled = mode.Equals("lecture")
+        If chapitre Is Nothing Then Return
+
+        Label_nom_chapitre.Text = StrConv(chapitre.nom, VbStrConv.ProperCase)
+        Label_description.Text = majuscule(chapitre.description, False)
+        Label_progeniteur.Text = StrConv(chapitre.progeniteur, VbStrConv.ProperCase)
+        Label_mode_solo.Text = majuscule(chapitre.mode_solo, False)
+        Label_spés_interdites.Text = majuscule(Replace(chapitre.spécialité_interdite, "/", ", "), False)
+        Label_implant_non_fonctionnel.Text = majuscule(Replace(chapitre.implant_non_fonctionnel, "/", ", "), False)
+        'les éléments rangés par id affichent leur nom
+        Label_mode_escouade_assaut.Text = nom_par_id(W40KCG.liste_modes_escouade_deathwatch, chapitre.mode_escouade_assaut)
+        Label_mode_escouade_defense.Text = nom_par_id(W40KCG.liste_modes_escouade_deathwatch, chapitre.mode_escouade_defense)
+        Label_code_conduite.Text = nom_par_id(W40KCG.liste_codes_de_conduite_chapitre_deathwatch, chapitre.code_conduite_chapitre)
+        Dim malédiction As malédiction_primarque_deathwatch = Récupère_élément_par_param(W40KCG.liste_malédictions_primarque_deathwatch, chapitre.malédiction_primarque, "id")
+        If malédiction IsNot Nothing Then
+            Label_malediction_primarque_nom.Text = majuscule(malédiction.nom, False)
+            Label_malediction_primarque_effet1.Text = majuscule(Rendre_texte_lisible(malédiction.effet_niveau1).Trim, False)
+            Label_malediction_primarque_effet2.Text = majuscule(Rendre_texte_lisible(malédiction.effet_niveau2).Trim, False)
+            Label_malediction_primarque_effet3.Text = majuscule(Rendre_texte_lisible(malédiction.effet_niveau3).Trim, False)
+        End If
+        ' Each list item keeps the stored entry as its id: the removal buttons take it out of the
+        ' chapter's string by that id.
+        For Each effet As String In Split(chapitre.effet, "/")
+            If Not effet.Equals("") Then ListBox_effets.Items.Add(New liste_associative_clef_valeur(majuscule(Rendre_texte_lisible(effet).Trim, False), effet))
+        Next
+        For Each id As String In Split(chapitre.passés, "/")
+            If Not id.Equals("") Then ListBox_passés.Items.Add(New liste_associative_clef_valeur(nom_par_id(W40KCG.liste_passés_deathwatch, id), id))
+        Next
+        For Each id As String In Split(chapitre.accessoires_chapitre, "/")
+            If Not id.Equals("") Then ListBox_accessoires_chapitre.Items.Add(New liste_associative_clef_valeur(nom_par_id(W40KCG.liste_accessoires_de_chapitre_deathwatch, id), id))
+        Next
+        For Each a As base_amélioration In liste_améliorations
+            ListBox_améliorations_chapitre.Items.Add(New liste_associative_clef_valeur(majuscule(a.type & " " & a.nom & " (rang " & a.nb_max_ou_rang & ", " & a.cout & " xps)", False), a.id))
+        Next
+        For Each p As pouvoirs_deathwatch In liste_pouvoirs
+            ListBox_pouvoirs.Items.Add(New liste_associative_clef_valeur(majuscule(p.nom & " (discipline " & p.discipline & ")", False), p.id))
+        Next
+    End Sub
+
+    ''' <summary>The name of the entry of that id in the list, or the id itself when it is unknown.</summary>
+    Private Function nom_par_id(ByVal liste As Object, ByVal id As String) As String
+        Dim élément = Récupère_élément_par_param(liste, id, "id")
+        If élément Is Nothing Then Return id
+        Return StrConv(élément.nom, VbStrConv.ProperCase)
+    End Function
+
 End Class

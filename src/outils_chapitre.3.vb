@@ -287,4 +287,60 @@ Partial Public Class outils_chapitre
         réaffiche_détails_chapitre(Nothing)
     End Sub
 
+    Private Sub bouton_nouveau_chapitre_Click(sender As Object, e As EventArgs) Handles bouton_nouveau_chapitre.Click
+        ' The two texts without initializer start empty, as the display and the file need a value.
+        nouveau_chapitre = New chapitres_deathwatch With {.code_conduite_chapitre = "", .mode_solo = ""}
+        nouveau_chapitre.id = Nouvel_id("50-chapitre", W40KCG.liste_chapitres_deathwatch)
+        liste_améliorations.Clear()
+        liste_pouvoirs.Clear()
+        passe_en_édition("création")
+    End Sub
+
+    ''' <summary>
+    ''' Edits the chosen chapter itself, so that the save, which updates its node, leaves the
+    ''' in-memory list in step with the file.
+    ''' </summary>
+    Private Sub bouton_edit_chapitre_Click(sender As Object, e As EventArgs) Handles bouton_edit_chapitre.Click
+        nouveau_chapitre = Récupère_élément_par_param(W40KCG.liste_chapitres_deathwatch, ComboBox_choix_chapitre.SelectedItem.id.ToString, "id")
+        passe_en_édition("édition")
+    End Sub
+
+    ''' <summary>
+    ''' New chapter from the chosen one (asked for when none is chosen): its upgrades and powers are
+    ''' copied, and it needs a name of its own, since the name links it to them.
+    ''' </summary>
+    Private Sub bouton_copie_chapitre_Click(sender As Object, e As EventArgs) Handles bouton_copie_chapitre.Click
+        If ComboBox_choix_chapitre.SelectedItem Is Nothing Then
+            Choix.liste_choix.Clear()
+            For Each chapitre As chapitres_deathwatch In W40KCG.liste_chapitres_deathwatch
+                Choix.liste_choix.Add("texte;" & chapitre.nom & ";" & chapitre.id)
+            Next
+            Choix.effet_choisi = "annuler"
+            Choix.texte_choix = "choisir le chapitre à copier"
+            Choix.ShowDialog()
+            If Choix.effet_choisi.Equals("annuler") Then Return
+            'la sélection charge ses améliorations et pouvoirs
+            ComboBox_choix_chapitre.SelectedValue = Split(Choix.effet_choisi, ";")(2)
+        End If
+        Dim modèle As chapitres_deathwatch = Récupère_élément_par_param(W40KCG.liste_chapitres_deathwatch, ComboBox_choix_chapitre.SelectedItem.id.ToString, "id")
+        nouveau_chapitre = modèle.Clone
+        nouveau_chapitre.id = Nouvel_id("50-chapitre", W40KCG.liste_chapitres_deathwatch)
+        liste_améliorations = liste_améliorations.ConvertAll(Function(a) CType(a.Clone, base_amélioration))
+        liste_pouvoirs = liste_pouvoirs.ConvertAll(Function(p) CType(p.Clone, pouvoirs_deathwatch))
+        passe_en_édition("création")
+        bouton_modifier_nom_chapitre_Click(sender, e)
+        réaffiche_détails_chapitre(nouveau_chapitre)
+    End Sub
+
+    Private Sub passe_en_édition(ByVal nouveau_mode As String)
+        mode = nouveau_mode
+        bouton_nouveau_chapitre.Enabled = False
+        bouton_copie_chapitre.Enabled = False
+        bouton_edit_chapitre.Enabled = False
+        bouton_sauver_chapitre.Enabled = True
+        bouton_cancel_chapitre.Enabled = True
+        liste_infos.Clear()
+        réaffiche_détails_chapitre(nouveau_chapitre)
+    End Sub
+
 End Class

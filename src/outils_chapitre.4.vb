@@ -397,4 +397,21 @@ Partial Public Class outils_chapitre
         End Select
         Return effet_final
     End Function
+
+    ''' <summary>
+    ''' Adds the chapter's characteristic bonus, written like the chapters of the data:
+    ''' "car;&lt;key&gt;;+5".
+    ''' </summary>
+    Private Sub bouton_choix_caracs_Click(sender As Object, e As EventArgs) Handles bouton_choix_caracs.Click
+        Choix.liste_choix.Clear()
+        For Each caractéristique In W40KCG.dico_caractéristiques
+            Choix.liste_choix.Add("texte;" & caractéristique.Value & ";" & caractéristique.Key)
+        Next
+        Choix.texte_choix = "choisir la caractéristique qui reçoit le bonus de +5 du chapitre"
+        Choix.ShowDialog()
+        If Not nouveau_chapitre.effet.Equals("") Then nouveau_chapitre.effet += "/"
+        nouveau_chapitre.effet += "car;" & Split(StrConv(Choix.effet_choisi, VbStrConv.Lowercase), ";")(2) & ";+5"
+        réaffiche_détails_chapitre(nouveau_chapitre)
+    End Sub
+
 End Class

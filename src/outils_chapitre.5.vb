@@ -311,4 +311,57 @@ Partial Public Class outils_chapitre
         réaffiche_détails_chapitre(nouveau_chapitre)
     End Sub
 
+    Private Sub bouton_progéniteur_Click(sender As Object, e As EventArgs) Handles bouton_progéniteur.Click
+        Choix.liste_choix.Clear()
+        ' "-" is the value of a chapter without progenitor (first founding).
+        Choix.liste_choix.Add("texte;aucun (première fondation);-")
+        For Each chapitre As chapitres_deathwatch In W40KCG.liste_chapitres_deathwatch
+            Choix.liste_choix.Add("texte;" & chapitre.nom & ";" & chapitre.nom)
+        Next
+        Choix.texte_choix = "choisir le chapitre progéniteur, dont le chapitre a reçu la semence génétique"
+        Choix.ShowDialog()
+        ' The progenitor is kept by name, as the conditions on "id progeniteur" compare it.
+        nouveau_chapitre.progeniteur = Split(StrConv(Choix.effet_choisi, VbStrConv.Lowercase), ";")(2)
+        réaffiche_détails_chapitre(nouveau_chapitre)
+    End Sub
+
+    Private Sub bouton_fondateur_Click(sender As Object, e As EventArgs) Handles bouton_fondateur.Click
+        Choix.liste_choix.Clear()
+        Choix.liste_choix.Add("seuil;1;3;un capitaine du chapitre progéniteur")
+        Choix.liste_choix.Add("seuil;4;6;un héros de la légion d'origine")
+        Choix.liste_choix.Add("seuil;7;8;un champion désigné par les hauts seigneurs de terra")
+        Choix.liste_choix.Add("seuil;9;10;inconnu, son nom s'est perdu dans les archives")
+        Choix.texte_choix = "choisir le père fondateur du chapitre (les seuils pour une détermination aléatoire sont entre paranthèses)." & vbNewLine & "le programme a déterminé aléatoirement le nombre " & aleat(10, "")
+        Choix.ShowDialog()
+        Dim paramètres = Split(StrConv(Choix.effet_choisi, VbStrConv.Lowercase), ";")
+        liste_infos("père fondateur") = paramètres(3)
+        réaffiche_détails_chapitre(nouveau_chapitre)
+    End Sub
+
+    ''' <summary>
+    ''' Two steps, each kept in the information list: the home world's environment, then the
+    ''' chapter's relations with it.
+    ''' </summary>
+    Private Sub bouton_monde_natal_environnement_et_relations_Click(sender As Object, e As EventArgs) Handles bouton_monde_natal_environnement_et_relations.Click
+        Choix.liste_choix.Clear()
+        Choix.liste_choix.Add("seuil;1;2;monde sauvage")
+        Choix.liste_choix.Add("seuil;3;4;monde féodal")
+        Choix.liste_choix.Add("seuil;5;6;monde-ruche")
+        Choix.liste_choix.Add("seuil;7;8;monde mort ou glacé")
+        Choix.liste_choix.Add("seuil;9;10;flotte, le chapitre n'a pas de monde natal")
+        Choix.texte_choix = "choisir l'environnement du monde natal du chapitre (les seuils pour une détermination aléatoire sont entre paranthèses)." & vbNewLine & "le programme a déterminé aléatoirement le nombre " & aleat(10, "")
+        Choix.ShowDialog()
+        liste_infos("monde natal") = Split(StrConv(Choix.effet_choisi, VbStrConv.Lowercase), ";")(3)
+
+        Choix.liste_choix.Clear()
+        Choix.liste_choix.Add("seuil;1;4;le chapitre y recrute sans se mêler de son gouvernement")
+        Choix.liste_choix.Add("seuil;5;7;le chapitre gouverne le monde")
+        Choix.liste_choix.Add("seuil;8;9;la population vénère le chapitre comme des dieux")
+        Choix.liste_choix.Add("seuil;10;10;la population ignore tout du chapitre")
+        Choix.texte_choix = "choisir les relations du chapitre avec son monde natal (les seuils pour une détermination aléatoire sont entre paranthèses)." & vbNewLine & "le programme a déterminé aléatoirement le nombre " & aleat(10, "")
+        Choix.ShowDialog()
+        liste_infos("relations avec le monde natal") = Split(StrConv(Choix.effet_choisi, VbStrConv.Lowercase), ";")(3)
+        réaffiche_détails_chapitre(nouveau_chapitre)
+    End Sub
+
 End Class

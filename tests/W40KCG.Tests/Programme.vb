@@ -13,6 +13,9 @@ Public Module Programme
             dossier = Path.GetDirectoryName(dossier.TrimEnd("/"c))
         Loop
         Directory.SetCurrentDirectory(dossier)
+        ' xunit runs each test under its own context: without this one, the loader's progress
+        ' events run on a pool thread and paint the main window from there (native crashes).
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext)
         Dim fenêtre = Global.W40KCG.My.MyProject.Forms.W40KCG
         If Not fenêtre.Visible Then fenêtre.Show()
         Attendre_chargement()
