@@ -59,6 +59,12 @@ Partial Public Class RT_perso_v3
         Compléter_listes()
         If perso_rt.Améliorations Is Nothing Then perso_rt.Améliorations = New List(Of Améliorations_personnage)
         If perso_rt.Capacité_spéciale Is Nothing Then perso_rt.Capacité_spéciale = New List(Of String)
+        ' Le réaffichage ne remplit pas la liste d'une étape déjà choisie : le choix enregistré y est mis
+        For Each étape In {New With {.combo = ComboBox_carrières, .nom = perso_rt.Carrière}, New With {.combo = ComboBox_mondes_natals, .nom = perso_rt.monde_natal},
+                           New With {.combo = ComboBox_héritages, .nom = perso_rt.héritage}, New With {.combo = ComboBox_appels_espace, .nom = perso_rt.Appel_espace},
+                           New With {.combo = ComboBox_épreuves, .nom = perso_rt.épreuve}, New With {.combo = ComboBox_motivations, .nom = perso_rt.motivation}}
+            If Not étape.nom.Equals("-") Then étape.combo.Items.Add(majuscule(étape.nom, False))
+        Next
         Traitement_de_réaffichage_et_de_recalcul()
     End Sub
 #End Region
