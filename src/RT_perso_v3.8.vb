@@ -70,7 +70,7 @@ Partial Public Class RT_perso_v3
         'Armes, telles que calculées dans la grille
         For i = 0 To DataGridView_armes.RowCount - 1
             For Each colonne In {"nom", "groupe", "portée", "modes", "dégâts", "pénétration", "autonomie", "rechargement", "attributs"}
-                champs.SetField("arme_" & colonne & "_" & i + 1, DataGridView_armes.Rows(i).Cells(colonne & "_arme").Value)
+                champs.SetField("arme_" & colonne & "_" & i + 1, DataGridView_armes.Rows(i).Cells(colonne & "_arme").Value & "")
             Next
         Next
 
