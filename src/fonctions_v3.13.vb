@@ -136,7 +136,7 @@ Partial Module fonctions_v3
                     Modifie_nombre(perso, carac, sens * CInt(détails(détails.Count - 1)))
                     Recalcul_caracs(perso)
 
-                Case "caractéristique"
+                Case "caractéristique", "amélioration de caractéristique"
                     ' amélioration achetée : "caractéristique;cc;1" ajoute un palier de +5 (amel_cc)
                     If W40KCG.reverse_dico_caractéristiques.ContainsKey(valeur) Then valeur = W40KCG.reverse_dico_caractéristiques(valeur)
                     Modifie_nombre(perso, "amel_" & valeur, sens * CInt(If(détails.Count > 2, détails(2), "1")))
