@@ -1010,7 +1010,7 @@ Partial Class RT_perso_v3
         Me.GroupBox2.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Padding = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.GroupBox2.Size = New System.Drawing.Size(704, 543)
+        Me.GroupBox2.Size = New System.Drawing.Size(712, 543)
         Me.GroupBox2.TabIndex = 29
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Caractéristiques"
@@ -1093,7 +1093,7 @@ Partial Class RT_perso_v3
         Me.FlowLayoutPanel1.Location = New System.Drawing.Point(4, 24)
         Me.FlowLayoutPanel1.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
-        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(688, 514)
+        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(700, 514)
         Me.FlowLayoutPanel1.TabIndex = 5
         '
         'label_base_ct

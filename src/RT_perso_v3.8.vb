@@ -125,6 +125,8 @@ Partial Public Class RT_perso_v3
         Next
         For Each fichier In fichiers
             lecteur = New PdfReader(fichier)
+            ' le formulaire aplati n'a plus de champs : il n'est pas recopié (sinon référence vide)
+            lecteur.Catalog.Remove(PdfName.Acroform)
             For page = 1 To lecteur.NumberOfPages
                 copie.AddPage(copie.GetImportedPage(lecteur, page))
             Next

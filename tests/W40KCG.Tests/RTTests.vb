@@ -111,6 +111,8 @@ Public Class RTTests
     <Fact>
     Public Sub Nouveau_perso_tire_ses_caractéristiques()
         Dim f = Ouvrir()
+        ' la grille des caractéristiques garde ses dix colonnes : le bouton reste visible sous elle
+        Assert.True(f.caracs_aleat.Bottom <= f.FlowLayoutPanel1.ClientSize.Height)
         f.caracs_aleat.PerformClick()
         For Each boîte In {f.texte_cc, f.texte_ct, f.texte_f, f.texte_e, f.texte_ag, f.texte_int, f.texte_per, f.texte_fm, f.texte_soc}
             Assert.InRange(CInt(boîte.Text), 2, 20)
@@ -210,6 +212,7 @@ Public Class RTTests
         Avec(Sub() f.Bouton_générer_pdf.PerformClick(), OK)
         ' les champs aplatis sont écrits en clair dans les flux de la page
         Dim lecteur As New iTextSharp.text.pdf.PdfReader("Data/persos/testeur rt.pdf")
+        Assert.Null(lecteur.Catalog.Get(iTextSharp.text.pdf.PdfName.Acroform))
         Dim texte As String = ""
         For i = 1 To lecteur.XrefSize - 1
             Dim flux = TryCast(lecteur.GetPdfObject(i), iTextSharp.text.pdf.PrStream)
