@@ -1,0 +1,277 @@
+Imports W40KCG
+
+''' <summary>
+''' The DW character sheet driven as a user does: Nouveau perso with DW chosen, characteristics,
+''' chapter and speciality, XP, weapon and armour, then save, close, open again and print.
+''' </summary>
+Public Class DWTests
+
+    Private Shared ReadOnly Fiche As Func(Of DW_perso) = Function() Global.W40KCG.My.MyProject.Forms.DW_perso
+
+    ''' <summary>
+    ''' Runs the action while answering the modal dialogs it opens (Choix, message boxes) in order.
+    ''' A dialog nobody expected is answered with its first button and makes the test fail.
+    ''' </summary>
+    Private Shared Sub Avec(action As Action, ParamArray réponses() As Action(Of Form))
+        Dim file As New Queue(Of Action(Of Form))(réponses)
+        Dim inattendus As New List(Of String)
+        Dim attente As Boolean = False
+        Dim minuterie As New Timer With {.Interval = 50}
+        AddHandler minuterie.Tick, Sub()
+                                       If attente Then Return
+                                       Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Modal)
+                                       If f Is Nothing Then Return
+                                       ' the Choix dialog is shown again and again: the next answer waits until it is hidden
+                                       attente = True
+                                       Dim fermé As EventHandler = Nothing
+                                       fermé = Sub(o, a)
+                                                   If f.Visible Then Return
+                                                   attente = False
+                                                   RemoveHandler f.VisibleChanged, fermé
+                                               End Sub
+                                       AddHandler f.VisibleChanged, fermé
+                                       If file.Count > 0 Then
+                                           file.Dequeue()(f)
+                                       Else
+                                           inattendus.Add(String.Join(" ", Tous(f).Select(Function(c) c.Text)))
+                                           Tous(f).OfType(Of Button).First(Function(b) b.Visible).PerformClick()
+                                       End If
+                                   End Sub
+        minuterie.Start()
+        Try
+            action()
+        Finally
+            minuterie.Stop()
+        End Try
+        Assert.Empty(inattendus)
+        Assert.Empty(file)
+    End Sub
+
+    ''' <summary>Picks the first line of the Choix list that contains the text.</summary>
+    Private Shared Function Choisir(texte As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim c As Choix = CType(f, Choix)
+                   c.ListBox_choix.SelectedItem = c.ListBox_choix.Items.Cast(Of String).First(Function(l) l.ToLower.Contains(texte))
+                   c.bouton_valide_choix.PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Clicks the message box button whose text is one of the given words.</summary>
+    Private Shared Function Bouton(ParamArray textes() As String) As Action(Of Form)
+        Return Sub(f)
+                   For Each b As Button In Tous(f).OfType(Of Button)()
+                       If textes.Contains(b.Text.Replace("&", "")) Then b.PerformClick() : Return
+                   Next
+                   f.Close()
+               End Sub
+    End Function
+
+    Private Shared Function Tous(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Tous(x)))
+    End Function
+
+    Private Shared ReadOnly Non As Action(Of Form) = Bouton("Non", "No")
+    Private Shared ReadOnly OK As Action(Of Form) = Bouton("OK")
+
+    ''' <summary>Nouveau perso, with DW chosen, as a user does.</summary>
+    Private Shared Function Nouveau() As DW_perso
+        If Not Global.W40KCG.params.jeu.Equals("DW") Then Choisir_jeu("DW")
+        If Principal().FermerPersoToolStripMenuItem.Enabled Then Fermer()
+        Principal().NouveauPersoToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Return Fiche()
+    End Function
+
+    ''' <summary>Fermer perso, without saving.</summary>
+    Private Shared Sub Fermer()
+        Avec(Sub() Principal().FermerPersoToolStripMenuItem.PerformClick(), Non)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks a button of the sheet with its tab shown, as a user does.</summary>
+    Private Shared Sub Cliquer(bouton As Control)
+        Dim page As Control = bouton
+        Do Until TypeOf page Is TabPage
+            page = page.Parent
+        Loop
+        Fiche().TabControl_perso.SelectedTab = page
+        Application.DoEvents()
+        CType(bouton, IButtonControl).PerformClick()
+    End Sub
+
+    Private Shared Sub Déclencher(contrôle As Control, méthode As String, args As EventArgs)
+        contrôle.GetType.GetMethod(méthode, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(contrôle, {args})
+    End Sub
+
+    ''' <summary>
+    ''' Chapter, with its first chapter accessory, then speciality, as the tab offers them.
+    ''' </summary>
+    Private Shared Sub Chapitre_et_spécialité(f As DW_perso, spécialité As String)
+        f.ComboBox_chapitre.SelectedItem = "Lions De Cendre"
+        Avec(Sub() Cliquer(f.bouton_valide_chapitre), Choisir("cape de cendre"))
+        f.ComboBox_spécialité.SelectedItem = spécialité
+        Avec(Sub() Cliquer(f.bouton_valide_spécialité))
+    End Sub
+
+    <Fact>
+    Public Sub Nouveau_perso_tire_ses_caractéristiques()
+        Dim f = Nouveau()
+        Cliquer(f.caracs_aleat)
+        For Each boîte In {f.texte_cc, f.texte_ct, f.texte_f, f.texte_e, f.texte_ag, f.texte_int, f.texte_per, f.texte_fm, f.texte_soc}
+            Assert.InRange(CInt(boîte.Text), 2, 20)
+        Next
+        Assert.Equal(30 + CInt(f.texte_ag.Text), CInt(f.label_total_ag.Text))
+        f.texte_f.Text = "12"
+        Assert.Equal("42", f.label_total_f.Text)
+        Assert.Equal("4", f.label_bonus_f.Text)
+        Fermer()
+    End Sub
+
+    <Fact>
+    Public Sub Une_spécialité_que_le_chapitre_interdit_est_refusée_tant_que_la_case_est_cochée()
+        Dim f = Nouveau()
+        f.ComboBox_chapitre.SelectedItem = "Lions De Cendre"
+        Avec(Sub() Cliquer(f.bouton_valide_chapitre), Choisir("sceau de serment"))
+        Assert.False(f.ComboBox_chapitre.Enabled)
+        Assert.Equal("Sceau De Serment", f.Label_accessoire_chapitre.Text)
+        Assert.DoesNotContain("Archiviste", f.ComboBox_spécialité.Items.Cast(Of String))
+        f.ComboBox_spécialité.SelectedItem = "Archiviste"
+        Assert.False(f.bouton_valide_spécialité.Enabled)
+        f.CheckBox_respect_limitation_chapitre_spécialité.Checked = False
+        f.ComboBox_spécialité.SelectedItem = "Archiviste"
+        Assert.True(f.bouton_valide_spécialité.Enabled)
+        Fermer()
+    End Sub
+
+    <Fact>
+    Public Sub Une_spécialité_choisie_ôte_les_chapitres_qui_l_interdisent()
+        Dim f = Nouveau()
+        f.ComboBox_spécialité.SelectedItem = "Apothicaire"
+        Avec(Sub() Cliquer(f.bouton_valide_spécialité))
+        Assert.DoesNotContain("Gardiens D'acier", f.ComboBox_chapitre.Items.Cast(Of String))
+        Assert.Contains("Lions De Cendre", f.ComboBox_chapitre.Items.Cast(Of String))
+        Fermer()
+    End Sub
+
+    <Fact>
+    Public Sub Chapitre_et_spécialité_apportent_leurs_effets_et_leurs_améliorations()
+        Dim f = Nouveau()
+        Chapitre_et_spécialité(f, "Apothicaire")
+        Assert.Equal("35", f.label_total_f.Text)
+        Assert.Contains("Medicae", f.ListBox_competences.Items.Cast(Of String))
+        Assert.Contains("Soins De Campagne", f.ListBox_talents.Items.Cast(Of String))
+        Assert.Equal("Cape De Cendre", f.Label_accessoire_chapitre.Text)
+        Assert.True(f.ListBox_améliorations_chapitre.Enabled)
+        Assert.Contains(f.ListBox_améliorations_chapitre.Items.Cast(Of Object), Function(a) a.texte.Contains("Intimidation"))
+        Assert.Contains(f.ListBox_améliorations_spécialité.Items.Cast(Of Object), Function(a) a.texte.Contains("Medicae"))
+        f.ToolStripButton_annuler.PerformClick()
+        Assert.True(f.ComboBox_spécialité.Enabled)
+        Assert.DoesNotContain("Soins De Campagne", f.ListBox_talents.Items.Cast(Of String))
+        Assert.Empty(f.ListBox_améliorations_spécialité.Items)
+        Fermer()
+    End Sub
+
+    ''' <summary>
+    ''' Spending XP: a skill, a talent and a characteristic advance bought with a double click,
+    ''' each paid from the XP left; undo gives the last one back.
+    ''' </summary>
+    <Fact>
+    Public Sub Dépenser_l_xp_achète_compétence_talent_et_caractéristique()
+        Dim f = Nouveau()
+        Chapitre_et_spécialité(f, "Apothicaire")
+        f.TabControl_perso.SelectedTab = f.xp_promos
+        Dim acheter = Sub(texte As String)
+                          f.ListBox_améliorations_sm.SelectedItem = f.ListBox_améliorations_sm.Items.Cast(Of Object).First(Function(a) a.texte.Contains(texte))
+                          Déclencher(f.ListBox_améliorations_sm, "OnDoubleClick", EventArgs.Empty)
+                      End Sub
+        acheter("Compétence Vigilance")
+        Assert.Equal("12100", f.Label_xp_actuel.Text)
+        Assert.Contains("Vigilance", f.ListBox_competences.Items.Cast(Of String))
+        acheter("Talent Ambidextre")
+        acheter("Force")
+        Assert.Equal("12900", f.Label_xp_actuel.Text)
+        Assert.Contains("Ambidextre", f.ListBox_talents.Items.Cast(Of String))
+        Assert.Equal("40", f.label_total_f.Text)
+        Assert.True(f.CheckBox_f_1.Checked)
+        f.ToolStripButton_annuler.PerformClick()
+        Assert.Equal("35", f.label_total_f.Text)
+        Assert.Equal("12400", f.Label_xp_actuel.Text)
+        Assert.Contains(f.ListBox_améliorations_sm.Items.Cast(Of Object), Function(a) a.texte.Contains("Force"))
+        Fermer()
+    End Sub
+
+    <Fact>
+    Public Sub Une_arme_et_une_armure_portée_s_affichent()
+        Dim f = Nouveau()
+        Avec(Sub() Cliquer(f.bouton_ajout_arme_distance), Choisir("bolter astartes"))
+        Assert.Equal("Bolter astartes", f.DataGridView_armes.Rows(0).Cells("nom_arme").Value)
+        Avec(Sub() Cliquer(f.bouton_ajouter_armure), Choisir("armure énergétique"), Choisir("de base"), Choisir("marquée"), Choisir("cicatrices"), Choisir("trophée"))
+        Dim grille = f.DataGridView_armures
+        Assert.Equal("Marquée par le feu, trophée de guerre", grille.Rows(0).Cells("historiques_armure").Value)
+        Assert.Equal("0", f.Label_pa_corps.Text)
+        Déclencher(grille, "OnCellClick", New DataGridViewCellEventArgs(grille.Columns("armure_portée").Index, 0))
+        Assert.Equal("10", f.Label_pa_corps.Text)
+        Assert.Equal("Armure énergétique astartes", f.Label_nom_armure_corps.Text)
+        Fermer()
+    End Sub
+
+    ''' <summary>
+    ''' Save writes Data/persos/nom.dw; after Fermer perso, Ouvrir perso lists it and opens it with
+    ''' the same values.
+    ''' </summary>
+    <Fact>
+    Public Sub Sauvegarder_fermer_et_rouvrir_garde_le_personnage()
+        Dim fichier As String = "Data/persos/frère varro.dw"
+        Dim f = Nouveau()
+        File.Delete(fichier)
+        Try
+            f.TextBox_nom.Text = "Frère Varro"
+            f.texte_cc.Text = "15"
+            Chapitre_et_spécialité(f, "Apothicaire")
+            Avec(Sub() Cliquer(f.bouton_ajout_arme_distance), Choisir("bolter astartes"))
+            Dim valeurs = Function(g As DW_perso) String.Join("|", g.TextBox_nom.Text, g.label_total_cc.Text, g.label_total_f.Text, g.ComboBox_chapitre.Text, g.ComboBox_spécialité.Text,
+                g.Label_accessoire_chapitre.Text, g.Label_xp_actuel.Text, g.ToolStripButton_annuler.Text, String.Join(",", g.ListBox_competences.Items.Cast(Of String)),
+                String.Join(",", g.ListBox_talents.Items.Cast(Of String)), g.DataGridView_armes.Rows(0).Cells("nom_arme").Value, g.ListBox_améliorations_sm.Items.Count)
+            Dim avant As String = valeurs(f)
+            Avec(Sub() f.ToolStripButton_sauvegarder.PerformClick(), OK)
+            Assert.True(File.Exists(fichier))
+            Fermer()
+            Assert.False(f.Visible)
+
+            Principal().OuvrirPersoToolStripMenuItem.PerformClick()
+            Dim liste = Application.OpenForms.OfType(Of liste_persos_v3).First()
+            liste.Listbox_objets.SelectedItem = liste.Listbox_objets.Items.Cast(Of liste_associative_clef_valeur).First(Function(i) i.id = fichier)
+            liste.Bouton_ok.PerformClick()
+            Application.DoEvents()
+            f = Fiche()
+            Assert.Equal(avant, valeurs(f))
+            Assert.False(f.bouton_valide_chapitre.Enabled)
+            Fermer()
+        Finally
+            File.Delete(fichier)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Générer_le_pdf_écrit_la_feuille_du_personnage()
+        Dim f = Nouveau()
+        f.TextBox_nom.Text = "Frère Cassian"
+        Chapitre_et_spécialité(f, "Apothicaire")
+        Avec(Sub() f.ToolStripButton_générer_pdf.PerformClick(), OK)
+        Dim lecteur As New iTextSharp.text.pdf.PdfReader("Data/persos/frère cassian.pdf")
+        Dim texte As String = ""
+        For i As Integer = 1 To lecteur.XrefSize - 1
+            Dim flux = TryCast(lecteur.GetPdfObject(i), iTextSharp.text.pdf.PrStream)
+            If flux IsNot Nothing Then texte &= Text.Encoding.GetEncoding(1252).GetString(iTextSharp.text.pdf.PdfReader.GetStreamBytes(flux))
+        Next
+        ' the sheet and one page for the chapter accessory's note
+        Assert.Equal(2, lecteur.NumberOfPages)
+        lecteur.Close()
+        File.Delete("Data/persos/frère cassian.pdf")
+        For Each attendu In {"Frère Cassian", "Lions De Cendre", "Apothicaire", "Medicae", "Soins De Campagne", "de cendre : +5 aux tests"}
+            Assert.Contains(attendu, texte)
+        Next
+        Fermer()
+    End Sub
+
+End Class
