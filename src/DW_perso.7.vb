@@ -89,6 +89,8 @@ Partial Public Class DW_perso
         doc.Open()
         For Each fichier In fichiers
             reader = New PdfReader(fichier)
+            ' le formulaire aplati n'a plus de champs : il n'est pas recopié (sinon référence vide)
+            reader.Catalog.Remove(PdfName.Acroform)
             For p As Integer = 1 To reader.NumberOfPages
                 copy.AddPage(copy.GetImportedPage(reader, p))
             Next

@@ -259,6 +259,7 @@ Public Class DWTests
         Chapitre_et_spécialité(f, "Apothicaire")
         Avec(Sub() f.ToolStripButton_générer_pdf.PerformClick(), OK)
         Dim lecteur As New iTextSharp.text.pdf.PdfReader("Data/persos/frère cassian.pdf")
+        Assert.Null(lecteur.Catalog.Get(iTextSharp.text.pdf.PdfName.Acroform))
         Dim texte As String = ""
         For i As Integer = 1 To lecteur.XrefSize - 1
             Dim flux = TryCast(lecteur.GetPdfObject(i), iTextSharp.text.pdf.PrStream)
