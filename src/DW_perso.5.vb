@@ -247,7 +247,21 @@ Partial Public Class DW_perso
                 Dim effet As String = amélioration.type & ";" & amélioration.nom & ";1"
                 If amélioration.type.Equals("compétence") Then effet = amélioration.type & ";" & amélioration.nom & ";" & amélioration.nb_max_ou_rang
                 If amélioration.type.Equals("amélioration de caractéristique") Then effet = "car;amel_" & W40KCG.dico_caractéristiques.First(Function(c) c.Value = amélioration.nom).Key & ";+1"
-                effet &= "/cout;" & amélioration.cout
+                Dim cout As Integer = amélioration.cout
+                ' un coût variable (-1) est celui du pouvoir choisi parmi ceux dont le personnage remplit les conditions
+                If amélioration.type.Equals("pouvoir") And cout.Equals(-1) Then
+                    Choix.liste_choix.Clear()
+                    For Each pouvoir In W40KCG.liste_pouvoirs_deathwatch
+                        If Récupère_élément_par_param(perso_dw.pouvoirs, pouvoir.nom, "nom") Is Nothing And Verif_respect_condition(pouvoir.condition, perso_dw) And pouvoir.cout <= perso_dw.xp_total - perso_dw.xp_actuel Then Choix.liste_choix.Add("texte;" & pouvoir.nom & " (" & pouvoir.cout & " xps);" & pouvoir.nom & ";" & pouvoir.cout)
+                    Next
+                    Choix.texte_choix = "Choisir le pouvoir"
+                    Choix.effet_choisi = "annuler"
+                    Choix.ShowDialog()
+                    If Choix.effet_choisi.Equals("annuler") Then Exit Sub
+                    effet = "pouvoir;" & Split(Choix.effet_choisi, ";")(2)
+                    cout = Split(Choix.effet_choisi, ";")(3)
+                End If
+                effet &= "/cout;" & cout
                 effet_ajouté = Analyse_effet(effet, perso_dw)
                 Ajout_effet(effet_ajouté, perso_dw)
                 amélioration.rang += 1

@@ -200,6 +200,22 @@ Public Class DWTests
         Fermer()
     End Sub
 
+    ''' <summary>A power bought with XP costs what the power chosen costs.</summary>
+    <Fact>
+    Public Sub Un_pouvoir_acheté_coûte_le_prix_du_pouvoir_choisi()
+        Dim f = Nouveau()
+        f.ComboBox_chapitre.SelectedItem = "Gardiens D'acier"
+        Avec(Sub() Cliquer(f.bouton_valide_chapitre))
+        f.ComboBox_spécialité.SelectedItem = "Archiviste"
+        Avec(Sub() Cliquer(f.bouton_valide_spécialité))
+        f.TabControl_perso.SelectedTab = f.xp_promos
+        f.ListBox_améliorations_spécialité.SelectedItem = f.ListBox_améliorations_spécialité.Items.Cast(Of Object).First(Function(a) a.texte.Contains("Pouvoir"))
+        Avec(Sub() Déclencher(f.ListBox_améliorations_spécialité, "OnDoubleClick", EventArgs.Empty), Choisir("bouclier mental"))
+        Assert.Equal("12400", f.Label_xp_actuel.Text)
+        Assert.Equal({"Trait De Foudre", "Bouclier Mental"}, f.TreeView_pouvoirs.Nodes.Cast(Of TreeNode).SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)).Select(Function(n) n.Text))
+        Fermer()
+    End Sub
+
     <Fact>
     Public Sub Une_arme_et_une_armure_portée_s_affichent()
         Dim f = Nouveau()
