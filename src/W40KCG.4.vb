@@ -413,6 +413,13 @@ Partial Public Class W40KCG
         outil.Show()
     End Sub
 
+    Private Sub CréationDentitéDémoniaqueToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CréationDentitéDémoniaqueToolStripMenuItem.Click
+        ' Same as the chapter tool: it disposes itself when it closes.
+        Dim outil As New outil_création_démon
+        outil.MdiParent = Me
+        outil.Show()
+    End Sub
+
     'Form remplace la méthode Dispose pour nettoyer la liste des composants.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

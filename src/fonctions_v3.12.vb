@@ -299,7 +299,7 @@ Partial Module fonctions_v3
     ''' donne à la propriété nommée par le noeud (sans tenir compte de la casse, la sauvegarde
     ''' l'écrit en minuscules) la valeur, la liste ou le dictionnaire que le noeud contient
     ''' </summary>
-    Private Sub Remplir_propriété(ByVal objet As Object, ByVal noeud As XmlElement)
+    Public Sub Remplir_propriété(ByVal objet As Object, ByVal noeud As XmlElement)
         Dim prop As Reflection.PropertyInfo = objet.GetType.GetProperty(noeud.Name, Reflection.BindingFlags.IgnoreCase Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
         If prop Is Nothing OrElse Not prop.CanWrite Then Exit Sub
         Dim type_prop As Type = prop.PropertyType

@@ -402,6 +402,19 @@ Partial Public Class outil_création_démon
         TextBox_description.Text = majuscule(nouveau_démon.description, False)
     End Sub
 
+    ''' <summary>
+    ''' Asks the demon's type (its kind, shown before its power), offering its allegiance as a
+    ''' start: "démon de khorne", or "démon" without allegiance.
+    ''' </summary>
+    Private Function Afficher_desc() As String
+        Dim type_proposé As String = "démon"
+        If Not nouveau_démon.allégeance.Equals("sans allégeance") Then type_proposé &= " de " & nouveau_démon.allégeance
+        Choix.effet_choisi = "textbox||" & type_proposé
+        Choix.texte_choix = "Etape 3 : décrivez le type du démon"
+        Choix.ShowDialog()
+        Return Choix.effet_choisi
+    End Function
+
 #End Region
 
 #End Region

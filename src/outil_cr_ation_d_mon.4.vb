@@ -93,12 +93,132 @@ Partial Public Class outil_création_démon
                 ' Step 5 leaves nothing to undo here.
                 Case "étape 5"
                     'ne fait rien
+                ' An effect that changed nothing leaves an empty entry after its marker.
+                Case ""
+                    'ne fait rien
                 Case Else
                     ' An unknown kind is reported by name, and the remaining parts of the string
                     ' are still processed.
                     MsgBox("oter effet démon " & dec(0))
             End Select
         Next
+    End Sub
+
+
+    ''' <summary>
+    ''' Applies an effect string ("/"-separated entries of the kinds Oter_effet_démon undoes) to
+    ''' nouveau_démon and returns what it did, written so that Oter_effet_démon undoes exactly that:
+    ''' a characteristic roll gets the amount added; an allegiance bonus is added when signed and set
+    ''' when not; "comp;x;=;N" and "trait;x;=;N" raise to N and "comp;x;N" adds N (the returned entry
+    ''' holds the difference); "niveau psy;N" sets and "niveau psy;+N" adds; "au choix" asks, N times
+    ''' for "pouvoir psychique;au choix;&lt;discipline&gt;;N", and comes back as the ids chosen. What
+    ''' the demon already had is left out of the result.
+    ''' </summary>
+    Private Function Ajouter_effet_démon(ByVal effets As String) As String
+        Dim fait As New List(Of String)
+        For Each effet As String In Split(effets, "/")
+            Dim dec = Split(effet, ";")
+            Select Case dec(0)
+                Case "", "-"
+                    'rien à appliquer
+                Case "car"
+                    Dim nom As String = "jet_" & dec(1)
+                    If dec(1).StartsWith("allégeance") Then nom = dec(1)
+                    Dim valeur As Integer = CInt(dec(2))
+                    If nom.Equals(dec(1)) And Not (dec(2).StartsWith("+") Or dec(2).StartsWith("-")) Then valeur -= CallByName(nouveau_démon, nom, CallType.Get)
+                    CallByName(nouveau_démon, nom, CallType.Let, CallByName(nouveau_démon, nom, CallType.Get) + valeur)
+                    fait.Add(effet)
+                Case "comp", "trait"
+                    Dim dico As SortedDictionary(Of String, Integer) = nouveau_démon.competences
+                    If dec(0).Equals("trait") Then dico = nouveau_démon.traits
+                    Dim avant As Integer = 0
+                    dico.TryGetValue(dec(1), avant)
+                    Dim écart As Integer
+                    If dec(2).Equals("=") Then écart = Math.Max(CInt(dec(3)) - avant, 0) Else écart = CInt(dec(2))
+                    If Not écart.Equals(0) Then
+                        dico(dec(1)) = avant + écart
+                        fait.Add(dec(0) & ";" & dec(1) & ";" & écart)
+                    End If
+                Case "talent"
+                    If Not nouveau_démon.talents.Contains(dec(1)) Then
+                        nouveau_démon.talents.Add(dec(1))
+                        fait.Add(effet)
+                    End If
+                Case "note"
+                    nouveau_démon.notes.Add(dec(1))
+                    fait.Add(effet)
+                Case "id arme"
+                    nouveau_démon.armes.Add(dec(1))
+                    fait.Add(effet)
+                Case "niveau psy"
+                    Dim écart As Integer = CInt(dec(1))
+                    If Not (dec(1).StartsWith("+") Or dec(1).StartsWith("-")) Then écart -= nouveau_démon.niveau_psy
+                    nouveau_démon.niveau_psy += écart
+                    fait.Add("niveau psy;" & écart)
+                Case "discipline", "pouvoir psychique"
+                    Dim liste As Object = W40KCG.liste_pouvoirs_darkheresy
+                    Dim possédés As List(Of String) = nouveau_démon.pouvoirs_psychiques
+                    If dec(0).Equals("discipline") Then
+                        liste = W40KCG.liste_disciplines_darkheresy
+                        possédés = nouveau_démon.id_disciplines
+                    End If
+                    Dim nombre As Integer = 1
+                    If dec.Count > 3 Then nombre = CInt(dec(3))
+                    For n As Integer = 1 To nombre
+                        Dim id As String = ""
+                        If dec(1).Equals("au choix") Then
+                            Choix.liste_choix.Clear()
+                            For Each élément In liste
+                                If possédés.Contains(élément.id) Then Continue For
+                                ' The minor powers are not a discipline to learn; a power is
+                                ' offered from the discipline named, or from any.
+                                If dec(0).Equals("discipline") Then
+                                    If élément.nom.Equals("mineur") Then Continue For
+                                ElseIf dec.Count > 2 AndAlso Not dec(2).Equals("au choix") AndAlso Not élément.discipline.Equals(dec(2)) Then
+                                    Continue For
+                                End If
+                                Choix.liste_choix.Add("texte;" & élément.nom & ";" & élément.id)
+                            Next
+                            Choix.texte_choix = "Choisir : " & dec(0) & " (" & n & "/" & nombre & ")"
+                            Choix.effet_choisi = "annuler"
+                            Choix.ShowDialog()
+                            If Not Choix.effet_choisi.Equals("annuler") Then id = Split(StrConv(Choix.effet_choisi, VbStrConv.Lowercase), ";")(2)
+                        Else
+                            Dim élément = Récupère_élément_par_param(liste, dec(1), "nom")
+                            If élément IsNot Nothing Then id = élément.id
+                        End If
+                        If Not id.Equals("") And Not possédés.Contains(id) Then
+                            possédés.Add(id)
+                            fait.Add(dec(0) & ";" & id)
+                        End If
+                    Next
+                Case "don majeur", "étape 5"
+                    ' Nothing to apply; kept so that the undo list holds it as before.
+                    fait.Add(effet)
+                Case Else
+                    MsgBox("ajouter effet démon " & dec(0))
+            End Select
+        Next
+        Return Join(fait.ToArray, "/")
+    End Function
+
+    ''' <summary>
+    ''' Shows the chosen demon file, read back into nouveau_démon, or an empty sheet. While a demon is
+    ''' being created or edited, the list refilled by the save leaves it in place.
+    ''' </summary>
+    Private Sub ComboBox_choix_démon_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_choix_démon.SelectedIndexChanged
+        If Not mode.Equals("read") Then Exit Sub
+        If ComboBox_choix_démon.SelectedItem Is Nothing Then
+            Effacer_démon()
+            Exit Sub
+        End If
+        nouveau_démon = New démon_darkheresy
+        Dim fichier As New XmlDocument
+        fichier.Load(ComboBox_choix_démon.SelectedItem.id)
+        For Each noeud As XmlElement In fichier.DocumentElement.ChildNodes.OfType(Of XmlElement)()
+            Remplir_propriété(nouveau_démon, noeud)
+        Next
+        Afficher_démon()
     End Sub
 
 
@@ -161,7 +281,6 @@ Partial Public Class outil_création_démon
 
     Private Sub Remplir_combobox()
         Dim memoire As New ArrayList
-        ComboBox_choix_démon.DataSource = memoire
 
         Dim libellé As String = ""
         Dim chemin As String = ""
@@ -177,6 +296,8 @@ Partial Public Class outil_création_démon
 
             memoire.Add(New liste_associative_clef_valeur(libellé, chemin))
         Next
+        ' Bound once filled: an ArrayList tells the combo nothing of the items added after.
+        ComboBox_choix_démon.DataSource = memoire
         ComboBox_choix_démon.DisplayMember = "texte"
         ' No demon is preselected after a refill.
         ComboBox_choix_démon.SelectedItem = Nothing

@@ -36,7 +36,9 @@ Partial Public Class outil_création_démon
         Dim Old_Reader As PdfReader = New PdfReader("Data/DH/DH_feuille_démon_officielle.pdf")
         ' The stamper writes to a "_temp" file rather than the final name, because the final file
         ' is rebuilt afterwards from this one with PdfCopy.
-        Dim Stamper As PdfStamper = New PdfStamper(Old_Reader, New FileStream("Data/persos/" & nom_perso & "_temp.pdf", FileMode.Create, FileAccess.Write))
+        ' The library leaves the streams it is given open: each is closed after its writer.
+        Dim flux As New FileStream("Data/persos/" & nom_perso & "_temp.pdf", FileMode.Create, FileAccess.Write)
+        Dim Stamper As PdfStamper = New PdfStamper(Old_Reader, flux)
         Dim Form As AcroFields = Stamper.AcroFields
 
         Form.SetField("nom", StrConv(nouveau_démon.nom, VbStrConv.ProperCase))
@@ -227,10 +229,12 @@ Partial Public Class outil_création_démon
         ' edited. It must be set before Close writes the file.
         Stamper.FormFlattening = True
         Stamper.Close()
+        flux.Close()
 
         Dim doc_resultat As New Document
         ' FileMode.Create replaces any earlier sheet saved for the same name.
-        Dim writer As PdfCopy = New PdfCopy(doc_resultat, New FileStream("Data/persos/" & nom_perso & ".pdf", FileMode.Create))
+        flux = New FileStream("Data/persos/" & nom_perso & ".pdf", FileMode.Create)
+        Dim writer As PdfCopy = New PdfCopy(doc_resultat, flux)
         doc_resultat.Open()
         Old_Reader = New PdfReader("Data/persos/" & nom_perso & "_temp.pdf")
         doc_resultat.NewPage()
@@ -238,6 +242,7 @@ Partial Public Class outil_création_démon
         Dim page As PdfImportedPage = writer.GetImportedPage(Old_Reader, 1)
         writer.AddPage(page)
         doc_resultat.Close()
+        flux.Close()
         File.Delete("Data/persos/" & nom_perso & "_temp.pdf")
 
         MsgBox("PDF sauvegardé dans Data/persos/" & nom_perso & ".pdf")

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The chapter tool as a user drives it with DW chosen: Outils > Création de chapitre, choose,
-''' create, copy, save into Data/DW/50 - perso.xml (restored afterwards). The Choix dialogs and
-''' message boxes are answered by a timer while they are open.
+''' create, copy, save into Data/DW/50 - perso.xml (restored afterwards). The Choix dialogs are
+''' answered by a timer while they are open.
 ''' </summary>
 Public Class ChapitreTests
 
@@ -11,7 +11,7 @@ Public Class ChapitreTests
     Private Shared WithEvents minuteur As New Timer With {.Interval = 30}
 
     ''' <summary>Answers of the next dialogs: start of the option to pick, or text to type.</summary>
-    Private Shared Sub Répondre(ParamArray textes() As String)
+    Friend Shared Sub Répondre(ParamArray textes() As String)
         For Each texte In textes
             réponses.Enqueue(texte)
         Next
@@ -19,9 +19,6 @@ Public Class ChapitreTests
     End Sub
 
     Private Shared Sub Minuteur_Tick(sender As Object, e As EventArgs) Handles minuteur.Tick
-        For Each fenêtre As Form In Application.OpenForms.Cast(Of Form).ToList
-            If fenêtre.GetType.Name.Contains("MessageBox") Then fenêtre.Close()
-        Next
         Dim choix = Global.W40KCG.My.MyProject.Forms.Choix
         If Not choix.Visible OrElse réponses.Count = 0 Then Return
         Dim texte As String = réponses.Dequeue()
@@ -33,6 +30,7 @@ Public Class ChapitreTests
             valider_vide.Add(choix.bouton_valide_choix.Enabled)
             choix.TextBox_texte_choix.Text = texte
         End If
+        If réponses.Count = 0 Then minuteur.Stop()
         choix.bouton_valide_choix.PerformClick()
     End Sub
 
@@ -102,7 +100,7 @@ Public Class ChapitreTests
                 Répondre("agilité")
                 outil.bouton_choix_caracs.PerformClick()
                 Assert.Equal("Lions De Cendre", outil.Label_progeniteur.Text)
-                outil.bouton_sauver_chapitre.PerformClick()
+                Avec_messages(Sub() outil.bouton_sauver_chapitre.PerformClick())
                 outil.Close()
 
                 Assert.Equal("faucons de braise", Lire("//chapitres/chapitre/@nom"))
@@ -123,7 +121,7 @@ Public Class ChapitreTests
                 Répondre("gardiens de cuivre")
                 outil.bouton_copie_chapitre.PerformClick()
                 Assert.Equal("Gardiens De Cuivre", outil.Label_nom_chapitre.Text)
-                outil.bouton_sauver_chapitre.PerformClick()
+                Avec_messages(Sub() outil.bouton_sauver_chapitre.PerformClick())
                 outil.Close()
 
                 Dim fenêtre = Principal()

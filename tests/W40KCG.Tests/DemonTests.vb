@@ -1,0 +1,88 @@
+''' <summary>
+''' The demon tool as a user drives it with DH chosen: Outils > Création d'entité démoniaque,
+''' a new demon step by step, saved in Data/persos (removed afterwards), chosen again, printed.
+''' The Choix dialogs are answered as in ChapitreTests.
+''' </summary>
+Public Class DemonTests
+
+    Private Const fichier As String = "Data/persos/test croc.démon_dh"
+
+    Private Shared Function Ouvrir_outil() As outil_création_démon
+        Choisir_jeu("DH")
+        Dim fenêtre = Principal()
+        fenêtre.CréationDentitéDémoniaqueToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Return fenêtre.MdiChildren.OfType(Of outil_création_démon).Last
+    End Function
+
+    ''' <summary>New demon of that power, rolled, of allegiance khorne and type "sanguinaire".</summary>
+    Private Shared Function Nouveau_démon(puissance As String) As outil_création_démon
+        Dim outil = Ouvrir_outil()
+        ChapitreTests.Répondre(puissance)
+        outil.bouton_nouveau_démon.PerformClick()
+        outil.bouton_jet_tous.PerformClick()
+        ChapitreTests.Répondre("khorne", "sanguinaire")
+        outil.bouton_valide_caracs.PerformClick()
+        Return outil
+    End Function
+
+    Private Shared Function Textes(liste As ListBox) As String()
+        Return liste.Items.Cast(Of Object).Select(Function(x) CStr(x)).ToArray
+    End Function
+
+    <Fact>
+    Public Sub Un_démon_créé_est_sauvé_rouvert_et_imprimé()
+        Dim outil = Nouveau_démon("démon mineur")
+        Try
+            outil.TextBox_nom.Text = "test croc"
+            outil.TextBox_nom.Focus()
+            outil.TextBox_description.Focus()
+            outil.TabControl1.SelectedIndex = 1
+            ChapitreTests.Répondre("01-50")
+            outil.bouton_ajout_manifestation_mineure.PerformClick()
+            ChapitreTests.Répondre("51-100")
+            outil.bouton_ajout_manifestation_mineure.PerformClick()
+            Assert.Contains("Assaut acharné", Textes(outil.ListBox_talents))
+            ChapitreTests.Répondre("griffes")
+            outil.bouton_suppr_manifestation_mineure.PerformClick()
+            Assert.DoesNotContain("Assaut acharné", Textes(outil.ListBox_talents))
+            Dim type As String = outil.Label_type.Text, total_cc As String = outil.Label_total_cc.Text
+            Assert.Equal("Sanguinaire (démon mineur)", type)
+            Avec_messages(Sub() outil.bouton_sauver_démon.PerformClick())
+            Assert.True(File.Exists(fichier))
+            outil.Close()
+
+            outil = Ouvrir_outil()
+            outil.ComboBox_choix_démon.SelectedItem = outil.ComboBox_choix_démon.Items.Cast(Of liste_associative_clef_valeur).Single(Function(x) x.texte = "Test Croc")
+            Assert.Equal("Test croc", outil.TextBox_nom.Text)
+            Assert.Equal(type, outil.Label_type.Text)
+            Assert.Equal(total_cc, outil.Label_total_cc.Text)
+            Assert.Equal("20", outil.Label_allégeance_f.Text)
+            Assert.Equal({"Aura glaciale (manifestation mineure)"}, Textes(outil.ListBox_manifestations))
+            Assert.Equal("1", outil.Label_manifestations_mineures.Text)
+
+            Avec_messages(Sub() outil.bouton_générer_pdf.PerformClick())
+            Assert.True(File.Exists("Data/persos/test croc.pdf"))
+            Assert.False(File.Exists("Data/persos/test croc_temp.pdf"))
+        Finally
+            outil.Close()
+            For Each f In {fichier, "Data/persos/test croc.pdf"}
+                If File.Exists(f) Then File.Delete(f)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Annuler_l_allégeance_ote_ce_qu_elle_a_ajouté_et_rien_de_plus()
+        Dim outil = Nouveau_démon("démon majeur")
+        ' the major demon already has force surnaturelle 1; khorne raises it to 2
+        Assert.Contains("Force surnaturelle (x3)", Textes(outil.ListBox_traits))
+        Assert.Contains("Frénésie", Textes(outil.ListBox_talents))
+        outil.bouton_annuler_étape.PerformClick()
+        Assert.Contains("Force surnaturelle (x2)", Textes(outil.ListBox_traits))
+        Assert.DoesNotContain("Frénésie", Textes(outil.ListBox_talents))
+        Assert.Equal("0", outil.Label_allégeance_cc.Text)
+        outil.Close()
+    End Sub
+
+End Class
