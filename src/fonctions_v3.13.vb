@@ -136,7 +136,7 @@ Partial Module fonctions_v3
                     Modifie_nombre(perso, carac, sens * CInt(détails(détails.Count - 1)))
                     Recalcul_caracs(perso)
 
-                Case "caractéristique"
+                Case "caractéristique", "amélioration de caractéristique"
                     ' amélioration achetée : "caractéristique;cc;1" ajoute un palier de +5 (amel_cc)
                     If W40KCG.reverse_dico_caractéristiques.ContainsKey(valeur) Then valeur = W40KCG.reverse_dico_caractéristiques(valeur)
                     Modifie_nombre(perso, "amel_" & valeur, sens * CInt(If(détails.Count > 2, détails(2), "1")))
@@ -177,6 +177,9 @@ Partial Module fonctions_v3
                     If élément IsNot Nothing Then élément.rang += sens * nombre
                 Case "id talent virtuose"
                     Modifie_liste(perso.talents_virtuose, Récupère_élément_par_param(W40KCG.liste_talents_virtuose_darkheresy, valeur, "id"), ajout)
+                Case "talent de foi"
+                    Modifie_liste(perso.talents_de_foi, Récupère_élément_par_param(W40KCG.liste_talents_de_foi_darkheresy, valeur, "id"), ajout)
+                Case "compétence de maître" : Modifie_liste(perso.maîtrises_compétences, valeur, ajout)
                 Case "pouvoir exalté"
                     Modifie_liste(perso.pouvoirs_exaltés, Récupère_élément_par_param(W40KCG.liste_pouvoirs_exaltés_darkheresy, valeur, "nom"), ajout)
                 Case "pouvoir"
