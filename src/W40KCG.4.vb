@@ -288,6 +288,15 @@ Partial Public Class W40KCG
 
     End Sub
 
+    Private Sub ArchétypesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ArchétypesToolStripMenuItem.Click
+
+        ' outils_cartes_et_arch builds the tool that choix_menu_liste names when it is created
+        choix_menu_liste = "archetypes"
+        outils_cartes_et_arch.MdiParent = Me
+        outils_cartes_et_arch.Show()
+
+    End Sub
+
     Private Sub ConstructionDeVaisseauToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ConstructionDeVaisseauToolStripMenuItem.Click
 
         MsgBox("A venir ultérieurement")
@@ -362,6 +371,7 @@ Partial Public Class W40KCG
     Private Sub GroupesDePJsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GroupesDePJsToolStripMenuItem.Click
         ' Same precondition as the other child tools: this form must be an MDI container before
         ' MdiParent is assigned.
+        choix_menu_liste = "voie des origines"
         outils_voies_et_arch.MdiParent = Me
         outils_voies_et_arch.Show()
     End Sub
@@ -394,6 +404,13 @@ Partial Public Class W40KCG
         Outil_gestion_promos_alter.MdiParent = Me
         Outil_gestion_promos_alter.Show()
 
+    End Sub
+
+    Private Sub CréationDeChapitreToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CréationDeChapitreToolStripMenuItem.Click
+        ' The tool disposes itself when it closes, so each click opens a new one.
+        Dim outil As New outils_chapitre
+        outil.MdiParent = Me
+        outil.Show()
     End Sub
 
     'Form remplace la méthode Dispose pour nettoyer la liste des composants.
