@@ -85,7 +85,18 @@ Public Class ParametragesTests
             ' a converted character is no longer offered
             Assert.Empty(fenêtre.groupbox_liste_persos.Controls.OfType(Of RadioButton).Where(Function(r) r.Text = "Test Conversion"))
             fenêtre.Close()
+            ' the converted character opens in its sheet
+            Principal().nom_perso_ouvert = converti
+            Dim fiche = Global.W40KCG.My.MyProject.Forms.RT_perso_v3
+            Avec_messages(Sub()
+                              fiche.MdiParent = Principal()
+                              fiche.Show()
+                          End Sub)
+            Assert.Equal("Test Conversion", fiche.TextBox_nom.Text)
+            Assert.Equal("12", fiche.texte_cc.Text)
+            Avec_messages(Sub() fiche.Close())
         Finally
+            Principal().nom_perso_ouvert = Nothing
             File.Delete(ancien)
             File.Delete(converti)
         End Try
