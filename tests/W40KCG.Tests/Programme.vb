@@ -8,9 +8,6 @@
 Public Module Programme
 
     Public Function Principal() As Global.W40KCG.W40KCG
-        ' as in the program, the loader's progress comes back on the window's thread (xunit's own
-        ' context would run it on a pool thread, drawing at the same time as the window)
-        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Dim dossier As String = AppDomain.CurrentDomain.BaseDirectory
         Do Until File.Exists(Path.Combine(dossier, "Data", "prefs.xml"))
             dossier = Path.GetDirectoryName(dossier.TrimEnd("/"c))
