@@ -162,6 +162,29 @@ Partial Public Class DW_perso
         End If
     End Sub
 
+    ''' <summary>
+    ''' Un passé prédéfini remplace le texte du passé par sa description ; "Perso" laisse le
+    ''' texte saisi, que la zone de texte garde.
+    ''' </summary>
+    Private Sub ComboBox_passé_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_passé.SelectedIndexChanged
+        If ComboBox_passé.SelectedItem Is Nothing OrElse StrConv(ComboBox_passé.SelectedItem, VbStrConv.Lowercase).Equals(perso_dw.passé) Then Exit Sub
+        perso_dw.passé = ComboBox_passé.SelectedItem
+        Dim passé As base = Récupère_élément_par_param(W40KCG.liste_passés_deathwatch, perso_dw.passé, "nom")
+        If passé IsNot Nothing Then TextBox_passé.Text = majuscule(passé.description, False)
+    End Sub
+
+    Private Sub TextBox_passé_TextChanged(sender As Object, e As EventArgs) Handles TextBox_passé.TextChanged
+        perso_dw.texte_passé = TextBox_passé.Text
+    End Sub
+
+    Private Sub ComboBox_code_conduite_personnel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_code_conduite_personnel.SelectedIndexChanged
+        If ComboBox_code_conduite_personnel.SelectedItem IsNot Nothing Then perso_dw.code_conduite_personnel = ComboBox_code_conduite_personnel.SelectedItem
+    End Sub
+
+    Private Sub Bouton_aleatoire_code_conduite_personnel_Click(sender As Object, e As EventArgs) Handles bouton_aleatoire_code_conduite_personnel.Click
+        ComboBox_code_conduite_personnel.SelectedIndex = aleat(ComboBox_code_conduite_personnel.Items.Count, "") - 1
+    End Sub
+
     Private Sub Bouton_spé_avancée_Click(sender As Object, e As EventArgs) Handles bouton_spé_avancée.Click
         Choix.liste_choix.Clear()
         For Each spé_av In Spécialités_avancées_possibles()

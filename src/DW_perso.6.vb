@@ -25,6 +25,63 @@ Partial Public Class DW_perso
         End If
     End Sub
 
+    ''' <summary>
+    ''' Boutons de la grille des armes : accessoires, attributs et suppression. L'arme est
+    ''' retrouvée par la colonne cachée index_arme.
+    ''' </summary>
+    Private Sub DataGridView_armes_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_armes.CellClick
+        If e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
+        Dim arme As armes_deathwatch = Récupère_élément_par_param(perso_dw.armes, CStr(DataGridView_armes.Rows(e.RowIndex).Cells("index_arme").Value), "index")
+        Dim colonne As String = DataGridView_armes.Columns(e.ColumnIndex).Name
+        If arme Is Nothing Then Exit Sub
+        Choix.liste_choix.Clear()
+        Select Case colonne
+            Case "ajout_accessoire_arme"
+                For Each accessoire In W40KCG.liste_accessoires_armes_v3
+                    If Not arme.accessoires.Contains(accessoire.nom) Then Choix.liste_choix.Add("accessoire;" & accessoire.nom)
+                Next
+            Case "ajout_attribut_arme"
+                For Each attribut In W40KCG.liste_attributs_armes_v3
+                    If Not arme.attributs.Contains(attribut.nom) Then Choix.liste_choix.Add("attribut;" & attribut.nom)
+                Next
+            Case "suppr_accessoire_arme", "suppr_attribut_arme"
+                For Each élément In Split(If(colonne.Contains("accessoire"), arme.accessoires, arme.attributs), "/")
+                    If Not élément.Equals("") Then Choix.liste_choix.Add("texte;" & élément)
+                Next
+            Case "supprimer_arme"
+                perso_dw.armes.Remove(arme)
+                Traitement_de_réaffichage_et_de_recalcul()
+                Exit Sub
+            Case Else
+                Exit Sub
+        End Select
+        If Choix.liste_choix.Count.Equals(0) Then Exit Sub
+        Choix.texte_choix = "Faire un choix pour l'arme " & arme.nom
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Choix.effet_choisi.Equals("annuler") Then Exit Sub
+        Dim choisi As String = StrConv(Split(Choix.effet_choisi, ";")(1), VbStrConv.Lowercase)
+        Select Case colonne
+            Case "ajout_accessoire_arme" : arme.accessoires = If(arme.accessoires.Equals(""), choisi, arme.accessoires & "/" & choisi)
+            Case "ajout_attribut_arme" : arme.attributs = If(arme.attributs.Equals(""), choisi, arme.attributs & "/" & choisi)
+            Case "suppr_accessoire_arme" : arme.accessoires = Join(Split(arme.accessoires, "/").Where(Function(a) Not a.Equals(choisi)).ToArray, "/")
+            Case "suppr_attribut_arme" : arme.attributs = Join(Split(arme.attributs, "/").Where(Function(a) Not a.Equals(choisi)).ToArray, "/")
+        End Select
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
+    Private Sub DataGridView_armes_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_armes.CellEndEdit
+        Dim arme As armes_deathwatch = Récupère_élément_par_param(perso_dw.armes, CStr(DataGridView_armes.Rows(e.RowIndex).Cells("index_arme").Value), "index")
+        If arme Is Nothing Then Exit Sub
+        Dim valeur As String = CStr(DataGridView_armes.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
+        Select Case DataGridView_armes.Columns(e.ColumnIndex).Name
+            Case "nom_arme" : arme.nom = valeur
+            Case "qualité_arme" : arme.qualité = StrConv(valeur, VbStrConv.Lowercase)
+            Case "description_arme" : arme.description_perso = valeur
+        End Select
+        Traitement_de_réaffichage_et_de_recalcul()
+    End Sub
+
     Private Sub Bouton_ajouter_armure_Click(sender As Object, e As EventArgs) Handles bouton_ajouter_armure.Click
         Choix.liste_choix.Clear()
         For Each armure In W40KCG.liste_armures_deathwatch

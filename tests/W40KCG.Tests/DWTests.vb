@@ -231,6 +231,29 @@ Public Class DWTests
         Fermer()
     End Sub
 
+    <Fact>
+    Public Sub Un_attribut_ajouté_par_la_grille_des_armes_s_affiche()
+        Dim f = Nouveau()
+        Avec(Sub() Cliquer(f.bouton_ajout_arme_distance), Choisir("bolter astartes"))
+        Dim grille = f.DataGridView_armes
+        Avec(Sub() Déclencher(grille, "OnCellClick", New DataGridViewCellEventArgs(grille.Columns("ajout_attribut_arme").Index, 0)), Choisir("fiable"))
+        Assert.Equal("Déchirante, fiable", grille.Rows(0).Cells("attributs_arme").Value)
+        Fermer()
+    End Sub
+
+    <Fact>
+    Public Sub Un_passé_choisi_remplace_le_texte_du_passé_et_reste_choisi()
+        Dim f = Nouveau()
+        Chapitre_et_spécialité(f, "Apothicaire")
+        f.TextBox_passé.Text = "Mon propre passé"
+        f.ComboBox_passé.SelectedItem = "Enfant Des Ruches"
+        Assert.Equal("Recruté dans les bas-fonds d'une cité-ruche.", f.TextBox_passé.Text)
+        Cliquer(f.bouton_ajout_xp)
+        Assert.Equal("Enfant Des Ruches", f.ComboBox_passé.SelectedItem)
+        Assert.Equal("Recruté dans les bas-fonds d'une cité-ruche.", f.TextBox_passé.Text)
+        Fermer()
+    End Sub
+
     ''' <summary>
     ''' Save writes Data/persos/nom.dw; after Fermer perso, Ouvrir perso lists it and opens it with
     ''' the same values.
