@@ -94,7 +94,8 @@ Public Class ParametragesTests
                           End Sub)
             Assert.Equal("Test Conversion", fiche.TextBox_nom.Text)
             Assert.Equal("12", fiche.texte_cc.Text)
-            Avec_messages(Sub() fiche.Close())
+            Avec_messages(Sub() fiche.Close(), DialogResult.No)
+            Assert.False(fiche.Visible)
         Finally
             Principal().nom_perso_ouvert = Nothing
             File.Delete(ancien)

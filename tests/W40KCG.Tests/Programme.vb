@@ -49,17 +49,17 @@ Public Module Programme
     End Sub
 
     ''' <summary>
-    ''' Runs an action that shows message boxes, answering each with its default button
-    ''' (Return); gives back the texts shown.
+    ''' Runs an action that shows message boxes, answering each with réponse, or with its
+    ''' default button (Return); gives back the texts shown.
     ''' </summary>
-    Public Function Avec_messages(ByVal action As Action) As List(Of String)
+    Public Function Avec_messages(ByVal action As Action, Optional ByVal réponse As DialogResult = DialogResult.None) As List(Of String)
         Dim textes As New List(Of String)
         Dim minuterie As New Timer With {.Interval = 50}
         AddHandler minuterie.Tick, Sub()
                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
                                            If f.GetType.Name = "MessageBoxForm" Then
                                                textes.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                                               f.DialogResult = If(f.AcceptButton IsNot Nothing, f.AcceptButton.DialogResult, DialogResult.OK)
+                                               f.DialogResult = If(réponse <> DialogResult.None, réponse, If(f.AcceptButton IsNot Nothing, f.AcceptButton.DialogResult, DialogResult.OK))
                                                f.Close()
                                            End If
                                        Next
