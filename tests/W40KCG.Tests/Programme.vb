@@ -73,4 +73,69 @@ Public Module Programme
         Return textes
     End Function
 
+    ''' <summary>
+    ''' Runs the action while answering the modal dialogs it opens (Choix, message boxes) in order.
+    ''' A dialog nobody expected is answered with its first button and makes the test fail.
+    ''' </summary>
+    Public Sub Avec(action As Action, ParamArray réponses() As Action(Of Form))
+        Dim file As New Queue(Of Action(Of Form))(réponses)
+        Dim inattendus As New List(Of String)
+        Dim attente As Boolean = False
+        Dim minuterie As New Timer With {.Interval = 50}
+        AddHandler minuterie.Tick, Sub()
+                                       If attente Then Return
+                                       Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Modal)
+                                       If f Is Nothing Then Return
+                                       ' the Choix dialog is shown again and again: the next answer waits until it is hidden
+                                       attente = True
+                                       Dim fermé As EventHandler = Nothing
+                                       fermé = Sub(o, a)
+                                                   If f.Visible Then Return
+                                                   attente = False
+                                                   RemoveHandler f.VisibleChanged, fermé
+                                               End Sub
+                                       AddHandler f.VisibleChanged, fermé
+                                       If file.Count > 0 Then
+                                           file.Dequeue()(f)
+                                       Else
+                                           inattendus.Add(String.Join(" ", Tous(f).Select(Function(c) c.Text)))
+                                           Tous(f).OfType(Of Button).First(Function(b) b.Visible).PerformClick()
+                                       End If
+                                   End Sub
+        minuterie.Start()
+        Try
+            action()
+        Finally
+            minuterie.Stop()
+        End Try
+        Assert.Empty(inattendus)
+        Assert.Empty(file)
+    End Sub
+
+    ''' <summary>Picks the first line of the Choix list that contains the text.</summary>
+    Public Function Choisir(texte As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim c As Choix = CType(f, Choix)
+                   c.ListBox_choix.SelectedItem = c.ListBox_choix.Items.Cast(Of String).First(Function(l) l.ToLower.Contains(texte))
+                   c.bouton_valide_choix.PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Clicks the message box button whose text is one of the given words.</summary>
+    Public Function Bouton(ParamArray textes() As String) As Action(Of Form)
+        Return Sub(f)
+                   For Each b As Button In Tous(f).OfType(Of Button)()
+                       If textes.Contains(b.Text.Replace("&", "")) Then b.PerformClick() : Return
+                   Next
+                   f.Close()
+               End Sub
+    End Function
+
+    Public Function Tous(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Tous(x)))
+    End Function
+
+    Public ReadOnly Non As Action(Of Form) = Bouton("Non", "No")
+    Public ReadOnly OK As Action(Of Form) = Bouton("OK")
+
 End Module

@@ -8,63 +8,6 @@ Public Class RTTests
 
     Private Shared ReadOnly Fiche As Func(Of RT_perso_v3) = Function() Global.W40KCG.My.MyProject.Forms.RT_perso_v3
 
-    ''' <summary>
-    ''' Runs the action while answering the modal dialogs it opens (Choix, message boxes) in order.
-    ''' A dialog nobody expected is answered with its first button and makes the test fail, so none
-    ''' is left open.
-    ''' </summary>
-    Private Shared Sub Avec(action As Action, ParamArray réponses() As Action(Of Form))
-        Dim file As New Queue(Of Action(Of Form))(réponses)
-        Dim inattendus As New List(Of String)
-        Dim répondu As Form = Nothing
-        Dim minuterie As New Timer With {.Interval = 50}
-        AddHandler minuterie.Tick, Sub()
-                                       If répondu IsNot Nothing AndAlso répondu.Visible Then Return
-                                       répondu = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.Modal)
-                                       If répondu Is Nothing Then Return
-                                       If file.Count > 0 Then
-                                           file.Dequeue()(répondu)
-                                       Else
-                                           inattendus.Add(String.Join(" ", Tous(répondu).Select(Function(c) c.Text)))
-                                           Tous(répondu).OfType(Of Button).First(Function(b) b.Visible).PerformClick()
-                                       End If
-                                   End Sub
-        minuterie.Start()
-        Try
-            action()
-        Finally
-            minuterie.Stop()
-        End Try
-        Assert.Empty(inattendus)
-        Assert.Empty(file)
-    End Sub
-
-    ''' <summary>Picks the first line of the Choix list that contains the text.</summary>
-    Private Shared Function Choisir(texte As String) As Action(Of Form)
-        Return Sub(f)
-                   Dim c As Choix = CType(f, Choix)
-                   c.ListBox_choix.SelectedItem = c.ListBox_choix.Items.Cast(Of String).First(Function(l) l.ToLower.Contains(texte))
-                   c.bouton_valide_choix.PerformClick()
-               End Sub
-    End Function
-
-    ''' <summary>Clicks the message box button whose text is one of the given words.</summary>
-    Private Shared Function Bouton(ParamArray textes() As String) As Action(Of Form)
-        Return Sub(f)
-                   For Each b As Button In Tous(f).OfType(Of Button)()
-                       If textes.Contains(b.Text.Replace("&", "")) Then b.PerformClick() : Return
-                   Next
-                   f.Close()
-               End Sub
-    End Function
-
-    Private Shared Function Tous(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Tous(x)))
-    End Function
-
-    Private Shared ReadOnly Oui As Action(Of Form) = Bouton("Oui", "Yes")
-    Private Shared ReadOnly Non As Action(Of Form) = Bouton("Non", "No")
-    Private Shared ReadOnly OK As Action(Of Form) = Bouton("OK")
 
     ''' <summary>Opens the sheet as the main window and the character list do.</summary>
     Private Shared Function Ouvrir(Optional fichier As String = "") As RT_perso_v3
