@@ -23,7 +23,7 @@ Partial Public Class W40KCG
             Dim tab_temp() As String
 
             tab_temp = Split(chemin_fichier, "/")
-            ' The file name is the part after the last backslash, or the whole path if there
+            ' The file name is the part after the last slash, or the whole path if there
             ' is none. It is used in messages and to build the provenance.
             nom_fichier = tab_temp(tab_temp.Count - 1)
 
