@@ -87,7 +87,7 @@ Partial Public Class W40KCG
             liste_extensions_v3.Clear()
             For j = 0 To dico_jeu.Count - 1
 
-                ' Each game code maps to a folder, for example "Data\DH". A missing folder throws,
+                ' Each game code maps to a folder, for example "Data/DH". A missing folder throws,
                 ' which ends the whole scan; extensions already added stay in the list.
                 Dim fichiers_xml As String() = System.IO.Directory.GetFileSystemEntries("Data/" & dico_jeu.Keys(j), "*.xml")
                 For Each chemin As String In fichiers_xml
