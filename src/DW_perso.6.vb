@@ -32,42 +32,8 @@ Partial Public Class DW_perso
     Private Sub DataGridView_armes_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_armes.CellClick
         If e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
         Dim arme As armes_deathwatch = Récupère_élément_par_param(perso_dw.armes, CStr(DataGridView_armes.Rows(e.RowIndex).Cells("index_arme").Value), "index")
-        Dim colonne As String = DataGridView_armes.Columns(e.ColumnIndex).Name
         If arme Is Nothing Then Exit Sub
-        Choix.liste_choix.Clear()
-        Select Case colonne
-            Case "ajout_accessoire_arme"
-                For Each accessoire In W40KCG.liste_accessoires_armes_v3
-                    If Not arme.accessoires.Contains(accessoire.nom) Then Choix.liste_choix.Add("accessoire;" & accessoire.nom)
-                Next
-            Case "ajout_attribut_arme"
-                For Each attribut In W40KCG.liste_attributs_armes_v3
-                    If Not arme.attributs.Contains(attribut.nom) Then Choix.liste_choix.Add("attribut;" & attribut.nom)
-                Next
-            Case "suppr_accessoire_arme", "suppr_attribut_arme"
-                For Each élément In Split(If(colonne.Contains("accessoire"), arme.accessoires, arme.attributs), "/")
-                    If Not élément.Equals("") Then Choix.liste_choix.Add("texte;" & élément)
-                Next
-            Case "supprimer_arme"
-                perso_dw.armes.Remove(arme)
-                Traitement_de_réaffichage_et_de_recalcul()
-                Exit Sub
-            Case Else
-                Exit Sub
-        End Select
-        If Choix.liste_choix.Count.Equals(0) Then Exit Sub
-        Choix.texte_choix = "Faire un choix pour l'arme " & arme.nom
-        Choix.effet_choisi = "annuler"
-        Choix.ShowDialog()
-        If Choix.effet_choisi.Equals("annuler") Then Exit Sub
-        Dim choisi As String = StrConv(Split(Choix.effet_choisi, ";")(1), VbStrConv.Lowercase)
-        Select Case colonne
-            Case "ajout_accessoire_arme" : arme.accessoires = If(arme.accessoires.Equals(""), choisi, arme.accessoires & "/" & choisi)
-            Case "ajout_attribut_arme" : arme.attributs = If(arme.attributs.Equals(""), choisi, arme.attributs & "/" & choisi)
-            Case "suppr_accessoire_arme" : arme.accessoires = Join(Split(arme.accessoires, "/").Where(Function(a) Not a.Equals(choisi)).ToArray, "/")
-            Case "suppr_attribut_arme" : arme.attributs = Join(Split(arme.attributs, "/").Where(Function(a) Not a.Equals(choisi)).ToArray, "/")
-        End Select
-        Traitement_de_réaffichage_et_de_recalcul()
+        If Bouton_grille_armes(DataGridView_armes.Columns(e.ColumnIndex).Name, arme, perso_dw.armes) Then Traitement_de_réaffichage_et_de_recalcul()
     End Sub
 
     Private Sub DataGridView_armes_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_armes.CellEndEdit

@@ -384,4 +384,49 @@ Partial Module fonctions_v3
     End Sub
 
 #End Region
+#Region " != OK   grille des armes des fiches"
+
+    ''' <summary>
+    ''' Bouton cliqué dans la grille des armes d'une fiche : ajout ou retrait d'un accessoire ou
+    ''' d'un attribut (choisi par Choix, rangé en minuscules et séparé par "/"), ou suppression
+    ''' de l'arme de la liste armes. Rend True quand l'arme ou la liste a changé.
+    ''' </summary>
+    Public Function Bouton_grille_armes(ByVal colonne As String, ByVal arme As Object, ByVal armes As Object) As Boolean
+        Choix.liste_choix.Clear()
+        Select Case colonne
+            Case "ajout_accessoire_arme"
+                For Each accessoire In W40KCG.liste_accessoires_armes_v3
+                    If Not arme.accessoires.Contains(accessoire.nom) Then Choix.liste_choix.Add("accessoire;" & accessoire.nom)
+                Next
+            Case "ajout_attribut_arme"
+                For Each attribut In W40KCG.liste_attributs_armes_v3
+                    If Not arme.attributs.Contains(attribut.nom) Then Choix.liste_choix.Add("attribut;" & attribut.nom)
+                Next
+            Case "suppr_accessoire_arme", "suppr_attribut_arme"
+                For Each élément In Split(If(colonne.Contains("accessoire"), arme.accessoires, arme.attributs), "/")
+                    If Not élément.Equals("") Then Choix.liste_choix.Add("texte;" & élément)
+                Next
+            Case "supprimer_arme"
+                armes.Remove(arme)
+                Return True
+            Case Else
+                Return False
+        End Select
+        If Choix.liste_choix.Count.Equals(0) Then Return False
+        Choix.texte_choix = "Faire un choix pour l'arme " & arme.nom
+        Choix.effet_choisi = "annuler"
+        Choix.ShowDialog()
+        If Choix.effet_choisi.Equals("annuler") Then Return False
+        Dim choisi As String = StrConv(Split(Choix.effet_choisi, ";")(1), VbStrConv.Lowercase)
+        Select Case colonne
+            Case "ajout_accessoire_arme" : arme.accessoires = If(arme.accessoires.Equals(""), choisi, arme.accessoires & "/" & choisi)
+            Case "ajout_attribut_arme" : arme.attributs = If(arme.attributs.Equals(""), choisi, arme.attributs & "/" & choisi)
+            Case "suppr_accessoire_arme" : arme.accessoires = Join(Split(arme.accessoires, "/").Where(Function(a) Not a.Equals(choisi)).ToArray, "/")
+            Case "suppr_attribut_arme" : arme.attributs = Join(Split(arme.attributs, "/").Where(Function(a) Not a.Equals(choisi)).ToArray, "/")
+        End Select
+        Return True
+    End Function
+
+#End Region
+
 End Module
