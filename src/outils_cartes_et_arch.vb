@@ -180,7 +180,6 @@ Partial Public Class outils_cartes_et_arch
             ' Setting Parent adds carte to the form's controls.
             carte.Parent = Me
 
-            AddHandler carte.MouseClick, AddressOf carte_MouseClick
             'programmation de la flèche, pour désigner les mondes cliqués.
             fleche.BackgroundImage = Image.FromFile("Data/images/icones/arrow_left.png")
             fleche.BackgroundImageLayout = ImageLayout.Stretch
@@ -221,7 +220,6 @@ Partial Public Class outils_cartes_et_arch
             ' Setting Sorted after filling reorders the names alphabetically. An item's position
             ' then no longer matches its position in tableau_mondes_cartographiés.
             combobox_choix.Sorted = True
-            AddHandler combobox_choix.SelectedIndexChanged, AddressOf combobox_choix_SelectedIndexChanged
             groupbox_choix.Controls.Add(combobox_choix)
             Dim label_choix_par_type As New Label
             label_choix_par_type.Text = "Choix par type"
@@ -406,7 +404,6 @@ Partial Public Class outils_cartes_et_arch
             bouton_nouveau.Text = ""
             bouton_nouveau.Left = 5
             bouton_nouveau.Top = 30
-            AddHandler bouton_nouveau.Click, AddressOf bouton_nouveau_Click
             Me.Controls.Add(bouton_nouveau)
             'edit
             bouton_edit.Name = "bouton_edit"
@@ -419,7 +416,6 @@ Partial Public Class outils_cartes_et_arch
             ' Only the new button starts enabled. Edit, save and cancel, like the field controls,
             ' start disabled.
             bouton_edit.Enabled = False
-            AddHandler bouton_edit.Click, AddressOf bouton_edit_Click
             Me.Controls.Add(bouton_edit)
             'sauver
             bouton_sauver.Name = "bouton_sauver"
@@ -430,7 +426,6 @@ Partial Public Class outils_cartes_et_arch
             bouton_sauver.Left = 85
             bouton_sauver.Top = 30
             bouton_sauver.Enabled = False
-            AddHandler bouton_sauver.Click, AddressOf bouton_sauver_Click
             Me.Controls.Add(bouton_sauver)
             'cancel
             bouton_cancel.Name = "bouton_cancel"
@@ -441,7 +436,6 @@ Partial Public Class outils_cartes_et_arch
             bouton_cancel.Left = 125
             bouton_cancel.Top = 30
             bouton_cancel.Enabled = False
-            AddHandler bouton_cancel.Click, AddressOf bouton_cancel_Click
             Me.Controls.Add(bouton_cancel)
             'textbox pour le nom de l'archétype. 
             textbox_nom_arch.Name = "nom"
@@ -449,7 +443,6 @@ Partial Public Class outils_cartes_et_arch
             textbox_nom_arch.Left = 5
             textbox_nom_arch.Top = 70
             textbox_nom_arch.Enabled = False
-            AddHandler textbox_nom_arch.Click, AddressOf textbox_nom_arch_Click
             Me.Controls.Add(textbox_nom_arch)
             'groupbox principal pour l'archetype
             Dim groupbox_arch As New GroupBox With {.Text = "Archetype"}
