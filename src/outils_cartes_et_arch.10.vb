@@ -30,7 +30,8 @@ Partial Public Class outils_cartes_et_arch
 #End Region
 
     ''' <summary>
-    ''' Remplit tableau_archetypes et reverse_tableau_archetypes avec les archétypes chargés.
+    ''' Remplit tableau_archetypes et reverse_tableau_archetypes avec les archétypes chargés et
+    ''' ceux que l'outil a sauvés dans Data/<jeu>/50 - perso.book.
     ''' </summary>
     Function initialise_tableau_archetypes()
         For Each arch As archétypes_darkheresy In W40KCG.liste_archétypes_darkheresy
@@ -68,6 +69,44 @@ Partial Public Class outils_cartes_et_arch
             End With
             reverse_tableau_archetypes.Add(arch.nom, a)
         Next
+        ' puis ceux que l'outil a sauvés, une ligne "archetype=" de 50 - perso.book chacun, dans
+        ' l'ordre de composer_ligne_arch (seul DH livre ce fichier)
+        Dim livre As String = "Data/" & params.jeu & "/50 - perso.book"
+        If System.IO.File.Exists(livre) Then
+            For Each ligne As String In System.IO.File.ReadAllLines(livre, System.Text.Encoding.GetEncoding("ISO-8859-1"))
+                Dim champs() As String = Split(ligne, "=", 22)
+                If champs(0).Equals("archetype") Then
+                    Dim a As Integer = reverse_tableau_archetypes.Count
+                    ReDim Preserve tableau_archetypes(a)
+                    With tableau_archetypes(a)
+                        .index = a
+                        .nom = champs(1)
+                        .cc = champs(2)
+                        .ct = champs(3)
+                        .f = champs(4)
+                        .e = champs(5)
+                        .ag = champs(6)
+                        .int = champs(7)
+                        .per = champs(8)
+                        .fm = champs(9)
+                        .soc = champs(10)
+                        .deplacements = champs(11)
+                        .blessures = champs(12)
+                        .traits = champs(13)
+                        .competences = champs(14)
+                        .talents = champs(15)
+                        .pouvoirs_psychiques = champs(16)
+                        .armure = champs(17)
+                        .armes = champs(18)
+                        .equipement = champs(19)
+                        .niveau_de_menace = champs(20)
+                        .provenance = "données perso"
+                        .description = champs(21)
+                    End With
+                    reverse_tableau_archetypes.Add(champs(1), a)
+                End If
+            Next
+        End If
         Return 0
     End Function
 

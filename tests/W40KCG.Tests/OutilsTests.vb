@@ -30,6 +30,40 @@ Public Class OutilsTests
     End Sub
 
     <Fact>
+    Public Sub Archétypes_un_archétype_sauvé_une_fois_revient_et_s_édite_en_place()
+        Dim livre As String = "Data/DH/50 - perso.book"
+        Dim outil As Global.W40KCG.outils_cartes_et_arch = Nothing
+        Try
+            Choisir_jeu("DH")
+            Principal().ArchétypesToolStripMenuItem.PerformClick()
+            outil = Global.W40KCG.My.MyProject.Forms.outils_cartes_et_arch
+            outil.bouton_nouveau.PerformClick()
+            outil.textbox_nom_arch.Text = "garde test"
+            For Each c In {"cc", "ct", "f", "e", "ag", "int", "per", "fm", "soc"}
+                outil.Controls.Find("textbox_" & c, True)(0).Text = "31"
+            Next
+            CType(outil.GetType.GetField("textbox_blessures", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(outil), TextBox).Text = "9"
+            Contrôles(outil).OfType(Of ComboBox).First(Function(c) c.Items.Contains("Xenos Minima")).SelectedItem = "Xenos Minima"
+            Assert.Equal({"Sauvegarde effectuée avec succès"}, Avec_messages(Sub() outil.bouton_sauver.PerformClick()))
+            ' DH loaded again and the tool opened anew: the saved archetype is listed and editable
+            Choisir_jeu("DH")
+            Principal().ArchétypesToolStripMenuItem.PerformClick()
+            outil = Global.W40KCG.My.MyProject.Forms.outils_cartes_et_arch
+            outil.combobox_choix_arch.SelectedItem = "Garde Test"
+            Assert.Equal("31", outil.textbox_ag.Text)
+            Assert.True(outil.bouton_edit.Enabled)
+            outil.bouton_edit.PerformClick()
+            outil.textbox_ag.Text = "42"
+            Assert.Equal({"Sauvegarde effectuée avec succès"}, Avec_messages(Sub() outil.bouton_sauver.PerformClick()))
+            Dim lignes = File.ReadAllLines(livre).Where(Function(l) l <> "").ToArray
+            Assert.Equal({"archetype=garde test=31=31=31=31=42=31=31=31=31= / / /=9========xenos minima="}, lignes)
+        Finally
+            If outil IsNot Nothing Then outil.Close()
+            File.WriteAllText(livre, "")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Groupes_de_PJs_colorie_les_choix_des_persos_cochés()
         Choisir_jeu("RT")
         Dim fichiers As String() = {"Data/persos/test groupe a.perso", "Data/persos/test groupe b.perso"}
