@@ -227,7 +227,7 @@ Partial Public Class W40KCG
     End Sub
 
     Private Sub Blog_Click(sender As System.Object, e As System.EventArgs) Handles blog.Click
-        System.Diagnostics.Process.Start("http://projet-blog.example")
+        Ouvrir_lien("http://projet-blog.example")
     End Sub
 
     Private Sub ArmesToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ArmesToolStripMenuItem1.Click
@@ -305,7 +305,7 @@ Partial Public Class W40KCG
 
     Private Sub ToolStrip_aide_Click(sender As System.Object, e As System.EventArgs) Handles ToolStrip_aide.Click
 
-        System.Diagnostics.Process.Start("http://projet-blog.example")
+        Ouvrir_lien("http://projet-blog.example")
 
     End Sub
 
@@ -338,7 +338,7 @@ Partial Public Class W40KCG
 
     Private Sub PageFacebookDuProjetToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PageFacebookDuProjetToolStripMenuItem.Click
 
-        System.Diagnostics.Process.Start("http://projet-page.example")
+        Ouvrir_lien("http://projet-page.example")
 
     End Sub
 

@@ -43,35 +43,35 @@ Public Class about
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' Opens the default mail client. This fails if no mailto handler is registered.
-        System.Diagnostics.Process.Start("mailto:author@mail.example?subject=W40KCG")
+        Ouvrir_lien("mailto:author@mail.example?subject=W40KCG")
     End Sub
 
     Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
-        System.Diagnostics.Process.Start("http://www.games-workshop.com")
+        Ouvrir_lien("http://www.games-workshop.com")
     End Sub
 
     Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
-        System.Diagnostics.Process.Start("http://www.fantasyflightgames.com")
+        Ouvrir_lien("http://www.fantasyflightgames.com")
     End Sub
 
     Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
-        System.Diagnostics.Process.Start("http://www.games-workshop-fr.com")
+        Ouvrir_lien("http://www.games-workshop-fr.com")
     End Sub
 
     Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        System.Diagnostics.Process.Start("http://www.bibliothequeinterdite.fr")
+        Ouvrir_lien("http://www.bibliothequeinterdite.fr")
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_DH.LinkClicked
-        System.Diagnostics.Process.Start("http://www.edgeent.com/v2_fr/edge_minisite.asp?eidm=181")
+        Ouvrir_lien("http://www.edgeent.com/v2_fr/edge_minisite.asp?eidm=181")
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_RT.LinkClicked
-        System.Diagnostics.Process.Start("http://www.edgeent.com/v2_fr/edge_minisite.asp?eidm=246")
+        Ouvrir_lien("http://www.edgeent.com/v2_fr/edge_minisite.asp?eidm=246")
     End Sub
 
     Private Sub LinkLabel_wcg_vox_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_wcg_vox.LinkClicked
-        System.Diagnostics.Process.Start("http://voxludi.net/groupes/warhammer-%e2%80%93-divers/forum/topic/wcg-le-generateur-de-personnage-pour-warhammer-v2/")
+        Ouvrir_lien("http://voxludi.net/groupes/warhammer-%e2%80%93-divers/forum/topic/wcg-le-generateur-de-personnage-pour-warhammer-v2/")
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -79,34 +79,34 @@ Public Class about
     End Sub
 
     Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        System.Diagnostics.Process.Start("http://ad-gloriam-imperator.forum.example/modules.php?name=Forums&file=viewtopic&t=1433")
+        Ouvrir_lien("http://ad-gloriam-imperator.forum.example/modules.php?name=Forums&file=viewtopic&t=1433")
     End Sub
 
     Private Sub LinkLabel14_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
-        System.Diagnostics.Process.Start("http://www.sden.org/forums/viewtopic.php?f=99&t=41424")
+        Ouvrir_lien("http://www.sden.org/forums/viewtopic.php?f=99&t=41424")
     End Sub
 
     Private Sub LinkLabel16_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel16.LinkClicked
-        System.Diagnostics.Process.Start("http://www.pandapirate.net/casus/viewtopic.php?f=26&t=17158")
+        Ouvrir_lien("http://www.pandapirate.net/casus/viewtopic.php?f=26&t=17158")
     End Sub
 
     Private Sub LinkLabel_vox_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_vox.LinkClicked
-        System.Diagnostics.Process.Start("http://voxludi.net/groupes/dark-heresy-divers/forum/topic/dh-rt-w40kcg-le-gestionnaire-de-personnages/")
+        Ouvrir_lien("http://voxludi.net/groupes/dark-heresy-divers/forum/topic/dh-rt-w40kcg-le-gestionnaire-de-personnages/")
     End Sub
 
     Private Sub LinkLabel_dw_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_DW.LinkClicked
-        System.Diagnostics.Process.Start("http://www.edgeent.com/v2_fr/edge_minisite.asp?eidm=247")
+        Ouvrir_lien("http://www.edgeent.com/v2_fr/edge_minisite.asp?eidm=247")
     End Sub
 
     Private Sub LinkLabel_bc_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_BC.LinkClicked
-        System.Diagnostics.Process.Start("http://www.edgeent.com/v2_fr/edge_minisite.asp?eidm=298")
+        Ouvrir_lien("http://www.edgeent.com/v2_fr/edge_minisite.asp?eidm=298")
     End Sub
 
     Private Sub LinkLabel_blog_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_blog.LinkClicked
-        System.Diagnostics.Process.Start("http://blog.w40kcg.example")
+        Ouvrir_lien("http://blog.w40kcg.example")
     End Sub
 
     Private Sub LinkLabel_edge_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_edge.LinkClicked
-        System.Diagnostics.Process.Start("http://www.edgeent.com/v2_fr/index.asp")
+        Ouvrir_lien("http://www.edgeent.com/v2_fr/index.asp")
     End Sub
 End Class

@@ -39,4 +39,16 @@ Public Module fonctions
         Return résultat
     End Function
 
+    ''' <summary>
+    ''' Opens a link (web page or mail address) with the system's handler; where the runtime
+    ''' cannot start the URL itself (Mono), xdg-open is asked to.
+    ''' </summary>
+    Public Sub Ouvrir_lien(ByVal url As String)
+        Try
+            Process.Start(url)
+        Catch ex As System.ComponentModel.Win32Exception
+            Process.Start("xdg-open", url)
+        End Try
+    End Sub
+
 End Module
