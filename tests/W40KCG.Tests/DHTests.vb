@@ -86,6 +86,16 @@ Public Class DHTests
         Next
     End Sub
 
+    ''' <summary>Opens the saved character through the main menu's list of characters.</summary>
+    Private Function Rouvrir() As DH_perso_v3
+        Principal().OuvrirPersoToolStripMenuItem.PerformClick()
+        Dim liste = Application.OpenForms.OfType(Of liste_persos_v3).First()
+        liste.Listbox_objets.SelectedItem = liste.Listbox_objets.Items.Cast(Of liste_associative_clef_valeur).First(Function(i) i.id = fichier)
+        liste.Bouton_ok.PerformClick()
+        Application.DoEvents()
+        Return Global.W40KCG.My.MyProject.Forms.DH_perso_v3
+    End Function
+
     Private Sub Nettoyer()
         For Each f In Directory.GetFiles("Data/persos", "essai dh*")
             File.Delete(f)
@@ -111,12 +121,7 @@ Public Class DHTests
             Fermer()
             Assert.True(Principal().NouveauPersoToolStripMenuItem.Enabled)
 
-            Principal().OuvrirPersoToolStripMenuItem.PerformClick()
-            Dim liste = Application.OpenForms.OfType(Of liste_persos_v3).First()
-            liste.Listbox_objets.SelectedItem = liste.Listbox_objets.Items.Cast(Of liste_associative_clef_valeur).First(Function(i) i.id = fichier)
-            liste.Bouton_ok.PerformClick()
-            Application.DoEvents()
-            fiche = Global.W40KCG.My.MyProject.Forms.DH_perso_v3
+            fiche = Rouvrir()
             Assert.Equal("garde impérial", Perso(fiche).carrière)
             Assert.Equal("Essai Dh", fiche.TextBox_nom.Text)
             Avec_réponse(DialogResult.Yes, Sub() fiche.ToolStrip_bouton_sauvegarder.PerformClick())
@@ -168,6 +173,39 @@ Public Class DHTests
                 Assert.Contains("(Essai Dh)", texte.ToString)
                 Assert.Contains("(Garde imp", texte.ToString)
             Next
+            Fermer()
+        Finally
+            Nettoyer()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Un_pouvoir_exalté_de_rang_1_passe_au_rang_2_puis_l_annulation_le_retire()
+        Try
+            Dim fiche = Nouvelle_fiche()
+            Monde_et_carrière(fiche)
+            fiche.TextBox_nom.Text = "essai dh"
+            fiche.TextBox_montant_xp.Text = "1000"
+            Déclenche(fiche.bouton_ajout_xp)
+            Avec_réponse(DialogResult.Yes, Sub() fiche.ToolStrip_bouton_sauvegarder.PerformClick())
+            Fermer()
+            ' no entry of the data gives a rank-1 exalted power: the saved character holds one
+            Dim sauvé As New Xml.XmlDocument
+            sauvé.Load(fichier)
+            sauvé.DocumentElement.InnerXml &= "<pouvoirs_exaltés><pouvoirs_exalté nom=""tempête mentale"" discipline=""télépathie"" rang=""1"" cout=""500"" /></pouvoirs_exaltés>"
+            sauvé.Save(fichier)
+            fiche = Rouvrir()
+            Dim personnage = Perso(fiche)
+            Dim xp As Integer = personnage.xp_actuel
+            Assert.True(fiche.bouton_rang_pouvoir.Enabled)
+
+            Avec(Sub() Déclenche(fiche.bouton_rang_pouvoir), Choisir("domination mentale"))
+            Assert.Equal(2, personnage.pouvoirs_exaltés.Single(Function(p) p.nom = "domination mentale").rang)
+            Assert.Equal(xp + 1000, personnage.xp_actuel)
+
+            fiche.ToolStripButton_annuler.PerformClick()
+            Assert.Equal({"tempête mentale"}, personnage.pouvoirs_exaltés.Select(Function(p) p.nom))
+            Assert.Equal(xp, personnage.xp_actuel)
             Fermer()
         Finally
             Nettoyer()
