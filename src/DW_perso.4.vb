@@ -99,7 +99,7 @@ Partial Public Class DW_perso
         Dim choisi As Object = ComboBox_chapitre.SelectedItem
         ComboBox_chapitre.Items.Clear()
         For Each chap In W40KCG.liste_chapitres_deathwatch
-            If Not (CheckBox_respect_limitation_chapitre_chapitre.Checked And Split(chap.spécialité_interdite, "/").Contains(perso_dw.spécialité)) Then
+            If Not (CheckBox_respect_limitation_chapitre_chapitre.Checked And Not perso_dw.spécialité.Equals("") And Split(chap.spécialité_interdite, "/").Contains(perso_dw.spécialité)) Then
                 ComboBox_chapitre.Items.Add(StrConv(chap.nom, VbStrConv.ProperCase))
             End If
         Next

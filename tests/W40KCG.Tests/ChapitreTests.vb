@@ -109,6 +109,10 @@ Public Class ChapitreTests
                 Assert.Equal("lions de cendre", chapitre.progeniteur)
                 Assert.Equal("car;ag;+5", chapitre.effet)
                 Assert.Equal("dw50", chapitre.provenance)
+                ' it forbids no speciality: a new character's sheet lists it with the others
+                Principal().NouveauPersoToolStripMenuItem.PerformClick()
+                Assert.Equal({"Faucons De Braise", "Gardiens D'acier", "Lions De Cendre"}, Global.W40KCG.My.MyProject.Forms.DW_perso.ComboBox_chapitre.Items.Cast(Of String).OrderBy(Function(c) c))
+                Avec(Sub() Principal().FermerPersoToolStripMenuItem.PerformClick(), Non)
             End Sub)
     End Sub
 
