@@ -270,6 +270,8 @@ Partial Public Class DW_perso
                 Dim effet As String = amélioration.type & ";" & amélioration.nom & ";1"
                 If amélioration.type.Equals("compétence") Then effet = amélioration.type & ";" & amélioration.nom & ";" & amélioration.nb_max_ou_rang
                 If amélioration.type.Equals("amélioration de caractéristique") Then effet = "car;amel_" & W40KCG.dico_caractéristiques.First(Function(c) c.Value = amélioration.nom).Key & ";+1"
+                ' une marque de fabrique ("marque de fabrique (renom) (type:objet)") apporte la marque que décrit son effet
+                If amélioration.nom.StartsWith("marque de fabrique") Then effet = amélioration.effet
                 Dim cout As Integer = amélioration.cout
                 ' un coût variable (-1) est celui du pouvoir choisi parmi ceux dont le personnage remplit les conditions
                 If amélioration.type.Equals("pouvoir") And cout.Equals(-1) Then

@@ -229,6 +229,29 @@ Partial Module fonctions_v3
                     Dim marque = Récupère_élément_par_param(W40KCG.liste_marques_blackcrusade, valeur, "id")
                     perso.effet_de_marque = If(ajout, effet, "-")
                     perso.allégeance_marque = If(ajout And marque IsNot Nothing, marque.nom, "-")
+                Case "marque de fabrique"
+                    ' "marque de fabrique;objet du livre;arme, armure ou équipement;coût maximal" : la
+                    ' marque suit son arme ou son armure, ajoutée au personnage, par l'index de l'objet
+                    ' (un équipement n'est que la marque). L'ôter retire la dernière marque de ce
+                    ' modèle et son objet, même renommés dans l'onglet.
+                    Dim livre As Object = W40KCG.liste_équipements_deathwatch, objets As Object = Nothing
+                    If détails(2).Equals("arme") Then livre = W40KCG.liste_armes_deathwatch : objets = perso.armes
+                    If détails(2).Equals("armure") Then livre = W40KCG.liste_armures_deathwatch : objets = perso.armures
+                    Dim modèle = Récupère_élément_par_param(livre, valeur, "nom")
+                    If ajout Then
+                        Dim marque As New marque_de_fabrique_deathwatch With {.id = Nouvel_id("marque", perso.marques_de_fabrique), .id_modèle = modèle.id, .nom = valeur, .type_objet = détails(2), .cout_actuel = modèle.réquisition, .cout_max = CInt(détails(3))}
+                        If objets IsNot Nothing Then
+                            marque.index_objet = If(détails(2).Equals("arme"), Ajout_arme_v3(perso, valeur), Ajout_armure_v3(perso, valeur))
+                            Dim objet = Récupère_élément_par_param(objets, marque.index_objet, "index")
+                            objet.marque_de_fabrique = True
+                            marque.qualité = objet.qualité
+                        End If
+                        perso.marques_de_fabrique.Add(marque)
+                    Else
+                        Dim marque = Enumerable.LastOrDefault(Of marque_de_fabrique_deathwatch)(perso.marques_de_fabrique, Function(m) m.id_modèle.Equals(modèle.id))
+                        If marque IsNot Nothing And objets IsNot Nothing Then Modifie_liste(objets, Récupère_élément_par_param(objets, marque.index_objet, "index"), False)
+                        Modifie_liste(perso.marques_de_fabrique, marque, False)
+                    End If
 
                 Case "arme"
                     If ajout Then

@@ -49,6 +49,19 @@ Public Class DWTests
         Avec(Sub() Cliquer(f.bouton_valide_spécialité))
     End Sub
 
+    ''' <summary>Buys, with a double click, the first advance of the XP tab whose text contains texte.</summary>
+    Private Shared Sub Acheter(f As DW_perso, texte As String)
+        f.TabControl_perso.SelectedTab = f.xp_promos
+        For Each liste In {f.ListBox_améliorations_sm, f.ListBox_améliorations_dw, f.ListBox_améliorations_chapitre, f.ListBox_améliorations_spécialité}
+            Dim a = liste.Items.Cast(Of Object).FirstOrDefault(Function(x) x.texte.Contains(texte))
+            If a Is Nothing OrElse Not liste.Enabled Then Continue For
+            liste.SelectedItem = a
+            Déclencher(liste, "OnDoubleClick", EventArgs.Empty)
+            Return
+        Next
+        Assert.Fail("amélioration introuvable : " & texte)
+    End Sub
+
     <Fact>
     Public Sub Nouveau_perso_tire_ses_caractéristiques()
         Dim f = Nouveau()
@@ -115,16 +128,11 @@ Public Class DWTests
     Public Sub Dépenser_l_xp_achète_compétence_talent_et_caractéristique()
         Dim f = Nouveau()
         Chapitre_et_spécialité(f, "Apothicaire")
-        f.TabControl_perso.SelectedTab = f.xp_promos
-        Dim acheter = Sub(texte As String)
-                          f.ListBox_améliorations_sm.SelectedItem = f.ListBox_améliorations_sm.Items.Cast(Of Object).First(Function(a) a.texte.Contains(texte))
-                          Déclencher(f.ListBox_améliorations_sm, "OnDoubleClick", EventArgs.Empty)
-                      End Sub
-        acheter("Compétence Vigilance")
+        Acheter(f, "Compétence Vigilance")
         Assert.Equal("12100", f.Label_xp_actuel.Text)
         Assert.Contains("Vigilance", f.ListBox_competences.Items.Cast(Of String))
-        acheter("Talent Ambidextre")
-        acheter("Force")
+        Acheter(f, "Talent Ambidextre")
+        Acheter(f, "Force")
         Assert.Equal("12900", f.Label_xp_actuel.Text)
         Assert.Contains("Ambidextre", f.ListBox_talents.Items.Cast(Of String))
         Assert.Equal("40", f.label_total_f.Text)
@@ -150,6 +158,43 @@ Public Class DWTests
         Assert.Equal("12400", f.Label_xp_actuel.Text)
         Assert.Equal({"Trait De Foudre", "Bouclier Mental"}, f.TreeView_pouvoirs.Nodes.Cast(Of TreeNode).SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)).Select(Function(n) n.Text))
         Fermer()
+    End Sub
+
+    ''' <summary>
+    ''' A mark of manufacture advance brings a signature bolter; its name and quality, edited in
+    ''' the marks tab, go to the weapon and into the saved file; undo takes mark and weapon back.
+    ''' </summary>
+    <Fact>
+    Public Sub Une_marque_de_fabrique_achetée_se_modifie_s_enregistre_et_s_annule()
+        Dim fichier As String = "Data/persos/frère orsino.dw"
+        Dim f = Nouveau()
+        Try
+            f.TextBox_nom.Text = "Frère Orsino"
+            Chapitre_et_spécialité(f, "Apothicaire")
+            Acheter(f, "Marque de fabrique")
+            Assert.Equal("12500", f.Label_xp_actuel.Text)
+            f.TabControl_perso.SelectedTab = f.marques_fabrique
+            f.ComboBox_marques_de_fabrique.SelectedIndex = 0
+            Assert.Equal("bolter astartes", f.Label_nom_marque.Text)
+            Assert.Equal("10", f.Label_cout_max_marque.Text)
+            Avec(Sub() f.bouton_modifier_nom_marque.PerformClick(), Sub(c As Choix)
+                                                                     c.TextBox_texte_choix.Text = "colère d'orsino"
+                                                                     c.bouton_valide_choix.PerformClick()
+                                                                 End Sub)
+            Avec(Sub() f.bouton_modifier_qualité_marque.PerformClick(), Choisir("de maître"))
+            f.bouton_enregistrer_marque_de_fabrique.PerformClick()
+            Dim arme = f.DataGridView_armes.Rows(0)
+            Assert.Equal({"Colère d'orsino", "De Maître", "1d10+11"}, {arme.Cells("nom_arme").Value, arme.Cells("qualité_arme").Value, arme.Cells("dégâts_arme").Value})
+            Avec(Sub() f.ToolStripButton_sauvegarder.PerformClick(), OK)
+            Assert.Contains("nom=""colère d'orsino""", File.ReadAllText(fichier))
+            f.ToolStripButton_annuler.PerformClick()
+            Assert.Empty(f.ComboBox_marques_de_fabrique.Items)
+            Assert.Equal(0, f.DataGridView_armes.RowCount)
+            Assert.Equal("12000", f.Label_xp_actuel.Text)
+            Fermer()
+        Finally
+            File.Delete(fichier)
+        End Try
     End Sub
 
     <Fact>

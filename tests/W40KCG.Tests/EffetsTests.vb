@@ -182,4 +182,19 @@ Public Class EffetsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Une_marque_de_fabrique_d_armure_ou_d_équipement_est_ajoutée_puis_ôtée()
+        Choisir_jeu("DW")
+        Dim perso As New personnage_deathwatch With {.armes = New List(Of armes_deathwatch), .armures = New List(Of armures_deathwatch), .marques_de_fabrique = New List(Of marque_de_fabrique_deathwatch)}
+        Dim effet As String = "marque de fabrique;bouclier de combat;armure;20/marque de fabrique;grappin astartes;équipement;5"
+        Ajout_effet(effet, perso)
+
+        Assert.True(perso.armures.Single().marque_de_fabrique)
+        Assert.Equal({"armure:01-armure02:10:20", "équipement:01-equipement03:3:5"}, perso.marques_de_fabrique.Select(Function(m) String.Join(":", m.type_objet, m.id_modèle, m.cout_actuel, m.cout_max)))
+        Assert.Equal(perso.armures.Single().index, perso.marques_de_fabrique(0).index_objet)
+        Ote_effet(effet, perso)
+        Assert.Empty(perso.armures)
+        Assert.Empty(perso.marques_de_fabrique)
+    End Sub
+
 End Class
