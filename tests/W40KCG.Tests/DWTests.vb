@@ -160,6 +160,16 @@ Public Class DWTests
         Fermer()
     End Sub
 
+    <Fact>
+    Public Sub La_spécialité_donne_les_blessures()
+        Dim f = Nouveau()
+        Assert.Equal("0", f.Label_blessures.Text)
+        f.ComboBox_spécialité.SelectedItem = "Marine D'assaut"
+        Avec(Sub() Cliquer(f.bouton_valide_spécialité))
+        Assert.InRange(CInt(f.Label_blessures.Text), 19, 23)
+        Fermer()
+    End Sub
+
     ''' <summary>
     ''' A mark of manufacture advance brings a signature bolter; its name and quality, edited in
     ''' the marks tab, go to the weapon and into the saved file; undo takes mark and weapon back.
