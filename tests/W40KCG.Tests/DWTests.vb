@@ -207,6 +207,30 @@ Public Class DWTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' With XP added, advances bought up to promotion 3 open the marine d'assaut's advanced
+    ''' speciality.
+    ''' </summary>
+    <Fact>
+    Public Sub Avec_de_l_xp_les_améliorations_mènent_à_la_promotion_3_et_à_la_spécialité_avancée()
+        Dim f = Nouveau()
+        Chapitre_et_spécialité(f, "Marine D'assaut")
+        f.TextBox_montant_xp.Text = "10000"
+        Cliquer(f.bouton_ajout_xp)
+        For Each texte In {"Vigilance (", "Vigilance +10", "Ambidextre", "Force +5", "Marque", "Intimidation", "universelles", "warp"}
+            Acheter(f, texte)
+        Next
+        Assert.Equal("2", f.Label_promotion.Text)
+        Assert.False(f.bouton_spé_avancée.Enabled)
+        For Each texte In {"Capacité de combat +5", "Endurance +5", "Force +10"}
+            Acheter(f, texte)
+        Next
+        Assert.Equal("3", f.Label_promotion.Text)
+        Avec(Sub() Cliquer(f.bouton_spé_avancée), Choisir("maître des lames"))
+        Assert.Equal("Maître des lames", f.Label_spé_avancée.Text)
+        Fermer()
+    End Sub
+
     <Fact>
     Public Sub Une_arme_et_une_armure_portée_s_affichent()
         Dim f = Nouveau()
