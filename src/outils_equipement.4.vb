@@ -182,8 +182,8 @@ Partial Public Class outils_equipement
     ''' est ajoutée (ou remplacée, en modification) dans la liste de l'outil.
     ''' </summary>
     Private Sub bouton_sauver_arme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bouton_sauver_arme.Click
-        If TextBox_nom_arme.Text.Equals("") Or ComboBox_genre_arme.SelectedItem Is Nothing Or ComboBox_type_arme.SelectedItem Is Nothing Or ComboBox_groupe_arme.SelectedItem Is Nothing Then
-            MsgBox("Le nom, le genre, le type et le groupe sont obligatoires !")
+        If TextBox_nom_arme.Text.Equals("") Or ComboBox_genre_arme.SelectedItem Is Nothing Or ComboBox_type_arme.SelectedItem Is Nothing Or ComboBox_groupe_arme.SelectedItem Is Nothing Or ComboBox_mode_c.SelectedItem Is Nothing Or ComboBox_type_degats_arme.SelectedItem Is Nothing Or ComboBox_rechargement_arme.SelectedItem Is Nothing Or ComboBox_disponibilité_arme.SelectedItem Is Nothing Then
+            MsgBox("Le nom, le genre, le type, le groupe, le mode coup par coup, le type de dégâts, le rechargement et la disponibilité sont obligatoires !")
             Exit Sub
         End If
         creer_ligne_arme()

@@ -57,6 +57,16 @@ Public Class EquipementTests
         Return outil
     End Function
 
+    ''' <summary>The older editor as Outils > Equipements > Equipement opens it (RT chosen).</summary>
+    Private Shared Function Ouvrir_RT() As outils_equipement
+        Principal().EquipementToolStripMenuItem1.PerformClick()
+        Application.DoEvents()
+        Return Principal().MdiChildren.OfType(Of outils_equipement).Last
+    End Function
+
+    Private Const Fichier_RT As String = "Data/RT/50 - perso.book"
+    Private Shared ReadOnly Latin1 As Text.Encoding = Text.Encoding.GetEncoding("ISO-8859-1")
+
     Private Shared Function Lire(fichier As String, chemin As String) As String
         Dim doc As New Xml.XmlDocument
         doc.Load(fichier)
@@ -176,9 +186,7 @@ Public Class EquipementTests
         Sur_fichier_restauré("RT", fichier,
             Sub()
                 Dim fenêtre = Principal()
-                fenêtre.EquipementToolStripMenuItem1.PerformClick()
-                Application.DoEvents()
-                Dim outil = fenêtre.MdiChildren.OfType(Of outils_equipement).Last
+                Dim outil = Ouvrir_RT()
                 Assert.Equal(fenêtre.liste_armes_roguetrader.Count, outil.ComboBox_choix_arme.Items.Count)
                 Assert.Equal(fenêtre.liste_armures_roguetrader.Count, outil.ComboBox_choix_armure.Items.Count)
 
@@ -208,6 +216,34 @@ Public Class EquipementTests
                 outil.ComboBox_choix_arme.SelectedItem = "Carabine D'essai"
                 Assert.Equal("Fiable", outil.ListBox_attributs_arme.Items(0))
                 Assert.True(outil.bouton_edit_arme.Enabled)
+                outil.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Equipement_RT_une_arme_de_corps_à_corps_sans_rechargement_est_refusée_puis_sauvée_une_fois_remplie()
+        Sur_fichier_restauré("RT", Fichier_RT,
+            Sub()
+                minuteur.Stop()
+                Dim outil = Ouvrir_RT()
+                outil.bouton_nouveau_arme.PerformClick()
+                outil.TextBox_nom_arme.Text = "hache d'essai"
+                outil.ComboBox_genre_arme.SelectedItem = "Corps À Corps"
+                outil.ComboBox_type_arme.SelectedItem = "Primitives"
+                outil.ComboBox_groupe_arme.SelectedItem = "Corps À Corps"
+                outil.ComboBox_mode_c.SelectedItem = "-"
+                outil.TextBox_mode_sa_arme.Text = "-"
+                outil.TextBox_mode_fa_arme.Text = "-"
+                outil.TextBox_nb_des_degats_arme.Text = "1"
+                outil.ComboBox_type_des_degats_arme.SelectedItem = "d10"
+                outil.ComboBox_type_degats_arme.SelectedItem = "I"
+                outil.ComboBox_disponibilité_arme.SelectedItem = "Courant"
+                outil.ComboBox_modif_bf_arme.SelectedItem = "+1"
+                Assert.Equal({"Le nom, le genre, le type, le groupe, le mode coup par coup, le type de dégâts, le rechargement et la disponibilité sont obligatoires !"},
+                             Avec_messages(AddressOf outil.bouton_sauver_arme.PerformClick))
+                outil.ComboBox_rechargement_arme.SelectedItem = "/"
+                Assert.Equal({"Arme sauvegardée avec succès"}, Avec_messages(AddressOf outil.bouton_sauver_arme.PerformClick))
+                Assert.Equal({"arme=hache d'essai==cac=primitives=corps à corps==/=1d10=i===/== kg=courant==+1"}, File.ReadAllLines(Fichier_RT, Latin1))
                 outil.Close()
             End Sub)
     End Sub
