@@ -9,13 +9,27 @@ Partial Public Class outils_equipement
     ''' Les armes et armures de l'outil sont celles que le programme a chargées pour RT, copiées champ à
     ''' champ dans les structures de l'outil. Les dictionnaires inverses donnent l'index d'un objet à
     ''' partir de son nom affiché (en minuscules). Elles sont copiées avant InitializeComponent, dont les
-    ''' filtres cochés remplissent déjà la liste des armes.
+    ''' filtres cochés remplissent déjà la liste des armes. Les lignes "arme=" et "armure=" que l'outil a
+    ''' écrites dans le fichier des données perso s'y ajoutent.
     ''' </summary>
     Public Sub New()
+        Dim lignes_perso() As String = {}
+        If System.IO.File.Exists(Fichier_perso()) Then lignes_perso = System.IO.File.ReadAllLines(Fichier_perso(), Encodage_perso)
         ReDim armes(W40KCG.liste_armes_roguetrader.Count - 1)
         reverse_armes = New Dictionary(Of String, Integer)
         For i As Integer = 0 To armes.Count - 1
             armes(i) = Copie_champs(W40KCG.liste_armes_roguetrader(i), New arme)
+        Next
+        ' champs de creer_ligne_arme : "corps à corps" s'y écrit "cac", trois modes "-" s'écrivent "/" et les attributs sont séparés par ";"
+        For Each ligne In lignes_perso.Where(Function(l) l.StartsWith("arme="))
+            Dim une_arme = Lire_ligne_perso(ligne, "nom modèle genre type groupe portée modes dégats type_dégats pénétration autonomie rechargement attributs poids disponibilité description modif_bf", New arme)
+            If une_arme.genre.Equals("cac") Then une_arme.genre = "corps à corps"
+            If une_arme.modes.Equals("/") Then une_arme.modes = "-/-/-"
+            une_arme.attributs = une_arme.attributs.Replace(";", "/")
+            ReDim Preserve armes(armes.Count)
+            armes(armes.Count - 1) = une_arme
+        Next
+        For i As Integer = 0 To armes.Count - 1
             reverse_armes(Nom_arme(armes(i))) = i
         Next
 
@@ -25,6 +39,12 @@ Partial Public Class outils_equipement
         reverse_armures = New Dictionary(Of String, Integer)
         For i As Integer = 0 To armures.Count - 1
             armures(i) = Copie_champs(W40KCG.liste_armures_roguetrader(i), New armure)
+        Next
+        For Each ligne In lignes_perso.Where(Function(l) l.StartsWith("armure="))
+            ReDim Preserve armures(armures.Count)
+            armures(armures.Count - 1) = Lire_ligne_perso(ligne, "nom type pa_tête pa_bras pa_corps pa_jambes poids disponibilité description", New armure)
+        Next
+        For i As Integer = 0 To armures.Count - 1
             reverse_armures(armures(i).nom) = i
             ComboBox_choix_armure.Items.Add(StrConv(armures(i).nom, VbStrConv.ProperCase))
             If Not ComboBox_type_armure.Items.Contains(StrConv(armures(i).type, VbStrConv.ProperCase)) Then ComboBox_type_armure.Items.Add(StrConv(armures(i).type, VbStrConv.ProperCase))
@@ -48,6 +68,19 @@ Partial Public Class outils_equipement
         Return CType(copie, T)
     End Function
 
+    ' champs nommés d'une ligne "type=champ=champ..." du fichier des données perso, dans l'ordre de la ligne
+    Private Function Lire_ligne_perso(Of T As Structure)(ByVal ligne As String, ByVal champs As String, ByVal structure_outil As T) As T
+        Dim copie As ValueType = structure_outil
+        GetType(T).GetField("provenance").SetValue(copie, StrConv(params.jeu & "50", VbStrConv.Lowercase))
+        Dim valeurs() As String = Split(ligne, "=")
+        Dim noms() As String = Split(champs, " ")
+        For i As Integer = 0 To noms.Count - 1
+            Dim champ As Reflection.FieldInfo = GetType(T).GetField(noms(i))
+            champ.SetValue(copie, Convert.ChangeType(valeurs(i + 1), champ.FieldType))
+        Next
+        Return CType(copie, T)
+    End Function
+
     ' nom affiché dans la liste des armes, en minuscules : "nom" ou "nom--modèle"
     Private Function Nom_arme(ByVal une_arme As arme) As String
         If une_arme.modèle Is Nothing OrElse une_arme.modèle.Equals("") Then Return StrConv(une_arme.nom, VbStrConv.Lowercase)
@@ -63,9 +96,15 @@ Partial Public Class outils_equipement
         Next
     End Sub
 
+    Private Function Fichier_perso() As String
+        Return "Data/" & params.jeu & "/50 - perso.book"
+    End Function
+
+    Private ReadOnly Encodage_perso As System.Text.Encoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
+
     ' ajoute une ligne "type=champs" au fichier des données perso du jeu
     Private Sub Ecrire_ligne_perso(ByVal ligne As String)
-        Dim objWriter As New System.IO.StreamWriter("Data/" & params.jeu & "/50 - perso.book", True, System.Text.Encoding.GetEncoding("ISO-8859-1"))
+        Dim objWriter As New System.IO.StreamWriter(Fichier_perso(), True, Encodage_perso)
         objWriter.WriteLine(ligne)
         objWriter.Close()
     End Sub

@@ -66,6 +66,10 @@ Public Class EquipementTests
 
     Private Const Fichier_RT As String = "Data/RT/50 - perso.book"
     Private Shared ReadOnly Latin1 As Text.Encoding = Text.Encoding.GetEncoding("ISO-8859-1")
+    ' two melee weapons (with and without attributes) and an armour as the older editor writes them
+    Private Shared ReadOnly Lignes_RT As String() = {"arme=hache d'essai==cac=primitives=corps à corps==/=1d10=i===/=équilibrée;fiable=3 kg=courant==+1",
+                                                     "arme=dague d'essai==cac=primitives=corps à corps==/=1d5=p===/== kg=courant==+1",
+                                                     "armure=cuirasse d'essai=primitive=0=2=4=2=5=rare="}
 
     Private Shared Function Lire(fichier As String, chemin As String) As String
         Dim doc As New Xml.XmlDocument
@@ -244,6 +248,24 @@ Public Class EquipementTests
                 outil.ComboBox_rechargement_arme.SelectedItem = "/"
                 Assert.Equal({"Arme sauvegardée avec succès"}, Avec_messages(AddressOf outil.bouton_sauver_arme.PerformClick))
                 Assert.Equal({"arme=hache d'essai==cac=primitives=corps à corps==/=1d10=i===/== kg=courant==+1"}, File.ReadAllLines(Fichier_RT, Latin1))
+                outil.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Equipement_RT_les_armes_et_armures_sauvées_sont_dans_l_outil_à_sa_réouverture()
+        Sur_fichier_restauré("RT", Fichier_RT,
+            Sub()
+                File.WriteAllLines(Fichier_RT, Lignes_RT, Latin1)
+                Dim outil = Ouvrir_RT()
+                Assert.Equal(Principal().liste_armes_roguetrader.Count + 2, outil.ComboBox_choix_arme.Items.Count)
+                outil.ComboBox_choix_arme.SelectedItem = "Hache D'essai"
+                Assert.Equal({"Corps À Corps", "-", "-", "-", "/", "3 kg"}, {outil.ComboBox_genre_arme.SelectedItem, outil.ComboBox_mode_c.SelectedItem, outil.TextBox_mode_sa_arme.Text, outil.TextBox_mode_fa_arme.Text, outil.ComboBox_rechargement_arme.SelectedItem, outil.TextBox_poids_arme.Text})
+                Assert.Equal({"Équilibrée", "Fiable"}, outil.ListBox_attributs_arme.Items.Cast(Of String))
+                Assert.True(outil.bouton_edit_arme.Enabled)
+                outil.ComboBox_choix_armure.SelectedItem = "Cuirasse D'essai"
+                Assert.Equal({"Primitive", "2", "4", "Rare"}, {outil.ComboBox_type_armure.SelectedItem, outil.TextBox_pa_bras.Text, outil.TextBox_pa_corps.Text, outil.ComboBox_disponibilité_armure.SelectedItem})
+                Assert.True(outil.bouton_edit_armure.Enabled)
                 outil.Close()
             End Sub)
     End Sub
