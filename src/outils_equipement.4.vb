@@ -102,11 +102,13 @@ Partial Public Class outils_equipement
 
     Private ReadOnly Encodage_perso As System.Text.Encoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
 
-    ' ajoute une ligne "type=champs" au fichier des données perso du jeu
-    Private Sub Ecrire_ligne_perso(ByVal ligne As String)
-        Dim objWriter As New System.IO.StreamWriter(Fichier_perso(), True, Encodage_perso)
-        objWriter.WriteLine(ligne)
-        objWriter.Close()
+    ' ajoute une ligne "type=champs" au fichier des données perso du jeu, ou remplace celle qui commence par début (objet modifié)
+    Private Sub Ecrire_ligne_perso(ByVal ligne As String, ByVal début As String)
+        Dim lignes As New List(Of String)
+        If System.IO.File.Exists(Fichier_perso()) Then lignes.AddRange(System.IO.File.ReadAllLines(Fichier_perso(), Encodage_perso))
+        Dim index As Integer = lignes.FindIndex(Function(l) début IsNot Nothing AndAlso l.StartsWith(début))
+        If index < 0 Then lignes.Add(ligne) Else lignes(index) = ligne
+        System.IO.File.WriteAllLines(Fichier_perso(), lignes, Encodage_perso)
     End Sub
 
 #End Region
@@ -226,7 +228,7 @@ Partial Public Class outils_equipement
             Exit Sub
         End If
         creer_ligne_arme()
-        Ecrire_ligne_perso("arme=" & ligne_finale_arme)
+        Ecrire_ligne_perso("arme=" & ligne_finale_arme, If(mode_edit_arme, "arme=" & armes(index_arme).nom & "=" & armes(index_arme).modèle & "=", Nothing))
 
         If mode_edit_arme.Equals(False) Then
             index_arme = armes.Count
@@ -344,7 +346,7 @@ Partial Public Class outils_equipement
         ligne_finale_armure &= TextBox_pa_tete.Text & "=" & TextBox_pa_bras.Text & "=" & TextBox_pa_corps.Text & "=" & TextBox_pa_jambes.Text & "=" & StrConv(TextBox_poids_armure.Text, VbStrConv.Lowercase) & "="
         If params.jeu.Equals("DH") Then ligne_finale_armure &= TextBox_prix_armure.Text & "="
         ligne_finale_armure &= StrConv(ComboBox_disponibilité_armure.SelectedItem, VbStrConv.Lowercase) & "=" & StrConv(TextBox_description_armure.Text, VbStrConv.Lowercase)
-        Ecrire_ligne_perso("armure=" & ligne_finale_armure)
+        Ecrire_ligne_perso("armure=" & ligne_finale_armure, If(mode_edit_armure, "armure=" & armures(index_armure).nom & "=", Nothing))
 
         If mode_edit_armure.Equals(False) Then
             index_armure = armures.Count

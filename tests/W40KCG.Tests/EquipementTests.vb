@@ -270,4 +270,24 @@ Public Class EquipementTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Equipement_RT_une_arme_ou_une_armure_modifiée_garde_une_seule_ligne()
+        Sur_fichier_restauré("RT", Fichier_RT,
+            Sub()
+                File.WriteAllLines(Fichier_RT, Lignes_RT, Latin1)
+                Dim outil = Ouvrir_RT()
+                outil.ComboBox_choix_arme.SelectedItem = "Dague D'essai"
+                outil.bouton_edit_arme.PerformClick()
+                outil.TextBox_penetration_arme.Text = "2"
+                outil.bouton_sauver_arme.PerformClick()
+                outil.TabControl_outil.SelectedTab = outil.TabPage_armures
+                outil.ComboBox_choix_armure.SelectedItem = "Cuirasse D'essai"
+                outil.bouton_edit_armure.PerformClick()
+                outil.TextBox_pa_corps.Text = "6"
+                outil.bouton_sauver_armure.PerformClick()
+                Assert.Equal({Lignes_RT(0), Replace(Lignes_RT(1), "=p=", "=p=2"), Replace(Lignes_RT(2), "=4=", "=6=")}, File.ReadAllLines(Fichier_RT, Latin1))
+                outil.Close()
+            End Sub)
+    End Sub
+
 End Class
