@@ -9,13 +9,27 @@ Partial Public Class outils_equipement
     ''' Les armes et armures de l'outil sont celles que le programme a chargées pour RT, copiées champ à
     ''' champ dans les structures de l'outil. Les dictionnaires inverses donnent l'index d'un objet à
     ''' partir de son nom affiché (en minuscules). Elles sont copiées avant InitializeComponent, dont les
-    ''' filtres cochés remplissent déjà la liste des armes.
+    ''' filtres cochés remplissent déjà la liste des armes. Les lignes "arme=" et "armure=" que l'outil a
+    ''' écrites dans le fichier des données perso s'y ajoutent.
     ''' </summary>
     Public Sub New()
+        Dim lignes_perso() As String = {}
+        If System.IO.File.Exists(Fichier_perso()) Then lignes_perso = System.IO.File.ReadAllLines(Fichier_perso(), Encodage_perso)
         ReDim armes(W40KCG.liste_armes_roguetrader.Count - 1)
         reverse_armes = New Dictionary(Of String, Integer)
         For i As Integer = 0 To armes.Count - 1
             armes(i) = Copie_champs(W40KCG.liste_armes_roguetrader(i), New arme)
+        Next
+        ' champs de creer_ligne_arme : "corps à corps" s'y écrit "cac", trois modes "-" s'écrivent "/" et les attributs sont séparés par ";"
+        For Each ligne In lignes_perso.Where(Function(l) l.StartsWith("arme="))
+            Dim une_arme = Lire_ligne_perso(ligne, "nom modèle genre type groupe portée modes dégats type_dégats pénétration autonomie rechargement attributs poids disponibilité description modif_bf", New arme)
+            If une_arme.genre.Equals("cac") Then une_arme.genre = "corps à corps"
+            If une_arme.modes.Equals("/") Then une_arme.modes = "-/-/-"
+            une_arme.attributs = une_arme.attributs.Replace(";", "/")
+            ReDim Preserve armes(armes.Count)
+            armes(armes.Count - 1) = une_arme
+        Next
+        For i As Integer = 0 To armes.Count - 1
             reverse_armes(Nom_arme(armes(i))) = i
         Next
 
@@ -25,6 +39,12 @@ Partial Public Class outils_equipement
         reverse_armures = New Dictionary(Of String, Integer)
         For i As Integer = 0 To armures.Count - 1
             armures(i) = Copie_champs(W40KCG.liste_armures_roguetrader(i), New armure)
+        Next
+        For Each ligne In lignes_perso.Where(Function(l) l.StartsWith("armure="))
+            ReDim Preserve armures(armures.Count)
+            armures(armures.Count - 1) = Lire_ligne_perso(ligne, "nom type pa_tête pa_bras pa_corps pa_jambes poids disponibilité description", New armure)
+        Next
+        For i As Integer = 0 To armures.Count - 1
             reverse_armures(armures(i).nom) = i
             ComboBox_choix_armure.Items.Add(StrConv(armures(i).nom, VbStrConv.ProperCase))
             If Not ComboBox_type_armure.Items.Contains(StrConv(armures(i).type, VbStrConv.ProperCase)) Then ComboBox_type_armure.Items.Add(StrConv(armures(i).type, VbStrConv.ProperCase))
@@ -48,6 +68,19 @@ Partial Public Class outils_equipement
         Return CType(copie, T)
     End Function
 
+    ' champs nommés d'une ligne "type=champ=champ..." du fichier des données perso, dans l'ordre de la ligne
+    Private Function Lire_ligne_perso(Of T As Structure)(ByVal ligne As String, ByVal champs As String, ByVal structure_outil As T) As T
+        Dim copie As ValueType = structure_outil
+        GetType(T).GetField("provenance").SetValue(copie, StrConv(params.jeu & "50", VbStrConv.Lowercase))
+        Dim valeurs() As String = Split(ligne, "=")
+        Dim noms() As String = Split(champs, " ")
+        For i As Integer = 0 To noms.Count - 1
+            Dim champ As Reflection.FieldInfo = GetType(T).GetField(noms(i))
+            champ.SetValue(copie, Convert.ChangeType(valeurs(i + 1), champ.FieldType))
+        Next
+        Return CType(copie, T)
+    End Function
+
     ' nom affiché dans la liste des armes, en minuscules : "nom" ou "nom--modèle"
     Private Function Nom_arme(ByVal une_arme As arme) As String
         If une_arme.modèle Is Nothing OrElse une_arme.modèle.Equals("") Then Return StrConv(une_arme.nom, VbStrConv.Lowercase)
@@ -63,11 +96,19 @@ Partial Public Class outils_equipement
         Next
     End Sub
 
-    ' ajoute une ligne "type=champs" au fichier des données perso du jeu
-    Private Sub Ecrire_ligne_perso(ByVal ligne As String)
-        Dim objWriter As New System.IO.StreamWriter("Data/" & params.jeu & "/50 - perso.book", True, System.Text.Encoding.GetEncoding("ISO-8859-1"))
-        objWriter.WriteLine(ligne)
-        objWriter.Close()
+    Private Function Fichier_perso() As String
+        Return "Data/" & params.jeu & "/50 - perso.book"
+    End Function
+
+    Private ReadOnly Encodage_perso As System.Text.Encoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
+
+    ' ajoute une ligne "type=champs" au fichier des données perso du jeu, ou remplace celle qui commence par début (objet modifié)
+    Private Sub Ecrire_ligne_perso(ByVal ligne As String, ByVal début As String)
+        Dim lignes As New List(Of String)
+        If System.IO.File.Exists(Fichier_perso()) Then lignes.AddRange(System.IO.File.ReadAllLines(Fichier_perso(), Encodage_perso))
+        Dim index As Integer = lignes.FindIndex(Function(l) début IsNot Nothing AndAlso l.StartsWith(début))
+        If index < 0 Then lignes.Add(ligne) Else lignes(index) = ligne
+        System.IO.File.WriteAllLines(Fichier_perso(), lignes, Encodage_perso)
     End Sub
 
 #End Region
@@ -182,12 +223,12 @@ Partial Public Class outils_equipement
     ''' est ajoutée (ou remplacée, en modification) dans la liste de l'outil.
     ''' </summary>
     Private Sub bouton_sauver_arme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bouton_sauver_arme.Click
-        If TextBox_nom_arme.Text.Equals("") Or ComboBox_genre_arme.SelectedItem Is Nothing Or ComboBox_type_arme.SelectedItem Is Nothing Or ComboBox_groupe_arme.SelectedItem Is Nothing Then
-            MsgBox("Le nom, le genre, le type et le groupe sont obligatoires !")
+        If TextBox_nom_arme.Text.Equals("") Or ComboBox_genre_arme.SelectedItem Is Nothing Or ComboBox_type_arme.SelectedItem Is Nothing Or ComboBox_groupe_arme.SelectedItem Is Nothing Or ComboBox_mode_c.SelectedItem Is Nothing Or ComboBox_type_degats_arme.SelectedItem Is Nothing Or ComboBox_rechargement_arme.SelectedItem Is Nothing Or ComboBox_disponibilité_arme.SelectedItem Is Nothing Then
+            MsgBox("Le nom, le genre, le type, le groupe, le mode coup par coup, le type de dégâts, le rechargement et la disponibilité sont obligatoires !")
             Exit Sub
         End If
         creer_ligne_arme()
-        Ecrire_ligne_perso("arme=" & ligne_finale_arme)
+        Ecrire_ligne_perso("arme=" & ligne_finale_arme, If(mode_edit_arme, "arme=" & armes(index_arme).nom & "=" & armes(index_arme).modèle & "=", Nothing))
 
         If mode_edit_arme.Equals(False) Then
             index_arme = armes.Count
@@ -305,7 +346,7 @@ Partial Public Class outils_equipement
         ligne_finale_armure &= TextBox_pa_tete.Text & "=" & TextBox_pa_bras.Text & "=" & TextBox_pa_corps.Text & "=" & TextBox_pa_jambes.Text & "=" & StrConv(TextBox_poids_armure.Text, VbStrConv.Lowercase) & "="
         If params.jeu.Equals("DH") Then ligne_finale_armure &= TextBox_prix_armure.Text & "="
         ligne_finale_armure &= StrConv(ComboBox_disponibilité_armure.SelectedItem, VbStrConv.Lowercase) & "=" & StrConv(TextBox_description_armure.Text, VbStrConv.Lowercase)
-        Ecrire_ligne_perso("armure=" & ligne_finale_armure)
+        Ecrire_ligne_perso("armure=" & ligne_finale_armure, If(mode_edit_armure, "armure=" & armures(index_armure).nom & "=", Nothing))
 
         If mode_edit_armure.Equals(False) Then
             index_armure = armures.Count
