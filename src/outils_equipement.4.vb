@@ -335,8 +335,8 @@ Partial Public Class outils_equipement
     ''' en DH)=disponibilité=description".
     ''' </summary>
     Private Sub bouton_sauver_armure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bouton_sauver_armure.Click
-        If TextBox_nom_armure.Text.Equals("") Or ComboBox_type_armure.SelectedItem Is Nothing Then
-            MsgBox("Le nom et le type sont obligatoires !")
+        If TextBox_nom_armure.Text.Equals("") Or ComboBox_type_armure.SelectedItem Is Nothing Or ComboBox_disponibilité_armure.SelectedItem Is Nothing Then
+            MsgBox("Le nom, le type et la disponibilité sont obligatoires !")
             Exit Sub
         End If
         For Each pa As TextBox In {TextBox_pa_tete, TextBox_pa_bras, TextBox_pa_corps, TextBox_pa_jambes}
