@@ -241,7 +241,8 @@ Partial Public Class BC_perso
                 Dim ids As New List(Of String)(Split(armure.id_améliorations, "/"))
                 Choix.liste_choix.Clear()
                 For Each amel In W40KCG.liste_améliorations_armure_blackcrusade
-                    If ids.Contains(amel.id) <> ajout Then Choix.liste_choix.Add("texte;" & amel.nom & ";" & amel.id)
+                    ' seules les améliorations utilisables avec le type de l'armure sont proposées
+                    If ids.Contains(amel.id) <> ajout And (Not ajout Or amel.utilisable_avec.Equals("toutes") Or amel.utilisable_avec.Contains(armure.type)) Then Choix.liste_choix.Add("texte;" & amel.nom & ";" & amel.id)
                 Next
                 If Choix.liste_choix.Count.Equals(0) Then
                     MsgBox("Il n'y a rien à choisir !")

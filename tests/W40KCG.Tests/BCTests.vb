@@ -9,6 +9,8 @@ Public Class BCTests
 
     Private Shared réponses As New Queue(Of String)
     Private Shared WithEvents minuteur As New Timer With {.Interval = 30}
+    ''' <summary>The options the last answered Choix dialog showed.</summary>
+    Private Shared proposés As New List(Of String)
 
     ''' <summary>Queues the answers of the next Choix dialogs: text the option starts with.</summary>
     Private Shared Sub Répondre(ParamArray textes() As String)
@@ -29,6 +31,7 @@ Public Class BCTests
         Dim choix = Global.W40KCG.My.MyProject.Forms.Choix
         If choix.Visible AndAlso réponses.Count > 0 Then
             Dim texte As String = réponses.Dequeue()
+            proposés = choix.ListBox_choix.Items.Cast(Of Object).Select(Function(i) CStr(i)).ToList
             If choix.TextBox_texte_choix.Visible Then choix.TextBox_texte_choix.Text = texte
             For Each élément In choix.ListBox_choix.Items
                 If CStr(élément).StartsWith(texte, StringComparison.OrdinalIgnoreCase) Then
@@ -191,6 +194,25 @@ Public Class BCTests
         Assert.Equal("khorne", bc.perso_bc.allégeance_marque)
         Assert.Equal(force + 5, bc.perso_bc.total_f)
         Assert.Equal("Marque du Chaos Khorne", bc.CheckBox_marque_chaos.Text)
+        Fermer(bc)
+    End Sub
+
+    <Fact>
+    Public Sub Les_améliorations_proposées_sont_celles_du_type_de_l_armure()
+        Dim bc = Perso_créé()
+        Répondre("armure", "auspex", "vox", "injecteurs")
+        Cliquer(bc.bouton_ajouter_armure)
+        Dim armures = bc.DataGridView_armures
+        Dim proposées As New List(Of String)
+        For ligne = 0 To 1
+            armures.CurrentCell = armures.Rows(ligne).Cells("ajout_amel_armure")
+            Répondre({"ornements", "plaques"}(ligne))
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(armures, {New DataGridViewCellEventArgs(armures.CurrentCell.ColumnIndex, ligne)})
+            proposées.Add(String.Join("/", proposés))
+        Next
+        Assert.Equal({"manteau de cuir renforcé", "armure énergétique des légions"}, bc.perso_bc.armures.Select(Function(a) a.nom))
+        Assert.Equal({"01-amélioration_armure02", "01-amélioration_armure01"}, bc.perso_bc.armures.Select(Function(a) a.id_améliorations))
+        Assert.Equal({"Ornements Profanes", "Plaques Renforcées/Ornements Profanes"}, proposées)
         Fermer(bc)
     End Sub
 
