@@ -532,6 +532,17 @@ Partial Public Class BC_perso
         End If
     End Sub
 
+    Private Sub TextBox_carac_laquais_TextChanged(sender As Object, e As EventArgs) Handles TextBox_cc_laquais.TextChanged, TextBox_ct_laquais.TextChanged, TextBox_f_laquais.TextChanged, TextBox_e_laquais.TextChanged, TextBox_ag_laquais.TextChanged, TextBox_int_laquais.TextChanged, TextBox_per_laquais.TextChanged, TextBox_fm_laquais.TextChanged, TextBox_soc_laquais.TextChanged
+        ' la valeur tapée devient le total du laquais (TextBox_cc_laquais -> total_cc) ; celle que
+        ' Reaffiche_laquais vient d'afficher est déjà ce total
+        Dim laquais As laquais_blackcrusade = Laquais_choisi()
+        If laquais Is Nothing OrElse Not IsNumeric(sender.Text) Then Exit Sub
+        Dim carac As String = "total_" & Split(sender.Name, "_")(1)
+        If CallByName(laquais, carac, CallType.Get) = CInt(sender.Text) Then Exit Sub
+        CallByName(laquais, carac, CallType.Let, CInt(sender.Text))
+        Reaffiche_laquais(laquais)
+    End Sub
+
     Private Sub Bouton_modifier_nom_laquais_Click(sender As Object, e As EventArgs) Handles bouton_modifier_nom_laquais.Click
         Dim laquais As laquais_blackcrusade = Laquais_choisi()
         If laquais Is Nothing Then Exit Sub

@@ -216,4 +216,25 @@ Public Class BCTests
         Fermer(bc)
     End Sub
 
+    <Fact>
+    Public Sub Les_caractéristiques_tapées_du_laquais_comptent_et_restent_après_réouverture()
+        Dim bc = Perso_créé()
+        bc.ComboBox_laquais.SelectedIndex = 0
+        Dim restant As Integer = bc.Label_carac_restant_laquais.Text
+        bc.TextBox_cc_laquais.Text = "25"
+        bc.TextBox_ct_laquais.Text = "30"
+        Assert.Equal(CStr(restant - 24 - 29), bc.Label_carac_restant_laquais.Text)
+        Assert.Equal(Color.Black, bc.Label_carac_restant_laquais.ForeColor)
+        bc.TextBox_f_laquais.Text = "60"
+        Assert.Equal(Color.Red, bc.Label_carac_restant_laquais.ForeColor)
+        File.Delete("Data/persos/test bc.bc")
+        bc.ToolStripButton_sauvegarder.PerformClick()
+        Fermer(bc)
+        Dim rouvert = Fiche("Data/persos/test bc.bc")
+        Dim laquais = rouvert.perso_bc.laquais.Single
+        Assert.Equal({25, 30, 60, 1}, {laquais.total_cc, laquais.total_ct, laquais.total_f, laquais.total_e})
+        Fermer(rouvert)
+        File.Delete("Data/persos/test bc.bc")
+    End Sub
+
 End Class
