@@ -40,75 +40,55 @@ Partial Public Class outils_cartes_et_arch
             For Each carac As String In Split(arch.caractéristiques, "/")
                 caracs.Add(Split(carac, ";")(0), Split(carac, ";")(1))
             Next
-            Dim a As Integer = reverse_tableau_archetypes.Count
-            ReDim Preserve tableau_archetypes(a)
-            With tableau_archetypes(a)
-                .index = a
-                .nom = arch.nom
-                .cc = caracs("cc")
-                .ct = caracs("ct")
-                .f = caracs("f")
-                .e = caracs("e")
-                .ag = caracs("ag")
-                .int = caracs("int")
-                .per = caracs("per")
-                .fm = caracs("fm")
-                .soc = caracs("soc")
-                .deplacements = arch.mouvement
-                .blessures = arch.blessures
-                .traits = sans_genre(arch.traits)
-                .competences = sans_genre(arch.competences)
-                .talents = sans_genre(arch.talents)
-                .pouvoirs_psychiques = sans_genre(arch.pouvoirs)
-                .armure = sans_genre(arch.armures)
-                .armes = sans_genre(arch.armes)
-                .equipement = sans_genre(arch.equipement)
-                .niveau_de_menace = arch.menace
-                .provenance = Infos_extension(arch.provenance, "nom")
-                .description = arch.description
-            End With
-            reverse_tableau_archetypes.Add(arch.nom, a)
+            Dim champs() As String = {"archetype", arch.nom, caracs("cc"), caracs("ct"), caracs("f"), caracs("e"), caracs("ag"), caracs("int"), caracs("per"), caracs("fm"), caracs("soc"), arch.mouvement, arch.blessures, sans_genre(arch.traits), sans_genre(arch.competences), sans_genre(arch.talents), sans_genre(arch.pouvoirs), sans_genre(arch.armures), sans_genre(arch.armes), sans_genre(arch.equipement), arch.menace, arch.description}
+            Ajoute_archetype(champs, Infos_extension(arch.provenance, "nom"))
         Next
-        ' puis ceux que l'outil a sauvés, une ligne "archetype=" de 50 - perso.book chacun, dans
-        ' l'ordre de composer_ligne_arch (seul DH livre ce fichier)
+        ' puis ceux que l'outil a sauvés, une ligne "archetype=" de 50 - perso.book chacun
+        ' (seul DH livre ce fichier)
         Dim livre As String = "Data/" & params.jeu & "/50 - perso.book"
         If System.IO.File.Exists(livre) Then
             For Each ligne As String In System.IO.File.ReadAllLines(livre, System.Text.Encoding.GetEncoding("ISO-8859-1"))
                 Dim champs() As String = Split(ligne, "=", 22)
-                If champs(0).Equals("archetype") Then
-                    Dim a As Integer = reverse_tableau_archetypes.Count
-                    ReDim Preserve tableau_archetypes(a)
-                    With tableau_archetypes(a)
-                        .index = a
-                        .nom = champs(1)
-                        .cc = champs(2)
-                        .ct = champs(3)
-                        .f = champs(4)
-                        .e = champs(5)
-                        .ag = champs(6)
-                        .int = champs(7)
-                        .per = champs(8)
-                        .fm = champs(9)
-                        .soc = champs(10)
-                        .deplacements = champs(11)
-                        .blessures = champs(12)
-                        .traits = champs(13)
-                        .competences = champs(14)
-                        .talents = champs(15)
-                        .pouvoirs_psychiques = champs(16)
-                        .armure = champs(17)
-                        .armes = champs(18)
-                        .equipement = champs(19)
-                        .niveau_de_menace = champs(20)
-                        .provenance = "données perso"
-                        .description = champs(21)
-                    End With
-                    reverse_tableau_archetypes.Add(champs(1), a)
-                End If
+                If champs(0).Equals("archetype") Then Ajoute_archetype(champs, "données perso")
             Next
         End If
         Return 0
     End Function
+
+    ''' <summary>
+    ''' Ajoute un archétype à tableau_archetypes et reverse_tableau_archetypes, ses champs dans
+    ''' l'ordre d'une ligne "archetype=" de composer_ligne_arch.
+    ''' </summary>
+    Private Sub Ajoute_archetype(ByVal champs() As String, ByVal provenance As String)
+        Dim a As Integer = reverse_tableau_archetypes.Count
+        ReDim Preserve tableau_archetypes(a)
+        With tableau_archetypes(a)
+            .index = a
+            .nom = champs(1)
+            .cc = champs(2)
+            .ct = champs(3)
+            .f = champs(4)
+            .e = champs(5)
+            .ag = champs(6)
+            .int = champs(7)
+            .per = champs(8)
+            .fm = champs(9)
+            .soc = champs(10)
+            .deplacements = champs(11)
+            .blessures = champs(12)
+            .traits = champs(13)
+            .competences = champs(14)
+            .talents = champs(15)
+            .pouvoirs_psychiques = champs(16)
+            .armure = champs(17)
+            .armes = champs(18)
+            .equipement = champs(19)
+            .niveau_de_menace = champs(20)
+            .provenance = provenance
+            .description = champs(21)
+        End With
+        reverse_tableau_archetypes.Add(champs(1), a)
+    End Sub
 
     ''' <summary>
     ''' Les champs d'un archétype chargé sont des effets "genre;..." séparés par "/", ou "-" s'ils

@@ -13,8 +13,7 @@ Partial Public Class outils_equipement
     ''' écrites dans le fichier des données perso s'y ajoutent.
     ''' </summary>
     Public Sub New()
-        Dim lignes_perso() As String = {}
-        If System.IO.File.Exists(Fichier_perso()) Then lignes_perso = System.IO.File.ReadAllLines(Fichier_perso(), Encodage_perso)
+        Dim lignes_perso As List(Of String) = Lire_lignes_perso()
         ReDim armes(W40KCG.liste_armes_roguetrader.Count - 1)
         reverse_armes = New Dictionary(Of String, Integer)
         For i As Integer = 0 To armes.Count - 1
@@ -102,10 +101,15 @@ Partial Public Class outils_equipement
 
     Private ReadOnly Encodage_perso As System.Text.Encoding = System.Text.Encoding.GetEncoding("ISO-8859-1")
 
+    ' lignes du fichier des données perso du jeu (aucune tant que l'outil n'y a rien écrit)
+    Private Function Lire_lignes_perso() As List(Of String)
+        If Not System.IO.File.Exists(Fichier_perso()) Then Return New List(Of String)
+        Return New List(Of String)(System.IO.File.ReadAllLines(Fichier_perso(), Encodage_perso))
+    End Function
+
     ' ajoute une ligne "type=champs" au fichier des données perso du jeu, ou remplace celle qui commence par début (objet modifié)
     Private Sub Ecrire_ligne_perso(ByVal ligne As String, ByVal début As String)
-        Dim lignes As New List(Of String)
-        If System.IO.File.Exists(Fichier_perso()) Then lignes.AddRange(System.IO.File.ReadAllLines(Fichier_perso(), Encodage_perso))
+        Dim lignes As List(Of String) = Lire_lignes_perso()
         Dim index As Integer = lignes.FindIndex(Function(l) début IsNot Nothing AndAlso l.StartsWith(début))
         If index < 0 Then lignes.Add(ligne) Else lignes(index) = ligne
         System.IO.File.WriteAllLines(Fichier_perso(), lignes, Encodage_perso)
