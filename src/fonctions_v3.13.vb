@@ -450,6 +450,18 @@ Partial Module fonctions_v3
         Return True
     End Function
 
+    ' nom du type de dégâts choisi dans un éditeur d'armes, pour son infobulle
+    Public Function Nom_type_dégâts(ByVal code As Object) As String
+        Select Case code
+            Case "E" : Return "Energétique"
+            Case "I" : Return "Impact"
+            Case "P" : Return "Perforant"
+            Case "X" : Return "Explosif"
+            Case "*" : Return "Spécial"
+            Case Else : Return "Aucun"
+        End Select
+    End Function
+
 #End Region
 
 End Module

@@ -26,14 +26,7 @@ Partial Public Class outils_equipement_v3
     End Sub
 
     Private Sub ComboBox_type_degats_arme_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_type_degats_arme.SelectedIndexChanged
-        Select Case ComboBox_type_degats_arme.SelectedItem
-            Case "E" : ToolTip1.SetToolTip(ComboBox_type_degats_arme, "Energétique")
-            Case "I" : ToolTip1.SetToolTip(ComboBox_type_degats_arme, "Impact")
-            Case "P" : ToolTip1.SetToolTip(ComboBox_type_degats_arme, "Perforant")
-            Case "X" : ToolTip1.SetToolTip(ComboBox_type_degats_arme, "Explosif")
-            Case "*" : ToolTip1.SetToolTip(ComboBox_type_degats_arme, "Spécial")
-            Case Else : ToolTip1.SetToolTip(ComboBox_type_degats_arme, "Aucun")
-        End Select
+        ToolTip1.SetToolTip(ComboBox_type_degats_arme, Nom_type_dégâts(ComboBox_type_degats_arme.SelectedItem))
     End Sub
 
     Private Sub Bouton_ajout_attribut_arme_Click(sender As Object, e As EventArgs) Handles bouton_ajout_attribut_arme.Click
