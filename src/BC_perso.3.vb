@@ -90,7 +90,7 @@ Partial Public Class BC_perso
                 perso_bc.bonus_per = Math.Floor((perso_bc.total_per - perso_bc.bonus_per_non_mult) / 10) * perso_bc.multipl_per + var_bonus_per + perso_bc.bonus_bonus_per
                 perso_bc.bonus_fm = Math.Floor((perso_bc.total_fm - perso_bc.bonus_fm_non_mult) / 10) * perso_bc.multipl_fm + var_bonus_fm + perso_bc.bonus_bonus_fm
                 perso_bc.bonus_soc = Math.Floor((perso_bc.total_soc - perso_bc.bonus_soc_non_mult) / 10) * perso_bc.multipl_soc + var_bonus_soc + perso_bc.bonus_bonus_soc
-                perso_bc.bonus_infamie = Math.Floor((perso_bc.total_infamie - perso_bc.bonus_infamie_non_mult) / 10) * perso_bc.multipl_infamie + var_bonus_infamie + perso_bc.bonus_bonus_int
+                perso_bc.bonus_infamie = Math.Floor((perso_bc.total_infamie - perso_bc.bonus_infamie_non_mult) / 10) * perso_bc.multipl_infamie + var_bonus_infamie
 
                 ' remplissage des cases d'affichage des caracs
                 RemoveHandler texte_cc.TextChanged, AddressOf Jet_carac_TextChanged
@@ -1382,7 +1382,7 @@ Partial Public Class BC_perso
                 ' good piece.
                 Me.Label_pa_tête.Text = armure_g_tête + armure_d_tête + perso_bc.armure_naturelle_tête & qualité_armure_tete
                 Me.Label_pa_bras_droit.Text = armure_g_bras + armure_d_bras + perso_bc.armure_naturelle_bras & qualité_armure_bras
-                Me.Label_pa_bras_gauche.Text = armure_g_bras + perso_bc.armure_naturelle_bras & qualité_armure_bras
+                Me.Label_pa_bras_gauche.Text = armure_g_bras + armure_d_bras + perso_bc.armure_naturelle_bras & qualité_armure_bras
                 Me.Label_pa_corps.Text = armure_g_corps + armure_d_corps + perso_bc.armure_naturelle_corps & qualité_armure_corps
                 Me.Label_pa_jambe_droite.Text = armure_g_jambes + armure_d_jambes + perso_bc.armure_naturelle_jambes & qualité_armure_jambes
                 Me.Label_pa_jambe_gauche.Text = armure_g_jambes + armure_d_jambes + perso_bc.armure_naturelle_jambes & qualité_armure_jambes
