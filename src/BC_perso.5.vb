@@ -107,13 +107,10 @@ Partial Public Class BC_perso
                             If Not (arme.accessoires.Equals("")) Then arme.accessoires &= "/"
                             arme.accessoires &= StrConv(parti(1), VbStrConv.Lowercase)
                         Case Is = ("suppr_accessoire_arme")
-                            ' The order matters. "/name" removes a middle or last item, "name/"
-                            ' then removes a first item, and the bare name removes a sole item.
+                            ' The list is split on "/" and only the item that matches exactly is removed.
                             ' For example, removing "b" from "a/b/c" gives "a/c", and removing "a"
                             ' from "a/b" gives "b".
-                            arme.accessoires = Replace(arme.accessoires, "/" & StrConv(parti(1), VbStrConv.Lowercase), "")
-                            arme.accessoires = Replace(arme.accessoires, StrConv(parti(1) & "/", VbStrConv.Lowercase), "")
-                            arme.accessoires = Replace(arme.accessoires, StrConv(parti(1), VbStrConv.Lowercase), "")
+                            arme.accessoires = Retire_element_liste(arme.accessoires, StrConv(parti(1), VbStrConv.Lowercase))
                         Case Is = ("ajout_attribut_arme")
                             Dim nom_attribut_a_ajouter As String = StrConv(parti(1), VbStrConv.Lowercase)
                             ' A "(x)" attribute needs a value from 1 to 10. For example, "name
@@ -133,18 +130,14 @@ Partial Public Class BC_perso
                             End If
                             arme.attributs &= nom_attribut_a_ajouter
                         Case Is = ("suppr_attribut_arme")
-                            ' Uses the same three-step removal order as accessories.
-                            arme.attributs = Replace(arme.attributs, "/" & StrConv(parti(1), VbStrConv.Lowercase), "")
-                            arme.attributs = Replace(arme.attributs, StrConv(parti(1) & "/", VbStrConv.Lowercase), "")
-                            arme.attributs = Replace(arme.attributs, StrConv(parti(1), VbStrConv.Lowercase), "")
+                            ' Uses the same removal as accessories.
+                            arme.attributs = Retire_element_liste(arme.attributs, StrConv(parti(1), VbStrConv.Lowercase))
                         Case Is = ("ajout_defaut_arme")
                             If Not (arme.défaut.Equals("")) Then arme.défaut &= "/"
                             arme.défaut &= StrConv(parti(1), VbStrConv.Lowercase)
                         Case Is = ("suppr_defaut_arme")
-                            ' Uses the same three-step removal order as accessories.
-                            arme.défaut = Replace(arme.défaut, "/" & StrConv(parti(1), VbStrConv.Lowercase), "")
-                            arme.défaut = Replace(arme.défaut, StrConv(parti(1) & "/", VbStrConv.Lowercase), "")
-                            arme.défaut = Replace(arme.défaut, StrConv(parti(1), VbStrConv.Lowercase), "")
+                            ' Uses the same removal as accessories.
+                            arme.défaut = Retire_element_liste(arme.défaut, StrConv(parti(1), VbStrConv.Lowercase))
                     End Select
                 Else
                     Exit Sub
@@ -200,6 +193,12 @@ Partial Public Class BC_perso
         End If
         Traitement_de_réaffichage_et_de_recalcul()
     End Sub
+
+    Private Function Retire_element_liste(liste As String, element As String) As String
+        Dim elements As New System.Collections.Generic.List(Of String)(Split(liste, "/"))
+        elements.Remove(element)
+        Return Join(elements.ToArray(), "/")
+    End Function
 
 #End Region
 
