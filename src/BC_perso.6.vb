@@ -568,6 +568,8 @@ Partial Public Class BC_perso
             Dim page As PdfImportedPage = copy.GetImportedPage(reader, p)
             copy.AddPage(page)
         Next
+        copy.FreeReader(reader)
+        reader.Close()
         ' Ajout feuille de notes
         For i = 0 To paquet - 1
             ' Each note file has one page, taken in the order of its number.
@@ -575,6 +577,8 @@ Partial Public Class BC_perso
             doc.NewPage()
             Dim page As PdfImportedPage = copy.GetImportedPage(reader, 1)
             copy.AddPage(page)
+            copy.FreeReader(reader)
+            reader.Close()
         Next
         doc.Close()
         flux.Close()
