@@ -128,6 +128,7 @@ Partial Public Class BC_perso
     ''' </summary>
     Private Sub Bouton_valider_talent_bonus_Click(sender As System.Object, e As System.EventArgs) Handles Bouton_valider_talent_bonus.Click
         Dim talent_bonus As talents_personnage_blackcrusade = Récupère_élément_par_param(perso_bc.talents, StrConv(ComboBox_talent_bonus.SelectedItem, VbStrConv.Lowercase), "nom")
+        effet_ajouté = "-"
         If Not talent_bonus.effet.Equals("-") Then
             effet_ajouté = Analyse_effet(talent_bonus.effet, perso_bc)
             Ajout_effet(effet_ajouté, perso_bc)
@@ -148,6 +149,7 @@ Partial Public Class BC_perso
     ''' </summary>
     Private Sub Bouton_valider_trait_bonus_Click(sender As System.Object, e As System.EventArgs) Handles Bouton_valider_trait_bonus.Click
         Dim trait_bonus As traits_personnage = Récupère_élément_par_param(perso_bc.traits, StrConv(ComboBox_trait_bonus.SelectedItem, VbStrConv.Lowercase), "nom")
+        effet_ajouté = "-"
         If Not trait_bonus.effet.Equals("-") Then
             effet_ajouté = Analyse_effet(trait_bonus.effet, perso_bc)
             Ajout_effet(effet_ajouté, perso_bc)
