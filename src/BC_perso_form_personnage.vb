@@ -216,12 +216,15 @@ Partial Public Class BC_perso
             Label_compétence_laquais_restant.Text = 0
             ListBox_competences_laquais.Items.Clear()
             bouton_ajout_comp_laquais.Enabled = False
+            bouton_supprimer_comp_laquais.Enabled = False
             Label_talents_laquais_restant.Text = 0
             ListBox_talents_laquais.Items.Clear()
             bouton_ajout_talent_laquais.Enabled = False
+            bouton_supprimer_talent_laquais.Enabled = False
             Label_traits_laquais_restant.Text = 0
             ListBox_traits_laquais.Items.Clear()
             bouton_ajout_trait_laquais.Enabled = False
+            bouton_supprimer_trait_laquais.Enabled = False
             bouton_supprimer_laquais.Enabled = False
             bouton_réinitialiser_laquais.Enabled = False
         End If
