@@ -63,6 +63,7 @@ Public Class Choix
                 ListBox_choix.Items.Add(Effet_vers_affichage(liste_choix(i)))
             Next
         Else
+            choix_effectué = False
             ' "textbox" alone opens an empty box. "textbox||value" opens the box prefilled with
             ' value, and OK is enabled at once.
             If effet_choisi.Equals("textbox") Then
@@ -313,8 +314,10 @@ Public Class Choix
                         MsgBox("Jeu manquant " & params.jeu_long & " dans la gestion du choix des talents par id")
                 End Select
 
-                Dim temp_talent = Récupère_élément_par_param(la_liste, valeurs_effet(1), "id")
-                effet = "talent : " & temp_talent.nom
+                If la_liste IsNot Nothing Then
+                    Dim temp_talent = Récupère_élément_par_param(la_liste, valeurs_effet(1), "id")
+                    effet = "talent : " & temp_talent.nom
+                End If
 
             Case "implant"
                 If valeurs_effet.Count > 3 Then
