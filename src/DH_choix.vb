@@ -643,7 +643,7 @@ Public Class DH_choix
                                 ' with "a;b;c" and a current severity of "a", the result is "b".
                                 For c = 0 To tab2.Count - 1
                                     If tab2(c).Equals(gravité_des_premier_trouble) Then
-                                        gravité_des_nouveaux_troubles = tab2(c + 1)
+                                        gravité_des_nouveaux_troubles = tab2(Math.Min(c + 1, tab2.Count - 1))
                                         Exit For
                                     End If
                                 Next c
@@ -810,6 +810,7 @@ fin_trouble:
         'chargement de la promotion de base
 
         FileOpen(1, chemin, OpenMode.Input)
+        Try
 
         Do While Not EOF(1)
 
@@ -831,7 +832,9 @@ fin_trouble:
             End Select
         Loop 'tant que vraie
 
-        FileClose(1)
+        Finally
+            FileClose(1)
+        End Try
 
 
         'modif de valeurs en fonction de la promotion alternative
