@@ -302,7 +302,7 @@ Partial Public Class DH_perso
             End If
         ElseIf modif_dégat > 0 Then
             DataGrid_armes.Rows(ligne_arme).Cells("dégats").Value = DataGrid_armes.Rows(ligne_arme).Cells("dégats").Value & "+" & modif_dégat
-        Else
+        ElseIf modif_dégat < 0 Then
             ' The expression has no modifier yet; a negative value brings its own minus sign.
             DataGrid_armes.Rows(ligne_arme).Cells("dégats").Value = DataGrid_armes.Rows(ligne_arme).Cells("dégats").Value & modif_dégat
         End If
