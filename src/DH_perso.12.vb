@@ -507,6 +507,8 @@ Partial Public Class DH_perso
             bouton_ajout_armure.Enabled = True
 
         Catch ex As Exception
+            FileClose(2)
+            FileClose(1)
             MsgBox(ex.Message)
 
         End Try
