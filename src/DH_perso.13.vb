@@ -11,8 +11,8 @@ Partial Public Class DH_perso
         'boucle qui compare le résultat du jet parmi tous les choix proposés
         For i = 1 To (ComboBox_carriere.Items.Count)
             ' Example: with 4 careers limite is 25, and a roll of 30 selects the second item. The
-            ' Integer assignment rounds 100 / Count, so 3 careers give 33.
-            If jet > (limite * (i - 1)) And jet < (limite * i) Then
+            ' roll is multiplied by the number of careers, so the rounding of limite drops no roll.
+            If jet * ComboBox_carriere.Items.Count > 100 * (i - 1) And jet * ComboBox_carriere.Items.Count <= 100 * i Then
                 ComboBox_carriere.Text = StrConv(ComboBox_carriere.Items.Item(i - 1), VbStrConv.ProperCase)
                 Label_carriere.Text = "(" & jet & ")"
                 Exit For
