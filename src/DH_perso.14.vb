@@ -68,10 +68,10 @@ Partial Public Class DH_perso
     ''' </summary>
     Private Sub bouton_valide_divination_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bouton_valide_divination.Click
         For index As Integer = 0 To W40KCG.tableau_divinations.Count - 1
-            ' String.Contains is a case-sensitive substring test over the whole entry, and Option
-            ' Compare Text does not change it. The first entry containing the name is the one
+            ' String.Equals is a case-sensitive test on the name field, and Option Compare Text
+            ' does not change it. The first entry whose name equals the selection is the one
             ' used.
-            If W40KCG.tableau_divinations(index).Contains(ComboBox_divination.SelectedItem) Then
+            If Split(W40KCG.tableau_divinations(index), "=")(2).Equals(ComboBox_divination.SelectedItem) Then
                 Dim split_divination As String() = Split(W40KCG.tableau_divinations(index), "=")
                 Label_divination_description.Text = split_divination(3)
                 ' Effects are "/"-separated; each is "type;target;value", e.g. "car;cc;5" or
