@@ -26,8 +26,9 @@ Partial Public Class DH_perso
                 End If
                 Dim gains_comp As New List(Of String)
                 Dim faction_comp As String = ""
-                ' File number 1 is fixed. It is closed only after the whole file has been read.
+                ' File number 1 is fixed. It is closed once reading ends, even after an error.
                 FileOpen(1, dossier, OpenMode.Input)
+                Try
                 Do While Not EOF(1)
                     Dim file_line As String = FileSystem.LineInput(1)
                     Dim tampon_2() As String = Split(file_line, "=")
@@ -288,7 +289,9 @@ Partial Public Class DH_perso
 
                     End Select
                 Loop
-                FileClose(1)
+                Finally
+                    FileClose(1)
+                End Try
 
 
                 xp_ajout = tampon(3)
