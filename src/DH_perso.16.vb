@@ -42,6 +42,7 @@ Partial Public Class DH_perso
         ' overwritten. ISO-8859-1 is used so that accented keys and values are written as single
         ' bytes.
         Dim writer As StreamWriter = New StreamWriter("Data\persos\" & nom_fichier & ".tmp", False, System.Text.Encoding.GetEncoding("ISO-8859-1"))
+        Try
 
         'On charge le nom
         liste_sauvegarde.Add("jeu=" & jeu)
@@ -361,7 +362,7 @@ Partial Public Class DH_perso
                 accs = StrConv(DataGrid_armes.Rows(i).Cells("accessoires").Value, VbStrConv.Lowercase)
             End If
             ' The whole weapon line is lowercased and ends with a trailing "=".
-            liste_sauvegarde.Add(StrConv("arme=" & DataGrid_armes.Rows(i).Cells("nom").Value & "=" & attr & "=" & accs & "=" & DataGrid_armes.Rows(i).Cells("qualité").Value & DataGrid_armes.Rows(i).Cells("notes_armes").Value, VbStrConv.Lowercase) & "=")
+            liste_sauvegarde.Add(StrConv("arme=" & DataGrid_armes.Rows(i).Cells("nom").Value & "=" & attr & "=" & accs & "=" & DataGrid_armes.Rows(i).Cells("qualité").Value & "=" & DataGrid_armes.Rows(i).Cells("notes_armes").Value, VbStrConv.Lowercase) & "=")
         Next i
 
         For i = 0 To DataGrid_armures.RowCount - 1
@@ -456,7 +457,9 @@ Partial Public Class DH_perso
         ProgressBar1.Value = ProgressBar1.Value + 12.5
         ' The writer must be closed before the copies below, so that the .tmp is flushed and no
         ' longer held open.
-        writer.Close()
+        Finally
+            writer.Close()
+        End Try
 
         ' The existing-file check comes after the .tmp is written, so the .tmp is already complete
         ' whichever branch runs.
