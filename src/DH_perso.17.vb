@@ -204,6 +204,7 @@ Partial Class DH_perso
     End Sub
 
     Private Sub TextBox_corruption_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_corruption.LostFocus
+        If Not IsNumeric(TextBox_corruption.Text) Then Exit Sub
         ' Thresholds fall every 10 points. Going from 18 to 34 compares 1 with 3 and asks about
         ' two malignancies. A drop gives a negative count, so the loop does not run.
         If Not Math.Floor(CInt(TextBox_corruption.Text) / 10) = Math.Floor(actuel_corruption / 10) Then
@@ -277,6 +278,7 @@ Partial Class DH_perso
     End Sub
 
     Private Sub TextBox_folie_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_folie.LostFocus
+        If Not IsNumeric(TextBox_folie.Text) Then Exit Sub
         ' Each of 40, 60 and 80 queues one disorder when crossed upward. A jump from 30 to 85
         ' queues three.
         If CInt(TextBox_folie.Text) >= 40 And actuel_folie < 40 Then
