@@ -37,12 +37,14 @@ Partial Public Class DH_perso
         ' Relative paths depend on the working directory, and Data\persos must already exist. The
         ' main sheet is written to a temporary file, and the merge later copies it into
         ' nom_pdf.pdf.
-        Dim tampon_pdf As New PdfStamper(lecteur_pdf, New FileStream("Data\persos\" & nom_pdf & "_temp.pdf", FileMode.Create, FileAccess.Write))
+        Dim flux_temp As New FileStream("Data\persos\" & nom_pdf & "_temp.pdf", FileMode.Create, FileAccess.Write)
+        Dim tampon_pdf As New PdfStamper(lecteur_pdf, flux_temp)
         Dim x, y, z As Integer
         Dim uneChaine, titre_talent As String
         ' AcroFields.SetField does nothing for a field name the template lacks. This lets one
         ' routine fill both sheets, even though many fields exist on only one of them.
         Dim fieldsReader As AcroFields = tampon_pdf.AcroFields
+        Try
 
         ' The name is shown in proper case whatever was typed: "GRIM" is saved as "grim" and shown
         ' as "Grim".
@@ -66,7 +68,7 @@ Partial Public Class DH_perso
             fieldsReader.SetField("diz_cc", Mid(Me.total_cc.Text, 1, 1))
         Else : fieldsReader.SetField("diz_cc", 0)
         End If
-        fieldsReader.SetField("unite_cc", Mid(Me.total_cc.Text, 2, 1))
+        fieldsReader.SetField("unite_cc", Strings.Right(Me.total_cc.Text, 1))
         ' "Oui" is the value written to the tick boxes. Unchecked boxes are left as the template
         ' has them.
         If CheckBox_cc1.Checked Then
@@ -86,7 +88,7 @@ Partial Public Class DH_perso
             fieldsReader.SetField("diz_ct", Mid(Me.total_ct.Text, 1, 1))
         Else : fieldsReader.SetField("diz_ct", 0)
         End If
-        fieldsReader.SetField("unite_ct", Mid(Me.total_ct.Text, 2, 1))
+        fieldsReader.SetField("unite_ct", Strings.Right(Me.total_ct.Text, 1))
         If CheckBox_ct1.Checked Then
             fieldsReader.SetField("ct1", "Oui")
         End If
@@ -104,7 +106,7 @@ Partial Public Class DH_perso
             fieldsReader.SetField("diz_f", Mid(Me.total_f.Text, 1, 1))
         Else : fieldsReader.SetField("diz_f", 0)
         End If
-        fieldsReader.SetField("unite_f", Mid(Me.total_f.Text, 2, 1))
+        fieldsReader.SetField("unite_f", Strings.Right(Me.total_f.Text, 1))
         ' The bonus is shown in brackets next to the characteristic.
         fieldsReader.SetField("bonus_f", "(" & bonus_f & ")")
         If CheckBox_f1.Checked Then
@@ -124,7 +126,7 @@ Partial Public Class DH_perso
             fieldsReader.SetField("diz_e", Mid(Me.total_e.Text, 1, 1))
         Else : fieldsReader.SetField("diz_e", 0)
         End If
-        fieldsReader.SetField("unite_e", Mid(Me.total_e.Text, 2, 1))
+        fieldsReader.SetField("unite_e", Strings.Right(Me.total_e.Text, 1))
         fieldsReader.SetField("bonus_e", "(" & bonus_e & ")")
         If CheckBox_e1.Checked Then
             fieldsReader.SetField("e1", "Oui")
@@ -143,7 +145,7 @@ Partial Public Class DH_perso
             fieldsReader.SetField("diz_ag", Mid(Me.total_ag.Text, 1, 1))
         Else : fieldsReader.SetField("diz_ag", 0)
         End If
-        fieldsReader.SetField("unite_ag", Mid(Me.total_ag.Text, 2, 1))
+        fieldsReader.SetField("unite_ag", Strings.Right(Me.total_ag.Text, 1))
         fieldsReader.SetField("bonus_ag", "(" & bonus_ag & ")")
         If CheckBox_ag1.Checked Then
             fieldsReader.SetField("ag1", "Oui")
@@ -162,7 +164,7 @@ Partial Public Class DH_perso
             fieldsReader.SetField("diz_int", Mid(Me.total_int.Text, 1, 1))
         Else : fieldsReader.SetField("diz_int", 0)
         End If
-        fieldsReader.SetField("unite_int", Mid(Me.total_int.Text, 2, 1))
+        fieldsReader.SetField("unite_int", Strings.Right(Me.total_int.Text, 1))
         fieldsReader.SetField("bonus_int", "(" & bonus_int & ")")
         If CheckBox_int1.Checked Then
             fieldsReader.SetField("int1", "Oui")
@@ -181,7 +183,7 @@ Partial Public Class DH_perso
             fieldsReader.SetField("diz_per", Mid(Me.total_per.Text, 1, 1))
         Else : fieldsReader.SetField("diz_per", 0)
         End If
-        fieldsReader.SetField("unite_per", Mid(Me.total_per.Text, 2, 1))
+        fieldsReader.SetField("unite_per", Strings.Right(Me.total_per.Text, 1))
         fieldsReader.SetField("bonus_per", "(" & bonus_per & ")")
         If CheckBox_per1.Checked Then
             fieldsReader.SetField("per1", "Oui")
@@ -200,7 +202,7 @@ Partial Public Class DH_perso
             fieldsReader.SetField("diz_fm", Mid(Me.total_fm.Text, 1, 1))
         Else : fieldsReader.SetField("diz_fm", 0)
         End If
-        fieldsReader.SetField("unite_fm", Mid(Me.total_fm.Text, 2, 1))
+        fieldsReader.SetField("unite_fm", Strings.Right(Me.total_fm.Text, 1))
         fieldsReader.SetField("bonus_fm", "(" & bonus_fm & ")")
         If CheckBox_fm1.Checked Then
             fieldsReader.SetField("fm1", "Oui")
@@ -219,7 +221,7 @@ Partial Public Class DH_perso
             fieldsReader.SetField("diz_soc", Mid(Me.total_soc.Text, 1, 1))
         Else : fieldsReader.SetField("diz_soc", 0)
         End If
-        fieldsReader.SetField("unite_soc", Mid(Me.total_soc.Text, 2, 1))
+        fieldsReader.SetField("unite_soc", Strings.Right(Me.total_soc.Text, 1))
         fieldsReader.SetField("bonus_soc", "(" & bonus_soc & ")")
         If CheckBox_soc1.Checked Then
             fieldsReader.SetField("soc1", "Oui")
@@ -363,7 +365,7 @@ Partial Public Class DH_perso
                             fieldsReader.SetField("duperie_1", "Oui")
                             If competences_perso(x).rang > 1 Then
                                 fieldsReader.SetField("duperie_2", "Oui")
-                                If competences_perso(x).rang > 2 Then fieldsReader.SetField("duperie3", "Oui")
+                                If competences_perso(x).rang > 2 Then fieldsReader.SetField("duperie_3", "Oui")
                             End If
                         End If
                         fieldsReader.SetField("total_duperie", y)
@@ -542,8 +544,8 @@ Partial Public Class DH_perso
                     If Mid(competences_perso(x).nom, 1, 6).Equals("langue") And n < 4 And competences_perso(x).rang > 0 And modèle.Equals("DH_feuille_officielle") Then
                         ' Strips the leading "langue (" (8 characters) and the closing bracket.
                         ' For "langue (xyz)", 12 characters long, Mid from 9 for 3 gives "xyz".
-                        competences_perso(x).nom = Mid(competences_perso(x).nom, 9, competences_perso(x).nom.Length - 9)
-                        fieldsReader.SetField("langue" & n, StrConv(competences_perso(x).nom, VbStrConv.ProperCase))
+                        uneChaine = Mid(competences_perso(x).nom, 9, competences_perso(x).nom.Length - 9)
+                        fieldsReader.SetField("langue" & n, StrConv(uneChaine, VbStrConv.ProperCase))
                         If competences_perso(x).rang > 0 Then
                             fieldsReader.SetField("langue" & n & "_1", "Oui")
                             If competences_perso(x).rang > 1 Then
@@ -870,6 +872,11 @@ Partial Public Class DH_perso
         ' no longer carry form fields with the same names.
         tampon_pdf.FormFlattening = True
         tampon_pdf.Close()
+        Catch
+            flux_temp.Close()
+            lecteur_pdf.Close()
+            Throw
+        End Try
 
         '****page 4 : pouvoirs s'il y en a****
         Dim niveau_psy As String = ""
