@@ -94,6 +94,7 @@ Partial Public Class DH_perso
             ' "métier (une au choix)" becomes "métier". This only works when the marker ends the
             ' name and has exactly one space before it.
             comp = Mid(comp, 1, comp.Length - 15)
+            Choix.liste_choix.Clear()
             For a As Integer = 0 To competences_perso.Count - 1
                 ' Only skills of the chosen family with a rank below 1 are offered.
                 If competences_perso(a).nom.StartsWith(comp) AndAlso competences_perso(a).rang < 1 Then
