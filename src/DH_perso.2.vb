@@ -62,6 +62,7 @@ Partial Public Class DH_perso
                             End If
 
                             Dim decompose2 As String() = Split(calcul, "d")
+                            If decompose2(0) = "" Then decompose2(0) = "1"
 
                             Dim i As Double
                             ' Rolls one die with aleat per count: "8d10" makes 8 calls to aleat
@@ -103,8 +104,10 @@ Partial Public Class DH_perso
                     Select Case effet
                         Case "pauvreté"
                             pecule_depart = pecule_depart / 2
+                            Textbox_Trones.Text = pecule_depart
                         Case "richesse"
                             pecule_depart = pecule_depart * 2
+                            Textbox_Trones.Text = pecule_depart
                         Case Else
                             '8d10+30
                             '10d10
@@ -136,6 +139,7 @@ Partial Public Class DH_perso
                             ' Unlike the first roll, this one goes into recup. The box shows
                             ' pecule_depart + recup, and pecule_depart keeps its earlier value.
                             Dim decompose2 As String() = Split(calcul, "d")
+                            If decompose2(0) = "" Then decompose2(0) = "1"
                             Dim recup As Integer = 0
                             Dim i As Double
                             For i = 0 To decompose2(0) - 1
@@ -421,6 +425,7 @@ Partial Public Class DH_perso
 
         If ListBox_traits.Items.Contains("Intouchable") Then
             total_soc.Text = (texte_soc_nb + CInt(base_soc.Text) + CInt(divers_soc.Text) + bonus_avances_soc) / 2
+            bonus_soc = Math.Floor(CInt(total_soc.Text) / 10) * multipl_soc
         Else
 
             total_soc.Text = texte_soc_nb + CInt(base_soc.Text) + CInt(divers_soc.Text) + bonus_avances_soc
@@ -483,13 +488,12 @@ Partial Public Class DH_perso
                     'rien
                 ElseIf DataGrid_armes.Rows(compteur_armes_degats).Cells("modif_bf").Value = "+1" Then
                     'on reinitialise tout a la valeur precedente
-                    ancien_bf = (ancien_bf / multipl_f) * (multipl_f + 1)
+                    Dim ancien_bf_plus As Integer = (ancien_bf / multipl_f) * (multipl_f + 1)
                     ' This scales ancien_bf and bonus_f by (multipl_f + 1) / multipl_f. With
                     ' multipl_f 1, an old value of 3 and a new value of 4 become 6 and 8, a change
-                    ' of 2. Both fields stay scaled for the rows that follow and after the loop.
-                    bonus_f = (bonus_f / multipl_f) * (multipl_f + 1)
-                    bonus_degats_memo = bonus_f - ancien_bf
-                    modif_dégats_armes(compteur_armes_degats, bonus_degats_memo)
+                    ' of 2. The scaled values are used for this row only.
+                    Dim bonus_f_plus As Integer = (bonus_f / multipl_f) * (multipl_f + 1)
+                    modif_dégats_armes(compteur_armes_degats, bonus_f_plus - ancien_bf_plus)
                 End If
             Next
 
@@ -521,9 +525,9 @@ Partial Public Class DH_perso
 
 
         Else
-            ' Non-numeric input does not trigger a recalculation. The message depends on texte_cc,
-            ' whichever field was passed.
-            If Not texte_cc.Text = "" Then
+            ' Non-numeric input does not trigger a recalculation. The message depends on the
+            ' value passed.
+            If Not CStr(jet_carac) = "" Then
                 MsgBox("La valeur doit être un nombre !", MsgBoxStyle.Critical)
                 jet_carac = 2
             End If
@@ -548,11 +552,15 @@ Partial Public Class DH_perso
         ' Removing from the end keeps the remaining indexes valid. The first two controls of each
         ' group stay in place.
         For compteur = GroupBox_competences.Controls.Count - 1 To 2 Step -1
+            Dim ancien_controle As Control = GroupBox_competences.Controls(compteur)
             GroupBox_competences.Controls.RemoveAt(compteur)
+            ancien_controle.Dispose()
         Next
 
         For compteur = GroupBox_competences_2.Controls.Count - 1 To 2 Step -1
+            Dim ancien_controle As Control = GroupBox_competences_2.Controls(compteur)
             GroupBox_competences_2.Controls.RemoveAt(compteur)
+            ancien_controle.Dispose()
         Next
 
 
