@@ -228,15 +228,19 @@ Partial Public Class DH_perso
 
                 Case Is = "trait"
                     ' The new slot index is the dictionary count, so the array and the dictionary
-                    ' must always grow together. Adding a name already present makes
-                    ' Dictionary.Add throw.
-                    Dim q As Integer = reverse_traits_achetables_perso.Count()
-                    ReDim Preserve traits_achetables_perso(q)
-                    traits_achetables_perso(q).nom = ajoutaajouter(1)
-                    traits_achetables_perso(q).rang = 0
-                    traits_achetables_perso(q).cout = ajoutaajouter(2)
+                    ' must always grow together. A name already present keeps its slot and only
+                    ' its cost is updated.
+                    If reverse_traits_achetables_perso.ContainsKey(ajoutaajouter(1)) = False Then
+                        Dim q As Integer = reverse_traits_achetables_perso.Count()
+                        ReDim Preserve traits_achetables_perso(q)
+                        traits_achetables_perso(q).nom = ajoutaajouter(1)
+                        traits_achetables_perso(q).rang = 0
+                        traits_achetables_perso(q).cout = ajoutaajouter(2)
 
-                    reverse_traits_achetables_perso.Add(ajoutaajouter(1), q)
+                        reverse_traits_achetables_perso.Add(ajoutaajouter(1), q)
+                    Else
+                        traits_achetables_perso(reverse_traits_achetables_perso(ajoutaajouter(1))).cout = ajoutaajouter(2)
+                    End If
 
                 Case Else
                     MessageBox.Show("Cas d'ajout dans le plan de carrière non trouvé : " & ajoutaajouter(0))
