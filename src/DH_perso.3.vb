@@ -1095,18 +1095,21 @@ Partial Public Class DH_perso
 #Region "Ajout d'age sup"
                 Case "age"
                     ' Dice add to age_supplémentaire on top of what it already holds, while a
-                    ' plain number replaces it. The age box then grows by the whole of
-                    ' age_supplémentaire. If it holds 3, a 1d5 roll of 2 makes it 5 and the box
-                    ' gains 5.
+                    ' plain number replaces it. The age box then grows by the new roll or
+                    ' number only. If it holds 3, a 1d5 roll of 2 makes it 5 and the box
+                    ' gains 2.
+                    Dim ajout_age As Integer = 0
                     If effet_detaille(1).Contains("d") Then
                         Dim des_age() As String = Split(effet_detaille(1), "d")
                         For n = 0 To CInt(des_age(0)) - 1
-                            age_supplémentaire += aleat(CInt(des_age(1)), effet_detaille(1) & " années supplémentaires")
+                            ajout_age += CInt(aleat(CInt(des_age(1)), effet_detaille(1) & " années supplémentaires"))
                         Next
+                        age_supplémentaire += ajout_age
                     Else
                         age_supplémentaire = CInt(effet_detaille(1))
+                        ajout_age = CInt(effet_detaille(1))
                     End If
-                    TextBox_age.Text = CInt(TextBox_age.Text) + age_supplémentaire
+                    TextBox_age.Text = CInt(TextBox_age.Text) + ajout_age
 #End Region
 
 #Region "Ajout de taille"
