@@ -65,10 +65,9 @@ Partial Public Class DH_perso
                 ' A trait opened from another trait finds number 2 still open. The Catch below
                 ' then moves it to the next number.
                 num_fichier = 2
-                Me.ListBox_traits.Items.Add(StrConv(nom_effet, VbStrConv.ProperCase))
-                ' IndexOf returns the first equal entry. If this trait name was already listed,
-                ' the description goes in at the earlier entry's position.
-                index = Me.ListBox_traits.Items.IndexOf(StrConv(nom_effet, VbStrConv.ProperCase))
+                ' Add returns the position of the new entry, even if this trait name was
+                ' already listed.
+                index = Me.ListBox_traits.Items.Add(StrConv(nom_effet, VbStrConv.ProperCase))
             Case "historique"
                 num_fichier = 3
         End Select
@@ -87,6 +86,7 @@ Partial Public Class DH_perso
         Dim sauv_effet, t As String
         Dim i, j, k, k2, switch_num, sauv_switch As Integer
 
+        Try
         Do Until EOF(num_fichier)
             ' Each line is key=value, and only the text between the first and second "=" is used.
             ' A line without "=" matches no key and is skipped.
@@ -97,9 +97,9 @@ Partial Public Class DH_perso
             Select Case chaine(0)
                 Case "description"
                     If effet = "trait" Then
-                        ' Inserted at the same index as the name, so both trait lists stay
-                        ' aligned.
-                        Me.ListBox_desc_traits.Items.Insert(index, StrConv(nom_effet, VbStrConv.ProperCase) & " : " & chaine(1))
+                        ' Inserted at the name's index, or at the end when nested trait
+                        ' descriptions came first, so both trait lists stay aligned.
+                        Me.ListBox_desc_traits.Items.Insert(Math.Min(index, Me.ListBox_desc_traits.Items.Count), StrConv(nom_effet, VbStrConv.ProperCase) & " : " & chaine(1))
                     End If
 
                 Case "effet"
@@ -125,7 +125,7 @@ Partial Public Class DH_perso
                             Case "comp"
                                 If chaine_effet(1).Contains("une au choix") Then
                                     ajout_effet("comp;" & chaine_effet(1) & ";" & chaine_effet(2))
-                                End If
+                                Else
 
                                 ' The original number is kept here because chaine_effet(2) is
                                 ' replaced by "bonus" or "acquise" below. For example, "+10" adds
@@ -149,6 +149,7 @@ Partial Public Class DH_perso
                                         competences_perso(i).rang = sauv_effet
                                 End Select
                                 redessine_competences()
+                                End If
 
                             Case "car"
                                 If chaine_effet(1).Contains(";") Then
@@ -360,6 +361,7 @@ Partial Public Class DH_perso
                             Case "age"
                                 ' "NdX" adds N aleat rolls to age_supplémentaire. A plain number
                                 ' replaces age_supplémentaire instead of adding to it.
+                                Dim age_avant As Integer = age_supplémentaire
                                 If chaine_effet(1).Contains("d") Then
                                     chaine3 = Split(chaine_effet(1), "d")
                                     For k2 = 0 To CInt(chaine3(0)) - 1
@@ -367,9 +369,10 @@ Partial Public Class DH_perso
                                     Next
                                 Else
                                     age_supplémentaire = CInt(chaine_effet(1))
+                                    age_avant = 0
                                 End If
 
-                                TextBox_age.Text = CInt(TextBox_age.Text) + age_supplémentaire
+                                TextBox_age.Text = CInt(TextBox_age.Text) + age_supplémentaire - age_avant
 
                             Case "pecule"
                                 Me.argent("pecule", chaine_effet(1), 1)
@@ -449,9 +452,11 @@ Partial Public Class DH_perso
             End Select
 
         Loop
+        Finally
         ' Frees this number so a later call, or a parent that opened this trait, can open files
         ' again.
         FileClose(num_fichier)
+        End Try
 
         ' The bonus tab is rebuilt once, after every line of the file has been applied.
         remplir_onglet_bonus()
