@@ -190,17 +190,21 @@ Partial Public Class DH_perso
                                         resultat_toutes_conditions = False
                                     End If
                                 Case "comp"
+                                    Dim comp_trouvee As Boolean = False
                                     For l = 0 To reverse_competences_perso.Count - 1
                                         ' Any skill key containing the required name counts, as
                                         ' long as its rank is above 0.
                                         If reverse_competences_perso.Keys(l).Contains(recup_condition_pendante(1)) Then
                                             Dim num_competences_perso As Integer = reverse_competences_perso(reverse_competences_perso.Keys(l))
                                             If competences_perso(num_competences_perso).rang > 0 Then
-                                                resultat_toutes_conditions = True
+                                                comp_trouvee = True
                                                 Exit For
                                             End If
                                         End If
                                     Next
+                                    If Not comp_trouvee Then
+                                        resultat_toutes_conditions = False
+                                    End If
                                 Case "talent"
                                     Dim compte_talents = 0
                                     ' There are two forms. "talent;name" needs one talent whose
@@ -243,17 +247,20 @@ Partial Public Class DH_perso
                                         Exit For
                                     End If
                                 Case "pouvoir"
-                                    resultat_toutes_conditions = False
+                                    Dim pouvoir_trouve As Boolean = False
                                     ' Powers are the second-level nodes of the tree. The
                                     ' condition's name is put in proper case before it is compared
                                     ' with the node text.
                                     For n = 0 To TreeView_pouvoirs_discipline.Nodes.Count - 1
                                         For o = 0 To TreeView_pouvoirs_discipline.Nodes(n).Nodes.Count - 1
                                             If TreeView_pouvoirs_discipline.Nodes(n).Nodes(o).Text = StrConv(recup_condition_pendante(1), vbProperCase) Then
-                                                resultat_toutes_conditions = True
+                                                pouvoir_trouve = True
                                             End If
                                         Next
                                     Next
+                                    If Not pouvoir_trouve Then
+                                        resultat_toutes_conditions = False
+                                    End If
                                 Case "expérience vécue"
                                     ' Equals is case-sensitive, so the combo text must be exactly
                                     ' the proper-case form of the condition value.
