@@ -45,7 +45,7 @@ Partial Public Class DH_perso
                                     Continue For
                                 End If
                             Else
-                                If Not tableau_carrieres(1).Contains(StrConv(ComboBox_carriere.SelectedItem, VbStrConv.Lowercase)) Then
+                                If Not tableau(1).Contains(StrConv(ComboBox_carriere.SelectedItem, VbStrConv.Lowercase)) Then
                                     bool_condition = False
                                     Exit For
                                 End If
@@ -316,7 +316,7 @@ Partial Public Class DH_perso
 
                 If CInt(tableau_elems(3)) > CInt(Label_xp_total.Text) - CInt(Label_xp_actuel.Text) Then
                     cond_histo = False
-                    Exit For
+                    Continue For
                 Else
 
                     ' "toutes" allows every career. A field containing "-" is an exclusion list,
