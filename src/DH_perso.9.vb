@@ -242,7 +242,7 @@ Partial Public Class DH_perso
                                 Dim dis As String = W40KCG.tableau_pouvoirs.Item(num).discipline
                                 Dim n0 As Integer
                                 'on regarde si la discipline à déjà été ajoutée
-                                If ListBox_disciplines.Items.Contains(dis) = False Then
+                                If discipline_dans_arbre(dis) = False Then
                                     TreeView_pouvoirs_discipline.Nodes.Add(StrConv(dis, VbStrConv.ProperCase))
                                 End If
                                 ' If no node text matches, n0 stays 0 and the power goes under the
@@ -325,10 +325,9 @@ Partial Public Class DH_perso
                         Next
                         ListBox_effets_troubles.Items.Add(StrConv(detail_effet(2), VbStrConv.ProperCase) & " : " & detail_trouble)
 
-                        ' Dictionary.Add throws on a key that is already present, so a second copy
-                        ' of the same disorder fails after both list boxes have already received
-                        ' their entries.
-                        dico_troubles_persos.Add(detail_effet(2), detail_effet(1))
+                        ' Assigning by key replaces the value of a disorder that is already
+                        ' present, so a second copy of the same disorder keeps the later value.
+                        dico_troubles_persos(detail_effet(2)) = detail_effet(1)
 
                     Case "degats"
                         For i2 As Integer = 0 To DataGrid_armes.RowCount - 1
@@ -347,7 +346,7 @@ Partial Public Class DH_perso
                             Me.ajout_effet("arme;" & detail_effet(1))
                         End If
                     Case "pouvoir"
-                        Me.ajout_effet(effet)
+                        Me.ajout_effet(tabl_effet(i))
 
 
                     Case Else
@@ -357,6 +356,15 @@ Partial Public Class DH_perso
             End If
         Next
         Return 0
+    End Function
+
+    Private Function discipline_dans_arbre(ByVal dis As String) As Boolean
+        For Each noeud As System.Windows.Forms.TreeNode In TreeView_pouvoirs_discipline.Nodes
+            If noeud.Text = StrConv(dis, VbStrConv.ProperCase) Then
+                Return True
+            End If
+        Next
+        Return False
     End Function
 
 End Class
