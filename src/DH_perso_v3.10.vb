@@ -11,9 +11,10 @@ Partial Public Class DH_perso_v3
     ''' </summary>
     Private Sub ToolStripButton_convertir_perso_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton_convertir_perso.Click
         Dim path As String = ""
+        Dim chemin_fichier As String = ""
         Dim fichier As Stream = Nothing
-        ' Only the bare file name (SafeFileName) is kept. Both passes reopen it under the relative
-        ' folder Data/persos.
+        ' The bare file name (SafeFileName) is kept in path. Both passes reopen the file from its
+        ' full name.
         Dim openFileDialog1 As New OpenFileDialog() With {.InitialDirectory = My.Application.Info.DirectoryPath & "/Data/persos", .Filter = "Fichiers de perso (*.perso)|*.perso|All files (*.*)|*.*", .FilterIndex = 1, .RestoreDirectory = True, .Title = "Ouvrir un personnage"}
 
         If openFileDialog1.ShowDialog() = DialogResult.OK Then
@@ -23,15 +24,17 @@ Partial Public Class DH_perso_v3
                 fichier = openFileDialog1.OpenFile()
                 If (fichier IsNot Nothing) Then
                     path = openFileDialog1.SafeFileName
+                    chemin_fichier = openFileDialog1.FileName
                     fichier.Close()
                 End If
             Catch Ex As Exception
                 MsgBox(Ex.Message)
+                Exit Sub
             End Try
 
             ' File number 100 is shared with the second pass, and every exit from this pass closes
             ' it first.
-            FileOpen(100, "Data/persos/" & path, OpenMode.Input)
+            FileOpen(100, chemin_fichier, OpenMode.Input)
 
             Dim type_carriere As String = ""
             Dim cheminement_professionnel As New List(Of String)
@@ -42,6 +45,7 @@ Partial Public Class DH_perso_v3
             ' written to perso_dh. The file is read a second time below because the career ranks
             ' are applied to perso_dh first. Lines such as cout_carac, talent and
             ' amélioration_élite then adjust entries of perso_dh.améliorations.
+            Try
             Do While Not EOF(100)
                 ' Split has no limit, so every "=" in a line starts a new field. Under Option
                 ' Compare Text the Select Case keys match regardless of case, while String.Equals
@@ -114,6 +118,11 @@ Partial Public Class DH_perso_v3
                         version_perso = line_input(1)
                 End Select
             Loop
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                FileClose(100)
+                Exit Sub
+            End Try
             FileClose(100)
 
             'Verif si nouvelle version
@@ -160,7 +169,7 @@ Partial Public Class DH_perso_v3
                 ' Any exception from here on shows its message and skips the remaining lines, the
                 ' plan resolution and the final refresh.
                 Try
-                    FileOpen(100, "Data/persos/" & path, OpenMode.Input)
+                    FileOpen(100, chemin_fichier, OpenMode.Input)
                     Do While Not EOF(100)
                         Dim line_input() As String = Split(LineInput(100), "=", , CompareMethod.Text)
                         Select Case line_input(0)
@@ -917,6 +926,7 @@ Partial Public Class DH_perso_v3
                     Traitement_de_réaffichage_et_de_recalcul()
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    FileClose(100)
                 End Try
 
             End If
