@@ -56,8 +56,8 @@ Partial Public Class DH_perso_v3
                             For j As Integer = 0 To condition.Count - 1 'pour chaque condition
                                 Dim comp_perso As competences_personnage = Récupère_élément_par_param(perso_dh.competences, condition(j), "id")
                                 If Not comp_perso Is Nothing Then
-                                    ' A skill found by id counts only at rank exactly 3.
-                                    If Not comp_perso.rang = 3 Then prenable = False
+                                    ' A skill found by id counts at rank 3 or more.
+                                    If comp_perso.rang < 3 Then prenable = False
                                 Else
                                     ' With " (tous)", every owned skill whose name starts with the
                                     ' stem must be at rank 3 or more. If no skill starts with the
@@ -1599,7 +1599,7 @@ Partial Public Class DH_perso_v3
                 ' Example: 4, +1, natural 2, bonne gives "7 *".
                 label_pa_tête.Text = pa_tete + pa_tete_bionique + perso_dh.armure_naturelle_tête & pa_tete_qualité
                 label_pa_bras_droit.Text = pa_bras + pa_bras_bionique + perso_dh.armure_naturelle_bras & pa_bras_qualité
-                label_pa_bras_gauche.Text = pa_bras + perso_dh.armure_naturelle_bras & pa_bras_qualité
+                label_pa_bras_gauche.Text = pa_bras + pa_bras_bionique + perso_dh.armure_naturelle_bras & pa_bras_qualité
                 label_pa_corps.Text = pa_corps + pa_corps_bionique + perso_dh.armure_naturelle_corps & pa_corps_qualité
                 label_pa_jambe_droite.Text = pa_jambes + pa_jambes_bionique + perso_dh.armure_naturelle_jambes & pa_jambes_qualité
                 label_pa_jambe_gauche.Text = pa_jambes + pa_jambes_bionique + perso_dh.armure_naturelle_jambes & pa_jambes_qualité
