@@ -299,6 +299,9 @@ Partial Public Class DH_perso_v3
                     Next
                     ComboBox_particularités.Enabled = True
                     bouton_particularité.Enabled = True
+                Else
+                    ComboBox_particularités.Enabled = False
+                    bouton_particularité.Enabled = False
                 End If
 
                 Bouton_corpulence.Enabled = True
