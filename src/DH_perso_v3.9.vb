@@ -397,6 +397,7 @@ Partial Public Class DH_perso_v3
 
         Dim talent As Talents_personnage = Récupère_élément_par_param(perso_dh.talents, StrConv(ComboBox_talent_bonus.SelectedItem, VbStrConv.Lowercase), "nom")
 
+        effet_ajouté = ""
         ' An effect of "-" means the talent has nothing to apply. Only its rank changes.
         If Not talent.effet.Equals("-") Then
 
@@ -434,6 +435,7 @@ Partial Public Class DH_perso_v3
 
         Dim trait As traits_personnage = Récupère_élément_par_param(perso_dh.traits, StrConv(ComboBox_trait_bonus.SelectedItem, VbStrConv.Lowercase), "nom")
 
+        effet_ajouté = ""
         ' An effect of "-" means the trait has nothing to apply. Only its rank changes.
         If Not trait.effet.Equals("-") Then
 
@@ -488,6 +490,7 @@ Partial Public Class DH_perso_v3
 
         Dim mutation As mutations_darkheresy = Récupère_élément_par_param(W40KCG.liste_mutations_darkheresy, StrConv(combo_mutation.SelectedItem, VbStrConv.Lowercase), "nom")
 
+        effet_ajouté = ""
         ' An effect of "-" means the mutation has nothing to apply, but its name is still added.
         If Not mutation.effet.Equals("-") Then
             effet_ajouté = Analyse_effet(mutation.effet, perso_dh)
