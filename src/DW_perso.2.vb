@@ -38,19 +38,19 @@ Partial Public Class DW_perso
                 fonctions_v3.Recalcul_caracs(perso_dw)
 
                 Dim bonus_f_mult As Integer = 0
-                If Not perso_dw.bonus_f_non_mult.Equals(0) Then bonus_f_mult = perso_dw.bonus_f_non_mult / 10
+                If Not perso_dw.bonus_f_non_mult.Equals(0) Then bonus_f_mult = Math.Floor(perso_dw.bonus_f_non_mult / 10)
                 Dim bonus_e_mult As Integer = 0
-                If Not perso_dw.bonus_e_non_mult.Equals(0) Then bonus_e_mult = perso_dw.bonus_e_non_mult / 10
+                If Not perso_dw.bonus_e_non_mult.Equals(0) Then bonus_e_mult = Math.Floor(perso_dw.bonus_e_non_mult / 10)
                 Dim bonus_ag_mult As Integer = 0
-                If Not perso_dw.bonus_ag_non_mult.Equals(0) Then bonus_ag_mult = perso_dw.bonus_ag_non_mult / 10
+                If Not perso_dw.bonus_ag_non_mult.Equals(0) Then bonus_ag_mult = Math.Floor(perso_dw.bonus_ag_non_mult / 10)
                 Dim bonus_int_mult As Integer = 0
-                If Not perso_dw.bonus_int_non_mult.Equals(0) Then bonus_int_mult = perso_dw.bonus_int_non_mult / 10
+                If Not perso_dw.bonus_int_non_mult.Equals(0) Then bonus_int_mult = Math.Floor(perso_dw.bonus_int_non_mult / 10)
                 Dim bonus_per_mult As Integer = 0
-                If Not perso_dw.bonus_per_non_mult.Equals(0) Then bonus_per_mult = perso_dw.bonus_per_non_mult / 10
+                If Not perso_dw.bonus_per_non_mult.Equals(0) Then bonus_per_mult = Math.Floor(perso_dw.bonus_per_non_mult / 10)
                 Dim bonus_fm_mult As Integer = 0
-                If Not perso_dw.bonus_fm_non_mult.Equals(0) Then bonus_fm_mult = perso_dw.bonus_fm_non_mult / 10
+                If Not perso_dw.bonus_fm_non_mult.Equals(0) Then bonus_fm_mult = Math.Floor(perso_dw.bonus_fm_non_mult / 10)
                 Dim bonus_soc_mult As Integer = 0
-                If Not perso_dw.bonus_soc_non_mult.Equals(0) Then bonus_soc_mult = perso_dw.bonus_soc_non_mult / 10
+                If Not perso_dw.bonus_soc_non_mult.Equals(0) Then bonus_soc_mult = Math.Floor(perso_dw.bonus_soc_non_mult / 10)
 
                 ' The bonus is the tens of the total without the non-multiplied part, times the
                 ' multiplier, plus that part's own tens, which are never multiplied. Example:
