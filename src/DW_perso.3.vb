@@ -243,6 +243,8 @@ Partial Public Class DW_perso
         If Not trait.effet.Equals("-") Then
             effet_ajouté = Analyse_effet(trait.effet, perso_dw)
             Ajout_effet(effet_ajouté, perso_dw)
+        Else
+            effet_ajouté = "-"
         End If
         trait.rang += 1
         Actions_annulables("Bonus : ajout du trait " & trait.nom, "trait;" & trait.nom & "/" & effet_ajouté, perso_dw.liste_des_actions_annulables)
@@ -263,6 +265,8 @@ Partial Public Class DW_perso
         If Not trauma.effet.Equals("-") Then
             effet_ajouté = Analyse_effet(trauma.effet, perso_dw)
             Ajout_effet(effet_ajouté, perso_dw)
+        Else
+            effet_ajouté = "-"
         End If
         perso_dw.traumatismes.Add(trauma.nom)
         Actions_annulables("Bonus : ajout du traumatisme " & trauma.nom, "traumatisme de guerre;" & trauma.nom & "/" & effet_ajouté, perso_dw.liste_des_actions_annulables)
