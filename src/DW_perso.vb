@@ -52,8 +52,8 @@ Partial Public Class DW_perso
                 For Each [property] As PropertyInfo In properties
                     Dim propertyValue As Object = [property].GetValue(element, Nothing)
                     ' SetValue throws if the target does not have this property or it cannot be
-                    ' written. The Catch below then ends the whole block, so the lists assigned
-                    ' after that point stay unset.
+                    ' written. The Catch below then ends the whole block and assigns the lists
+                    ' that were not reached.
                     [property].SetValue(personnage_a_ajouter, propertyValue, Nothing)
                 Next
                 comp_perso_dw.Add(personnage_a_ajouter)
@@ -80,7 +80,7 @@ Partial Public Class DW_perso
             perso_dw.talents = Talents_personnage_dw
 
             ' Traits are copied the same way. A failure here leaves the gear lists below
-            ' unassigned.
+            ' to be assigned by the Catch.
             For Each element In W40KCG.liste_traits_deathwatch
                 Dim personnage_a_ajouter As New traits_personnage
                 Dim type_element As Type = element.GetType()
@@ -108,6 +108,19 @@ Partial Public Class DW_perso
         Catch ex As Exception
 
             Dim s = ""
+            System.Diagnostics.Debug.WriteLine(ex.ToString())
+            perso_dw.competences = comp_perso_dw
+            perso_dw.pouvoirs = pouv_perso_dw
+            perso_dw.talents = Talents_personnage_dw
+            perso_dw.traits = traits_perso_dw
+            perso_dw.armes = arm_perso_dw
+            perso_dw.armures = armu_perso_dw
+            perso_dw.cybernétiques = cyb_perso_dw
+            perso_dw.traumatismes = trau_perso_dw
+            perso_dw.améliorations = améliorations_perso_dw
+            perso_dw.marques_de_fabrique = marques_perso_dw
+            If perso_dw.id_honneurs Is Nothing Then perso_dw.id_honneurs = New List(Of String)
+            If perso_dw.id_modes_escouade_autres_chapitre Is Nothing Then perso_dw.id_modes_escouade_autres_chapitre = New List(Of String)
 
         End Try
 
