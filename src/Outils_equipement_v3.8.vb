@@ -65,7 +65,7 @@ Partial Public Class outils_equipement_v3
                     ComboBox_signe_degats_arme.SelectedItem = Nothing
                     TextBox_score_degats_arme.Text = ""
                 Else
-                    TextBox_score_degats_arme.Text = score_degats
+                    TextBox_score_degats_arme.Text = -score_degats
                 End If
             End If
 
@@ -243,10 +243,14 @@ Partial Public Class outils_equipement_v3
                     Case "attribut"
                         'cette partie ne sert que pour indiquer clairement aux joueurs les éventuels attributs qui augmente leur valeur par un multiple de la BFM du démon
                         Dim valeur_initiale As Integer = 0
-                        ' Only "[bfm du démon]" and plain numbers are read here. With no third
-                        ' field nothing is subtracted.
+                        ' The same "[bfm du démon]" forms and plain numbers as the add path are read
+                        ' here. With no third field nothing is subtracted.
                         If carac2.Count > 2 Then
-                            If carac2(2).Equals("[bfm du démon]") Then
+                            If carac2(2).Equals("[bfm du démon:2]") Then
+                                valeur_initiale = Math.Floor(Math.Floor(CInt(Label_fm_démon.Text) / 10) / 2)
+                            ElseIf carac2(2).Equals("[bfm du démonx2]") Then
+                                valeur_initiale = Math.Floor(CInt(Label_fm_démon.Text) / 10) * 2
+                            ElseIf carac2(2).Equals("[bfm du démon]") Then
                                 valeur_initiale = CInt(Math.Floor(CInt(Label_fm_démon.Text) / 10))
                             Else
                                 valeur_initiale = CInt(carac2(2))
@@ -256,16 +260,17 @@ Partial Public Class outils_equipement_v3
                         ' enumerated. A matched valued entry keeps the remainder and is dropped at
                         ' 0 or below. A matched entry without a value is dropped.
                         Dim attributs_restants As New List(Of String)
+                        Dim attribut_trouvé As Boolean = False
                         For Each attribut2 As Object In ListBox_attributs_arme.Items
                             Dim attribut2_minuscule As String = StrConv(attribut2, vbLowerCase)
-                            If attribut2_minuscule.StartsWith(carac2(1)) Then
+                            If Not attribut_trouvé AndAlso attribut2_minuscule.StartsWith(carac2(1)) Then
                                 If carac2.Count > 2 Then
                                     Dim valeurs() As String = Split(attribut2_minuscule, " (")
                                     Dim valeur_existante As Integer = CInt(Replace(valeurs(1), ")", "")) - valeur_initiale
                                     If valeur_existante > 0 Then
                                         attributs_restants.Add(StrConv(carac2(1) & " (" & valeur_existante & ")", vbProperCase))
                                     End If
-                                    Exit For
+                                    attribut_trouvé = True
                                 End If
                             Else
                                 attributs_restants.Add(attribut2)
