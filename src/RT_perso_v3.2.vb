@@ -1227,6 +1227,7 @@ Partial Public Class RT_perso_v3
                 'poste d'équipage
                 bouton_modifier_poste_equipage.Enabled = False
                 If perso_rt.Poste_equipage.Equals("-") = False Then
+                    ComboBox_poste_equipage.Items.Clear()
                     ComboBox_poste_equipage.Items.Add(majuscule(perso_rt.Poste_equipage, False))
                     ComboBox_poste_equipage.SelectedItem = majuscule(perso_rt.Poste_equipage, False)
                     ' Changing the crew post is offered only with at least 100 experience still
@@ -1722,7 +1723,7 @@ Partial Public Class RT_perso_v3
                 ' armour. Example: worn body "4" and "+2" with natural 0 shows 6.
                 label_pa_tête.Text = pa_tête_max + bonus_tête + perso_rt.armure_naturelle_tête & affichage_pa_tête_max_qualité
                 label_pa_bras_droit.Text = pa_bras_max + bonus_bras + perso_rt.armure_naturelle_bras & affichage_pa_bras_max_qualité
-                label_pa_bras_gauche.Text = pa_bras_max + perso_rt.armure_naturelle_bras & affichage_pa_bras_max_qualité
+                label_pa_bras_gauche.Text = pa_bras_max + bonus_bras + perso_rt.armure_naturelle_bras & affichage_pa_bras_max_qualité
                 label_pa_corps.Text = pa_corps_max + bonus_corps + perso_rt.armure_naturelle_corps & affichage_pa_corps_max_qualité
                 label_pa_jambe_droite.Text = pa_jambes_max + bonus_jambes + perso_rt.armure_naturelle_jambes & affichage_pa_jambes_max_qualité
                 label_pa_jambe_gauche.Text = pa_jambes_max + bonus_jambes + perso_rt.armure_naturelle_jambes & affichage_pa_jambes_max_qualité
