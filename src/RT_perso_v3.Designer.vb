@@ -1037,7 +1037,7 @@ Partial Class RT_perso_v3
         Me.CheckBox_fusil_lance_toile.Name = "CheckBox_fusil_lance_toile"
         Me.CheckBox_fusil_lance_toile.Size = New System.Drawing.Size(22, 21)
         Me.CheckBox_fusil_lance_toile.TabIndex = 80
-        Me.CheckBox_fusil_lance_toile.Tag = "formation aux armes exotiques (fusil lance-flammes)"
+        Me.CheckBox_fusil_lance_toile.Tag = "formation aux armes exotiques (fusil lance-toile)"
         Me.CheckBox_fusil_lance_toile.UseVisualStyleBackColor = True
         Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
