@@ -401,7 +401,11 @@ Partial Public Class W40KCG
             ' and no loading starts.
             bgw_progressbar.RunWorkerAsync(System.IO.Directory.GetFileSystemEntries("Data/" & params.jeu & "/", "*.xml"))
         Catch ex As Exception
-
+            If Not bgw_progressbar.IsBusy Then
+                ProgressBar1.Visible = False
+                Label_progress_bar.Visible = False
+            End If
+            MessageBox.Show("Erreur au chargement des données du jeu !" & vbCrLf & ex.Message, "Erreur critique", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
