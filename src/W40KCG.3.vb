@@ -53,10 +53,9 @@ Partial Public Class W40KCG
 
                     If node.nodetype.Equals("Comment") = False Then
 
-                        ' Every child of a category is cast to XmlElement. A comment or text
-                        ' node between entries fails the cast, and the catch below abandons
-                        ' the rest of the file.
-                        For Each node2 As System.Xml.XmlElement In node.ChildNodes 'conditions_CT
+                        ' Only the element children of a category are read. A comment or text
+                        ' node between entries is skipped.
+                        For Each node2 As System.Xml.XmlElement In node.SelectNodes("*") 'conditions_CT
 
                             Dim nom_classe As String = ""
                             Dim liste_à_remplir As Object = Nothing
