@@ -187,6 +187,8 @@ Public Class cartes_v3
         For Each element In carte.Controls
             If element.name.Equals("fleche") Then
                 carte.Controls.Remove(element)
+                element.BackgroundImage.Dispose()
+                element.Dispose()
                 flèche = True
             ElseIf element.name.startswith("canvas") Then
                 For Each cercle As Object In element.shapes
