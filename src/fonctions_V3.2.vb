@@ -74,10 +74,12 @@ Partial Module fonctions_v3
                                 End If
                             Else
                                 If qualité.Equals("médiocre") Then
-                                    If arme_perso.attributs.Equals("") = False Then
-                                        arme_perso.attributs &= "/"
+                                    If Not arme_perso.attributs.contains("peu fiable") Then
+                                        If arme_perso.attributs.Equals("") = False Then
+                                            arme_perso.attributs &= "/"
+                                        End If
+                                        arme_perso.attributs &= "peu fiable"
                                     End If
-                                    arme_perso.attributs &= "peu fiable"
 
                                 ElseIf qualité.Equals("bonne") Then
                                     If arme_perso.attributs.contains("peu fiable") Then
@@ -241,6 +243,7 @@ Partial Module fonctions_v3
                     arme_naturelle = New armes_roguetrader
                 Case Else
                     MsgBox("Le jeu " & params.jeu_long & " ne permet pas d'ajouter une arme naturelle")
+                    Return index_arme
             End Select
             arme_naturelle.nom = nom_arme
             If attributs.Equals("") = False Then
@@ -256,9 +259,14 @@ Partial Module fonctions_v3
             ' of range. Example: "1d5+2;X;0" gives dégâts "1d5+2", type "X" and pénétration "0".
             Dim tabtemp = Split(autres_params, ";", , CompareMethod.Text) 'récupère dans l'ordre : dégats; type de dégâts; pénétration
             arme_naturelle.dégâts = tabtemp(0) : arme_naturelle.type_dégâts = tabtemp(1) : arme_naturelle.pénétration = tabtemp(2)
-            ' Natural weapons take count+1 directly, with no search for a free index. Example: two
-            ' weapons already held gives index 3.
+            ' Natural weapons start at count+1 and move up while an existing weapon holds the
+            ' index. Example: two weapons with indexes 1 and 2 gives index 3.
             index_arme = perso.armes.count + 1
+            Dim arme_existante = Récupère_élément_par_param(perso.armes, index_arme, "index")
+            While arme_existante IsNot Nothing
+                index_arme += 1
+                arme_existante = Récupère_élément_par_param(perso.armes, index_arme, "index")
+            End While
             arme_naturelle.index = index_arme
             perso.armes.add(arme_naturelle)
         End If
