@@ -174,6 +174,7 @@ Partial Module fonctions_v3
                             liste = My.Forms.W40KCG.liste_pouvoirs_deathwatch
                         Case Else
                             MsgBox("Jeu " & params.jeu & " manquant dans la vérification des pouvoirs dépensables")
+                            Return False
                     End Select
 
                     ' The search stops at the first power that is not owned, is affordable and
@@ -295,6 +296,7 @@ Partial Module fonctions_v3
                                     If i.Equals(split_amel.Count - 1) Then
                                         If split_amel(i).EndsWith(")") Then
                                             split_amel(i) = Replace(split_amel(i), ")", "", 1, 1)
+                                            récupération_valeur = type_talent & split_amel(i)
                                         End If
                                     End If
                                 End If
@@ -384,7 +386,7 @@ Partial Module fonctions_v3
                                         If pouvoir Is Nothing Then
                                             valeur_retournée = True
                                         Else
-                                            MsgBox("Impossible de trouver le pouvoir " & pouvoir_nom & " depuis la vérification de disponibilité des améliorations")
+                                            valeur_retournée = False
                                         End If
                                     Case Else
                                         MsgBox("Vérification de pouvoir spécifique manquant pour " & params.jeu)
