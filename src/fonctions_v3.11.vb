@@ -459,6 +459,8 @@ talent_suivant:
                                     Case ">="
                                         If nb_laquais < seuil_laquais Then respect_condition = False
                                     Case "<="
+                                        ' Checked before the talent adds its minion, so a count
+                                        ' already at the threshold fails.
                                         If nb_laquais >= seuil_laquais Then respect_condition = False
                                     Case Else
                                         MsgBox("Cas '" & verif(1) & "' manquant dans l'analyse d'effet du nombre de laquais du chaos")
@@ -509,7 +511,7 @@ talent_suivant:
                                     If pouvoir.discipline.Equals(verif(2)) Then nb_discipline += 1
                                     If nb_discipline >= CInt(verif(3)) Then Exit For
                                 Next
-                                If nb_discipline <= 0 Then
+                                If nb_discipline < CInt(verif(3)) Then
                                     respect_condition = False
                                 End If
                             Else
