@@ -56,6 +56,7 @@ Partial Module fonctions_v3
                 classe = "W40KCG.personnage_blackcrusade"
             Case "OW"
                 MsgBox("classe de personnage manquante pour la sauvegarde dans " & params.jeu)
+                Exit Sub
         End Select
 
         xmlfile = New XmlDocument()
@@ -100,10 +101,8 @@ Partial Module fonctions_v3
             Dim typepropriete As String = StrConv(propriete.PropertyType.Name, VbStrConv.Lowercase)
             Dim valeurpropriete = propriete.GetValue(perso, Nothing)
             Dim save_element As Boolean = True
-            ' Properties that are Nothing are skipped here only when debug display is on.
-            If params.affiche_debug.Equals(True) Then
-                If valeurpropriete Is Nothing Then Continue For
-            End If
+            ' Properties that are Nothing are skipped.
+            If valeurpropriete Is Nothing Then Continue For
             perso_create = xmlfile.CreateElement(nompropriete)
             ' sauvegarde des items simples
             If typepropriete.Equals("string") Or typepropriete.Equals("int32") Or typepropriete.Equals("double") Or typepropriete.Equals("boolean") Then
@@ -362,7 +361,7 @@ Partial Module fonctions_v3
                 Txt = Rendre_texte_lisible(Txt)
                 tooltip.Show(Txt, où, 100, 30, 2500)
             Else
-                MsgBox("Impossible de trouver l'élément " & quoi & " dans l'affichage du texte d'indication du contrôle" & dans_quoi)
+                MsgBox("Impossible de trouver l'élément " & quoi & " dans l'affichage du texte d'indication du contrôle" & dans_quoi.ToString)
             End If
         End If
     End Sub
