@@ -80,6 +80,8 @@ Partial Module fonctions_v3
                         ' given to the options.
                         liste_types_historiques.Add(retour(3))
 
+                        Choix.liste_choix.Clear()
+
                         For Each ligne In liste_historiques
                             If Not liste_noms_historiques.Contains(ligne.nom) And ligne.type.Equals(retour(3)) Then
                                 If ligne.seuil_min.Equals(0) Then
@@ -164,6 +166,8 @@ Partial Module fonctions_v3
 
             For a = 1 To nombre_elems
 
+                Choix.liste_choix.Clear()
+
                 For Each ligne In source
                     ' This skips ids already on the armour and ids picked earlier in this call.
                     ' Entries with the "légions" condition are offered only when the armour name
@@ -184,7 +188,7 @@ Partial Module fonctions_v3
                     Choix.ShowDialog()
                     Dim retour = Split(StrConv(Choix.effet_choisi, VbStrConv.Lowercase), ";")
                     ' Options are "texte;nom;id", so field 2 is the id.
-                    liste_id.Add(retour(2))
+                    If UBound(retour) >= 2 Then liste_id.Add(retour(2))
 
                 Else
 
