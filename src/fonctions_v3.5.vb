@@ -21,6 +21,8 @@ Partial Module fonctions_v3
 
             If Not IsNumeric(Choix.effet_choisi) Then
                 Choix.effet_choisi = "textbox"
+            ElseIf Math.Round(CDbl(Choix.effet_choisi)) > Integer.MaxValue Or Math.Round(CDbl(Choix.effet_choisi)) < Integer.MinValue Then
+                Choix.effet_choisi = "textbox"
             ElseIf (Not max.Equals(0)) And CInt(Choix.effet_choisi) > max Then
                 Choix.effet_choisi = "textbox"
             ElseIf negatif_possible.Equals(False) And CInt(Choix.effet_choisi) < 0 Then
