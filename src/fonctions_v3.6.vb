@@ -143,10 +143,9 @@ Partial Module fonctions_v3
                 Dim liste_armes = doc_mise_à_niveau.SelectNodes("//armes/arme")
                 If liste_armes.Count > 0 Then
                     For Each arme As XmlNode In liste_armes
-                        ' Assumes every weapon and armour already has an index attribute. The
-                        ' indexer returns Nothing for a missing one, and setting Value then
-                        ' throws. The Integer is stored as its text.
-                        arme.Attributes("index").Value = index_arme
+                        ' SetAttribute creates a missing index attribute or overwrites an
+                        ' existing one. The Integer is stored as its text.
+                        CType(arme, XmlElement).SetAttribute("index", CStr(index_arme))
                         index_arme += 1
                         compteur += 1
                     Next
@@ -155,7 +154,7 @@ Partial Module fonctions_v3
                 liste_armes = doc_mise_à_niveau.SelectNodes("//armures/armure")
                 If liste_armes.Count > 0 Then
                     For Each armure As XmlNode In liste_armes
-                        armure.Attributes("index").Value = index_armure
+                        CType(armure, XmlElement).SetAttribute("index", CStr(index_armure))
                         index_armure += 1
                         compteur += 1
                     Next
@@ -713,8 +712,8 @@ Partial Module fonctions_v3
                         'on vérifie si l'elohiem est ajoutable
                         Dim peut_elohiem As Boolean = False
                         Dim elohiem_utilisable As Boolean = False
-                        ' Also assumes rank 5 is in the career plan, and that the "choix d'une
-                        ' promotion alternative" undo record exists when rank 5 holds another id.
+                        ' Also assumes rank 5 is in the career plan. When rank 5 holds another id,
+                        ' the "choix d'une promotion alternative" undo record is read if present.
                         Dim tableau_carrière = doc_mise_à_niveau.SelectSingleNode("//plan_de_carrière/plan_de_carrière[@clef=""5""]")
                         ' Elohiem is open when rank 5 of the plan is 02-promo09, or when the undo
                         ' record shows a switch to it. Only the second path sets
@@ -723,7 +722,7 @@ Partial Module fonctions_v3
                             peut_elohiem = True
                         Else
                             Dim annulations = doc_mise_à_niveau.SelectSingleNode("//liste_des_actions_annulable[@clef=""choix d'une promotion alternative""]")
-                            If annulations.Attributes("valeur").Value.Contains("switch;promo;02-promo09;") Then
+                            If Not annulations Is Nothing AndAlso annulations.Attributes("valeur").Value.Contains("switch;promo;02-promo09;") Then
                                 peut_elohiem = True
                                 elohiem_utilisable = True
                             End If
