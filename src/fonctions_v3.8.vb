@@ -84,7 +84,7 @@ Partial Module fonctions_v3
                     ' Expects prefix!!condition!!then!!else; fewer than four parts throws. Each
                     ' branch is decoded recursively.
                     Dim a() As String = Split(tableau(i), "!!")
-                    txt = txt & a(0) & " si " & Rendre_texte_lisible(a(1)) & " alors " & Rendre_texte_lisible(a(2)) & " sinon " & Rendre_texte_lisible(a(3)) & vbCrLf
+                    txt = txt & a(0) & " si " & Rendre_texte_lisible(a(1)).TrimEnd(ControlChars.Cr, ControlChars.Lf) & " alors " & Rendre_texte_lisible(a(2)).TrimEnd(ControlChars.Cr, ControlChars.Lf) & " sinon " & Rendre_texte_lisible(a(3)).TrimEnd(ControlChars.Cr, ControlChars.Lf) & vbCrLf
                 Else
                     Dim tableau2() As String = Split(tableau(i), "/")
                     Dim i2 As Integer
