@@ -116,8 +116,12 @@ Public Class liste_persos_v3
 
             'on charge le fichier
             Dim doc_source As New XmlDocument
-            ' A missing or malformed file throws here, and this handler has no catch.
-            doc_source.Load(selectedid_source)
+            ' A missing or malformed file leaves the fields at "?" and OK disabled.
+            Try
+                doc_source.Load(selectedid_source)
+            Catch ex As Exception
+                Exit Sub
+            End Try
 
             'on boucle sous le châpitre
             For Each element_source In doc_source.DocumentElement.ChildNodes
@@ -362,6 +366,7 @@ Public Class liste_persos_v3
         If Textbox_intitulé4.Text < My.Application.Info.Version.ToString Then
             Dim rep3 = MessageBox.Show("Le fichier est d'une version inférieure à la version du programme." & vbCrLf & "Le programme va tenter de mettre le fichier à jour." & vbCrLf & vbCrLf & "Voulez-vous continuer le chargement ?", "Problème au chargement", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
             If rep3 = Windows.Forms.DialogResult.No Then
+                W40KCG.nom_perso_ouvert = Nothing
                 Exit Sub
             Else
                 Mise_à_niveau_perso_v3(W40KCG.nom_perso_ouvert, Textbox_intitulé4.Text)
@@ -371,6 +376,7 @@ Public Class liste_persos_v3
         ElseIf Textbox_intitulé4.Text > My.Application.Info.Version.ToString Then
             Dim rep2 = MessageBox.Show("Le fichier est d'une version supérieure à la version du programme." & vbCrLf & "Voulez-vous continuer le chargement ?", "Problème au chargement", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
             If rep2 = Windows.Forms.DialogResult.No Then
+                W40KCG.nom_perso_ouvert = Nothing
                 Exit Sub
             End If
         End If
