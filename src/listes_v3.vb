@@ -282,6 +282,7 @@ Public Class listes_v3
             Case "DW"
                 lecteurPDF_original = New PdfReader("Data/DW/DW_feuille_notes_officielle.pdf")
             Case "OW"
+                Exit Sub
             Case "RT"
                 lecteurPDF_original = New PdfReader("Data/RT/RT_feuille_notes_officielle.pdf")
         End Select
@@ -620,6 +621,10 @@ Public Class listes_v3
             ' Keep both places in step.
             Case "historiques", "experiences vécues", "promotions", "carrières", "carrières exaltées"
                 MsgBox("Pas de génération de PDF pour le moment")
+                doc.Close()
+                fluxTableau.Close()
+                lecteurPDF_original.Close()
+                Exit Sub
             Case "maîtrises de compétences"
                 Dim liste_recuperee = W40KCG.liste_maitrises_compétences_darkheresy
                 pdfTable = New PdfPTable(3)
