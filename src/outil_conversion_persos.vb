@@ -118,6 +118,7 @@ Public Class outil_conversion_persos
             ' Each line is split on every '='. data(0) is the key and the other entries are
             ' positional fields, so a value that itself contains '=' shifts every field after it.
             ' An empty line yields a single empty key, which falls to Case Else.
+            Try
             While Not EOF(100)
                 Dim data() As String = Split(LineInput(100), "=")
                 ' Under Option Compare Text this Select Case matches keys without regard to case.
@@ -302,12 +303,13 @@ Public Class outil_conversion_persos
                             ' The career's effet is a '/'-separated list. Each entry starting with
                             ' capacité_spéciale is split on ';' and its second part is kept, so
                             ' "capacité_spéciale;aaa/autre;bbb" gives one ability, "aaa". The
-                            ' value on the line itself is then ignored, and a second capa_speciale
-                            ' line adds the same abilities again.
+                            ' value on the line itself is then ignored, and the abilities are
+                            ' added only once, by the first capa_speciale line.
                             Dim dataspé() As String = Split(liste_carrieres.effet, "/")
+                            Dim déjà_ajoutées As Boolean = node.HasChildNodes
                             Dim s As Integer
                             For s = 0 To dataspé.Count - 1
-                                If dataspé(s).StartsWith("capacité_spéciale") Then
+                                If dataspé(s).StartsWith("capacité_spéciale") AndAlso Not déjà_ajoutées Then
                                     Dim dataspé2() As String = Split(dataspé(s), ";")
                                     Dim nodespé As Xml.XmlElement = doc.CreateElement("capacité_spéciale")
                                     Dim a As Xml.XmlNode
@@ -653,8 +655,8 @@ Public Class outil_conversion_persos
                             a.Value = liste_armes.id
                             nodecarac.Attributes.SetNamedItem(a)
                             a = doc.CreateNode(Xml.XmlNodeType.Attribute, "modes", Nothing)
-                            If a.Value.Equals("/") Then a.Value = "-"
                             a.Value = liste_armes.modes
+                            If a.Value.Equals("/") Then a.Value = "-"
                             nodecarac.Attributes.SetNamedItem(a)
                             a = doc.CreateNode(Xml.XmlNodeType.Attribute, "poids", Nothing)
                             a.Value = liste_armes.poids
@@ -1068,7 +1070,9 @@ Public Class outil_conversion_persos
                         MsgBox("Cas manquant dans la conversion : " & data(0))
                 End Select
             End While
-            FileClose(100)
+            Finally
+                FileClose(100)
+            End Try
             'On rectifie quelques erreurs dans les fichiers
             nodelignee = doc.SelectSingleNode("//lignée_navigator")
             ' When the file gave no lignée, it is inferred from a signature trait. The traits are
