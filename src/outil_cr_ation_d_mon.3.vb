@@ -392,7 +392,7 @@ Partial Public Class outil_création_démon
 
         For Each elem In nouveau_démon.armes
             Dim arme As armes_darkheresy = récupère_élément_par_param(W40KCG.liste_armes_darkheresy, elem, "id")
-            ListBox_armes.Items.Add(majuscule(arme.nom, False))
+            If Not arme Is Nothing Then ListBox_armes.Items.Add(majuscule(arme.nom, False))
         Next
 
         For Each elem In nouveau_démon.notes
