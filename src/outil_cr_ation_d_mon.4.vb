@@ -471,7 +471,7 @@ Partial Public Class outil_création_démon
                                             If nom_var.endswith("s") Then sub_element_list_nom_elt = Mid(nom_var, 1, nom_var.Length - 1)
                                             Dim sub_sub_element As System.Xml.XmlElement = xmlfile_save_démon.CreateElement(sub_element_list_nom_elt)
                                             Dim type_sousvar = val_var(o1).GetType
-                                            If Not type_sousvar.Equals("string") Then
+                                            If Not LCase(type_sousvar.Name).Equals("string") Then
                                                 For Each uneSousVar As System.Reflection.PropertyInfo In type_sousvar.GetProperties
                                                     Dim nom_sousvar As String = LCase(uneSousVar.Name)
                                                     Dim type_sousvar2 As String = LCase(uneSousVar.PropertyType.Name) 'lstr or dictionary(of string,integer) ou rien
