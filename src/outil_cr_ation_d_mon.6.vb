@@ -43,9 +43,13 @@ Partial Public Class outil_création_démon
                 Else
                     nouveau_démon.liste_des_actions_annulables.Add("étape 8", action)
                 End If
+            Else
+                If Not nouveau_démon.liste_des_actions_annulables.ContainsKey("étape 8") Then
+                    nouveau_démon.liste_des_actions_annulables.Add("étape 8", "-")
+                End If
             End If
-            ' The step advances even when "aucune" is picked, but then nothing is recorded under
-            ' "étape 8".
+            ' The step advances even when "aucune" is picked, and "étape 8" is then recorded
+            ' with "-" so that undo steps back without removing any effect.
             nouveau_démon.étape += 1
             Afficher_démon()
         End If
@@ -198,7 +202,7 @@ Partial Public Class outil_création_démon
                 nouveau_démon.étape -= 1
             Case "étape 8"
                 Dim action As String = nouveau_démon.liste_des_actions_annulables(key)
-                Oter_effet_démon(Replace(action, "++", "/"))
+                If Not action.Equals("-") Then Oter_effet_démon(Replace(action, "++", "/"))
                 ' Undoing step 8 also drops every chosen weapon, along with the weakness effects.
                 nouveau_démon.armes.Clear()
                 nouveau_démon.étape -= 1
