@@ -78,16 +78,17 @@ Partial Public Class outils_cartes_et_arch
         ligne &= comp_temp & "="
 
         Dim talent_temp As String = ""
-        For i As Integer = 0 To liste_tal_arch.Count - 1
+        Dim talent_keys As New List(Of String)(liste_tal_arch.Keys)
+        For i As Integer = 0 To talent_keys.Count - 1
             ' Only the keys are written to the line; the integer values stay in the dictionary.
             ' Removing and re-adding re-sorts the keys. Add throws if the rewritten key already
             ' exists.
-            Dim key As String = Replace(liste_tal_arch.Keys(i), " ou ", "||", Compare:=CompareMethod.Text)
-            Dim value As Integer = liste_tal_arch.Values(i)
-            liste_tal_arch.Remove(liste_tal_arch.Keys(i))
+            Dim key As String = Replace(talent_keys(i), " ou ", "||", Compare:=CompareMethod.Text)
+            Dim value As Integer = liste_tal_arch(talent_keys(i))
+            liste_tal_arch.Remove(talent_keys(i))
             liste_tal_arch.Add(key, value)
             If Not i.Equals(0) Then talent_temp &= "/"
-            talent_temp &= liste_tal_arch.Keys(i)
+            talent_temp &= key
         Next i
         ligne &= talent_temp & "="
 
