@@ -196,6 +196,7 @@ Partial Public Class outils_cartes_et_arch
         If W40KCG.choix_menu_liste.Equals("carte") Then
             Me.WindowState = FormWindowState.Maximized
         End If
+        MyBase.OnResize(e)
     End Sub
 
     Private Sub combobox_type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles combobox_type.SelectedIndexChanged
