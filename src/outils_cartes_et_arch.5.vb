@@ -176,6 +176,7 @@ Partial Public Class outils_cartes_et_arch
         Me.Controls("bouton_edit").Enabled = False
         Me.Controls("bouton_sauver").Enabled = True
         Me.Controls("bouton_cancel").Enabled = True
+        Me.Controls("combobox_choix_arch").Enabled = False
 
         '//on remplit les input du form par le contenu des champs de l'archétype sélectionné
         '// textbox_traits
