@@ -43,7 +43,7 @@ Partial Public Class outils_cartes_et_arch
                         If Not Choix.effet_choisi = "annuler" Then
                             Dim texte() As String = Split(Choix.effet_choisi, ";")
                             ' "||" separates the alternatives of one choice.
-                            If i > 1 Then resultat += "||"
+                            If resultat <> "" Then resultat += "||"
                             resultat += StrConv(texte(1), VbStrConv.Lowercase)
                         End If
                     End If
@@ -72,7 +72,7 @@ Partial Public Class outils_cartes_et_arch
                             Choix.texte_choix = ("Choisir le niveau de la compétence " & StrConv(texte(1), VbStrConv.ProperCase))
                             Choix.ShowDialog()
                             Dim message2() As String = Split(Choix.effet_choisi, ";")
-                            If i > 1 Then resultat += "||"
+                            If resultat <> "" Then resultat += "||"
                             ' Stored as "name;level", the format affichage_comp expands.
                             resultat += StrConv(message2(1), VbStrConv.Lowercase) + ";" + message2(2)
                         End If
@@ -92,7 +92,7 @@ Partial Public Class outils_cartes_et_arch
                         Choix.ShowDialog()
                         If Not Choix.effet_choisi = "annuler" Then
                             Dim texte() As String = Split(Choix.effet_choisi, ";")
-                            If i > 1 Then resultat += "||"
+                            If resultat <> "" Then resultat += "||"
                             resultat += StrConv(texte(1), VbStrConv.Lowercase)
                         End If
                     End If
@@ -112,7 +112,7 @@ Partial Public Class outils_cartes_et_arch
                         Choix.ShowDialog()
                         If Not Choix.effet_choisi = "annuler" Then
                             Dim texte() As String = Split(Choix.effet_choisi, ";")
-                            If i > 1 Then resultat += "||"
+                            If resultat <> "" Then resultat += "||"
                             resultat += StrConv(texte(1), VbStrConv.Lowercase)
                         End If
                     End If
@@ -157,7 +157,7 @@ Partial Public Class outils_cartes_et_arch
                                     liste_accessoires += texte3(1)
                                 Next
                             End If
-                            If i > 1 Then resultat += "||"
+                            If resultat <> "" Then resultat += "||"
                             ' A stored weapon choice is "name;damage;type;accessories", with
                             ' accessories joined by "*" and empty when none were added.
                             resultat += StrConv(texte(1), VbStrConv.Lowercase) + ";" + texte(2) + ";" + texte(3) + ";" + liste_accessoires
@@ -177,14 +177,15 @@ Partial Public Class outils_cartes_et_arch
                         Choix.ShowDialog()
                         If Not Choix.effet_choisi = "annuler" Then
                             Dim texte() As String = Split(Choix.effet_choisi, ";")
-                            If i > 1 Then resultat += "||"
+                            If resultat <> "" Then resultat += "||"
                             resultat += StrConv(texte(1), VbStrConv.Lowercase)
                         End If
                     End If
                 End If
             Next
             ' The whole "a||b||c" choice is stored as a single entry in the archetype list.
-            If sender.name = "ou_trait" Then
+            If resultat = "" Then
+            ElseIf sender.name = "ou_trait" Then
                 liste_traits_arch.Add(StrConv(resultat, VbStrConv.Lowercase))
                 rempli_textbox_arch("trait")
             ElseIf sender.name = "ou_competence" Then
