@@ -59,7 +59,7 @@ Partial Public Class outils_chapitre
 
         For Each param In W40KCG.liste_passés_deathwatch
             ' Only ids not already in the chapter's "/"-joined list are offered.
-            If Not (nouveau_chapitre.passés.Contains(param.id)) Then
+            If Not (("/" & nouveau_chapitre.passés & "/").Contains("/" & param.id & "/")) Then
                 Choix.liste_choix.Add("texte" & ";" & param.nom & ";" & param.id)
             End If
         Next
