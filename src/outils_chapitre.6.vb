@@ -43,7 +43,7 @@ Partial Public Class outils_chapitre
         End If
 
         ' Special equipment is asked for only when the chapter is not codex. Switching back to
-        ' codex leaves any stored "équipement du chapitre" entry in place.
+        ' codex removes any stored "équipement du chapitre" entry.
         If Not sauve(3).Equals("chapitre codex") Then
             'équipement spécial
             Choix.liste_choix.Clear()
@@ -70,6 +70,8 @@ Partial Public Class outils_chapitre
             Else
                 liste_infos(nom) = sauve2(4)
             End If
+        Else
+            liste_infos.Remove("équipement du chapitre")
         End If
         réaffiche_détails_chapitre(nouveau_chapitre)
     End Sub
@@ -307,11 +309,12 @@ Partial Public Class outils_chapitre
             End If
         Next
 
+        nouveau_chapitre.implant_non_fonctionnel = ""
         For Each implant In implants_fournies
             Dim tableau() As String = Split(StrConv(implant, VbStrConv.Lowercase), ";")
             If Not tableau(3).Equals("relancez 2 fois") Then
-                ' implant_non_fonctionnel is not cleared beforehand, so new picks are appended
-                ' after any value it already holds.
+                ' implant_non_fonctionnel is cleared beforehand, so new picks replace the
+                ' value it held before.
                 If Not nouveau_chapitre.implant_non_fonctionnel.Equals("") Then
                     nouveau_chapitre.implant_non_fonctionnel &= "/"
                 End If
