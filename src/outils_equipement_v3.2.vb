@@ -242,12 +242,12 @@ Partial Public Class outils_equipement_v3
 
         End Select
 
-        ' Both quality combos are bound to the same list object. Within one form they share a
-        ' single currency position, so choosing a quality in one also moves the other. The list is
+        ' The armour combo is bound to a copy of the list, so each combo keeps its own currency
+        ' position and the two qualities can be chosen independently. The list is
         ' bound only after the game switch has filled it, because a plain List(Of String) does not
         ' tell the combo about items added later.
         ComboBox_qualité_arme.DataSource = liste_qualités
-        ComboBox_qualité_armure.DataSource = liste_qualités
+        ComboBox_qualité_armure.DataSource = New List(Of String)(liste_qualités)
 
         ' These run after the game switch, so the per-game lists and the quality binding are
         ' already set.
