@@ -428,7 +428,7 @@ Partial Public Class outils_equipement_v3
 
         Else
 
-            MsgBox("Impossible de récupérer les données de l'arme d'id " & sender.selecteditem.id.ToString)
+            MsgBox("Impossible de récupérer les données de l'arme d'id " & ComboBox_choix_arme.SelectedItem.id.ToString)
 
         End If
 
