@@ -124,9 +124,10 @@ Partial Public Class outils_equipement_v3
                     If Not IsNumeric(TextBox_requisition_arme.Text) Then TextBox_requisition_arme.Text = 0
                     nouvelle_arme.réquisition = TextBox_requisition_arme.Text
                     'traitement conditions
+                    nouvelle_arme.condition = "-"
                     For x = 0 To ListBox_condition_arme.Items.Count - 1
-                        ' The condition is reset on the first item only, so an empty list
-                        ' leaves the previous value in place.
+                        ' The condition is reset before the loop, so an empty list stores "-",
+                        ' the value of a weapon without conditions.
                         If x.Equals(0) Then nouvelle_arme.condition = ""
                         If x > 0 Then nouvelle_arme.condition &= "/"
                         Dim condition_arme_temp As String
@@ -171,6 +172,12 @@ Partial Public Class outils_equipement_v3
                                 nouvelle_arme.liste_id_attribut_démon &= attr_démon.id
                             End If
                         Next
+                    Else
+                        nouvelle_arme.arme_démon = False
+                        nouvelle_arme.fm_démon = 0
+                        nouvelle_arme.alignement_démon = "universel"
+                        nouvelle_arme.force_liaison_démon = 0
+                        nouvelle_arme.liste_id_attribut_démon = ""
                     End If
             End Select
 
@@ -264,9 +271,7 @@ Partial Public Class outils_equipement_v3
 
             If mode_edit_arme.Equals(False) Then
                 node_parent.AppendChild(nouvel_attr)
-                ' The in-memory list is updated before Save. If Save then fails, the list
-                ' holds a weapon the file does not.
-                liste_des_armes.Add(nouvelle_arme)
+                ' The in-memory list is updated only after Save succeeds.
             Else
                 'récupérer posiiton objet original sous parent
                 Dim x As XmlNode = XmlDoc.SelectSingleNode("//armes/arme[@id='" & nouvelle_arme.id & "']")
@@ -281,6 +286,7 @@ Partial Public Class outils_equipement_v3
 
             ' The file is written only here, so any failure earlier leaves it unchanged.
             XmlDoc.Save("Data/" & params.jeu & "/50 - perso.xml") 'enregistre le fichier
+            If mode_edit_arme.Equals(False) Then liste_des_armes.Add(nouvelle_arme)
             MsgBox("Arme sauvegardée avec succès")
             ' The weapon list is reloaded after saving so the new or edited entry appears.
             Initialisation_des_armes()
