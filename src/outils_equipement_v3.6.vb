@@ -93,6 +93,7 @@ Partial Public Class outils_equipement_v3
                     nouvelle_armure.disponibilité = ComboBox_disponibilité_armure.Text
             End Select
             '' Incorpore l'objet effet dans l'armure
+            nouvelle_armure.effet = "-"
             For i = 0 To (ListBox_effet_armure.Items.Count - 1)
                 If i.Equals(0) Then nouvelle_armure.effet = ""
                 If i > 0 Then nouvelle_armure.effet &= "/"
