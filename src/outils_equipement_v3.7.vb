@@ -176,7 +176,7 @@ Partial Public Class outils_equipement_v3
         If ComboBox_type_armure.SelectedItem IsNot Nothing Then
             For Each amélioration In W40KCG.liste_améliorations_armure_blackcrusade
                 ' Upgrades whose id is already in the armour's list are not offered again.
-                If Not nouvelle_armure.id_améliorations.contains(amélioration.id) Then
+                If Not ("/" & nouvelle_armure.id_améliorations & "/").Contains("/" & amélioration.id & "/") Then
                     If amélioration.utilisable_avec.Equals("toutes") Then
                         Choix.liste_choix.Add("texte;" & amélioration.nom & ";" & amélioration.id)
                     Else
@@ -247,7 +247,7 @@ Partial Public Class outils_equipement_v3
             If StrConv(ComboBox_type_armure.SelectedItem, VbStrConv.Lowercase).Equals("armure énergétique") Then
 
                 For Each sys_aux In W40KCG.liste_systèmes_auxiliaires_armure_blackcrusade
-                    If Not nouvelle_armure.id_systèmes_aux.contains(sys_aux.id) Then
+                    If Not ("/" & nouvelle_armure.id_systèmes_aux & "/").Contains("/" & sys_aux.id & "/") Then
                         ' Equals compares case-sensitively even under Option Compare Text.
                         If sys_aux.condition.Equals("légions") Then
                             ' A "légions" system is offered only when the armour name contains
