@@ -13,6 +13,9 @@ Public Class parametrages
             Case "extensions"
                 GroupBox_options.Visible = False
                 Me.Text = "Extensions et contributions " & jeu_long
+                If Not File.Exists("Data/prefs.xml") Then
+                    Me.extensions_valid.Enabled = False
+                End If
                 Dim decalagetop, decalageleft As Integer
                 decalagetop = 1
                 decalageleft = 0
@@ -46,7 +49,10 @@ Public Class parametrages
                         End If
                         Dim strfichier As String = "Data/images/" + ext.id + ".png"
                         If File.Exists(strfichier) Then
-                            extensioncbx.Image = Image.FromFile(strfichier)
+                            Using imgfichier As Image = Image.FromFile(strfichier)
+                                extensioncbx.Image = New Bitmap(imgfichier)
+                            End Using
+                            AddHandler extensioncbx.Disposed, Sub(s As Object, ev As EventArgs) DirectCast(s, CheckBox).Image.Dispose()
                             extensioncbx.ImageAlign = ContentAlignment.MiddleLeft
                             extensioncbx.TextImageRelation = TextImageRelation.ImageBeforeText
                         End If
@@ -57,7 +63,7 @@ Public Class parametrages
                         decalagetop += 1
                         If decalagetop > 8 Then
                             decalagetop = 1
-                            decalageleft = 250
+                            decalageleft += 250
                             topfirst = 5
                         End If
                     End If
