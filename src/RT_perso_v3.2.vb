@@ -39,31 +39,31 @@ Partial Public Class RT_perso_v3
                 'BONUS AUTOMATIQUES issus des caracs non multipliées
                 Dim bonus_f_impossibles% = 0
                 If perso_rt.bonus_f_non_mult.Equals(0) = False Then
-                    bonus_f_impossibles = perso_rt.bonus_f_non_mult / 10
+                    bonus_f_impossibles = Math.Floor(perso_rt.bonus_f_non_mult / 10)
                 End If
                 Dim bonus_e_impossibles% = 0
                 If perso_rt.bonus_e_non_mult.Equals(0) = False Then
-                    bonus_e_impossibles = perso_rt.bonus_e_non_mult / 10
+                    bonus_e_impossibles = Math.Floor(perso_rt.bonus_e_non_mult / 10)
                 End If
                 Dim bonus_ag_impossibles% = 0
                 If perso_rt.bonus_ag_non_mult.Equals(0) = False Then
-                    bonus_ag_impossibles = perso_rt.bonus_ag_non_mult / 10
+                    bonus_ag_impossibles = Math.Floor(perso_rt.bonus_ag_non_mult / 10)
                 End If
                 Dim bonus_int_impossibles% = 0
                 If perso_rt.bonus_int_non_mult.Equals(0) = False Then
-                    bonus_int_impossibles = perso_rt.bonus_int_non_mult / 10
+                    bonus_int_impossibles = Math.Floor(perso_rt.bonus_int_non_mult / 10)
                 End If
                 Dim bonus_per_impossibles% = 0
                 If perso_rt.bonus_per_non_mult.Equals(0) = False Then
-                    bonus_per_impossibles = perso_rt.bonus_per_non_mult / 10
+                    bonus_per_impossibles = Math.Floor(perso_rt.bonus_per_non_mult / 10)
                 End If
                 Dim bonus_fm_impossibles% = 0
                 If perso_rt.bonus_fm_non_mult.Equals(0) = False Then
-                    bonus_fm_impossibles = perso_rt.bonus_fm_non_mult / 10
+                    bonus_fm_impossibles = Math.Floor(perso_rt.bonus_fm_non_mult / 10)
                 End If
                 Dim bonus_soc_impossibles% = 0
                 If perso_rt.bonus_soc_non_mult.Equals(0) = False Then
-                    bonus_soc_impossibles = perso_rt.bonus_soc_non_mult / 10
+                    bonus_soc_impossibles = Math.Floor(perso_rt.bonus_soc_non_mult / 10)
                 End If
 
 
