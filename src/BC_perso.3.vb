@@ -805,9 +805,9 @@ Partial Public Class BC_perso
                         ' ajout du talent
                         Dim nom_complet As String = talent.nom
                         ' récupération du nom du talent (avec x 2/3/4/5 si rang multiple)
-                        If talent.rang > 1 And talent.multiple.Equals("true") Then
+                        If talent.rang > 1 And talent.multiple.Equals(True) Then
                             ' The rank suffix " x N" is added only when rank is above 1 and
-                            ' multiple equals the string "true".
+                            ' the talent is multiple.
                             nom_complet += " x " & talent.rang
                         End If
                         Me.ListBox_talents.Items.Add(StrConv(nom_complet, VbStrConv.ProperCase))
