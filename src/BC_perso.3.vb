@@ -46,38 +46,37 @@ Partial Public Class BC_perso
                 ' bonus de certaines caracs (multiples de dizaines, les autres ne comptent pas)
                 Dim var_bonus_f As Integer = 0
                 If Not perso_bc.bonus_f_non_mult.Equals(0) Then
-                    ' Dividing with / yields a Double. Storing it in an Integer rounds half to
-                    ' even, so 15 gives 2 and 25 also gives 2, not a truncated tens digit. A value
-                    ' of 0 would give 0 anyway; the test only skips the division.
-                    var_bonus_f = perso_bc.bonus_f_non_mult / 10
+                    ' Only the tens digit counts, so 15 gives 1 and 25 gives 2. A value of 0
+                    ' would give 0 anyway; the test only skips the division.
+                    var_bonus_f = Math.Floor(perso_bc.bonus_f_non_mult / 10)
                 End If
                 Dim var_bonus_e As Integer = 0
                 If Not perso_bc.bonus_e_non_mult.Equals(0) Then
-                    var_bonus_e = perso_bc.bonus_e_non_mult / 10
+                    var_bonus_e = Math.Floor(perso_bc.bonus_e_non_mult / 10)
                 End If
                 Dim var_bonus_ag As Integer = 0
                 If Not perso_bc.bonus_ag_non_mult.Equals(0) Then
-                    var_bonus_ag = perso_bc.bonus_ag_non_mult / 10
+                    var_bonus_ag = Math.Floor(perso_bc.bonus_ag_non_mult / 10)
                 End If
                 Dim var_bonus_int As Integer = 0
                 If Not perso_bc.bonus_int_non_mult.Equals(0) Then
-                    var_bonus_int = perso_bc.bonus_int_non_mult / 10
+                    var_bonus_int = Math.Floor(perso_bc.bonus_int_non_mult / 10)
                 End If
                 Dim var_bonus_per As Integer = 0
                 If Not perso_bc.bonus_per_non_mult.Equals(0) Then
-                    var_bonus_per = perso_bc.bonus_per_non_mult / 10
+                    var_bonus_per = Math.Floor(perso_bc.bonus_per_non_mult / 10)
                 End If
                 Dim var_bonus_fm As Integer = 0
                 If Not perso_bc.bonus_fm_non_mult.Equals(0) Then
-                    var_bonus_fm = perso_bc.bonus_fm_non_mult / 10
+                    var_bonus_fm = Math.Floor(perso_bc.bonus_fm_non_mult / 10)
                 End If
                 Dim var_bonus_soc As Integer = 0
                 If Not perso_bc.bonus_soc_non_mult.Equals(0) Then
-                    var_bonus_soc = perso_bc.bonus_soc_non_mult / 10
+                    var_bonus_soc = Math.Floor(perso_bc.bonus_soc_non_mult / 10)
                 End If
                 Dim var_bonus_infamie As Integer = 0
                 If Not perso_bc.bonus_infamie_non_mult.Equals(0) Then
-                    var_bonus_infamie = perso_bc.bonus_infamie_non_mult / 10
+                    var_bonus_infamie = Math.Floor(perso_bc.bonus_infamie_non_mult / 10)
                 End If
 
                 ' The non-multiplied part is taken out before the tens digit is multiplied and is
