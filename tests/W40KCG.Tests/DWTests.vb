@@ -160,6 +160,26 @@ Public Class DWTests
         Fermer()
     End Sub
 
+    ''' <summary>
+    ''' Undoing a bonus trait without effect takes back that trait only, not the effect of the
+    ''' trait granted before it.
+    ''' </summary>
+    <Fact>
+    Public Sub Annuler_un_trait_sans_effet_garde_l_effet_du_trait_précédent()
+        Dim f = Nouveau()
+        f.texte_f.Text = "12"
+        f.ComboBox_trait_bonus.SelectedItem = "Force Surnaturelle"
+        Cliquer(f.Bouton_valider_trait_bonus)
+        Assert.Equal("8", f.label_bonus_f.Text)
+        f.ComboBox_trait_bonus.SelectedItem = "Sens Aiguisés"
+        Cliquer(f.Bouton_valider_trait_bonus)
+        Assert.Contains("Sens Aiguisés", f.ListBox_traits.Items.Cast(Of String))
+        f.ToolStripButton_annuler.PerformClick()
+        Assert.DoesNotContain("Sens Aiguisés", f.ListBox_traits.Items.Cast(Of String))
+        Assert.Equal("8", f.label_bonus_f.Text)
+        Fermer()
+    End Sub
+
     <Fact>
     Public Sub La_spécialité_donne_les_blessures()
         Dim f = Nouveau()

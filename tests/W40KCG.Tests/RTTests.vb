@@ -128,6 +128,49 @@ Public Class RTTests
         Fermer()
     End Sub
 
+    ''' <summary>Types the text in the Choix box and validates it.</summary>
+    Private Shared Function Saisir(texte As String) As Action(Of Form)
+        Return Sub(c As Form)
+                   DirectCast(c, Choix).TextBox_texte_choix.Text = texte
+                   DirectCast(c, Choix).bouton_valide_choix.PerformClick()
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub Le_poste_d_équipage_choisi_n_apparaît_qu_une_fois()
+        Dim f = Ouvrir()
+        Origines_et_carrière(f)
+        f.TabControl1.SelectedTab = f.onglet_xp_promo
+        f.ComboBox_poste_equipage.SelectedItem = "Capitaine"
+        f.bouton_valider_poste_equipage.PerformClick()
+        Avec(Sub() f.bouton_ajout_xp.PerformClick(), Saisir("100"))
+        Assert.Equal({"Capitaine"}, f.ComboBox_poste_equipage.Items.Cast(Of String))
+        Fermer()
+    End Sub
+
+    ''' <summary>
+    ''' Paying 100 XP a point, 270 XP left removes at most 2 insanity points.
+    ''' </summary>
+    <Fact>
+    Public Sub Diminuer_la_folie_en_payant_ne_dépasse_pas_l_xp_disponible()
+        Dim f = Ouvrir()
+        f.TabControl1.SelectedTab = f.onglet_mutation_folie
+        Avec(Sub() f.Bouton_ajout_folie.PerformClick(), Saisir("5"))
+        Assert.Equal("5", f.Label_score_folie.Text)
+        f.TabControl1.SelectedTab = f.onglet_xp_promo
+        Avec(Sub() f.bouton_ajout_xp.PerformClick(), Saisir(CStr(270 - CInt(f.Label_xp_total.Text) + CInt(f.Label_xp_actuel.Text))))
+        f.TabControl1.SelectedTab = f.onglet_mutation_folie
+        Dim invite As String = ""
+        Avec(Sub() f.Bouton_diminuer_folie.PerformClick(), Bouton("Oui", "Yes"), Sub(c As Form)
+                                                                                   invite = DirectCast(c, Choix).texte_choix
+                                                                                   Saisir("2")(c)
+                                                                               End Sub)
+        Assert.Contains("(maximum 2)", invite)
+        Assert.Equal("3", f.Label_score_folie.Text)
+        Assert.True(CInt(f.Label_xp_actuel.Text) <= CInt(f.Label_xp_total.Text))
+        Fermer()
+    End Sub
+
     <Fact>
     Public Sub Sauvegarder_fermer_ouvrir_et_imprimer_rendent_le_même_perso()
         Dim fichier As String = "Data/persos/testeur rt.rt"
