@@ -78,6 +78,12 @@ Public Class BCTests
         bouton.PerformClick()
     End Sub
 
+    ''' <summary>Makes the cell current and clicks it, as the user does in the grid.</summary>
+    Private Shared Sub Cliquer_cellule(grille As DataGridView, ligne As Integer, colonne As String)
+        grille.CurrentCell = grille.Rows(ligne).Cells(colonne)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grille, {New DataGridViewCellEventArgs(grille.CurrentCell.ColumnIndex, ligne)})
+    End Sub
+
     Private Shared Sub Double_clic(liste As ListBox, début As String)
         liste.SelectedItem = liste.Items.Cast(Of Object).First(Function(i) i.texte.StartsWith(début, StringComparison.OrdinalIgnoreCase))
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(liste, {EventArgs.Empty})
@@ -235,6 +241,57 @@ Public Class BCTests
         Assert.Equal({25, 30, 60, 1}, {laquais.total_cc, laquais.total_ct, laquais.total_f, laquais.total_e})
         Fermer(rouvert)
         File.Delete("Data/persos/test bc.bc")
+    End Sub
+
+    <Fact>
+    Public Sub Ôter_un_attribut_garde_celui_dont_le_nom_le_contient()
+        Dim bc = Perso_créé()
+        Assert.Equal("fiable", bc.perso_bc.armes.Single.attributs)
+        Répondre("attribut : peu fiable")
+        Cliquer_cellule(bc.DataGridView_armes, 0, "ajout_attribut_arme")
+        Répondre("attribut : fiable")
+        Cliquer_cellule(bc.DataGridView_armes, 0, "suppr_attribut_arme")
+        Assert.Equal("peu fiable", bc.perso_bc.armes.Single.attributs)
+        Fermer(bc)
+    End Sub
+
+    <Fact>
+    Public Sub Annuler_un_talent_bonus_sans_effet_ne_défait_que_ce_talent()
+        Dim bc = Perso_créé()
+        Dim xp As Integer = bc.perso_bc.xp_actuel
+        bc.ComboBox_talent_bonus.SelectedItem = "Frappe Brutale"
+        Cliquer(bc.Bouton_valider_talent_bonus)
+        Assert.Equal(1, bc.perso_bc.talents.First(Function(t) t.nom = "frappe brutale").rang)
+        bc.ToolStripButton_annuler.PerformClick()
+        Assert.Equal(0, bc.perso_bc.talents.First(Function(t) t.nom = "frappe brutale").rang)
+        Assert.Equal(1, bc.perso_bc.talents.First(Function(t) t.nom = "laquais du chaos (inférieur)").rang)
+        Assert.Equal(xp, bc.perso_bc.xp_actuel)
+        Fermer(bc)
+    End Sub
+
+    <Fact>
+    Public Sub Un_talent_multiple_possédé_est_proposé_en_bonus_et_montre_son_rang()
+        Dim bc = Perso_créé()
+        Dim nom As String = StrConv("laquais du chaos (inférieur)", VbStrConv.ProperCase)
+        Assert.Contains(nom, bc.ComboBox_talent_bonus.Items.Cast(Of String))
+        bc.ComboBox_talent_bonus.SelectedItem = nom
+        Cliquer(bc.Bouton_valider_talent_bonus)
+        Assert.Contains(StrConv("laquais du chaos (inférieur) x 2", VbStrConv.ProperCase), bc.ListBox_talents.Items.Cast(Of String))
+        Fermer(bc)
+    End Sub
+
+    <Fact>
+    Public Sub Une_pièce_d_armure_ajoutée_compte_sur_les_deux_bras()
+        Dim bc = Perso_créé()
+        Répondre("manteau de cuir")
+        Cliquer(bc.bouton_ajouter_armure)
+        bc.perso_bc.armures(1).pa_bras = "+1"
+        Cliquer_cellule(bc.DataGridView_armures, 0, "armure_portée")
+        Cliquer_cellule(bc.DataGridView_armures, 1, "armure_portée")
+        Assert.Equal({True, True}, bc.perso_bc.armures.Select(Function(a) a.armure_portée))
+        Assert.Equal("3", bc.Label_pa_bras_droit.Text)
+        Assert.Equal("3", bc.Label_pa_bras_gauche.Text)
+        Fermer(bc)
     End Sub
 
 End Class
