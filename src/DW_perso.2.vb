@@ -1019,9 +1019,7 @@ Partial Public Class DW_perso
                 DataGridView_armures.Sort(DataGridView_armures.Columns("marque_de_fabrique_armure"), System.ComponentModel.ListSortDirection.Descending)
                 Label_pa_tête.Text = (pa_tête + pa_tête_cumul + perso_dw.armure_naturelle_tête).ToString + pa_tête_txt
                 Label_pa_bras_droit.Text = (pa_bras + pa_bras_cumul_bras + perso_dw.armure_naturelle_bras).ToString + pa_bras_txt
-                ' The left arm gets the highest arm value and natural armour, but none of the "+"
-                ' values. The right arm and both legs do get them.
-                Label_pa_bras_gauche.Text = (pa_bras + perso_dw.armure_naturelle_bras).ToString + pa_bras_txt
+                Label_pa_bras_gauche.Text = (pa_bras + pa_bras_cumul_bras + perso_dw.armure_naturelle_bras).ToString + pa_bras_txt
                 Label_pa_corps.Text = (pa_corps + pa_corps_cumul + perso_dw.armure_naturelle_corps).ToString + pa_corps_txt
                 Label_pa_jambe_droite.Text = (pa_hanches + pa_hanches_cumul + perso_dw.armure_naturelle_jambes).ToString + pa_hanches_txt
                 Label_pa_jambe_gauche.Text = (pa_hanches + pa_hanches_cumul + perso_dw.armure_naturelle_jambes).ToString + pa_hanches_txt
