@@ -124,7 +124,7 @@ Partial Public Class outils_chapitre
         Choix.liste_choix.Clear()
 
         For Each param In W40KCG.liste_accessoires_de_chapitre_deathwatch
-            If Not (nouveau_chapitre.accessoires_chapitre.Contains(param.id)) Then
+            If Not (("/" & nouveau_chapitre.accessoires_chapitre & "/").Contains("/" & param.id & "/")) Then
                 Choix.liste_choix.Add("texte" & ";" & param.nom & ";" & param.id)
             End If
         Next
