@@ -85,4 +85,24 @@ Public Class DemonTests
         outil.Close()
     End Sub
 
+    <Fact>
+    Public Sub Annuler_après_aucune_faiblesse_revient_une_étape_à_la_fois()
+        Dim outil = Nouveau_démon("démon mineur")
+        outil.TabControl1.SelectedIndex = 1
+        outil.bouton_valide_manifestations.PerformClick()
+        outil.bouton_valide_dons.PerformClick()
+        ChapitreTests.Répondre("aucune")
+        outil.bouton_faiblesse.PerformClick()
+        Assert.True(outil.GroupBox_armes.Enabled)
+        ' weakness, gifts, then manifestations: each undo goes back one step
+        outil.bouton_annuler_étape.PerformClick()
+        Assert.True(outil.GroupBox_faiblesse.Enabled)
+        outil.bouton_annuler_étape.PerformClick()
+        Assert.True(outil.GroupBox_dons_dieux.Enabled)
+        outil.bouton_annuler_étape.PerformClick()
+        Assert.True(outil.GroupBox_manifestations.Enabled)
+        Assert.NotEqual("0", outil.Label_allégeance_cc.Text)
+        outil.Close()
+    End Sub
+
 End Class
