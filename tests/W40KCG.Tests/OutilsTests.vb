@@ -64,6 +64,21 @@ Public Class OutilsTests
     End Sub
 
     <Fact>
+    Public Sub Archétypes_un_choix_dont_la_première_option_est_annulée_ne_garde_que_la_seconde()
+        Choisir_jeu("DH")
+        Principal().ArchétypesToolStripMenuItem.PerformClick()
+        Dim outil = Global.W40KCG.My.MyProject.Forms.outils_cartes_et_arch
+        Try
+            outil.bouton_nouveau.PerformClick()
+            Avec(Sub() outil.ou_trait.PerformClick(), Choisir("2"), Bouton("Annuler"), Choisir("robuste"))
+            Assert.Contains("Robuste", Contrôles(outil).OfType(Of TextBox).Select(Function(t) t.Text))
+        Finally
+            outil.bouton_cancel.PerformClick()
+            outil.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Groupes_de_PJs_colorie_les_choix_des_persos_cochés()
         Choisir_jeu("RT")
         Dim fichiers As String() = {"Data/persos/test groupe a.perso", "Data/persos/test groupe b.perso"}
