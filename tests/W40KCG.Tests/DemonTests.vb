@@ -105,4 +105,32 @@ Public Class DemonTests
         outil.Close()
     End Sub
 
+    <Fact>
+    Public Sub Un_démon_dont_une_arme_n_existe_plus_s_affiche_sans_elle()
+        Dim outil = Nouveau_démon("démon mineur")
+        Try
+            outil.TextBox_nom.Text = "test croc"
+            outil.TextBox_nom.Focus()
+            outil.TextBox_description.Focus()
+            Avec_messages(Sub() outil.bouton_sauver_démon.PerformClick())
+            outil.Close()
+            ' a weapon whose entry was since removed from the lists
+            Dim doc As New Xml.XmlDocument
+            doc.Load(fichier)
+            Dim armes = doc.CreateElement("armes"), arme = doc.CreateElement("arme")
+            arme.SetAttribute("valeur", "01-arme retirée")
+            armes.AppendChild(arme)
+            doc.DocumentElement.AppendChild(armes)
+            doc.Save(fichier)
+
+            outil = Ouvrir_outil()
+            outil.ComboBox_choix_démon.SelectedItem = outil.ComboBox_choix_démon.Items.Cast(Of liste_associative_clef_valeur).Single(Function(x) x.texte = "Test Croc")
+            Assert.Equal("Test croc", outil.TextBox_nom.Text)
+            Assert.Empty(Textes(outil.ListBox_armes))
+        Finally
+            outil.Close()
+            If File.Exists(fichier) Then File.Delete(fichier)
+        End Try
+    End Sub
+
 End Class
