@@ -237,7 +237,7 @@ Partial Public Class outil_création_démon
         Choix.liste_choix.Clear()
         For Each arme_id In nouveau_démon.armes
             Dim test As armes_darkheresy = Récupère_élément_par_param(W40KCG.liste_armes_darkheresy, arme_id, "id")
-            Choix.liste_choix.Add("texte;" & test.nom & ";" & test.id)
+            If Not test Is Nothing Then Choix.liste_choix.Add("texte;" & test.nom & ";" & test.id)
         Next
         Choix.texte_choix = "Choisir l'arme à supprimer"
         Choix.effet_choisi = "annuler"
