@@ -1006,12 +1006,13 @@ Partial Public Class DH_perso_v3
                 ListBox_competences.Items.Clear() 'on efface la liste d'affichage
                 ListBox_competences_2.Items.Clear() 'on efface la liste d'affichage
                 ' Children from index 2 onward are the labels and checkboxes added on the previous
-                ' pass. They are removed counting down so the indices still to visit do not shift.
+                ' pass. They are disposed, which also removes them, counting down so the indices
+                ' still to visit do not shift.
                 For i_ctrl As Integer = GroupBox_competences.Controls.Count - 1 To 2 Step -1
-                    GroupBox_competences.Controls.RemoveAt(i_ctrl)
+                    GroupBox_competences.Controls(i_ctrl).Dispose()
                 Next
                 For i_ctrl As Integer = GroupBox_competences_2.Controls.Count - 1 To 2 Step -1
-                    GroupBox_competences_2.Controls.RemoveAt(i_ctrl)
+                    GroupBox_competences_2.Controls(i_ctrl).Dispose()
                 Next
 
                 Dim k As Integer = 0 'k = compteur de compétences affichées
