@@ -106,6 +106,7 @@ Partial Class DH_perso_v3
         Dim flux_pdf As New IO.FileStream("Data/persos/" & nom_perso & "_temp.pdf", IO.FileMode.Create, IO.FileAccess.Write)
         Dim rédacteur_pdf As iTextSharp.text.pdf.PdfStamper = New iTextSharp.text.pdf.PdfStamper(lecteur_pdf, flux_pdf)
         Dim champs = rédacteur_pdf.AcroFields
+        Try
 
         'Remplissage des champs simples
         champs.SetField("nom", StrConv(perso_dh.nom, VbStrConv.ProperCase))
@@ -869,6 +870,11 @@ Partial Class DH_perso_v3
         rédacteur_pdf.FormFlattening = True
         rédacteur_pdf.Close()
         flux_pdf.Close()
+        Catch
+            flux_pdf.Close()
+            lecteur_pdf.Close()
+            Throw
+        End Try
 
         ' Définir si une nouvelle page pour les pouvoirs est nécessaire ou non
         Dim besoin_page_suppl = False
