@@ -212,4 +212,25 @@ Public Class DHTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Un_talent_bonus_sans_effet_annulé_ne_retire_rien_d_autre()
+        Try
+            Dim fiche = Nouvelle_fiche()
+            Monde_et_carrière(fiche)
+            Dim personnage = Perso(fiche)
+            Dim état = Function() String.Join("/", personnage.competences.Select(Function(c) c.nom & c.rang)) & "|" & String.Join("/", personnage.talents.Select(Function(t) t.nom & t.rang)) & "|" & personnage.argent
+            Dim avant As String = état()
+            Dim nom As String = fiche.ComboBox_talent_bonus.Items.Cast(Of String).First(Function(t) personnage.talents.First(Function(p) p.nom = t.ToLower).effet = "-")
+            fiche.ComboBox_talent_bonus.SelectedItem = nom
+            Déclenche(fiche.Bouton_valider_talent_bonus)
+            Assert.Equal(1, personnage.talents.First(Function(t) t.nom = nom.ToLower).rang)
+
+            fiche.ToolStripButton_annuler.PerformClick()
+            Assert.Equal(avant, état())
+            Fermer()
+        Finally
+            Nettoyer()
+        End Try
+    End Sub
+
 End Class
