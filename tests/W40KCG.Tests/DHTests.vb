@@ -233,4 +233,25 @@ Public Class DHTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Un_perso_choisi_hors_de_Data_persos_se_convertit()
+        Dim dossier As String = Path.Combine(Path.GetTempPath(), "essai dh conversion")
+        Dim ancien As String = Path.Combine(dossier, "essai dh.perso")
+        Try
+            Directory.CreateDirectory(dossier)
+            File.WriteAllText(ancien, "jeu=DH" & vbCrLf & "nom=essai dh" & vbCrLf)
+            Dim fiche = Nouvelle_fiche()
+            Avec(Sub() fiche.ToolStripButton_convertir_perso.PerformClick(),
+                 Sub(f)
+                     Tous(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = ancien
+                     Tous(f).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                 End Sub)
+            Assert.Equal("essai dh", Perso(fiche).nom)
+            Fermer()
+        Finally
+            Directory.Delete(dossier, True)
+            Nettoyer()
+        End Try
+    End Sub
+
 End Class
