@@ -1053,6 +1053,8 @@ Partial Class DH_perso_v3
             Dim importedPage As iTextSharp.text.pdf.PdfImportedPage = pdf_complet.GetImportedPage(lecteur_pdf, page)
             pdf_complet.AddPage(importedPage)
         Next
+        pdf_complet.FreeReader(lecteur_pdf)
+        lecteur_pdf.Close()
 
         ' Compilation des feuilles pour les pouvoirs
         If besoin_page_suppl.Equals(True) Then
@@ -1063,6 +1065,8 @@ Partial Class DH_perso_v3
                 ' Only the power page is taken from each power file.
                 Dim importedPage As iTextSharp.text.pdf.PdfImportedPage = pdf_complet.GetImportedPage(lecteur_pdf, num_page_powers)
                 pdf_complet.AddPage(importedPage)
+                pdf_complet.FreeReader(lecteur_pdf)
+                lecteur_pdf.Close()
             Next
         End If
 
@@ -1072,6 +1076,8 @@ Partial Class DH_perso_v3
             finalDoc.NewPage()
             Dim importedPage As iTextSharp.text.pdf.PdfImportedPage = pdf_complet.GetImportedPage(lecteur_pdf, 1)
             pdf_complet.AddPage(importedPage)
+            pdf_complet.FreeReader(lecteur_pdf)
+            lecteur_pdf.Close()
 
         Next
 

@@ -241,6 +241,8 @@ Partial Public Class outil_création_démon
         ' Only page 1 of the filled sheet is copied into the final file.
         Dim page As PdfImportedPage = writer.GetImportedPage(Old_Reader, 1)
         writer.AddPage(page)
+        writer.FreeReader(Old_Reader)
+        Old_Reader.Close()
         doc_resultat.Close()
         flux.Close()
         File.Delete("Data/persos/" & nom_perso & "_temp.pdf")
