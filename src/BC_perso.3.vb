@@ -670,11 +670,11 @@ Partial Public Class BC_perso
                 ' list boxes being the first two controls of each group box.
                 For index As Integer = Me.GroupBox_competences.Controls.Count - 1 To 2 Step -1
                     ' supprime tous les controles de com sauf les deux listbox numéro 1
-                    Me.GroupBox_competences.Controls.RemoveAt(index)
+                    Me.GroupBox_competences.Controls(index).Dispose()
                 Next
                 For index As Integer = Me.GroupBox_competences_2.Controls.Count - 1 To 2 Step -1
                     ' supprime tous les controles de com sauf les deux listbox numéro 02
-                    Me.GroupBox_competences_2.Controls.RemoveAt(index)
+                    Me.GroupBox_competences_2.Controls(index).Dispose()
                 Next
 
                 Dim compteurcompets As Integer = 0

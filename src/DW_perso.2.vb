@@ -620,10 +620,10 @@ Partial Public Class DW_perso
                 ' by a previous refresh. Removal runs from the end, so the remaining indices stay
                 ' valid.
                 For index_c As Integer = GroupBox_competences.Controls.Count - 1 To 2 Step -1
-                    GroupBox_competences.Controls.RemoveAt(index_c)
+                    GroupBox_competences.Controls(index_c).Dispose()
                 Next
                 For index_c As Integer = GroupBox_competences_2.Controls.Count - 1 To 2 Step -1
-                    GroupBox_competences_2.Controls.RemoveAt(index_c)
+                    GroupBox_competences_2.Controls(index_c).Dispose()
                 Next
                 Dim i_c As Integer = 0
                 Dim ligne_i_c As Integer = 1

@@ -1253,10 +1253,10 @@ Partial Public Class RT_perso_v3
                 For i = GroupBox_competences.Controls.Count - 1 To 2 Step -1
                     ' Removal goes from the last control down, so indices stay valid. The first
                     ' two controls of each group are kept.
-                    GroupBox_competences.Controls.RemoveAt(i)
+                    GroupBox_competences.Controls(i).Dispose()
                 Next
                 For i = GroupBox_competences_2.Controls.Count - 1 To 2 Step -1
-                    GroupBox_competences_2.Controls.RemoveAt(i)
+                    GroupBox_competences_2.Controls(i).Dispose()
                 Next
                 'gestion des données
                 Dim nb_compe_ajout% = 0
@@ -1826,7 +1826,7 @@ Partial Public Class RT_perso_v3
                     For i = GroupBox_pouvoirs_navigator.Controls.Count - 1 To 6 Step -1
                         ' The first six controls are fixed ones. Everything after them is removed
                         ' before the rows are rebuilt.
-                        GroupBox_pouvoirs_navigator.Controls.RemoveAt(i)
+                        GroupBox_pouvoirs_navigator.Controls(i).Dispose()
                     Next
 
                     Dim v = 0
