@@ -2143,7 +2143,7 @@ Partial Class outils_equipement_v3
         Me.TextBox_description_armure.Location = New System.Drawing.Point(80, 456)
         Me.TextBox_description_armure.Multiline = True
         Me.TextBox_description_armure.Name = "TextBox_description_armure"
-        Me.TextBox_description_armure.ScrollBars = System.Windows.Forms.ScrollBars.Horizontal
+        Me.TextBox_description_armure.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox_description_armure.Size = New System.Drawing.Size(804, 59)
         Me.TextBox_description_armure.TabIndex = 11
         '
