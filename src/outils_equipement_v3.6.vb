@@ -74,9 +74,9 @@ Partial Public Class outils_equipement_v3
                     End If
                     nouvelle_armure.réquisition = TextBox_requisition_armure.Text
 
-                    ' Conditions are joined with "/". The first pass clears the old value; an
-                    ' empty list skips the loop, so the armour keeps its previous condition
-                    ' string.
+                    ' Conditions are joined with "/". The old value is cleared first, so an
+                    ' empty list stores "-", the value of an armour without conditions.
+                    nouvelle_armure.condition = "-"
                     For i = 0 To (ListBox_condition_armure.Items.Count - 1)
                         If i.Equals(0) Then nouvelle_armure.condition = ""
                         If i > 0 Then nouvelle_armure.condition &= "/"
