@@ -236,7 +236,6 @@ Partial Public Class outils_equipement_v3
             'Si le test indique que l'Objet n'est PAS en mode edition, sauvegarder comme nouvel Objet
             If mode_edit_armure.Equals(False) Then
                 aemplacement.AppendChild(objElemt)
-                liste_des_armures.Add(nouvelle_armure)
             Else
             'Si le test indique que l'Objet est en mode edition, sauvegarder par dessus l'ancien noeud
                 Dim old_arm As XmlNode
@@ -251,6 +250,7 @@ Partial Public Class outils_equipement_v3
             End If
 
             xmlDoc.Save("Data/" & params.jeu & "/50 - perso.xml")
+            If mode_edit_armure.Equals(False) Then liste_des_armures.Add(nouvelle_armure)
             MsgBox("armure sauvegardée avec succès")
 
             ' Reloads the lists from the data files, then clears the form through the cancel
