@@ -20,4 +20,19 @@ Public Class ChargementTests
         Assert.Equal(traits, Principal().liste_traits_roguetrader.Count)
     End Sub
 
+    <Fact>
+    Public Sub Un_commentaire_entre_deux_entrées_ne_coupe_pas_le_chargement()
+        Principal()
+        Dim fichier As String = "Data/RT/02 - dans la tempête.xml"
+        Dim avant As Byte() = File.ReadAllBytes(fichier)
+        File.WriteAllText(fichier, Replace(File.ReadAllText(fichier), "    <arme id=""02-arme02""", "    <!-- armes de corps à corps -->" & vbLf & "    <arme id=""02-arme02"""))
+        Try
+            Assert.Empty(Avec_messages(Sub() Choisir_jeu("RT")))
+            Assert.Contains(Principal().liste_armes_roguetrader, Function(a) a.id = "02-arme02")
+        Finally
+            File.WriteAllBytes(fichier, avant)
+            Choisir_jeu("RT")
+        End Try
+    End Sub
+
 End Class

@@ -146,6 +146,58 @@ Public Class EquipementTests
     End Sub
 
     <Fact>
+    Public Sub Armes_DW_une_arme_dont_on_ote_toutes_les_conditions_est_enregistrée_sans_condition()
+        Const fichier As String = "Data/DW/50 - perso.xml"
+        Sur_fichier_restauré("DW", fichier,
+            Sub()
+                Dim outil = Ouvrir_v3(Principal().ArmesToolStripMenuItem1)
+                outil.bouton_nouveau_arme.PerformClick()
+                outil.TextBox_nom_arme.Text = "bolter d'essai"
+                outil.ComboBox_genre_arme.SelectedItem = "Distance"
+                outil.ComboBox_type_arme.SelectedItem = "Armes À Bolts"
+                outil.ComboBox_groupe_arme.SelectedItem = "Base"
+                outil.TextBox_nb_des_degats_arme.Text = "1"
+                Répondre("talent : tir de précision")
+                outil.bouton_ajout_condition_arme.PerformClick()
+                outil.bouton_sauver_arme.PerformClick()
+
+                outil.ComboBox_choix_arme.SelectedIndex = outil.ComboBox_choix_arme.FindStringExact("Bolter D'essai")
+                outil.bouton_edit_arme.PerformClick()
+                Répondre("Talent : Tir De Précision")
+                outil.bouton_ote_condition_arme.PerformClick()
+                Assert.Empty(outil.ListBox_condition_arme.Items)
+                outil.bouton_sauver_arme.PerformClick()
+                Assert.Equal("-", Lire(fichier, "//armes/arme[@nom=""bolter d'essai""]/@condition"))
+                outil.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Armures_DH_une_armure_dont_on_ote_tous_les_effets_est_enregistrée_sans_effet()
+        Const fichier As String = "Data/DH/50 - perso.xml"
+        Sur_fichier_restauré("DH", fichier,
+            Sub()
+                Dim outil = Ouvrir_v3(Principal().ArmuresToolStripMenuItem1)
+                outil.bouton_nouveau_armure.PerformClick()
+                outil.TextBox_nom_armure.Text = "cuirasse d'essai"
+                outil.ComboBox_type_armure.SelectedItem = "Armure Carapace"
+                Répondre("note", "10")
+                outil.bouton_ajout_effet_armure.PerformClick()
+                outil.bouton_sauver_armure.PerformClick()
+                Assert.Equal("note;10", Lire(fichier, "//armures/armure[@nom=""cuirasse d'essai""]/@effet"))
+
+                outil.ComboBox_choix_armure.SelectedIndex = outil.ComboBox_choix_armure.FindStringExact("Cuirasse D'essai")
+                outil.bouton_edit_armure.PerformClick()
+                Répondre("Note")
+                outil.bouton_ote_effet_armure.PerformClick()
+                Assert.Empty(outil.ListBox_effet_armure.Items)
+                outil.bouton_sauver_armure.PerformClick()
+                Assert.Equal("-", Lire(fichier, "//armures/armure[@nom=""cuirasse d'essai""]/@effet"))
+                outil.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Armures_DH_une_nouvelle_armure_puis_ses_points_modifiés()
         Const fichier As String = "Data/DH/50 - perso.xml"
         Sur_fichier_restauré("DH", fichier,

@@ -104,6 +104,33 @@ Public Class ParametragesTests
     End Sub
 
     <Fact>
+    Public Sub Une_conversion_en_erreur_ne_bloque_pas_la_suivante()
+        Choisir_jeu("RT")
+        Dim cassé As String = "Data/persos/test cassé.perso"
+        Dim ancien As String = "Data/persos/test conversion.perso"
+        Dim converti As String = "Data/persos/test conversion.rt"
+        ' a line without its value ends the first conversion with an error
+        File.WriteAllLines(cassé, {"jeu=RT", "nom=test cassé", "age"})
+        File.WriteAllLines(ancien, {"jeu=RT", "nom=test conversion", "age=30", "jet_cc=12", "carriere=libre-marchand", "xp=500=4500"})
+        Try
+            Dim fenêtre As New Global.W40KCG.outil_conversion_persos
+            fenêtre.Show()
+            Dim boutons = fenêtre.groupbox_liste_persos.Controls.OfType(Of RadioButton)
+            boutons.Single(Function(r) r.Text = "Test Cassé").Checked = True
+            Assert.ThrowsAny(Of Exception)(Sub() Avec_messages(Sub() fenêtre.bouton_convertir.PerformClick()))
+            boutons.Single(Function(r) r.Text = "Test Conversion").Checked = True
+            Dim messages = Avec_messages(Sub() fenêtre.bouton_convertir.PerformClick())
+            Assert.Contains(messages, Function(m) m.Contains("Conversion terminée"))
+            Assert.True(File.Exists(converti))
+            fenêtre.Close()
+        Finally
+            File.Delete(cassé)
+            File.Delete(ancien)
+            File.Delete(converti)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Le_convertisseur_de_données_liste_les_types_et_convertit_les_attributs()
         Choisir_jeu("RT")
         Dim livre As String = "Data/RT/test.book"
