@@ -96,6 +96,26 @@ Public Class ListesTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Outside DH the lists without PDF export keep their button: a click says so and leaves no
+    ''' file open, so a second click says it again.
+    ''' </summary>
+    <Fact>
+    Public Sub Une_liste_sans_pdf_le_dit_à_chaque_clic()
+        Choisir_jeu("DW")
+        Dim liste As Global.W40KCG.listes_v3 = Nothing
+        Avec_messages(Sub() liste = Ouvrir(Principal().HistoriquesToolStripMenuItem))
+        Try
+            For i = 1 To 2
+                Assert.Equal({"Pas de génération de PDF pour le moment"}, Avec_messages(Sub() liste.bouton_générer_pdf.PerformClick()))
+            Next
+        Finally
+            liste.Close()
+            File.Delete("Data/persos/liste_des_historiques_temp.pdf")
+            File.Delete("Data/persos/liste_des_historiques_tableau.pdf")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Autres_n_ouvre_pas_de_liste()
         Dim fenêtre = Principal()
