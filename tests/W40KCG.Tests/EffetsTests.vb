@@ -197,4 +197,38 @@ Public Class EffetsTests
         Assert.Empty(perso.marques_de_fabrique)
     End Sub
 
+    ''' <summary>Types the text into the Choix dialog's box and validates it.</summary>
+    Private Function Taper(texte As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim c As Choix = CType(f, Choix)
+                   c.TextBox_texte_choix.Text = texte
+                   c.bouton_valide_choix.PerformClick()
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub Un_nombre_trop_grand_pour_un_entier_est_redemandé()
+        Principal()
+        Dim nombre As Integer = 0
+        Avec(Sub() nombre = Choisir_un_nombre(), Taper("99999999999"), Taper("5"))
+        Assert.Equal(5, nombre)
+    End Sub
+
+    <Fact>
+    Public Sub Les_systèmes_auxiliaires_d_une_armure_énergétique_supportent_l_annulation()
+        Choisir_jeu("BC")
+        Dim perso As New personnage_blackcrusade With {.armures = New List(Of armures_blackcrusade)}
+        Dim proposés As New List(Of Integer)
+        Dim premier As Action(Of Form) = Sub(f)
+                                             Dim c As Choix = CType(f, Choix)
+                                             proposés.Add(c.ListBox_choix.Items.Count)
+                                             c.ListBox_choix.SelectedIndex = 0
+                                             c.bouton_valide_choix.PerformClick()
+                                         End Sub
+        Avec(Sub() Ajout_armure_v3(perso, "armure énergétique des légions"), Bouton("Annuler"), premier, premier)
+
+        Assert.Equal({4, 3}, proposés)
+        Assert.Equal("01-système_auxiliaire01/01-système_auxiliaire02", perso.armures.Single().id_systèmes_aux)
+    End Sub
+
 End Class
