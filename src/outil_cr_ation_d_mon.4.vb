@@ -431,9 +431,7 @@ Partial Public Class outil_création_démon
             ' Type names are compared in lower case, e.g. "List`1" becomes "list`1".
             Dim type_prop As String = LCase(x.PropertyType.Name) 'lstr or dictionary(of string,integer) ou rien
             Dim val As Object = x.GetValue(nouveau_démon, Nothing)
-            If params.affiche_debug.Equals(True) Then
-                If val Is Nothing Then Continue For
-            End If
+            If val Is Nothing Then Continue For
             Dim element_parent As System.Xml.XmlElement = xmlfile_save_démon.CreateElement(nom)
             Dim element_parent_on_ajoute_ou_pas As Boolean = True
             ' Scalars become a valeur attribute. An empty string leaves the whole element out.
