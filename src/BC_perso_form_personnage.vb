@@ -81,7 +81,7 @@ Partial Public Class BC_perso
         ' The value is reset to "textbox" before each dialog, so a dialog that returns nothing
         ' usable leaves a non-numeric value and asks again. Only non-negative numbers end the
         ' loop.
-        While Not IsNumeric(Choix.effet_choisi) Or Choix.effet_choisi.StartsWith("-")
+        While Not IsNumeric(Choix.effet_choisi) OrElse Choix.effet_choisi.StartsWith("-") OrElse Math.Round(CDbl(Choix.effet_choisi)) > Integer.MaxValue
             Choix.effet_choisi = "textbox"
             Choix.texte_choix = String.Format("Choisir un nombre de points de {0} à ajouter", sender.tag)
             Choix.ShowDialog()
@@ -105,14 +105,14 @@ Partial Public Class BC_perso
 
     Private Sub Bouton_supprimer_corruption_Click(sender As Object, e As EventArgs) Handles bouton_supprimer_corruption.Click
         Choix.effet_choisi = "textbox"
-        While Not IsNumeric(Choix.effet_choisi) Or Choix.effet_choisi.StartsWith("-")
+        While Not IsNumeric(Choix.effet_choisi) OrElse Choix.effet_choisi.StartsWith("-") OrElse Math.Round(CDbl(Choix.effet_choisi)) > Integer.MaxValue
             Choix.effet_choisi = "textbox"
             Choix.texte_choix = String.Format("Choisir un nombre de points de corruption à supprimer (maximum {0})", perso_bc.points_corruption)
             Choix.ShowDialog()
             If IsNumeric(Choix.effet_choisi) Then
                 ' A number above the current corruption is replaced with the sentinel, so the loop
                 ' repeats. Removal can therefore never take points below zero.
-                If CInt(Choix.effet_choisi) > perso_bc.points_corruption Then
+                If Math.Round(CDbl(Choix.effet_choisi)) > perso_bc.points_corruption Then
                     Choix.effet_choisi = "textbox"
                 End If
             End If
@@ -417,7 +417,7 @@ Partial Public Class BC_perso
 
     Private Sub Bouton_infamie_Click(sender As Object, e As EventArgs) Handles bouton_ajout_infamie.Click, bouton_suppr_infamie.Click
         Choix.effet_choisi = "textbox"
-        While Not IsNumeric(Choix.effet_choisi) Or Choix.effet_choisi.StartsWith("-")
+        While Not IsNumeric(Choix.effet_choisi) OrElse Choix.effet_choisi.StartsWith("-") OrElse Math.Round(CDbl(Choix.effet_choisi)) > Integer.MaxValue
             Choix.effet_choisi = "textbox"
             Choix.texte_choix = If(sender Is bouton_ajout_infamie, "Choisir un nombre de points d'infamie à ajouter", "Choisir un nombre de points d'infamie à supprimer")
             Choix.ShowDialog()

@@ -43,6 +43,8 @@ Partial Public Class outils_equipement_v3
                 Choix.ShowDialog()
                 If IsNumeric(Choix.effet_choisi) = False Then
                     Choix.effet_choisi = "textbox"
+                ElseIf Math.Round(CDbl(Choix.effet_choisi)) > Integer.MaxValue Or Math.Round(CDbl(Choix.effet_choisi)) < Integer.MinValue Then
+                    Choix.effet_choisi = "textbox"
                 Else
                     If CInt(Choix.effet_choisi) < 0 Then Choix.effet_choisi = "textbox"
                     If CInt(Choix.effet_choisi) > 100 Then Choix.effet_choisi = "textbox"
@@ -91,6 +93,8 @@ Partial Public Class outils_equipement_v3
                 Choix.texte_choix = "Déterminez la force de liaison du démon, qui est le nombre de degrés de réussite au test concluant le rituel (voir Black Crusade p.202)"
                 Choix.ShowDialog()
                 If IsNumeric(Choix.effet_choisi) = False Then
+                    Choix.effet_choisi = "textbox"
+                ElseIf Math.Round(CDbl(Choix.effet_choisi)) > Integer.MaxValue Or Math.Round(CDbl(Choix.effet_choisi)) < Integer.MinValue Then
                     Choix.effet_choisi = "textbox"
                 Else
                     If CInt(Choix.effet_choisi) < 0 Then Choix.effet_choisi = "textbox"
@@ -336,6 +340,8 @@ Partial Public Class outils_equipement_v3
                         Choix.texte_choix = "Déterminer le score d'infamie du démon"
                         Choix.ShowDialog()
                         If IsNumeric(Choix.effet_choisi) = False Then
+                            Choix.effet_choisi = "textbox"
+                        ElseIf Math.Round(CDbl(Choix.effet_choisi)) > Integer.MaxValue Or Math.Round(CDbl(Choix.effet_choisi)) < Integer.MinValue Then
                             Choix.effet_choisi = "textbox"
                         Else
                             If CInt(Choix.effet_choisi) < 0 Then Choix.effet_choisi = "textbox"

@@ -372,7 +372,7 @@ Partial Public Class RT_perso_v3
 
         ' The sentinel "textbox" is not numeric, so the dialog always opens at least once. Zero is
         ' accepted and negative input is refused.
-        While Not IsNumeric(Choix.effet_choisi) Or Choix.effet_choisi.StartsWith("-")
+        While Not IsNumeric(Choix.effet_choisi) OrElse Choix.effet_choisi.StartsWith("-") OrElse Math.Round(CDbl(Choix.effet_choisi)) > Integer.MaxValue
             'c'est bien beau de faire une servante qui afficher avec une valeur dans le label mais en cas d'erreur elle met plus ce qu'on spécifie avant de rafficher, donc faut doubler à chaque fois le texte. 
             Choix.effet_choisi = "textbox"
             Choix.texte_choix = String.Format("Choisir un nombre de points de {0} à ajouter", sender.tag)
@@ -427,8 +427,8 @@ Partial Public Class RT_perso_v3
         ' removes nothing.
         While Choix_limité_pas_solide.Equals(False)
             If IsNumeric(Choix.effet_choisi) Then
-                If Not CInt(Choix.effet_choisi) < 0 Then
-                    If Not CInt(Choix.effet_choisi) > Possibilité_max_suppression Then
+                If Not Math.Round(CDbl(Choix.effet_choisi)) < 0 Then
+                    If Not Math.Round(CDbl(Choix.effet_choisi)) > Possibilité_max_suppression Then
                         Choix_limité_pas_solide = True
                     End If
                 End If
@@ -456,12 +456,12 @@ Partial Public Class RT_perso_v3
         Choix.effet_choisi = "textbox"
         ' Loops until the value is numeric, not negative, and no more than the current corruption
         ' points. An over-large value is reset to the sentinel to force another prompt.
-        While Not IsNumeric(Choix.effet_choisi) Or Choix.effet_choisi.StartsWith("-")
+        While Not IsNumeric(Choix.effet_choisi) OrElse Choix.effet_choisi.StartsWith("-") OrElse Math.Round(CDbl(Choix.effet_choisi)) > Integer.MaxValue
             Choix.effet_choisi = "textbox"
             Choix.texte_choix = String.Format("Choisir un nombre de points de corruption à supprimer (maximum {0})", perso_rt.points_corruption)
             Choix.ShowDialog()
             If IsNumeric(Choix.effet_choisi) Then
-                If CInt(Choix.effet_choisi) > perso_rt.points_corruption Then
+                If Math.Round(CDbl(Choix.effet_choisi)) > perso_rt.points_corruption Then
                     Choix.effet_choisi = "textbox"
                 End If
             End If
@@ -479,7 +479,7 @@ Partial Public Class RT_perso_v3
         Choix.effet_choisi = "textbox"
         ' Negative amounts are accepted and lower xp_total. After a first non-numeric entry the
         ' prompt is prefixed with the error text.
-        While Not IsNumeric(Choix.effet_choisi)
+        While Not IsNumeric(Choix.effet_choisi) OrElse Math.Round(CDbl(Choix.effet_choisi)) > Integer.MaxValue OrElse Math.Round(CDbl(Choix.effet_choisi)) < Integer.MinValue
             Choix.texte_choix = "Choisir le montant d'XP à ajouter. Les chiffres négatifs retrancheront l'xp disponible."
             If Not Choix.effet_choisi.Equals("textbox") Then
                 Choix.texte_choix = "Entrée incorrecte !!! " & Choix.texte_choix

@@ -300,6 +300,8 @@ Partial Public Class outils_chapitre
                     Choix.ShowDialog()
                     If Not IsNumeric(Choix.effet_choisi) Then
                         Choix.effet_choisi = "textbox"
+                    ElseIf Math.Round(CDbl(Choix.effet_choisi)) > Integer.MaxValue Or Math.Round(CDbl(Choix.effet_choisi)) < Integer.MinValue Then
+                        Choix.effet_choisi = "textbox"
                     End If
                 End While
                 ' Adds "+" to a non-negative bonus typed without a sign: "5" becomes "+5" and "0"
@@ -346,6 +348,8 @@ Partial Public Class outils_chapitre
                     Choix.ShowDialog()
                     If Not IsNumeric(Choix.effet_choisi) Then
                         Choix.effet_choisi = "textbox"
+                    ElseIf Math.Round(CDbl(Choix.effet_choisi)) > Integer.MaxValue Or Math.Round(CDbl(Choix.effet_choisi)) < Integer.MinValue Then
+                        Choix.effet_choisi = "textbox"
                     End If
                 End While
                 If CInt(Choix.effet_choisi) >= 0 And Not Choix.effet_choisi.StartsWith("+") Then
@@ -378,7 +382,7 @@ Partial Public Class outils_chapitre
                         Choix.texte_choix = "choisir le niveau du " & choix_type(1)
                         Choix.ShowDialog()
                         If IsNumeric(Choix.effet_choisi) Then
-                            If CInt(Choix.effet_choisi) < 1 Then
+                            If Math.Round(CDbl(Choix.effet_choisi)) < 1 Or Math.Round(CDbl(Choix.effet_choisi)) > Integer.MaxValue Then
                                 Choix.effet_choisi = "textbox"
                             End If
                         Else
