@@ -254,4 +254,20 @@ Public Class DHTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Un_fichier_illisible_de_la_liste_laisse_ok_grisé()
+        Choisir_jeu("DH")
+        File.WriteAllText("Data/persos/essai dh illisible.dh", "<perso_dh>")
+        Try
+            Principal().OuvrirPersoToolStripMenuItem.PerformClick()
+            Dim liste = Application.OpenForms.OfType(Of liste_persos_v3).First()
+            liste.Listbox_objets.SelectedItem = liste.Listbox_objets.Items.Cast(Of liste_associative_clef_valeur).First(Function(i) i.id.EndsWith("essai dh illisible.dh"))
+            Assert.Equal("?", liste.Textbox_intitulé1.Text)
+            Assert.False(liste.Bouton_ok.Enabled)
+            liste.Bouton_annuler.PerformClick()
+        Finally
+            File.Delete("Data/persos/essai dh illisible.dh")
+        End Try
+    End Sub
+
 End Class
