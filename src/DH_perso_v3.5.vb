@@ -218,22 +218,21 @@ Partial Public Class DH_perso_v3
                 '_____________________________________________________________________________________________________________________ 'récupération des bonus de caracs NON multipliés (par le backup)
                 Recalcul_caracs(perso_dh)
 
-                ' VB's "/" yields a Double, and storing it in an Integer rounds half to even. For
-                ' example 15 gives 2, 25 gives 2 and 14 gives 1.
+                ' Only the tens digit counts, so 15 gives 1, 25 gives 2 and 14 gives 1.
                 Dim bf_non_mult As Integer = 0
-                If Not perso_dh.bonus_f_non_mult.Equals(0) Then bf_non_mult = perso_dh.bonus_f_non_mult / 10
+                If Not perso_dh.bonus_f_non_mult.Equals(0) Then bf_non_mult = Math.Floor(perso_dh.bonus_f_non_mult / 10)
                 Dim be_non_mult As Integer = 0
-                If Not perso_dh.bonus_e_non_mult.Equals(0) Then be_non_mult = perso_dh.bonus_e_non_mult / 10
+                If Not perso_dh.bonus_e_non_mult.Equals(0) Then be_non_mult = Math.Floor(perso_dh.bonus_e_non_mult / 10)
                 Dim bag_non_mult As Integer = 0
-                If Not perso_dh.bonus_ag_non_mult.Equals(0) Then bag_non_mult = perso_dh.bonus_ag_non_mult / 10
+                If Not perso_dh.bonus_ag_non_mult.Equals(0) Then bag_non_mult = Math.Floor(perso_dh.bonus_ag_non_mult / 10)
                 Dim bint_non_mult As Integer = 0
-                If Not perso_dh.bonus_int_non_mult.Equals(0) Then bint_non_mult = perso_dh.bonus_int_non_mult / 10
+                If Not perso_dh.bonus_int_non_mult.Equals(0) Then bint_non_mult = Math.Floor(perso_dh.bonus_int_non_mult / 10)
                 Dim bper_non_mult As Integer = 0
-                If Not perso_dh.bonus_per_non_mult.Equals(0) Then bper_non_mult = perso_dh.bonus_per_non_mult / 10
+                If Not perso_dh.bonus_per_non_mult.Equals(0) Then bper_non_mult = Math.Floor(perso_dh.bonus_per_non_mult / 10)
                 Dim bfm_non_mult As Integer = 0
-                If Not perso_dh.bonus_fm_non_mult.Equals(0) Then bfm_non_mult = perso_dh.bonus_fm_non_mult / 10
+                If Not perso_dh.bonus_fm_non_mult.Equals(0) Then bfm_non_mult = Math.Floor(perso_dh.bonus_fm_non_mult / 10)
                 Dim bsoc_non_mult As Integer = 0
-                If Not perso_dh.bonus_soc_non_mult.Equals(0) Then bsoc_non_mult = perso_dh.bonus_soc_non_mult / 10 'la variable peut exister mais être vide
+                If Not perso_dh.bonus_soc_non_mult.Equals(0) Then bsoc_non_mult = Math.Floor(perso_dh.bonus_soc_non_mult / 10) 'la variable peut exister mais être vide
 
                 ' Only the part of the characteristic above its non-multiplied bonus is
                 ' multiplied; that bonus is added back as its own tens. Example: total 47,
