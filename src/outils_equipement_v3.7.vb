@@ -159,9 +159,8 @@ Partial Public Class outils_equipement_v3
             If Not Choix.effet_choisi.Equals("annuler") Then
                 Dim tableau As String() = Split(Choix.effet_choisi, ";")
                 ' Items.Remove matches by equality and silently does nothing when no item matches,
-                ' so this ProperCase form must equal exactly the text majuscule produced when the
-                ' effect was added.
-                ListBox_effet_armure.Items.Remove(StrConv(tableau(1), VbStrConv.ProperCase))
+                ' so the text is rebuilt with majuscule, as when the effect was added.
+                ListBox_effet_armure.Items.Remove(majuscule(tableau(1), False))
 
                 If ListBox_effet_armure.Items.Count.Equals(0) Then
                     bouton_ote_effet_armure.Enabled = False
