@@ -97,7 +97,7 @@ Partial Public Class BC_perso
 
             ' copie compétence
             For Each elem As base_competences_blackcrusade In W40KCG.liste_compétences_blackcrusade
-                Dim comp_truc2 As New competences_personnage_blackcrusade
+                Dim copie_compétence As New competences_personnage_blackcrusade
 
                 ' The properties come from the source's runtime type, so every one of them needs a
                 ' setter, and the target must accept them; otherwise SetValue throws. The copy is
@@ -109,10 +109,10 @@ Partial Public Class BC_perso
                     ' get the value from property
                     Dim value As Object = propertyInfo.GetValue(elem, Nothing)
                     ' set the value to property
-                    propertyInfo.SetValue(comp_truc2, value, Nothing)
+                    propertyInfo.SetValue(copie_compétence, value, Nothing)
                 Next
 
-                liste_compétences_base.Add(comp_truc2)
+                liste_compétences_base.Add(copie_compétence)
             Next
 
             perso_bc.competences = liste_compétences_base
@@ -120,7 +120,7 @@ Partial Public Class BC_perso
             ' copy talent
 
             For Each elem As base_talents_blackcrusade In W40KCG.liste_talents_blackcrusade
-                Dim talent_truc2 As New talents_personnage_blackcrusade
+                Dim copie_talent As New talents_personnage_blackcrusade
 
                 Dim ObjType As Type = elem.GetType()
                 Dim list As System.Reflection.PropertyInfo() = ObjType.GetProperties()
@@ -128,10 +128,10 @@ Partial Public Class BC_perso
                     ' get the value from property
                     Dim value As Object = propertyInfo.GetValue(elem, Nothing)
                     ' set the value to property
-                    propertyInfo.SetValue(talent_truc2, value, Nothing)
+                    propertyInfo.SetValue(copie_talent, value, Nothing)
                 Next
 
-                liste_talents_base.Add(talent_truc2)
+                liste_talents_base.Add(copie_talent)
             Next
 
             perso_bc.talents = liste_talents_base
@@ -140,7 +140,7 @@ Partial Public Class BC_perso
             ' copy trait
 
             For Each elem As base_traits In W40KCG.liste_traits_blackcrusade
-                Dim sous_truc2 As New traits_personnage
+                Dim copie_trait As New traits_personnage
 
                 Dim ObjType As Type = elem.GetType()
                 Dim list As System.Reflection.PropertyInfo() = ObjType.GetProperties()
@@ -148,10 +148,10 @@ Partial Public Class BC_perso
                     ' get the value from property
                     Dim value As Object = propertyInfo.GetValue(elem, Nothing)
                     ' set the value to property
-                    propertyInfo.SetValue(sous_truc2, value, Nothing)
+                    propertyInfo.SetValue(copie_trait, value, Nothing)
                 Next
 
-                liste_traits_base.Add(sous_truc2)
+                liste_traits_base.Add(copie_trait)
             Next
 
             perso_bc.traits = liste_traits_base
@@ -190,7 +190,7 @@ Partial Public Class BC_perso
             Dim liste_amel_base As New List(Of améliorations_blackcrusade)
 
             For Each elem As améliorations_blackcrusade In W40KCG.liste_améliorations_blackcrusade
-                Dim amel_truc2 As New améliorations_blackcrusade
+                Dim copie_amélioration As New améliorations_blackcrusade
 
                 Dim ObjType As Type = elem.GetType()
                 Dim list As System.Reflection.PropertyInfo() = ObjType.GetProperties()
@@ -198,10 +198,10 @@ Partial Public Class BC_perso
                     ' get the value from property
                     Dim value As Object = propertyInfo.GetValue(elem, Nothing)
                     ' set the value to property
-                    propertyInfo.SetValue(amel_truc2, value, Nothing)
+                    propertyInfo.SetValue(copie_amélioration, value, Nothing)
                 Next
 
-                liste_amel_base.Add(amel_truc2)
+                liste_amel_base.Add(copie_amélioration)
 
             Next
 
