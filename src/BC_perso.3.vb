@@ -265,16 +265,16 @@ Partial Public Class BC_perso
                 Next
 
                 'Affichage de l'orgueil
-                Dim valeurd As ArrayList
+                Dim valeurs_disponibles As ArrayList
                 If perso_bc.id_orgueil.Equals("-") Then
-                    valeurd = New ArrayList
+                    valeurs_disponibles = New ArrayList
                     Me.ComboBox_orgueil.DataSource = Nothing
                     For Each personnalisations As base_avec_effet In W40KCG.liste_orgueils_blackcrusade
-                        valeurd.Add(New liste_associative_clef_valeur(StrConv(personnalisations.nom, VbStrConv.ProperCase), personnalisations.id))
+                        valeurs_disponibles.Add(New liste_associative_clef_valeur(StrConv(personnalisations.nom, VbStrConv.ProperCase), personnalisations.id))
                     Next
-                    Me.ComboBox_orgueil.DataSource = valeurd
+                    Me.ComboBox_orgueil.DataSource = valeurs_disponibles
                     Me.ComboBox_orgueil.DisplayMember = "texte"
-                    If valeurd.Count > 0 Then
+                    If valeurs_disponibles.Count > 0 Then
                         ' ValueMember is set only when the list has items. An empty ArrayList
                         ' exposes no "id" property to bind, and setting ValueMember would throw.
                         Me.ComboBox_orgueil.ValueMember = "id"
@@ -302,14 +302,14 @@ Partial Public Class BC_perso
 
                 'Affichage de la disgrâce
                 If perso_bc.id_disgrâce.Equals("-") Then
-                    valeurd = New ArrayList
+                    valeurs_disponibles = New ArrayList
                     Me.ComboBox_disgrâce.DataSource = Nothing
                     For Each personnalisations As base_avec_effet In W40KCG.liste_disgrâces_blackcrusade
-                        valeurd.Add(New liste_associative_clef_valeur(StrConv(personnalisations.nom, VbStrConv.ProperCase), personnalisations.id))
+                        valeurs_disponibles.Add(New liste_associative_clef_valeur(StrConv(personnalisations.nom, VbStrConv.ProperCase), personnalisations.id))
                     Next
-                    Me.ComboBox_disgrâce.DataSource = valeurd
+                    Me.ComboBox_disgrâce.DataSource = valeurs_disponibles
                     Me.ComboBox_disgrâce.DisplayMember = "texte"
-                    If valeurd.Count > 0 Then
+                    If valeurs_disponibles.Count > 0 Then
                         Me.ComboBox_disgrâce.ValueMember = "id"
                     End If
                     Me.ComboBox_disgrâce.SelectedItem = Nothing
@@ -330,14 +330,14 @@ Partial Public Class BC_perso
 
                 'Affichage de la motivation
                 If perso_bc.id_motivation.Equals("-") Then
-                    valeurd = New ArrayList
+                    valeurs_disponibles = New ArrayList
                     Me.ComboBox_motivation.DataSource = Nothing
                     For Each personnalisations As base_avec_effet In W40KCG.liste_motivations_blackcrusade
-                        valeurd.Add(New liste_associative_clef_valeur(StrConv(personnalisations.nom, VbStrConv.ProperCase), personnalisations.id))
+                        valeurs_disponibles.Add(New liste_associative_clef_valeur(StrConv(personnalisations.nom, VbStrConv.ProperCase), personnalisations.id))
                     Next
-                    Me.ComboBox_motivation.DataSource = valeurd
+                    Me.ComboBox_motivation.DataSource = valeurs_disponibles
                     Me.ComboBox_motivation.DisplayMember = "texte"
-                    If valeurd.Count > 0 Then
+                    If valeurs_disponibles.Count > 0 Then
                         Me.ComboBox_motivation.ValueMember = "id"
                     End If
                     Me.ComboBox_motivation.SelectedItem = Nothing
@@ -435,7 +435,7 @@ Partial Public Class BC_perso
                 ' their DataSource was cleared just above.
                 If Not perso_bc.id_archetype.Equals("-") Then
                     ' valeurs
-                    Dim valeursd As New ArrayList
+                    Dim valeurs_caracs As New ArrayList
                     Dim valeurs_satur_khorne As New ArrayList
                     Dim valeurs_satur_nurgle As New ArrayList
                     Dim valeurs_satur_slaanesh As New ArrayList
@@ -474,7 +474,7 @@ Partial Public Class BC_perso
                         ' stay empty. In "type" mode the five god lists stay empty. Empty lists
                         ' have their group boxes hidden below.
                         If amelioration.type.Equals("amélioration de caractéristique") Then
-                            valeurs = valeursd
+                            valeurs = valeurs_caracs
                         Else
                             If type_tri_améliorations.Equals("allégeance") Then
                                 Select Case amelioration.alignement
@@ -582,9 +582,9 @@ Partial Public Class BC_perso
 
                     ' remplissage des listbox d'améliorations disponibles
                     ' listbox d'améliorations de caracs
-                    Me.ListBox_améliorations_caracs.DataSource = valeursd
+                    Me.ListBox_améliorations_caracs.DataSource = valeurs_caracs
                     Me.ListBox_améliorations_caracs.DisplayMember = "texte"
-                    If valeursd.Count > 0 Then
+                    If valeurs_caracs.Count > 0 Then
                         Me.ListBox_améliorations_caracs.ValueMember = "id"
                     End If
                     Me.ListBox_améliorations_caracs.SelectedItem = Nothing
@@ -679,8 +679,8 @@ Partial Public Class BC_perso
 
                 Dim compteurcompets As Integer = 0
                 Dim offset_ligne As Integer = 1
-                Dim carotte As GroupBox = Me.GroupBox_competences
-                Dim lembas As ListBox = Me.ListBox_competences
+                Dim groupbox_compétences_en_cours As GroupBox = Me.GroupBox_competences
+                Dim listbox_compétences_en_cours As ListBox = Me.ListBox_competences
 
                 ' sur combat
                 Me.ComboBox_competences_bonus.Items.Clear()
@@ -696,13 +696,13 @@ Partial Public Class BC_perso
                         ' rows past 108 keep going down the second box.
                         If compteurcompets.Equals(54) Then
                             ' basculement sur une nouvelle page
-                            carotte = Me.GroupBox_competences_2
-                            lembas = Me.ListBox_competences_2
+                            groupbox_compétences_en_cours = Me.GroupBox_competences_2
+                            listbox_compétences_en_cours = Me.ListBox_competences_2
                             offset_ligne = 1
                             Me.GroupBox_competences_2.Visible = True
                         End If
 
-                        lembas.Items.Add(StrConv(competence.nom, VbStrConv.ProperCase))
+                        listbox_compétences_en_cours.Items.Add(StrConv(competence.nom, VbStrConv.ProperCase))
 
                         ' ajout d'un label pour la carac associée
                         Dim caracteristique As New Label With {.BorderStyle = BorderStyle.FixedSingle, .Size = New Size(42, 14), .TextAlign = ContentAlignment.MiddleCenter, .Text = StrConv(Mid(competence.carac, 1, 3) + ".", VbStrConv.ProperCase), .Top = 30 + (offset_ligne * 13), .Left = 308}
@@ -711,7 +711,7 @@ Partial Public Class BC_perso
                         ' to 580 for the five gauge boxes, and 616 for the bonus. The
                         ' characteristic label is its first three letters plus a dot in proper
                         ' case, so "force" shows "For.".
-                        carotte.Controls.Add(caracteristique)
+                        groupbox_compétences_en_cours.Controls.Add(caracteristique)
 
                         ' ajout d'un label pour le bonus malus
                         caracteristique = New Label With {.BorderStyle = BorderStyle.FixedSingle, .Size = New Size(42, 14), .TextAlign = ContentAlignment.MiddleCenter}
@@ -722,7 +722,7 @@ Partial Public Class BC_perso
                         End If
                         caracteristique.Top = 30 + (offset_ligne * 13)
                         caracteristique.Left = 616
-                        carotte.Controls.Add(caracteristique)
+                        groupbox_compétences_en_cours.Controls.Add(caracteristique)
 
                         ' ajout d'un checkbox permettant de noter si c'est une compétence de base
                         offset_ligne += 1
@@ -739,7 +739,7 @@ Partial Public Class BC_perso
                         comp_de_base.Top = 30 + ((offset_ligne - 1) * 13)
                         comp_de_base.Left = 370
                         comp_de_base.AutoCheck = False
-                        carotte.Controls.Add(comp_de_base)
+                        groupbox_compétences_en_cours.Controls.Add(comp_de_base)
 
                         ' affichage de la jauge de maitrise
                         For niveau_competence As Integer = 0 To 4
@@ -761,7 +761,7 @@ Partial Public Class BC_perso
                             ' AutoCheck is off so the user's clicks cannot change a box that only
                             ' reflects stored state.
                             jauge.AutoCheck = False
-                            carotte.Controls.Add(jauge)
+                            groupbox_compétences_en_cours.Controls.Add(jauge)
                         Next
                         compteurcompets += 1
                     End If
@@ -787,12 +787,12 @@ Partial Public Class BC_perso
                 Me.ListBox_talents.Items.Clear()
 
                 ' on reset la sélection des checkboxes de groupbox_formation_des_armes
-                For Each br As Object In Me.GroupBox_formation_armes.Controls
-                    For Each oh As Object In br.controls
+                For Each groupbox_conteneur As Object In Me.GroupBox_formation_armes.Controls
+                    For Each controle As Object In groupbox_conteneur.controls
                         ' The exact type name is compared in lower case, so a control of a type
                         ' derived from CheckBox would not be reset.
-                        If StrConv(oh.gettype.name, VbStrConv.Lowercase).Equals("checkbox") Then
-                            oh.checked = False
+                        If StrConv(controle.gettype.name, VbStrConv.Lowercase).Equals("checkbox") Then
+                            controle.checked = False
                         End If
                     Next
                 Next
@@ -813,25 +813,25 @@ Partial Public Class BC_perso
 
                         ' cocher le ou les formations aux armes disponible(s)
                         If talent.nom.startswith("formation aux ") And Not talent.nom.equals("formation aux armes des légions") Then
-                            Dim not_found As Boolean = False
+                            Dim trouvé As Boolean = False
                             ' Weapon training boxes sit two levels down and are matched by a Tag
                             ' equal to the talent name. Exit For leaves only the inner loop, so
                             ' the other groups are still scanned and a second box with the same
                             ' Tag would also be checked. The message at 736 appears when no Tag
                             ' matched.
-                            For Each br As Object In Me.GroupBox_formation_armes.Controls
-                                For Each oh As Object In br.controls
+                            For Each groupbox_conteneur As Object In Me.GroupBox_formation_armes.Controls
+                                For Each controle As Object In groupbox_conteneur.controls
                                     ' récupération de la branche et du nom (dans le tag)
-                                    If Not oh.tag Is Nothing Then
-                                        If oh.tag.equals(talent.nom) Then
-                                            oh.checked = True
-                                            not_found = True
+                                    If Not controle.tag Is Nothing Then
+                                        If controle.tag.equals(talent.nom) Then
+                                            controle.checked = True
+                                            trouvé = True
                                             Exit For
                                         End If
                                     End If
                                 Next
                             Next
-                            If Not_Found = False Then
+                            If trouvé = False Then
                                 MsgBox("le checkbox associé à " + talent.nom + " n'a pas été trouvé !")
                             End If
                         End If
