@@ -399,14 +399,14 @@ Partial Public Class BC_perso
         ' This is read again after the rewrite above, so for a compound record it holds only the
         ' effect part, without the "||--||" suffix.
         Dim effet_a_ote As String = perso_bc.liste_des_actions_annulables.Values(perso_bc.liste_des_actions_annulables.Count - 1)
-        Dim action_possed As String = StrConv(perso_bc.liste_des_actions_annulables.Keys(perso_bc.liste_des_actions_annulables.Count - 1), VbStrConv.Lowercase)
+        Dim action_annulée As String = StrConv(perso_bc.liste_des_actions_annulables.Keys(perso_bc.liste_des_actions_annulables.Count - 1), VbStrConv.Lowercase)
         fonctions_v3.Ote_effet(effet_a_ote, perso_bc)
         ' This must come after both reads above, because once the entry is removed, Count - 1
         ' points at the previous action.
         perso_bc.liste_des_actions_annulables.Remove(perso_bc.liste_des_actions_annulables.Keys(perso_bc.liste_des_actions_annulables.Count - 1))
         ' The lowercased key must match one of these names to reset its stored id to "-". Any
         ' other action only loses its effect.
-        Select Case action_possed
+        Select Case action_annulée
             Case "choix de l'archétype"
                 ComboBox_archétype.Enabled = True
                 perso_bc.id_archetype = "-"

@@ -75,9 +75,9 @@ Partial Public Class BC_perso
                     End If
                 Case Is = ("suppr_defaut_arme")
                     If Not (arme.défaut.Equals("")) Then
-                        Dim liste_attributs() As String = Split(CStr(arme.défaut), "/")
-                        For i = 0 To liste_attributs.Count - 1
-                            Choix.liste_choix.Add("texte;" & liste_attributs(i))
+                        Dim liste_défauts() As String = Split(CStr(arme.défaut), "/")
+                        For i = 0 To liste_défauts.Count - 1
+                            Choix.liste_choix.Add("texte;" & liste_défauts(i))
                         Next
                         Choix.texte_choix = "Choisir le défaut à supprimer"
                     Else

@@ -591,13 +591,13 @@ Public Class Choix
         ' For choix_origine, everything up to the first ":" is dropped and the rest is kept, e.g.
         ' "choix_origine;x:y:z" returns "y:z". The StartsWith check is case-sensitive.
         If affichage.ToString.StartsWith("choix_origine") Then
-            Dim spliffé = Split(affichage, ":")
+            Dim parties = Split(affichage, ":")
             affichage = ""
-            For i As Integer = 1 To spliffé.Count - 1
+            For i As Integer = 1 To parties.Count - 1
                 If i > 1 Then
                     affichage = affichage & ":"
                 End If
-                affichage = affichage & spliffé(i)
+                affichage = affichage & parties(i)
             Next
         End If
 

@@ -777,8 +777,8 @@ Partial Public Class DW_perso
                         ' the "niveau psy" talent is held. The weapon section below adds this
                         ' value to force weapon penetration, so this block must stay before the
                         ' weapons block.
-                        Dim niveaupsy = fonctions_v3.Récupère_élément_par_param(perso_dw.talents, "niveau psy", "nom")
-                        If Not niveaupsy Is Nothing Then niveau_psy = niveaupsy.rang
+                        Dim talent_niveau_psy = fonctions_v3.Récupère_élément_par_param(perso_dw.talents, "niveau psy", "nom")
+                        If Not talent_niveau_psy Is Nothing Then niveau_psy = talent_niveau_psy.rang
                         GroupBox_pouvoirs.text = "Pouvoirs (niveau psy " + niveau_psy.ToString + ")"
 
                         For Each pouvoir As pouvoirs_deathwatch In perso_dw.pouvoirs

@@ -45,7 +45,7 @@ Partial Public Class DW_perso
             ' editing the sheet leaves the reference list untouched. A property value of a
             ' reference type is assigned as is and stays shared with the reference entry.
             For Each element In W40KCG.liste_compétences_deathwatch
-                Dim personnage_a_ajouter As New competences_personnage
+                Dim compétence_a_ajouter As New competences_personnage
                 Dim type_element As Type = element.GetType()
                 Dim properties As PropertyInfo() = type_element.GetProperties
                 ' Parcourir les propriétés
@@ -54,9 +54,9 @@ Partial Public Class DW_perso
                     ' SetValue throws if the target does not have this property or it cannot be
                     ' written. The Catch below then ends the whole block and assigns the lists
                     ' that were not reached.
-                    [property].SetValue(personnage_a_ajouter, propertyValue, Nothing)
+                    [property].SetValue(compétence_a_ajouter, propertyValue, Nothing)
                 Next
-                comp_perso_dw.Add(personnage_a_ajouter)
+                comp_perso_dw.Add(compétence_a_ajouter)
             Next
 
             perso_dw.competences = comp_perso_dw
@@ -67,30 +67,30 @@ Partial Public Class DW_perso
             ' This uses the same property copy as the skills, so talents picked on the sheet start
             ' from the reference values.
             For Each element In W40KCG.liste_talents_deathwatch
-                Dim personnage_a_ajouter As New Talents_personnage
+                Dim talent_a_ajouter As New Talents_personnage
                 Dim type_element As Type = element.GetType()
                 Dim properties As PropertyInfo() = type_element.GetProperties
                 ' Parcourir les propriétés
                 For Each [property] As PropertyInfo In properties
                     Dim propertyValue As Object = [property].GetValue(element, Nothing)
-                    [property].SetValue(personnage_a_ajouter, propertyValue, Nothing)
+                    [property].SetValue(talent_a_ajouter, propertyValue, Nothing)
                 Next
-                Talents_personnage_dw.Add(personnage_a_ajouter)
+                Talents_personnage_dw.Add(talent_a_ajouter)
             Next
             perso_dw.talents = Talents_personnage_dw
 
             ' Traits are copied the same way. A failure here leaves the gear lists below
             ' to be assigned by the Catch.
             For Each element In W40KCG.liste_traits_deathwatch
-                Dim personnage_a_ajouter As New traits_personnage
+                Dim trait_a_ajouter As New traits_personnage
                 Dim type_element As Type = element.GetType()
                 Dim properties As PropertyInfo() = type_element.GetProperties
                 ' Parcourir les propriétés
                 For Each [property] As PropertyInfo In properties
                     Dim propertyValue As Object = [property].GetValue(element, Nothing)
-                    [property].SetValue(personnage_a_ajouter, propertyValue, Nothing)
+                    [property].SetValue(trait_a_ajouter, propertyValue, Nothing)
                 Next
-                traits_perso_dw.Add(personnage_a_ajouter)
+                traits_perso_dw.Add(trait_a_ajouter)
             Next
             perso_dw.traits = traits_perso_dw
 
