@@ -48,27 +48,27 @@ Partial Public Class BC_perso
         If Not perso_bc.id_archetype.Equals("") Then
             ' If the id matches nothing, the field is left blank. The same applies to disgrace,
             ' motivation and pride.
-            Dim arch As base_avec_effet_et_condition = fonctions_v3.Récupère_élément_par_param(W40KCG.liste_archétypes_blackcrusade, perso_bc.id_archetype, "id")
-            If arch IsNot Nothing Then
-                fld.SetField("archetype", StrConv(arch.nom, VbStrConv.ProperCase))
+            Dim archétype As base_avec_effet_et_condition = fonctions_v3.Récupère_élément_par_param(W40KCG.liste_archétypes_blackcrusade, perso_bc.id_archetype, "id")
+            If archétype IsNot Nothing Then
+                fld.SetField("archetype", StrConv(archétype.nom, VbStrConv.ProperCase))
             End If
         End If
         If Not perso_bc.id_disgrâce.Equals("") Then
-            Dim dis As base_avec_effet = fonctions_v3.Récupère_élément_par_param(W40KCG.liste_disgrâces_blackcrusade, perso_bc.id_disgrâce, "id")
-            If dis IsNot Nothing Then
-                fld.SetField("disgrace", StrConv(dis.nom, VbStrConv.ProperCase))
+            Dim disgrâce As base_avec_effet = fonctions_v3.Récupère_élément_par_param(W40KCG.liste_disgrâces_blackcrusade, perso_bc.id_disgrâce, "id")
+            If disgrâce IsNot Nothing Then
+                fld.SetField("disgrace", StrConv(disgrâce.nom, VbStrConv.ProperCase))
             End If
         End If
         If Not perso_bc.id_motivation.Equals("") Then
-            Dim mot As base_avec_effet = fonctions_v3.Récupère_élément_par_param(W40KCG.liste_motivations_blackcrusade, perso_bc.id_motivation, "id")
-            If mot IsNot Nothing Then
-                fld.SetField("motivation", StrConv(mot.nom, VbStrConv.ProperCase))
+            Dim motivation As base_avec_effet = fonctions_v3.Récupère_élément_par_param(W40KCG.liste_motivations_blackcrusade, perso_bc.id_motivation, "id")
+            If motivation IsNot Nothing Then
+                fld.SetField("motivation", StrConv(motivation.nom, VbStrConv.ProperCase))
             End If
         End If
         If Not perso_bc.id_orgueil.Equals("") Then
-            Dim org As base_avec_effet = fonctions_v3.Récupère_élément_par_param(W40KCG.liste_orgueils_blackcrusade, perso_bc.id_orgueil, "id")
-            If org IsNot Nothing Then
-                fld.SetField("orgueil", StrConv(org.nom, VbStrConv.ProperCase))
+            Dim orgueil As base_avec_effet = fonctions_v3.Récupère_élément_par_param(W40KCG.liste_orgueils_blackcrusade, perso_bc.id_orgueil, "id")
+            If orgueil IsNot Nothing Then
+                fld.SetField("orgueil", StrConv(orgueil.nom, VbStrConv.ProperCase))
             End If
         End If
 
@@ -163,7 +163,7 @@ Partial Public Class BC_perso
                 valeur_représentative += 0.1
             End If
             If valeur_représentative > 0 Then
-                Dim plac As Boolean = False
+                Dim placé As Boolean = False
                 Dim élément As New Dictionary(Of competences_personnage_blackcrusade, Double)
                 élément.Add(comp, valeur_représentative)
 
@@ -173,14 +173,14 @@ Partial Public Class BC_perso
                 For i = 0 To compétences_correctement_triées.Count - 1
                     ' Each dictionary holds exactly one skill and its score, which is why
                     ' Values(0) and Keys(0) are enough.
-                    Dim comp_triée As Double = compétences_correctement_triées(i).Values(0)
-                    If valeur_représentative > comp_triée Then
+                    Dim valeur_triée As Double = compétences_correctement_triées(i).Values(0)
+                    If valeur_représentative > valeur_triée Then
                         compétences_correctement_triées.Insert(i, élément)
-                        plac = True
+                        placé = True
                         Exit For
                     End If
                 Next
-                If plac.Equals(False) Then
+                If placé.Equals(False) Then
                     compétences_correctement_triées.Add(élément)
                 End If
             End If
@@ -250,10 +250,10 @@ Partial Public Class BC_perso
                 End If
             Next
 
-            Dim bon As Integer = comp.bonus_malus
+            Dim bonus As Integer = comp.bonus_malus
             ' Being talented is shown as an extra +10 on top of the skill's own bonus or penalty.
             If comp.talentueux.Equals(True) Then
-                bon += 10
+                bonus += 10
             End If
 
             If Not nom_regroupement_comp_def_perso.Equals("") Then
@@ -264,31 +264,31 @@ Partial Public Class BC_perso
                     langue = Mid(langue, 1, langue.Length - 1)
                     fld.SetField(nom_regroupement_comp & "_texte", StrConv(langue, VbStrConv.ProperCase))
                 ElseIf nom_regroupement_comp_def_perso.StartsWith("connaissances_générales") Then
-                    Dim langue As String = Replace(comp.nom, "connaissances générales (", "")
-                    langue = Mid(langue, 1, langue.Length - 1)
-                    fld.SetField(nom_regroupement_comp & "_texte", StrConv(langue, VbStrConv.ProperCase))
+                    Dim spécialité As String = Replace(comp.nom, "connaissances générales (", "")
+                    spécialité = Mid(spécialité, 1, spécialité.Length - 1)
+                    fld.SetField(nom_regroupement_comp & "_texte", StrConv(spécialité, VbStrConv.ProperCase))
                 ElseIf nom_regroupement_comp_def_perso.StartsWith("connaissances_interdites") Then
-                    Dim langue As String = Replace(comp.nom, "connaissances interdites (", "")
-                    langue = Mid(langue, 1, langue.Length - 1)
-                    fld.SetField(nom_regroupement_comp & "_texte", StrConv(langue, VbStrConv.ProperCase))
+                    Dim spécialité As String = Replace(comp.nom, "connaissances interdites (", "")
+                    spécialité = Mid(spécialité, 1, spécialité.Length - 1)
+                    fld.SetField(nom_regroupement_comp & "_texte", StrConv(spécialité, VbStrConv.ProperCase))
                 ElseIf nom_regroupement_comp_def_perso.StartsWith("connaissances_scholastiques") Then
-                    Dim langue As String = Replace(comp.nom, "connaissances scholastiques (", "")
-                    langue = Mid(langue, 1, langue.Length - 1)
-                    fld.SetField(nom_regroupement_comp & "_texte", StrConv(langue, VbStrConv.ProperCase))
+                    Dim spécialité As String = Replace(comp.nom, "connaissances scholastiques (", "")
+                    spécialité = Mid(spécialité, 1, spécialité.Length - 1)
+                    fld.SetField(nom_regroupement_comp & "_texte", StrConv(spécialité, VbStrConv.ProperCase))
                 ElseIf nom_regroupement_comp_def_perso.StartsWith("métier") Then
-                    Dim langue As String = Replace(comp.nom, "métier (", "")
-                    langue = Mid(langue, 1, langue.Length - 1)
-                    fld.SetField(nom_regroupement_comp & "_texte", StrConv(langue, VbStrConv.ProperCase))
+                    Dim spécialité As String = Replace(comp.nom, "métier (", "")
+                    spécialité = Mid(spécialité, 1, spécialité.Length - 1)
+                    fld.SetField(nom_regroupement_comp & "_texte", StrConv(spécialité, VbStrConv.ProperCase))
                 End If
 
             End If
 
             ' A positive value gets an explicit plus sign and a negative value carries its own
             ' minus sign. For example, 10 gives "(+10)" and -5 gives "(-5)". Zero writes nothing.
-            If bon > 0 Then
-                fld.SetField(nom_regroupement_comp & "_bonus", "(+" & bon & ")")
-            ElseIf bon < 0 Then
-                fld.SetField(nom_regroupement_comp & "_bonus", "(" & bon & ")")
+            If bonus > 0 Then
+                fld.SetField(nom_regroupement_comp & "_bonus", "(+" & bonus & ")")
+            ElseIf bonus < 0 Then
+                fld.SetField(nom_regroupement_comp & "_bonus", "(" & bonus & ")")
             End If
         Next
 
@@ -389,8 +389,8 @@ Partial Public Class BC_perso
         fld.SetField("total_infamie", perso_bc.total_infamie)
         fld.SetField("corruption", perso_bc.points_corruption)
         ' Gestion du niveau psy
-        Dim t As Object = fonctions_v3.Récupère_élément_par_param(perso_bc.talents, "niveau psy", "nom")
-        fld.SetField("niveau_psy", t.rang)
+        Dim talent_niveau_psy As Object = fonctions_v3.Récupère_élément_par_param(perso_bc.talents, "niveau psy", "nom")
+        fld.SetField("niveau_psy", talent_niveau_psy.rang)
 
         ' Gestion des pouvoirs (dont disciplines)
         Dim indice_pouvoir As Integer = 1
