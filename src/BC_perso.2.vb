@@ -177,7 +177,6 @@ Partial Public Class BC_perso
 
 
         Catch ex As Exception
-            Dim truc As String = ""
         End Try
 
         ' copy améliorations

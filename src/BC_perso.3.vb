@@ -1388,8 +1388,7 @@ Partial Public Class BC_perso
 
                 ' Affichage des équipements
                 Me.ListBox_équipements.Items.Clear()
-                Dim mon_index = perso_bc.équipements.Count - 1
-                For counter As Integer = 0 To mon_index
+                For counter As Integer = 0 To perso_bc.équipements.Count - 1
                     Me.ListBox_équipements.Items.Add(majuscule(perso_bc.équipements(counter), False))
 
                     ' Equipment weight is looked up by name in liste_équipements_deathwatch. A

@@ -86,7 +86,6 @@ Partial Public Class BC_perso
             Choix.texte_choix = String.Format("Choisir un nombre de points de {0} à ajouter", sender.tag)
             Choix.ShowDialog()
         End While
-        Dim nb As Integer = Choix.effet_choisi
 
         ' The button's tag picks the kind of points.
         Select Case sender.tag
@@ -117,7 +116,6 @@ Partial Public Class BC_perso
                 End If
             End If
         End While
-        Dim nb As Integer = Choix.effet_choisi
         ' The removal is applied directly and adds no undo entry.
         Ajout_effet("car;corruption;-" & CInt(Choix.effet_choisi), perso_bc)
 

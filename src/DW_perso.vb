@@ -107,7 +107,6 @@ Partial Public Class DW_perso
 
         Catch ex As Exception
 
-            Dim s = ""
             System.Diagnostics.Debug.WriteLine(ex.ToString())
             perso_dw.competences = comp_perso_dw
             perso_dw.pouvoirs = pouv_perso_dw
