@@ -382,7 +382,7 @@ Partial Public Class BC_perso
                     Me.ComboBox_archétype.SelectedItem = Nothing
                     ' Until an archetype is chosen, every improvement list and the allegiance
                     ' check button are disabled. They are enabled only once the chosen archetype
-                    ' is found at 361.
+                    ' is found, in the Else branch below.
                     Me.ListBox_améliorations_caracs.Enabled = False
                     Me.ListBox_améliorations_khorne.Enabled = False
                     Me.ListBox_améliorations_nurgle.Enabled = False
@@ -768,7 +768,7 @@ Partial Public Class BC_perso
 
                     ' pour l'onglet combat :
                     If competence.rang < 4 Then
-                        ' Skills below rank 4 can still take a bonus rank. The bonus combo at 686
+                        ' Skills below rank 4 can still take a bonus rank. The other bonus combo
                         ' lists every skill, shown or not.
                         Me.ComboBox_competences_bonus.Items.Add(StrConv(competence.nom, VbStrConv.ProperCase))
                     End If
@@ -817,7 +817,7 @@ Partial Public Class BC_perso
                             ' Weapon training boxes sit two levels down and are matched by a Tag
                             ' equal to the talent name. Exit For leaves only the inner loop, so
                             ' the other groups are still scanned and a second box with the same
-                            ' Tag would also be checked. The message at 736 appears when no Tag
+                            ' Tag would also be checked. The message below appears when no Tag
                             ' matched.
                             For Each groupbox_conteneur As Object In Me.GroupBox_formation_armes.Controls
                                 For Each controle As Object In groupbox_conteneur.controls
@@ -956,8 +956,8 @@ Partial Public Class BC_perso
                         If perso_bc.effet_de_marque.Equals("-") Then
                             Dim effet = Analyse_effet("marque;01-marque01", perso_bc)
                             Ajout_effet(effet, perso_bc)
-                            ' The refresh calls itself right after granting the mark, and also at
-                            ' 842, 852, 857, 867, 872, 882 and 887. The nested call redraws
+                            ' The refresh calls itself right after granting the mark, and also after
+                            ' every other grant or removal below. The nested call redraws
                             ' everything with the new state. When it returns, this outer call
                             ' carries on and redoes every later step a second time. The cycle ends
                             ' only because the nested pass finds effet_de_marque changed. If
@@ -1116,7 +1116,7 @@ Partial Public Class BC_perso
                                 ' Half the tens digit of total_cc is a Double added to an Integer,
                                 ' so the sum is rounded half to even. With total_cc 50 the bonus
                                 ' is 2.5: damage 4 becomes 6, damage 5 becomes 8. The same happens
-                                ' for total_ct at 987.
+                                ' for total_ct below.
                                 degats += Math.Floor(perso_bc.total_cc / 10) / 2
                             End If
                         End If
