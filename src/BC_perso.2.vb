@@ -396,7 +396,7 @@ Partial Public Class BC_perso
                 ' The string built above puts no "/" between effet_arme and effet_car. So
                 ' effet_arme must either be empty (humain) or end with "/" (space marine du
                 ' chaos), or the first "car" entry is glued to the last weapon.
-                Dim effet_global_analyser As String = CStr(Analyse_effet(effet_global, perso_bc))
+                Dim effet_global_analyser As String = Analyse_effet(effet_global, perso_bc)
                 Ajout_effet(effet_global_analyser, perso_bc)
 
             Catch ex As Exception
