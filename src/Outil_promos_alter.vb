@@ -184,7 +184,6 @@ Public Class Outil_promos_alter
                     ok = False
                 End If
             Else
-                Dim titi As String = liste(i)
                 ' condition non gérée
             End If
 
