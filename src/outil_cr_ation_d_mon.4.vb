@@ -472,7 +472,6 @@ Partial Public Class outil_création_démon
                                             If Not LCase(type_sousvar.Name).Equals("string") Then
                                                 For Each uneSousVar As System.Reflection.PropertyInfo In type_sousvar.GetProperties
                                                     Dim nom_sousvar As String = LCase(uneSousVar.Name)
-                                                    Dim type_sousvar2 As String = LCase(uneSousVar.PropertyType.Name) 'lstr or dictionary(of string,integer) ou rien
                                                     Dim val_sousvar As Object = uneSousVar.GetValue(val_var(o1), Nothing)
                                                     Dim x5 = xmlfile_save_démon.CreateNode(XmlNodeType.Attribute, nom_sousvar, Nothing)
                                                     x5.Value = val_sousvar

@@ -128,10 +128,8 @@ Partial Public Class outils_cartes_et_arch
                 liste_arme_arch(i) = ""
                 For j As Integer = 0 To split_arme.Count - 1
                     Dim split_donnees() As String = Split(split_arme(j), " (", Compare:=CompareMethod.Text)
-                    Dim split_nom() As String = Split(split_donnees(0), " ", Compare:=CompareMethod.Text)
                     Dim liste_acc_nom_ind As String = ""
                     For k As Integer = 0 To W40KCG.liste_accessoires_armes_v3.Count - 1
-                        Dim t As String = W40KCG.liste_accessoires_armes_v3(k).nom
                         ' Contains here is ordinal, while Replace compares as text. An accessory
                         ' is therefore only detected with its exact case, and it is removed only
                         ' when preceded by a space.

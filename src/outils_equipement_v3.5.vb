@@ -245,7 +245,6 @@ Partial Public Class outils_equipement_v3
                 Dim attr_name As String = StrConv(p.Name, VbStrConv.Lowercase)
                 If attr_name.Equals("index") Or attr_name.Equals("provenance") Or attr_name.Equals("description_perso") Then Continue For 'Ignore les propriétés "index"
 
-                Dim attr_Type As String = StrConv(p.PropertyType.Name, VbStrConv.Lowercase) 'Type de la propriété
                 Dim attr_val = p.GetValue(list_genre(0), Nothing) 'Valeur de la propriété
                 Dim objet_attr = XmlDoc.CreateNode(XmlNodeType.Attribute, attr_name, Nothing) 'création du vide pour recevoir l'attribut
                 ' Every public property except the three skipped above becomes an attribute

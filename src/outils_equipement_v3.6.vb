@@ -143,10 +143,6 @@ Partial Public Class outils_equipement_v3
             ' file per game.
             xmlDoc.Load("Data/" & params.jeu & "/50 - perso.xml")
             Dim xmlNodeToAppendTo As XmlElement = Nothing
-            Dim xmlNodeToAppend As XmlElement
-            Dim xmlAttr As XmlAttribute
-            Dim xmlnode As XmlNode
-            Dim xmlAttrName As String
             Dim xmlElmName As String
             xmlNodeToAppendTo = Nothing
             ' Collecte la liste des balises contenant les attributs des objets
@@ -184,8 +180,6 @@ Partial Public Class outils_equipement_v3
                 nouvelle_armure.id = Nouvel_id("50-armure", aliste_des_objets, Nothing)
             End If
 
-            Dim nouvelle_armure_elem As XmlElement = xmlDoc.CreateElement("armure")
-
             ' Création de la nouvelle armure dans la liste des armures
             Dim aobjets = Nothing
             Select Case params.jeu
@@ -211,7 +205,6 @@ Partial Public Class outils_equipement_v3
                 ' These four properties are never written to the file.
                 If (xmlAttrName1.Equals("index")) Or (xmlAttrName1.Equals("provenance")) Or (xmlAttrName1.Equals("armure_portée")) Or (xmlAttrName1.Equals("description_perso")) Then
                 Else
-                    Dim xmlAttrType1 As String = StrConv(onepropertyinfo.PropertyType.Name, VbStrConv.Lowercase)
                     Dim xmlAttrValue1 As Object = onepropertyinfo.GetValue(aobjets(0), Nothing)
                     Dim objNewAttr1 As XmlNode = xmlDoc.CreateNode(XmlNodeType.Attribute, xmlAttrName1, Nothing)
                     ' The value is converted to a string by late binding, so any property type is
