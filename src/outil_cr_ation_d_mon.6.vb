@@ -236,8 +236,8 @@ Partial Public Class outil_création_démon
     Private Sub Bouton_supprimer_arme_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bouton_supprimer_arme.Click
         Choix.liste_choix.Clear()
         For Each arme_id In nouveau_démon.armes
-            Dim test As armes_darkheresy = Récupère_élément_par_param(W40KCG.liste_armes_darkheresy, arme_id, "id")
-            If Not test Is Nothing Then Choix.liste_choix.Add("texte;" & test.nom & ";" & test.id)
+            Dim arme As armes_darkheresy = Récupère_élément_par_param(W40KCG.liste_armes_darkheresy, arme_id, "id")
+            If Not arme Is Nothing Then Choix.liste_choix.Add("texte;" & arme.nom & ";" & arme.id)
         Next
         Choix.texte_choix = "Choisir l'arme à supprimer"
         Choix.effet_choisi = "annuler"
