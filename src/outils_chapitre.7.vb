@@ -107,16 +107,16 @@ Partial Public Class outils_chapitre
         ' The lookup uses the lowercased label, not the packN field, so liste_packs_amel must be
         ' keyed by lowercase labels such as "la force des armes". A missing key throws here.
         ' Nothing stops the same pack from being added twice, so each click appends a full set.
-        For Each chose As base_amélioration In liste_packs_amel(info(3))
-            Dim tmp As base_amélioration = chose.Clone
+        For Each modèle As base_amélioration In liste_packs_amel(info(3))
+            Dim amélioration As base_amélioration = modèle.Clone
             ' The chapter name is captured when the pack is added. A later rename does not reach
             ' these entries, which is why the guided mode names the chapter before adding the
             ' pack.
-            tmp.souscatégorie = nouveau_chapitre.nom
+            amélioration.souscatégorie = nouveau_chapitre.nom
             ' Each added entry gets a new id from the "50-chap" sequence, so two entries never
             ' share the id of the pack's template.
-            tmp.id = Nouvel_id("50-chap", W40KCG.liste_améliorations_deathwatch, Nothing)
-            liste_améliorations.Add(tmp)
+            amélioration.id = Nouvel_id("50-chap", W40KCG.liste_améliorations_deathwatch, Nothing)
+            liste_améliorations.Add(amélioration)
         Next
         réaffiche_détails_chapitre(nouveau_chapitre)
     End Sub
@@ -179,9 +179,9 @@ Partial Public Class outils_chapitre
         Dim info As String = ""
         ' Entries are joined with CRLF and no leading separator. An empty liste_infos shows an
         ' empty message box.
-        For Each chose As KeyValuePair(Of String, String) In liste_infos
+        For Each entrée As KeyValuePair(Of String, String) In liste_infos
             If Not info.Equals("") Then info &= vbCrLf
-            info &= chose.Key & " => " & chose.Value
+            info &= entrée.Key & " => " & entrée.Value
         Next
         MsgBox(info)
     End Sub
