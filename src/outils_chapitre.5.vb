@@ -202,10 +202,10 @@ Partial Public Class outils_chapitre
         Choix.texte_choix = "choisir un pouvoir"
         Choix.ShowDialog()
 
-        Dim passé = Split(StrConv(Choix.effet_choisi, VbStrConv.Lowercase), ";")
+        Dim paramètres = Split(StrConv(Choix.effet_choisi, VbStrConv.Lowercase), ";")
 
         Dim pouv As pouvoirs_deathwatch
-        pouv = Récupère_élément_par_param(W40KCG.liste_pouvoirs_deathwatch, passé(2), "id")
+        pouv = Récupère_élément_par_param(W40KCG.liste_pouvoirs_deathwatch, paramètres(2), "id")
 
         Dim nouv_pouv As New pouvoirs_deathwatch
         ' Changes below act on the result of Clone, not on the catalogue entry that was looked up.
