@@ -236,8 +236,7 @@ Partial Public Class outils_equipement_v3
             ' saved.
             list_genre.Add(nouvelle_arme)
 
-            Dim attr As String = "arme"
-            Dim nouvel_attr = XmlDoc.CreateElement(attr)
+            Dim nouvel_attr = XmlDoc.CreateElement("arme")
             Dim le_type As Type = list_genre(0).GetType
             Dim les_attributs = le_type.GetProperties
             For Each p As PropertyInfo In les_attributs
