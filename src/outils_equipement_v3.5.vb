@@ -236,7 +236,7 @@ Partial Public Class outils_equipement_v3
             ' saved.
             list_genre.Add(nouvelle_arme)
 
-            Dim nouvel_attr = XmlDoc.CreateElement("arme")
+            Dim element_arme = XmlDoc.CreateElement("arme")
             Dim le_type As Type = list_genre(0).GetType
             Dim les_attributs = le_type.GetProperties
             For Each p As PropertyInfo In les_attributs
@@ -256,24 +256,24 @@ Partial Public Class outils_equipement_v3
                 If Not liste_attrs_armes Is Nothing Then
                     liste_attrs_armes(attr_name) = objet_attr
                 Else
-                    nouvel_attr.Attributes.SetNamedItem(objet_attr)
+                    element_arme.Attributes.SetNamedItem(objet_attr)
                 End If
 
             Next
 
             If Not liste_attrs_armes Is Nothing Then
                 For Each i In liste_attrs_armes
-                    nouvel_attr.Attributes.SetNamedItem(i.Value)
+                    element_arme.Attributes.SetNamedItem(i.Value)
                 Next
             End If
 
             If mode_edit_arme.Equals(False) Then
-                node_parent.AppendChild(nouvel_attr)
+                node_parent.AppendChild(element_arme)
                 ' The in-memory list is updated only after Save succeeds.
             Else
                 'récupérer posiiton objet original sous parent
                 Dim x As XmlNode = XmlDoc.SelectSingleNode("//armes/arme[@id='" & nouvelle_arme.id & "']")
-                node_parent.ReplaceChild(nouvel_attr, x)
+                node_parent.ReplaceChild(element_arme, x)
 
                 'modification de l'élément dans list(of)
                 Dim objet_parent = fonctions_v3.Récupère_élément_par_param(liste_des_armes, nouvelle_arme.id, "id") 'récup élément
