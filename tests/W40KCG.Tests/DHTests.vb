@@ -237,8 +237,12 @@ Public Class DHTests
     Public Sub Un_perso_choisi_hors_de_Data_persos_se_convertit()
         Dim dossier As String = Path.Combine(Path.GetTempPath(), "essai dh conversion")
         Dim ancien As String = Path.Combine(dossier, "essai dh.perso")
+        ' The dialog starts in Data/persos beside the program; where that folder is missing,
+        ' Mono's dialog falls back to the desktop folder and stops on an error box.
+        Dim départ As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data")
         Try
             Directory.CreateDirectory(dossier)
+            Directory.CreateDirectory(Path.Combine(départ, "persos"))
             File.WriteAllText(ancien, "jeu=DH" & vbCrLf & "nom=essai dh" & vbCrLf)
             Dim fiche = Nouvelle_fiche()
             Avec(Sub() fiche.ToolStripButton_convertir_perso.PerformClick(),
@@ -250,6 +254,7 @@ Public Class DHTests
             Fermer()
         Finally
             Directory.Delete(dossier, True)
+            Directory.Delete(départ, True)
             Nettoyer()
         End Try
     End Sub
