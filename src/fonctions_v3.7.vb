@@ -102,11 +102,11 @@ Partial Module fonctions_v3
         Dim resultat As String
         Dim compte = 0
         resultat = suffixe
-        Dim lol = Nothing
+        Dim élément_trouvé = Nothing
 
         ' compte < 1 makes the loop run at least once. It stops at the first number whose id is
         ' absent from both lists.
-        While lol IsNot Nothing Or compte < 1
+        While élément_trouvé IsNot Nothing Or compte < 1
             compte += 1
             ' Numbers below 10 are padded to two digits, so "arme" gives "arme01", then "arme02",
             ' and later "arme10".
@@ -115,8 +115,8 @@ Partial Module fonctions_v3
             Else
                 resultat = suffixe & compte
             End If
-            lol = Récupère_élément_par_param(liste, resultat, "id")
-            If lol Is Nothing And liste2 IsNot Nothing Then lol = Récupère_élément_par_param(liste2, resultat, "id")
+            élément_trouvé = Récupère_élément_par_param(liste, resultat, "id")
+            If élément_trouvé Is Nothing And liste2 IsNot Nothing Then élément_trouvé = Récupère_élément_par_param(liste2, resultat, "id")
         End While
 
         Nouvel_id = resultat
