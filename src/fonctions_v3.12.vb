@@ -42,7 +42,7 @@ Partial Module fonctions_v3
         Dim perso_effect As XmlNode
         Dim element_create As XmlElement
         Dim typeperso As Reflection.Assembly
-        Dim ttrerso
+        Dim instance_classe
         Dim t As Type
         Dim propinfo() As Reflection.PropertyInfo
         Select Case params.jeu
@@ -93,8 +93,8 @@ Partial Module fonctions_v3
         typeperso = Reflection.Assembly.GetExecutingAssembly
         ' The list of saved fields comes from a new instance of the class picked above, but the
         ' values are read from perso. GetValue throws if perso lacks a property of that class.
-        ttrerso = typeperso.CreateInstance(classe)
-        t = ttrerso.GetType
+        instance_classe = typeperso.CreateInstance(classe)
+        t = instance_classe.GetType
         propinfo = t.GetProperties()
         For Each propriete In propinfo
             Dim nompropriete As String = StrConv(propriete.Name, VbStrConv.Lowercase)
