@@ -21,11 +21,11 @@ Partial Module fonctions_v3
         End Select
 
         ' The name is lowercased before the lookup by "nom".
-        Dim factice = Récupère_élément_par_param(liste_armures, StrConv(nom_armure, VbStrConv.Lowercase), "nom")
+        Dim armure_catalogue = Récupère_élément_par_param(liste_armures, StrConv(nom_armure, VbStrConv.Lowercase), "nom")
 
-        If factice IsNot Nothing Then
+        If armure_catalogue IsNot Nothing Then
 
-            armure = factice.clone
+            armure = armure_catalogue.clone
             armure.qualité = qualité
             ' The search starts at the current count and increments before each check, so the
             ' first index tried is count + 1. For example, three armours with indices 1, 2 and 3
@@ -53,7 +53,7 @@ Partial Module fonctions_v3
 
             If params.jeu.Equals("DW") Then
 
-                If factice.nb_historiques > 0 Then
+                If armure_catalogue.nb_historiques > 0 Then
 
                     Dim liste_historiques
                     If params.jeu.Equals("DW") Then liste_historiques = W40KCG.liste_historiques_armure_deathwatch
@@ -61,7 +61,7 @@ Partial Module fonctions_v3
                     Dim liste_noms_historiques As New List(Of String)
                     Dim liste_types_historiques As New List(Of String)
 
-                    For etape As Integer = 1 To factice.nb_historiques
+                    For etape As Integer = 1 To armure_catalogue.nb_historiques
 
                         Choix.liste_choix.Clear()
 
@@ -72,7 +72,7 @@ Partial Module fonctions_v3
                         If Not liste_types_historiques.Contains("légendes de guerre") Then Choix.liste_choix.Add("seuil;3;3;légendes de guerre")
                         If Not liste_types_historiques.Contains("savoir-faire d'artificier") Then Choix.liste_choix.Add("seuil;4;4;savoir-faire d'artificier")
 
-                        Choix.texte_choix = String.Format("Sélectionner la table où choisir l'historique de l'armure n°{0}/{1}." & vbCrLf & "Le programe a choisi le nombre " & aleat(5, "") & ", '5' correspondant à un choix de la table par le joueur", etape, factice.nb_historiques)
+                        Choix.texte_choix = String.Format("Sélectionner la table où choisir l'historique de l'armure n°{0}/{1}." & vbCrLf & "Le programe a choisi le nombre " & aleat(5, "") & ", '5' correspondant à un choix de la table par le joueur", etape, armure_catalogue.nb_historiques)
 
                         Choix.ShowDialog()
                         Dim retour = Split(StrConv(Choix.effet_choisi, VbStrConv.Lowercase), ";")
@@ -92,7 +92,7 @@ Partial Module fonctions_v3
                             End If
                         Next
 
-                        Choix.texte_choix = String.Format("Choisir l'historique de l'armure n°{0}/{1}" & vbCrLf & "Si des seuils existent, ils sont indiqués entre paranthèses. Le programme a choisi le nombre " & aleat(10, ""), etape, factice.nb_historiques)
+                        Choix.texte_choix = String.Format("Choisir l'historique de l'armure n°{0}/{1}" & vbCrLf & "Si des seuils existent, ils sont indiqués entre paranthèses. Le programme a choisi le nombre " & aleat(10, ""), etape, armure_catalogue.nb_historiques)
 
                         Choix.ShowDialog()
                         retour = Split(StrConv(Choix.effet_choisi, VbStrConv.Lowercase), ";")
@@ -119,7 +119,7 @@ Partial Module fonctions_v3
             End If
 
             If params.jeu.Equals("BC") Then
-                If factice.type.Equals("armure énergétique") Then
+                If armure_catalogue.type.Equals("armure énergétique") Then
                     ' In Black Crusade, power armour comes with three auxiliary systems chosen by
                     ' the player.
                     Ajoute_element_armure("au choix", "systèmes auxiliaires", armure, 3)
@@ -238,9 +238,9 @@ Partial Module fonctions_v3
 
             For a = 0 To tempo.Count - 1
                 ' Ids that have no entry in the catalogue are not offered for removal.
-                Dim factice = Récupère_élément_par_param(W40KCG.liste_systèmes_auxiliaires_armure_blackcrusade, tempo(a), "id")
-                If factice IsNot Nothing Then
-                    Choix.liste_choix.Add("texte;" & factice.nom & ";" & factice.id)
+                Dim système_auxiliaire = Récupère_élément_par_param(W40KCG.liste_systèmes_auxiliaires_armure_blackcrusade, tempo(a), "id")
+                If système_auxiliaire IsNot Nothing Then
+                    Choix.liste_choix.Add("texte;" & système_auxiliaire.nom & ";" & système_auxiliaire.id)
                 End If
             Next
 
