@@ -130,7 +130,7 @@ Partial Module fonctions_v3
 
                             Dim nom_recherche As String = Replace(amélioration.nom, " (au choix)", "")
 
-                            Dim conteur As Integer = 0
+                            Dim nb_compétences_trouvées As Integer = 0
 
                             ' Any skill with this prefix that sits exactly one step below the
                             ' target is enough. For a target of 2, one matching skill at rank 1
@@ -138,12 +138,12 @@ Partial Module fonctions_v3
                             For Each comp In perso.competences
                                 If comp.nom.StartsWith(nom_recherche) Then
                                     If comp.rang = amélioration.nb_max_ou_rang - 1 Then
-                                        conteur = conteur + 1
+                                        nb_compétences_trouvées = nb_compétences_trouvées + 1
                                     End If
                                 End If
                             Next
 
-                            If conteur.Equals(0) Then valeur_retournée = False
+                            If nb_compétences_trouvées.Equals(0) Then valeur_retournée = False
 
                         End If
 
