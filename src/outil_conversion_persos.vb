@@ -1139,29 +1139,29 @@ Public Class outil_conversion_persos
             ' "-". A korsaire ork gets the clan from the first pair (...) talent found, or an
             ' empty value if none matches.
             If nodecarriere.Attributes.ItemOf("valeur").Value.Equals("korsaire ork") Then
-                Dim paath As Xml.XmlNode
-                paath = doc.SelectSingleNode("//talents/talent[@nom='pair (bad moons)']")
-                If Not IsNothing(paath) Then
+                Dim talent_pair As Xml.XmlNode
+                talent_pair = doc.SelectSingleNode("//talents/talent[@nom='pair (bad moons)']")
+                If Not IsNothing(talent_pair) Then
                     nodeattributklan.Value = "bad moons"
                 Else
-                    paath = doc.SelectSingleNode("//talents/talent[@nom='pair (blood axes)']")
-                    If Not IsNothing(paath) Then
+                    talent_pair = doc.SelectSingleNode("//talents/talent[@nom='pair (blood axes)']")
+                    If Not IsNothing(talent_pair) Then
                         nodeattributklan.Value = "blood axes"
                     Else
-                        paath = doc.SelectSingleNode("//talents/talent[@nom='pair (death skulls)']")
-                        If Not IsNothing(paath) Then
+                        talent_pair = doc.SelectSingleNode("//talents/talent[@nom='pair (death skulls)']")
+                        If Not IsNothing(talent_pair) Then
                             nodeattributklan.Value = "death skulls"
                         Else
-                            paath = doc.SelectSingleNode("//talents/talent[@nom='pair (evil suns)']")
-                            If Not IsNothing(paath) Then
+                            talent_pair = doc.SelectSingleNode("//talents/talent[@nom='pair (evil suns)']")
+                            If Not IsNothing(talent_pair) Then
                                 nodeattributklan.Value = "evil suns"
                             Else
-                                paath = doc.SelectSingleNode("//talents/talent[@nom='pair (goffs)']")
-                                If Not IsNothing(paath) Then
+                                talent_pair = doc.SelectSingleNode("//talents/talent[@nom='pair (goffs)']")
+                                If Not IsNothing(talent_pair) Then
                                     nodeattributklan.Value = "goffs"
                                 Else
-                                    paath = doc.SelectSingleNode("//talents/talent[@nom='pair (snakebites)']")
-                                    If Not IsNothing(paath) Then
+                                    talent_pair = doc.SelectSingleNode("//talents/talent[@nom='pair (snakebites)']")
+                                    If Not IsNothing(talent_pair) Then
                                         nodeattributklan.Value = "snakebites"
                                     End If
                                 End If
