@@ -39,36 +39,36 @@ Partial Module fonctions_v3
         Try
 
 
-            For Each aa In liste_améliorations
-                If Not aa.promotion.Equals(rang_promotion_à_ajouter) Then
+            For Each amélioration In liste_améliorations
+                If Not amélioration.promotion.Equals(rang_promotion_à_ajouter) Then
                     Continue For
                 End If
 
 
                 ' Nothing means no filter on this field.
                 If catégorie IsNot Nothing Then
-                    If Not aa.catégorie.Equals(catégorie) Then
+                    If Not amélioration.catégorie.Equals(catégorie) Then
                         Continue For
                     End If
                 End If
                 If souscatégorie IsNot Nothing Then
-                    If Not aa.souscatégorie.Equals(souscatégorie) Then
+                    If Not amélioration.souscatégorie.Equals(souscatégorie) Then
                         Continue For
                     End If
                 End If
 
                 ' The condition is checked only for elite upgrades whose condition is not "-".
                 ' Every other matching upgrade is added unconditionally.
-                If Not aa.condition.Equals("-") AndAlso (aa.type.Equals("amélioration élite") _
-          And Not Verif_respect_condition(aa.condition, perso)) Then Continue For
+                If Not amélioration.condition.Equals("-") AndAlso (amélioration.type.Equals("amélioration élite") _
+          And Not Verif_respect_condition(amélioration.condition, perso)) Then Continue For
 
                 Dim temp As New Améliorations_personnage
-                Dim type As Type = aa.GetType
+                Dim type As Type = amélioration.GetType
                 Dim infos() As PropertyInfo = type.GetProperties ' on met dans un tableau toutes les propriétés de la variable
-                ' Each property is read from aa and written to temp through the same PropertyInfo.
+                ' Each property is read from amélioration and written to temp through the same PropertyInfo.
                 ' Any read or write failure lands in the Catch.
                 For Each info As PropertyInfo In infos ' on parcoure toutes les propriétés
-                    Dim rr As Object = info.GetValue(aa, Nothing) ' on recupere  la valeur de la propriété 
+                    Dim rr As Object = info.GetValue(amélioration, Nothing) ' on recupere  la valeur de la propriété 
                     info.SetValue(temp, rr, Nothing)
                 Next
                 ' This overwrites the rank copied from the list entry.
