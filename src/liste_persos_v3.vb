@@ -213,7 +213,7 @@ Public Class liste_persos_v3
                     Case Is = "extensions"
 
                         'on initialise le champ
-                        Dim renvoie As String = ""
+                        Dim titres_extensions As String = ""
                         Dim extensions_manquantes As New List(Of String)
 
                         'on liste toutes les extensions, attention à mettre en vert celles présentes, et en rouge celles manquantes.
@@ -252,8 +252,8 @@ Public Class liste_persos_v3
                             Next
 
                             'on écrit le titre de l'extension dans le champ texte
-                            If Not renvoie.Equals("") Then renvoie += ", "
-                            renvoie += StrConv(extension_titre, VbStrConv.ProperCase)
+                            If Not titres_extensions.Equals("") Then titres_extensions += ", "
+                            titres_extensions += StrConv(extension_titre, VbStrConv.ProperCase)
 
                             'pour le moment on ne connaît pas si l'extension est chargé
                             Dim extension_trouvée As Boolean = False
@@ -289,11 +289,11 @@ Public Class liste_persos_v3
                         Next
 
                         'on colorie le texte
-                        Me.Textbox_extensions.Text = renvoie
+                        Me.Textbox_extensions.Text = titres_extensions
 
                         'coloriage
                         For j As Integer = 0 To extensions_manquantes.Count - 1
-                            ' Each missing title was added to renvoie in ProperCase, so searching
+                            ' Each missing title was added to titres_extensions in ProperCase, so searching
                             ' for the ProperCase form finds it. Find returns the first match, so a
                             ' title that also appears earlier in the list colours that earlier
                             ' text instead.
