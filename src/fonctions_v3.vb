@@ -68,8 +68,7 @@ Partial Module fonctions_v3
                 ' Each property is read from amélioration and written to temp through the same PropertyInfo.
                 ' Any read or write failure lands in the Catch.
                 For Each info As PropertyInfo In infos ' on parcoure toutes les propriétés
-                    Dim rr As Object = info.GetValue(amélioration, Nothing) ' on recupere  la valeur de la propriété 
-                    info.SetValue(temp, rr, Nothing)
+                    info.SetValue(temp, info.GetValue(amélioration, Nothing), Nothing)
                 Next
                 ' This overwrites the rank copied from the list entry.
                 temp.rang = 0
