@@ -43,7 +43,7 @@ Partial Public Class W40KCG
 
         ' Verif_version returns 1 for accept and 0 for cancel. Any other value shows the unknown
         ' icon, and exactly one of the three icons is visible.
-        Dim sta As Integer = CInt(Verif_version())
+        Dim sta As Integer = Verif_version()
         If sta = 1 Then
             ToolStripStatusversion_accept.Visible = True
             ToolStripStatusversion_cancel.Visible = False

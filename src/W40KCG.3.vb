@@ -36,7 +36,7 @@ Partial Public Class W40KCG
             Dim step_barre As Double = 0
             ' Progress accumulates from the value already reached by the files loaded before
             ' this one.
-            Dim step_barre_original As Double = CDbl(pourcent)
+            Dim step_barre_original As Double = pourcent
 
             ' An empty root reports no progress for this file, yet still returns True.
             If xmlDoc.DocumentElement.ChildNodes.Count > 0 Then
@@ -44,7 +44,7 @@ Partial Public Class W40KCG
                 ' 100. For example, 4 files and 25 nodes give 100 / 4 / 25 = 1 point per node,
                 ' so the whole file adds 25. If nb_fichiers_à_charger is 0 the step is
                 ' infinite, and CInt throws at the first report.
-                step_barre = CDbl(100 / nb_fichiers_à_charger / xmlDoc.DocumentElement.ChildNodes.Count)
+                step_barre = 100 / nb_fichiers_à_charger / xmlDoc.DocumentElement.ChildNodes.Count
                 ' Classes are created by name from this assembly only, so every nom_classe
                 ' below must name a type compiled into it.
                 Dim execution_asm As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly

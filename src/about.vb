@@ -29,7 +29,7 @@ Public Class about
         ' Verif_version's result is read as 0 for a newer version (red bullet plus label), 1 for
         ' up to date (green bullet), and 2 for shows nothing. Any other value also leaves every
         ' indicator hidden, and the orange PictureBox_inconnu is never shown here.
-        Select Case CInt(My.Forms.W40KCG.Verif_version())
+        Select Case My.Forms.W40KCG.Verif_version()
             Case 0
                 Me.PictureBox_cancel.Visible = True
                 Me.label_latest.Text = "(Nouvelle version disponible)"
