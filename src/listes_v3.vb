@@ -617,8 +617,8 @@ Public Class listes_v3
                     droite_infos = New PdfPCell(New Phrase(majuscule(ligne.description, False), sousTitre))
                     pdfTable.AddCell(droite_infos)
                 Next
-            ' The button is disabled for these lists in New, so this branch only shows a message.
-            ' Keep both places in step.
+            ' The button is disabled for these lists in New, so this branch only shows a message,
+            ' closes the files opened so far and stops. Keep both places in step.
             Case "historiques", "experiences vécues", "promotions", "carrières", "carrières exaltées"
                 MsgBox("Pas de génération de PDF pour le moment")
                 doc.Close()
