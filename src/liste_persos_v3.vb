@@ -69,15 +69,15 @@ Public Class liste_persos_v3
 
             ' The entries are listed again on each pass, and index i relies on every call
             ' returning the same order as the count taken above.
-            Dim pwltFile As String = Directory.GetFileSystemEntries(dir, "*." & StrConv(params.jeu, VbStrConv.Lowercase))(i)
+            Dim chemin_fichier As String = Directory.GetFileSystemEntries(dir, "*." & StrConv(params.jeu, VbStrConv.Lowercase))(i)
             ' The returned path starts with dir, so this leaves only the file name. Example:
             ' "Data/persos/jean.dh" gives "jean.dh", then "jean", then "Jean".
-            Dim pwltFile_simple As String = Replace(pwltFile, dir, "")
-            pwltFile_simple = Replace(pwltFile_simple, "." & StrConv(params.jeu, VbStrConv.Lowercase), "")
-            articleName = StrConv(pwltFile_simple, VbStrConv.ProperCase)
+            Dim nom_fichier As String = Replace(chemin_fichier, dir, "")
+            nom_fichier = Replace(nom_fichier, "." & StrConv(params.jeu, VbStrConv.Lowercase), "")
+            articleName = StrConv(nom_fichier, VbStrConv.ProperCase)
             ' The full path is kept as the item id; it is the file loaded on selection and the
             ' value later stored in nom_perso_ouvert.
-            articleId = pwltFile.ToString
+            articleId = chemin_fichier.ToString
             myArray.Add(New liste_associative_clef_valeur(articleName, articleId))
 
         Next
