@@ -59,7 +59,6 @@ Partial Public Class W40KCG
 
                             Dim nom_classe As String = ""
                             Dim liste_à_remplir As Object = Nothing
-                            Dim objet_à_ajouter As Object = Nothing
                             ' Option Compare Text makes this Select Case case-insensitive, so
                             ' "Armes" and "armes" select the same mapping.
                             Select Case node.Name

@@ -155,7 +155,6 @@ Partial Module fonctions_v3
 
                                                 For Each proprieteoulistj In typesousproduitj.GetProperties
                                                     Dim nomproprieteoulistj As String = StrConv(proprieteoulistj.Name, VbStrConv.Lowercase)
-                                                    Dim typeproprieteoulistj As String = StrConv(proprieteoulistj.PropertyType.Name, VbStrConv.Lowercase)
                                                     Dim valeurproprieteoulistj = proprieteoulistj.GetValue(valeurproprieteouslist(j), Nothing)
                                                     perso_effect = xmlfile.CreateNode(XmlNodeType.Attribute, nomproprieteoulistj, Nothing)
                                                     perso_effect.Value = valeurproprieteoulistj
@@ -218,8 +217,6 @@ Partial Module fonctions_v3
                     ' in the dictionary's enumeration order.
                     For Each element_de_liste In valeurpropriete
                         Dim element_de_liste_create As XmlElement = xmlfile.CreateElement(nomsousproduit)
-                        Dim clef = element_de_liste.key
-                        Dim val = element_de_liste.value
                         Dim perso_effect_clef As XmlNode = xmlfile.CreateNode(XmlNodeType.Attribute, "clef", Nothing)
                         Dim perso_effect_val As XmlNode = xmlfile.CreateNode(XmlNodeType.Attribute, "valeur", Nothing)
                         perso_effect_clef.Value = element_de_liste.key
