@@ -414,7 +414,8 @@ Partial Public Class RT_perso_v3
         End If
 
         ' Available XP is xp_total minus xp_actuel. Example: 1000 − 750 = 250, 250/100 = 2.5, and
-        ' the integer division truncates that to 2, so at most 2 points or the current points, whichever is smaller.
+        ' the integer division truncates that to 2, so at most 2 points or the current points,
+        ' whichever is smaller.
         Dim Possibilité_max_suppression As Integer = Math.Min((perso_rt.xp_total - perso_rt.xp_actuel) \ 100, perso_rt.points_folie)
         ' When the user declines to pay, the only cap is the current insanity points.
         If prix_de_chaque_point_de_folie.Equals(0) Then
