@@ -16,11 +16,11 @@ Partial Public Class RT_perso_v3
     Private Sub ComboBox_carrières_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_carrières.SelectedIndexChanged
 
         If ComboBox_carrières.SelectedItem IsNot Nothing Then
-            Dim truc As carrières_roguetrader = Récupère_élément_par_param(W40KCG.liste_carrières_roguetrader, StrConv(ComboBox_carrières.SelectedItem, vbLowerCase), "nom")
-            If truc IsNot Nothing Then
+            Dim carrière_choisie As carrières_roguetrader = Récupère_élément_par_param(W40KCG.liste_carrières_roguetrader, StrConv(ComboBox_carrières.SelectedItem, vbLowerCase), "nom")
+            If carrière_choisie IsNot Nothing Then
                 ' The tooltip shows the entry's effect in readable form before the player commits
                 ' to it.
-                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(truc.effet), Nothing, ComboBox_carrières)
+                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(carrière_choisie.effet), Nothing, ComboBox_carrières)
                 bouton_valide_carrière.Enabled = True
             End If
         Else
@@ -36,18 +36,18 @@ Partial Public Class RT_perso_v3
         ' The selection tooltip is cleared on confirmation so it no longer describes a pending
         ' choice.
         ToolTip1.SetToolTip(ComboBox_carrières, Nothing)
-        Dim truc As carrières_roguetrader = Récupère_élément_par_param(W40KCG.liste_carrières_roguetrader, StrConv(ComboBox_carrières.SelectedItem, vbLowerCase), "nom")
+        Dim carrière_choisie As carrières_roguetrader = Récupère_élément_par_param(W40KCG.liste_carrières_roguetrader, StrConv(ComboBox_carrières.SelectedItem, vbLowerCase), "nom")
 
-        If truc IsNot Nothing Then
+        If carrière_choisie IsNot Nothing Then
             ' The effect is resolved against the character first, and that resolved string is what
             ' gets applied and recorded. Undo therefore reverses exactly what was applied, not the
             ' raw list entry.
-            effet_ajouté = Analyse_effet(truc.effet, perso_rt)
+            effet_ajouté = Analyse_effet(carrière_choisie.effet, perso_rt)
             Ajout_effet(effet_ajouté, perso_rt)
             Actions_annulables("choix d'une carrière", effet_ajouté, perso_rt.liste_des_actions_annulables)
             ' The career name is stored before the promotion calls because the first of them takes
             ' perso_rt.Carrière as its argument.
-            perso_rt.Carrière = truc.nom
+            perso_rt.Carrière = carrière_choisie.nom
             bouton_valide_carrière.Enabled = False
             ' Rank 1 promotion improvements are added for the chosen career and for the elite
             ' improvements.
@@ -55,8 +55,8 @@ Partial Public Class RT_perso_v3
             Ajout_améliorations_promotion(perso_rt, 1, "amélioration élite", "amélioration élite")
 
             ' Choosing a career marks every armour the character owns as worn.
-            For Each truc2 In perso_rt.Armures
-                truc2.armure_portée = True
+            For Each armure In perso_rt.Armures
+                armure.armure_portée = True
             Next
 
             ' The refresh comes last so the sheet shows every change made above.
@@ -86,9 +86,9 @@ Partial Public Class RT_perso_v3
     Private Sub ComboBox_mondes_natals_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_mondes_natals.SelectedIndexChanged
 
         If ComboBox_mondes_natals.SelectedItem IsNot Nothing Then
-            Dim truc As mondes_roguetrader = Récupère_élément_par_param(W40KCG.liste_mondes_roguetrader, StrConv(ComboBox_mondes_natals.SelectedItem, vbLowerCase), "nom")
-            If truc IsNot Nothing Then
-                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(truc.effet), Nothing, ComboBox_mondes_natals)
+            Dim monde_choisi As mondes_roguetrader = Récupère_élément_par_param(W40KCG.liste_mondes_roguetrader, StrConv(ComboBox_mondes_natals.SelectedItem, vbLowerCase), "nom")
+            If monde_choisi IsNot Nothing Then
+                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(monde_choisi.effet), Nothing, ComboBox_mondes_natals)
                 bouton_valide_monde_natal.Enabled = True
             End If
         Else
@@ -107,14 +107,14 @@ Partial Public Class RT_perso_v3
         If perso_rt.jet_e.Equals(0) Then
             MsgBox("Le score d'Endurance doit être déterminé avant que le Monde Natal ne puisse être choisi !")
         Else
-            Dim truc As mondes_roguetrader = Récupère_élément_par_param(W40KCG.liste_mondes_roguetrader, StrConv(ComboBox_mondes_natals.SelectedItem, vbLowerCase), "nom")
+            Dim monde_choisi As mondes_roguetrader = Récupère_élément_par_param(W40KCG.liste_mondes_roguetrader, StrConv(ComboBox_mondes_natals.SelectedItem, vbLowerCase), "nom")
 
-            If truc IsNot Nothing Then
+            If monde_choisi IsNot Nothing Then
                 Dim effets_classiques As String = ""
                 Dim blessures As String = ""
 
                 'On sépare les blessures des autres effets
-                Dim effets() As String = Split(truc.effet, "/")
+                Dim effets() As String = Split(monde_choisi.effet, "/")
                 ' Each "/"-separated entry that starts with the wounds formula goes to blessures,
                 ' and every other entry is joined back with "/" and no leading separator. If
                 ' several wounds entries exist, only the last one is kept. If there is none,
@@ -133,12 +133,12 @@ Partial Public Class RT_perso_v3
                 'On applique les effets qui ne sont pas des blessures, puis on cherche quel effet appliquer à la caractéristique destin
                 effet_ajouté = Analyse_effet(effets_classiques, perso_rt)
 
-                ' truc.destin holds "range;points" pairs separated by "/". For display,
+                ' monde_choisi.destin holds "range;points" pairs separated by "/". For display,
                 ' "1-5;2/6-10;3" becomes "1-5 : 2, 6-10 : 3", which labels the roll.
-                Dim destins As String = Replace(truc.destin, "/", ", ")
+                Dim destins As String = Replace(monde_choisi.destin, "/", ", ")
                 destins = Replace(destins, ";", " : ")
                 Dim valeur As Integer = aleat(10, "Points de destin : " & destins)
-                Dim plages_destins() As String = Split(truc.destin, "/")
+                Dim plages_destins() As String = Split(monde_choisi.destin, "/")
 
                 For j = 0 To plages_destins.Count - 1
                     Dim plages_splittées() As String = Split(plages_destins(j), ";")
@@ -167,9 +167,9 @@ Partial Public Class RT_perso_v3
                 ' The homeworld effects, destiny and wounds are recorded as one undoable action,
                 ' so a single undo reverses the whole homeworld.
                 Actions_annulables("choix d'un Monde Natal", effet_ajouté & "/" & blessures_avec_caractéristiques, perso_rt.liste_des_actions_annulables)
-                perso_rt.monde_natal = truc.nom
+                perso_rt.monde_natal = monde_choisi.nom
                 ' The homeworld type is stored alongside its name.
-                perso_rt.type_monde_origine = truc.type
+                perso_rt.type_monde_origine = monde_choisi.type
 
                 Traitement_de_réaffichage_et_de_recalcul()
 
@@ -197,9 +197,9 @@ Partial Public Class RT_perso_v3
     Private Sub ComboBox_héritages_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_héritages.SelectedIndexChanged
 
         If ComboBox_héritages.SelectedItem IsNot Nothing Then
-            Dim truc As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_héritages_roguetrader, StrConv(ComboBox_héritages.SelectedItem, vbLowerCase), "nom")
-            If truc IsNot Nothing Then
-                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(truc.effet), Nothing, ComboBox_héritages)
+            Dim héritage_choisi As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_héritages_roguetrader, StrConv(ComboBox_héritages.SelectedItem, vbLowerCase), "nom")
+            If héritage_choisi IsNot Nothing Then
+                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(héritage_choisi.effet), Nothing, ComboBox_héritages)
                 bouton_valide_héritage.Enabled = True
             End If
         Else
@@ -213,13 +213,13 @@ Partial Public Class RT_perso_v3
     ''' </summary>
     Private Sub Bouton_valide_héritage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bouton_valide_héritage.Click
         ToolTip1.SetToolTip(ComboBox_héritages, Nothing)
-        Dim truc As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_héritages_roguetrader, StrConv(ComboBox_héritages.SelectedItem, vbLowerCase), "nom")
+        Dim héritage_choisi As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_héritages_roguetrader, StrConv(ComboBox_héritages.SelectedItem, vbLowerCase), "nom")
 
-        If truc IsNot Nothing Then
-            effet_ajouté = Analyse_effet(truc.effet, perso_rt)
+        If héritage_choisi IsNot Nothing Then
+            effet_ajouté = Analyse_effet(héritage_choisi.effet, perso_rt)
             Ajout_effet(effet_ajouté, perso_rt)
             Actions_annulables("choix d'un Héritage", effet_ajouté, perso_rt.liste_des_actions_annulables)
-            perso_rt.héritage = truc.nom
+            perso_rt.héritage = héritage_choisi.nom
             Traitement_de_réaffichage_et_de_recalcul()
 
         End If
@@ -241,9 +241,9 @@ Partial Public Class RT_perso_v3
     Private Sub ComboBox_appels_espace_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_appels_espace.SelectedIndexChanged
 
         If ComboBox_appels_espace.SelectedItem IsNot Nothing Then
-            Dim truc As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_appels_espace_roguetrader, StrConv(ComboBox_appels_espace.SelectedItem, vbLowerCase), "nom")
-            If truc IsNot Nothing Then
-                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(truc.effet), Nothing, ComboBox_appels_espace)
+            Dim appel_choisi As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_appels_espace_roguetrader, StrConv(ComboBox_appels_espace.SelectedItem, vbLowerCase), "nom")
+            If appel_choisi IsNot Nothing Then
+                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(appel_choisi.effet), Nothing, ComboBox_appels_espace)
                 bouton_valide_appel_espace.Enabled = True
             End If
         Else
@@ -253,13 +253,13 @@ Partial Public Class RT_perso_v3
 
     Private Sub Bouton_valide_appel_espace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bouton_valide_appel_espace.Click
         ToolTip1.SetToolTip(ComboBox_appels_espace, Nothing)
-        Dim truc As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_appels_espace_roguetrader, StrConv(ComboBox_appels_espace.SelectedItem, vbLowerCase), "nom")
+        Dim appel_choisi As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_appels_espace_roguetrader, StrConv(ComboBox_appels_espace.SelectedItem, vbLowerCase), "nom")
 
-        If truc IsNot Nothing Then
-            effet_ajouté = Analyse_effet(truc.effet, perso_rt)
+        If appel_choisi IsNot Nothing Then
+            effet_ajouté = Analyse_effet(appel_choisi.effet, perso_rt)
             Ajout_effet(effet_ajouté, perso_rt)
             Actions_annulables("choix d'un Appel de l'espace", effet_ajouté, perso_rt.liste_des_actions_annulables)
-            perso_rt.Appel_espace = truc.nom
+            perso_rt.Appel_espace = appel_choisi.nom
             Traitement_de_réaffichage_et_de_recalcul()
 
         End If
@@ -277,9 +277,9 @@ Partial Public Class RT_perso_v3
 
     Private Sub ComboBox_épreuves_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_épreuves.SelectedIndexChanged
         If ComboBox_épreuves.SelectedItem IsNot Nothing Then
-            Dim truc As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_épreuves_roguetrader, StrConv(ComboBox_épreuves.SelectedItem, vbLowerCase), "nom")
-            If truc IsNot Nothing Then
-                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(truc.effet), Nothing, ComboBox_épreuves)
+            Dim épreuve_choisie As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_épreuves_roguetrader, StrConv(ComboBox_épreuves.SelectedItem, vbLowerCase), "nom")
+            If épreuve_choisie IsNot Nothing Then
+                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(épreuve_choisie.effet), Nothing, ComboBox_épreuves)
                 bouton_valide_épreuve.Enabled = True
             End If
         Else
@@ -290,13 +290,13 @@ Partial Public Class RT_perso_v3
 
     Private Sub Bouton_valide_épreuve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bouton_valide_épreuve.Click
         ToolTip1.SetToolTip(ComboBox_épreuves, Nothing)
-        Dim truc As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_épreuves_roguetrader, StrConv(ComboBox_épreuves.SelectedItem, vbLowerCase), "nom")
+        Dim épreuve_choisie As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_épreuves_roguetrader, StrConv(ComboBox_épreuves.SelectedItem, vbLowerCase), "nom")
 
-        If truc IsNot Nothing Then
-            effet_ajouté = Analyse_effet(truc.effet, perso_rt)
+        If épreuve_choisie IsNot Nothing Then
+            effet_ajouté = Analyse_effet(épreuve_choisie.effet, perso_rt)
             Ajout_effet(effet_ajouté, perso_rt)
             Actions_annulables("choix d'une épreuve", effet_ajouté, perso_rt.liste_des_actions_annulables)
-            perso_rt.épreuve = truc.nom
+            perso_rt.épreuve = épreuve_choisie.nom
             Traitement_de_réaffichage_et_de_recalcul()
 
         End If
@@ -314,9 +314,9 @@ Partial Public Class RT_perso_v3
 
     Private Sub ComboBox_motivations_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_motivations.SelectedIndexChanged
         If ComboBox_motivations.SelectedItem IsNot Nothing Then
-            Dim truc As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_motivations_roguetrader, StrConv(ComboBox_motivations.SelectedItem, vbLowerCase), "nom")
-            If truc IsNot Nothing Then
-                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(truc.effet), Nothing, ComboBox_motivations)
+            Dim motivation_choisie As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_motivations_roguetrader, StrConv(ComboBox_motivations.SelectedItem, vbLowerCase), "nom")
+            If motivation_choisie IsNot Nothing Then
+                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(motivation_choisie.effet), Nothing, ComboBox_motivations)
                 bouton_valide_motivation.Enabled = True
             End If
         Else
@@ -328,13 +328,13 @@ Partial Public Class RT_perso_v3
 
     Private Sub Bouton_valide_motivation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bouton_valide_motivation.Click
         ToolTip1.SetToolTip(ComboBox_motivations, Nothing)
-        Dim truc As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_motivations_roguetrader, StrConv(ComboBox_motivations.SelectedItem, vbLowerCase), "nom")
+        Dim motivation_choisie As base_effet_index_roguetrader = Récupère_élément_par_param(W40KCG.liste_motivations_roguetrader, StrConv(ComboBox_motivations.SelectedItem, vbLowerCase), "nom")
 
-        If truc IsNot Nothing Then
-            effet_ajouté = Analyse_effet(truc.effet, perso_rt)
+        If motivation_choisie IsNot Nothing Then
+            effet_ajouté = Analyse_effet(motivation_choisie.effet, perso_rt)
             Ajout_effet(effet_ajouté, perso_rt)
             Actions_annulables("choix d'une Motivation", effet_ajouté, perso_rt.liste_des_actions_annulables)
-            perso_rt.motivation = truc.nom
+            perso_rt.motivation = motivation_choisie.nom
             Traitement_de_réaffichage_et_de_recalcul()
 
         End If
@@ -352,9 +352,9 @@ Partial Public Class RT_perso_v3
 
     Private Sub ComboBox_lignée_perso_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_lignée_perso.SelectedIndexChanged
         If ComboBox_lignée_perso.SelectedItem IsNot Nothing Then
-            Dim truc As lignées_personnages_roguetrader = Récupère_élément_par_param(W40KCG.liste_lignées_personnages_roguetrader, StrConv(ComboBox_lignée_perso.SelectedItem, vbLowerCase), "nom")
-            If truc IsNot Nothing Then
-                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(truc.effet), Nothing, ComboBox_lignée_perso)
+            Dim lignée_choisie As lignées_personnages_roguetrader = Récupère_élément_par_param(W40KCG.liste_lignées_personnages_roguetrader, StrConv(ComboBox_lignée_perso.SelectedItem, vbLowerCase), "nom")
+            If lignée_choisie IsNot Nothing Then
+                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(lignée_choisie.effet), Nothing, ComboBox_lignée_perso)
                 bouton_valide_lignée_perso.Enabled = True
             End If
         Else
@@ -368,13 +368,13 @@ Partial Public Class RT_perso_v3
     ''' </summary>
     Private Sub Bouton_valide_lignée_perso_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bouton_valide_lignée_perso.Click
         ToolTip1.SetToolTip(ComboBox_lignée_perso, Nothing)
-        Dim truc As lignées_personnages_roguetrader = Récupère_élément_par_param(W40KCG.liste_lignées_personnages_roguetrader, StrConv(ComboBox_lignée_perso.SelectedItem, vbLowerCase), "nom")
+        Dim lignée_choisie As lignées_personnages_roguetrader = Récupère_élément_par_param(W40KCG.liste_lignées_personnages_roguetrader, StrConv(ComboBox_lignée_perso.SelectedItem, vbLowerCase), "nom")
 
-        If truc IsNot Nothing Then
-            effet_ajouté = Analyse_effet(truc.effet, perso_rt)
+        If lignée_choisie IsNot Nothing Then
+            effet_ajouté = Analyse_effet(lignée_choisie.effet, perso_rt)
             Ajout_effet(effet_ajouté, perso_rt)
             Actions_annulables("Choix d'une lignée de personnage", effet_ajouté, perso_rt.liste_des_actions_annulables)
-            perso_rt.lignée_perso = truc.nom
+            perso_rt.lignée_perso = lignée_choisie.nom
             Traitement_de_réaffichage_et_de_recalcul()
 
         End If
@@ -392,9 +392,9 @@ Partial Public Class RT_perso_v3
 
     Private Sub ComboBox_lignée_navigator_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_lignée_navigator.SelectedIndexChanged
         If ComboBox_lignée_navigator.SelectedItem IsNot Nothing Then
-            Dim truc As lignées_navigators_roguetrader = Récupère_élément_par_param(W40KCG.liste_lignées_navigators_roguetrader, StrConv(ComboBox_lignée_navigator.SelectedItem, vbLowerCase), "nom")
-            If truc IsNot Nothing Then
-                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(truc.effet), Nothing, ComboBox_lignée_navigator)
+            Dim lignée_choisie As lignées_navigators_roguetrader = Récupère_élément_par_param(W40KCG.liste_lignées_navigators_roguetrader, StrConv(ComboBox_lignée_navigator.SelectedItem, vbLowerCase), "nom")
+            If lignée_choisie IsNot Nothing Then
+                Affiche_tooltip(ToolTip1, Rendre_texte_lisible(lignée_choisie.effet), Nothing, ComboBox_lignée_navigator)
                 bouton_valide_lignée_navigator.Enabled = True
             End If
         Else
@@ -407,17 +407,17 @@ Partial Public Class RT_perso_v3
     ''' </summary>
     Private Sub Bouton_valide_lignée_navigator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bouton_valide_lignée_navigator.Click
         ToolTip1.SetToolTip(ComboBox_lignée_navigator, Nothing)
-        Dim truc As lignées_navigators_roguetrader = Récupère_élément_par_param(W40KCG.liste_lignées_navigators_roguetrader, StrConv(ComboBox_lignée_navigator.SelectedItem, vbLowerCase), "nom")
+        Dim lignée_choisie As lignées_navigators_roguetrader = Récupère_élément_par_param(W40KCG.liste_lignées_navigators_roguetrader, StrConv(ComboBox_lignée_navigator.SelectedItem, vbLowerCase), "nom")
 
-        If truc IsNot Nothing Then
-            effet_ajouté = Analyse_effet(truc.effet, perso_rt)
+        If lignée_choisie IsNot Nothing Then
+            effet_ajouté = Analyse_effet(lignée_choisie.effet, perso_rt)
             ' The navigator mutations are built as a separate effect from the initial mutation
             ' count and the lineage's mutation list. They are then applied and recorded together
             ' with the lineage effect, so one undo removes both.
-            Dim mutations As String = Analyse_effet("mutation_navigator;" & truc.nb_mutations_initiales & ";" & truc.mutations, perso_rt)
+            Dim mutations As String = Analyse_effet("mutation_navigator;" & lignée_choisie.nb_mutations_initiales & ";" & lignée_choisie.mutations, perso_rt)
             Ajout_effet(effet_ajouté & "/" & mutations, perso_rt)
             Actions_annulables("Choix d'une lignée de navigator", effet_ajouté & "/" & mutations, perso_rt.liste_des_actions_annulables)
-            perso_rt.Lignée_navigator = truc.nom
+            perso_rt.Lignée_navigator = lignée_choisie.nom
             Traitement_de_réaffichage_et_de_recalcul()
         End If
 
