@@ -196,9 +196,9 @@ Partial Public Class DH_perso
     ''' "talent;name;field2;field3" or "trait;name;cost". Always returns 0.
     ''' </summary>
     Function ajout_dans_plan_carrière(ajout As String)
-        Dim roipetauder As String() = Split(ajout, "/")
-        For i = 0 To roipetauder.Count - 1 Step 1
-            Dim ajoutaajouter As String() = Split(roipetauder(i), ";")
+        Dim ajouts As String() = Split(ajout, "/")
+        For i = 0 To ajouts.Count - 1 Step 1
+            Dim ajoutaajouter As String() = Split(ajouts(i), ";")
 
             Select Case ajoutaajouter(0)
                 Case Is = "comp"
