@@ -217,9 +217,9 @@ Partial Public Class DH_perso
                         reverse_comps_achetables_perso.Add(comp, index_comps)
                         index_comps = index_comps + 1
                     Else
-                        Dim hg As Integer = reverse_comps_achetables_perso(comp)
-                        comps_achetables_perso(hg).rang = ajoutaajouter(2)
-                        comps_achetables_perso(hg).cout = ajoutaajouter(3)
+                        Dim index_trouvé As Integer = reverse_comps_achetables_perso(comp)
+                        comps_achetables_perso(index_trouvé).rang = ajoutaajouter(2)
+                        comps_achetables_perso(index_trouvé).cout = ajoutaajouter(3)
                     End If
 
 
@@ -295,10 +295,10 @@ Partial Public Class DH_perso
             Dim sep() As String = Split(W40KCG.tableau_competences.Item(i), "=")
             ' Every skill in tableau_competences must have an entry here, otherwise the lookup
             ' throws.
-            Dim hg As Integer = reverse_competences_perso(sep(0))
+            Dim index_trouvé As Integer = reverse_competences_perso(sep(0))
             ' Rank 3 matches no case, so maxed skills are left out of the first list. They still
             ' appear in the skill-bonus list below.
-            Select Case competences_perso(hg).rang
+            Select Case competences_perso(index_trouvé).rang
                 Case Is = 0
                     ComboBox_competences_bonus.Items.Add(StrConv(sep(0) & " (Acquisition)", VbStrConv.ProperCase))
                 Case Is = 1
@@ -323,9 +323,9 @@ Partial Public Class DH_perso
             Dim sep() As String = Split(W40KCG.tableau_talents.Item(i), "=")
             If reverse_talents_perso.ContainsKey(sep(0)) = True Then
 
-                Dim hg As Integer = reverse_talents_perso(sep(0))
+                Dim index_trouvé As Integer = reverse_talents_perso(sep(0))
                 ' Talents taken at least once are no longer offered as a bonus.
-                If talents_perso(hg).nb_pris < 1 Then
+                If talents_perso(index_trouvé).nb_pris < 1 Then
                     ComboBox_talent_bonus.Items.Add(StrConv(sep(0), VbStrConv.ProperCase))
                 End If
             Else
