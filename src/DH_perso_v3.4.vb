@@ -835,14 +835,14 @@ Partial Class DH_perso_v3
 
         ' Ecriture des disciplines et pouvoirs psy dans le pdf
         If num_page_powers.Equals(-1) Then
-            Dim néant As String = ""
+            Dim noms_disciplines As String = ""
             For rg = 0 To perso_dh.disciplines.Count - 1
-                If Not néant.Equals("") Then
-                    néant &= " / "
+                If Not noms_disciplines.Equals("") Then
+                    noms_disciplines &= " / "
                 End If
-                néant &= majuscule(perso_dh.disciplines(rg), False)
+                noms_disciplines &= majuscule(perso_dh.disciplines(rg), False)
             Next
-            champs.SetField("nom_discipline", néant)
+            champs.SetField("nom_discipline", noms_disciplines)
 
             Dim pouv_nom_1 = ""
             Dim pouv_nom_2 As String = ""
