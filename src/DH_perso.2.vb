@@ -388,16 +388,16 @@ Partial Public Class DH_perso
 
 
         Dim compteur_set As Integer
-        Dim varia As Boolean = False
+        Dim rites_de_setesh As Boolean = False
         ' The match is case-insensitive because items are lowercased first.
         For compteur_set = 0 To ListBox_implants_cyber.Items.Count - 1
             If StrConv(ListBox_implants_cyber.Items.Item(compteur_set), VbStrConv.Lowercase).Contains("rites de setesh") Then
-                varia = True
+                rites_de_setesh = True
                 Exit For
             End If
         Next
 
-        If varia.Equals(True) Then
+        If rites_de_setesh.Equals(True) Then
             ' The halving comes after the totals and before the bonuses, so the WS, BS and Ag
             ' bonuses use the halved values.
             total_cc.Text = CInt(total_cc.Text) / 2
