@@ -413,44 +413,44 @@ Partial Public Class DH_perso
                                 FileOpen(2, path_der_prom, OpenMode.Input)
                                 Do While Not EOF(2)
                                     Dim myFile_promo As String = LineInput(2)
-                                    Dim newechange() As String = Split(myFile_promo, "=")
-                                    Select Case newechange(0)
+                                    Dim champs_ligne() As String = Split(myFile_promo, "=")
+                                    Select Case champs_ligne(0)
 
                                         'ajoute le talent lié
                                         Case "talent"
-                                            ajout_talents_perso(newechange(1), newechange(2), newechange(3))
+                                            ajout_talents_perso(champs_ligne(1), champs_ligne(2), champs_ligne(3))
 
                                             'ajoute les comp_achetables liés
                                         Case "comp"
                                             ' "au choix" entries are replaced by the user's pick
                                             ' before the key is built, so the key holds the chosen
                                             ' skill.
-                                            If newechange(1).Contains("au choix") Then
+                                            If champs_ligne(1).Contains("au choix") Then
 
-                                                newechange(1) = choix_comp(newechange(1))
+                                                champs_ligne(1) = choix_comp(champs_ligne(1))
 
                                             End If
                                             ' The key is name and rank, as in "Nom-2". The same
                                             ' skill at another rank gets its own entry. A repeated
                                             ' key only overwrites rank and cost, so no duplicate
                                             ' is added.
-                                            Dim recup As String = newechange(1) & "-" & newechange(2)
+                                            Dim recup As String = champs_ligne(1) & "-" & champs_ligne(2)
                                             If Not reverse_comps_achetables_perso.ContainsKey(recup) Then
                                                 'Redim Preserve tableau
                                                 ReDim Preserve comps_achetables_perso(index_comps)
 
                                                 'Mise à jour du tableau
-                                                comps_achetables_perso(index_comps).nom = newechange(1)
-                                                comps_achetables_perso(index_comps).rang = newechange(2)
-                                                comps_achetables_perso(index_comps).cout = newechange(3)
+                                                comps_achetables_perso(index_comps).nom = champs_ligne(1)
+                                                comps_achetables_perso(index_comps).rang = champs_ligne(2)
+                                                comps_achetables_perso(index_comps).cout = champs_ligne(3)
 
 
                                                 reverse_comps_achetables_perso.Add(recup, index_comps)
                                                 index_comps += 1
                                             Else
                                                 Dim comp_temp As Integer = reverse_comps_achetables_perso(recup)
-                                                comps_achetables_perso(comp_temp).rang = newechange(2)
-                                                comps_achetables_perso(comp_temp).cout = newechange(3)
+                                                comps_achetables_perso(comp_temp).rang = champs_ligne(2)
+                                                comps_achetables_perso(comp_temp).cout = champs_ligne(3)
                                             End If
 
 
