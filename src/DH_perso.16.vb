@@ -21,7 +21,7 @@ Partial Public Class DH_perso
         Dim nom_fichier As String
         Dim nouveau_nom As String
         Dim ext_chargees As String
-        Dim booli As MsgBoxResult
+        Dim réponse_remplacer As MsgBoxResult
 
         ProgressBar1.Visible = True
         ProgressBar1.Minimum = 0
@@ -464,8 +464,8 @@ Partial Public Class DH_perso
         ' The existing-file check comes after the .tmp is written, so the .tmp is already complete
         ' whichever branch runs.
         If File.Exists("Data\persos\" & nom_fichier & ".perso") = True Then
-            booli = MsgBox("Un personnage avec ce nom existe déjà, voulez-vous le remplacer ?" & vbLf & vbCr & "Cliquez sur OUI pour écraser le fichier" & vbLf & vbCr & "Cliquez sur NON pour enregistrer en tant que nouveau personnage", MsgBoxStyle.YesNo)
-            If booli = MsgBoxResult.Yes Then
+            réponse_remplacer = MsgBox("Un personnage avec ce nom existe déjà, voulez-vous le remplacer ?" & vbLf & vbCr & "Cliquez sur OUI pour écraser le fichier" & vbLf & vbCr & "Cliquez sur NON pour enregistrer en tant que nouveau personnage", MsgBoxStyle.YesNo)
+            If réponse_remplacer = MsgBoxResult.Yes Then
                 ' The previous file is kept as .bak before being overwritten. Only one backup
                 ' exists per name, because each replace overwrites the last .bak.
                 File.Copy("Data\persos\" & nom_fichier & ".perso", "Data\persos\" & nom_fichier & ".bak", True)
