@@ -396,8 +396,8 @@ Partial Public Class DH_perso
                                     ' item is lowercased and compared with case-sensitive Equals.
                                     ' Only the first match is replaced, and the new item goes to
                                     ' the end of the list. Nothing is added when no item matches.
-                                    If effet_detaille(2).Equals(StrConv(ListBox_equipement.Items(CInt(r)), vbLowerCase)) Then
-                                        ListBox_equipement.Items.RemoveAt(CInt(r))
+                                    If effet_detaille(2).Equals(StrConv(ListBox_equipement.Items(r), vbLowerCase)) Then
+                                        ListBox_equipement.Items.RemoveAt(r)
                                         ListBox_equipement.Items.Add(StrConv(effet_detaille(3), vbProperCase))
                                         Exit For
                                     End If
