@@ -581,9 +581,9 @@ Partial Public Class DH_perso
                             ' unknown one is appended at the end, which keeps the array index and
                             ' the dictionary value aligned.
                             If Not reverse_competences_perso.ContainsKey(donnees(1)) Then
-                                Dim nouvel_index As String = CStr(reverse_competences_perso.Count)
-                                reverse_competences_perso.Add(donnees(1), CInt(nouvel_index))
-                                ReDim Preserve competences_perso(CInt(nouvel_index))
+                                Dim nouvel_index As Integer = reverse_competences_perso.Count
+                                reverse_competences_perso.Add(donnees(1), nouvel_index)
+                                ReDim Preserve competences_perso(nouvel_index)
                             End If
                             Dim index_competence As Integer = reverse_competences_perso(donnees(1))
                             competences_perso(index_competence).nom = donnees(1)
