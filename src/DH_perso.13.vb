@@ -10,8 +10,9 @@ Partial Public Class DH_perso
         Dim limite As Integer = 100 / (ComboBox_carriere.Items.Count)
         'boucle qui compare le résultat du jet parmi tous les choix proposés
         For i = 1 To (ComboBox_carriere.Items.Count)
-            ' Example: with 4 careers limite is 25, and a roll of 30 selects the second item. The
-            ' roll is multiplied by the number of careers, so the rounding of limite drops no roll.
+            ' Example: with 4 careers each takes 25 points, and a roll of 30 selects the second
+            ' item. The roll is multiplied by the number of careers and compared with steps of 100,
+            ' so limite, which rounds 100 / Count, is not used and no roll falls between items.
             If jet * ComboBox_carriere.Items.Count > 100 * (i - 1) And jet * ComboBox_carriere.Items.Count <= 100 * i Then
                 ComboBox_carriere.Text = StrConv(ComboBox_carriere.Items.Item(i - 1), VbStrConv.ProperCase)
                 Label_carriere.Text = "(" & jet & ")"
