@@ -372,11 +372,11 @@ Partial Public Class RT_perso_v3
                     Else
                         ' An unknown homeworld name leaves the career list empty and only shows a
                         ' message.
-                        Dim monde_troué = Récupère_élément_par_param(W40KCG.liste_mondes_roguetrader, perso_rt.monde_natal, "nom")
-                        If monde_troué IsNot Nothing Then
+                        Dim monde_trouvé = Récupère_élément_par_param(W40KCG.liste_mondes_roguetrader, perso_rt.monde_natal, "nom")
+                        If monde_trouvé IsNot Nothing Then
                             'récupération du type
                             For i = 0 To W40KCG.liste_carrières_roguetrader.Count - 1
-                                If W40KCG.liste_carrières_roguetrader(i).type_monde_requis.Equals(monde_troué.type) Then
+                                If W40KCG.liste_carrières_roguetrader(i).type_monde_requis.Equals(monde_trouvé.type) Then
                                     ComboBox_carrières.Items.Add(majuscule(W40KCG.liste_carrières_roguetrader(i).nom, False))
                                 End If
                             Next
@@ -471,9 +471,9 @@ Partial Public Class RT_perso_v3
                     Dim hérite_enabled_ou_non As Boolean = False
                     Dim existence_petit_monde_ou_non As Boolean = True 'détermine si le monde natal choisi est un monde humain. Pertinent pour ne pas bloquer tout le temps l'hérédité
                     If perso_rt.monde_natal.Equals("-") = False Then
-                        Dim monde_troué As mondes_roguetrader = Récupère_élément_par_param(W40KCG.liste_mondes_roguetrader, perso_rt.monde_natal, "nom")
-                        If monde_troué IsNot Nothing Then
-                            If monde_troué.type.Equals("humain") = False Then
+                        Dim monde_trouvé As mondes_roguetrader = Récupère_élément_par_param(W40KCG.liste_mondes_roguetrader, perso_rt.monde_natal, "nom")
+                        If monde_trouvé IsNot Nothing Then
+                            If monde_trouvé.type.Equals("humain") = False Then
                                 existence_petit_monde_ou_non = False
                             End If
                         End If
