@@ -39,7 +39,7 @@ Partial Class DH_perso_v3
         Dim nb_comp_page = 1
         Dim talents_with_prises = True
         Dim talents_with_avantages = True
-        Dim tradtuction_langues As Boolean = True
+        Dim traduction_langues As Boolean = True
         Dim langue_bas_gothique_pré_remplie = True
         Dim talents_with_pre_prises = True
         Dim armes_spéciales_réunies = True
@@ -69,7 +69,7 @@ Partial Class DH_perso_v3
             Case "DH_feuille_by_bridenor.pdf"
                 nom_feuille_notes = "DH_feuille_notes_by_bridenor.pdf"
                 écriture_caracs_chiffres = False
-                tradtuction_langues = False
+                traduction_langues = False
                 armes_with_rofs = False
                 armes_spéciales_réunies = False
                 nb_powers_page = 12
@@ -285,9 +285,9 @@ Partial Class DH_perso_v3
                     nom_comp = "résistance_aux_intoxications"
                 Case Else
                     ' distinguer les autres compétences, notamment celles aux noms "genrés" des autres : langues, codes secrets, conduite, connaissances, expression artistique, langage secret, métier, orientation et pilotage. Il faudra différencier au sein de ces compétences celles qui possèdent un type
-                    If comp_actuelle.nom.Equals("langue (bas gothique)") And tradtuction_langues.Equals(True) And langue_bas_gothique_pré_remplie.Equals(True) Then
+                    If comp_actuelle.nom.Equals("langue (bas gothique)") And traduction_langues.Equals(True) And langue_bas_gothique_pré_remplie.Equals(True) Then
                         nom_spé = "langue_bas_gothique"
-                    ElseIf comp_actuelle.nom.StartsWith("langue") And tradtuction_langues.Equals(True) Then
+                    ElseIf comp_actuelle.nom.StartsWith("langue") And traduction_langues.Equals(True) Then
                         nom_spé = "langue_" & cpt_langue
                         cpt_langue += 1
                     ElseIf comp_actuelle.nom.StartsWith("codes secrets") Then
