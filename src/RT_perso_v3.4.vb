@@ -379,7 +379,6 @@ Partial Public Class RT_perso_v3
             Choix.ShowDialog()
         End While
         ' CInt rounds decimals to the nearest even integer, so "2,5" gives 2 and "3,5" gives 4.
-        Dim nombre_de_points = CInt(Choix.effet_choisi)
         Dim Effet_final As String = ""
 
         Select Case sender.tag ' ça va être le contexte du tag quand je fais le truc suivant.
@@ -467,7 +466,6 @@ Partial Public Class RT_perso_v3
                 End If
             End If
         End While
-        Dim nombre_de_points = CInt(Choix.effet_choisi)
 
         ' This is applied as a negative characteristic effect and is never recorded for undo.
         fonctions_v3.Ajout_effet("car;corruption;-" & CInt(Choix.effet_choisi), perso_rt)
