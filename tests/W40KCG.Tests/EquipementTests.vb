@@ -57,6 +57,20 @@ Public Class EquipementTests
         Return outil
     End Function
 
+    ''' <summary>A new DW bolter in the weapon editor, with the condition "talent : tir de précision".</summary>
+    Private Shared Function Nouveau_bolter_à_condition() As outils_equipement_v3
+        Dim outil = Ouvrir_v3(Principal().ArmesToolStripMenuItem1)
+        outil.bouton_nouveau_arme.PerformClick()
+        outil.TextBox_nom_arme.Text = "bolter d'essai"
+        outil.ComboBox_genre_arme.SelectedItem = "Distance"
+        outil.ComboBox_type_arme.SelectedItem = "Armes À Bolts"
+        outil.ComboBox_groupe_arme.SelectedItem = "Base"
+        outil.TextBox_nb_des_degats_arme.Text = "1"
+        Répondre("talent : tir de précision")
+        outil.bouton_ajout_condition_arme.PerformClick()
+        Return outil
+    End Function
+
     ''' <summary>The older editor as Outils > Equipements > Equipement opens it (RT chosen).</summary>
     Private Shared Function Ouvrir_RT() As outils_equipement
         Principal().EquipementToolStripMenuItem1.PerformClick()
@@ -125,15 +139,7 @@ Public Class EquipementTests
         Const fichier As String = "Data/DW/50 - perso.xml"
         Sur_fichier_restauré("DW", fichier,
             Sub()
-                Dim outil = Ouvrir_v3(Principal().ArmesToolStripMenuItem1)
-                outil.bouton_nouveau_arme.PerformClick()
-                outil.TextBox_nom_arme.Text = "bolter d'essai"
-                outil.ComboBox_genre_arme.SelectedItem = "Distance"
-                outil.ComboBox_type_arme.SelectedItem = "Armes À Bolts"
-                outil.ComboBox_groupe_arme.SelectedItem = "Base"
-                outil.TextBox_nb_des_degats_arme.Text = "1"
-                Répondre("talent : tir de précision")
-                outil.bouton_ajout_condition_arme.PerformClick()
+                Dim outil = Nouveau_bolter_à_condition()
                 Répondre("rang : 2", "renom : 20")
                 outil.bouton_ajout_condition_multiple_arme.PerformClick()
                 Assert.Equal({"Talent : Tir De Précision", "Rang : 2 Ou Renom : 20"}, outil.ListBox_condition_arme.Items.Cast(Of String))
@@ -150,15 +156,7 @@ Public Class EquipementTests
         Const fichier As String = "Data/DW/50 - perso.xml"
         Sur_fichier_restauré("DW", fichier,
             Sub()
-                Dim outil = Ouvrir_v3(Principal().ArmesToolStripMenuItem1)
-                outil.bouton_nouveau_arme.PerformClick()
-                outil.TextBox_nom_arme.Text = "bolter d'essai"
-                outil.ComboBox_genre_arme.SelectedItem = "Distance"
-                outil.ComboBox_type_arme.SelectedItem = "Armes À Bolts"
-                outil.ComboBox_groupe_arme.SelectedItem = "Base"
-                outil.TextBox_nb_des_degats_arme.Text = "1"
-                Répondre("talent : tir de précision")
-                outil.bouton_ajout_condition_arme.PerformClick()
+                Dim outil = Nouveau_bolter_à_condition()
                 outil.bouton_sauver_arme.PerformClick()
 
                 outil.ComboBox_choix_arme.SelectedIndex = outil.ComboBox_choix_arme.FindStringExact("Bolter D'essai")
