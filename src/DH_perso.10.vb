@@ -140,11 +140,13 @@ Partial Public Class DH_perso
                                 Dim T_bonus() As String = Split(bonus, "d")
                                 Dim k As Integer
                                 ' The count before "d" sets how many aleat rolls are summed. The
-                                ' removed amount is a fresh roll, and the text passed to aleat
-                                ' names the characteristic.
+                                ' amount the effect added, when ajout_effet recorded it, replaces
+                                ' this fresh roll, and the text passed to aleat names the
+                                ' characteristic.
                                 For k = 0 To T_bonus(0) - 1
                                     mod_car = mod_car + aleat(T_bonus(1), "caractéristique " + W40KCG.dico_caractéristiques(cible) + " +" + bonus)
                                 Next
+                                If jets_caractéristiques.ContainsKey(T_effet(i)) Then mod_car = jets_caractéristiques(T_effet(i))
                             Else
                                 mod_car = mod_car + bonus        ' si c'est juste +numéro
                             End If
@@ -165,6 +167,7 @@ Partial Public Class DH_perso
                                 For k = 0 To T_bonus(0) - 1
                                     mod_car = mod_car - aleat(T_bonus(1), "caractéristique " + W40KCG.dico_caractéristiques(cible) + " -" + bonus)
                                 Next
+                                If jets_caractéristiques.ContainsKey(T_effet(i)) Then mod_car = jets_caractéristiques(T_effet(i))
                             Else
                                 mod_car = mod_car - bonus        ' si c'est juste -numéro
                             End If

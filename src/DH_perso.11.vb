@@ -37,6 +37,9 @@ Partial Public Class DH_perso
     Private valeur_carriere As String = ""
     Dim index_comps As Integer = 0
     Dim age_supplémentaire As Integer = 0
+    ' Amount each dice-rolled characteristic effect added, keyed by its effect text, so that
+    ' ote_effet takes off the same amount.
+    Dim jets_caractéristiques As New Dictionary(Of String, Single)
     Dim pouvoirs_à_choisir As Integer = 0
     Dim liste_disciplines_à_choisir As New List(Of String)
     Dim liste_pouvoirs_discipline_à_choisir As New List(Of String)

@@ -134,6 +134,7 @@ Partial Public Class DH_perso
                             For n As Integer = 0 To des(0) - 1
                                 jet_par_défaut += aleat(des(1), "caractéristique " & W40KCG.dico_caractéristiques(élement_decision) & " +" & caractère_à_modifier)
                             Next
+                            jets_caractéristiques(effet_net(i)) = jet_par_défaut
                         Else
                             jet_par_défaut += caractère_à_modifier
                         End If
@@ -154,6 +155,7 @@ Partial Public Class DH_perso
                             For n As Integer = 0 To des(0) - 1
                                 jet_par_défaut -= aleat(des(1), "caractéristique " & W40KCG.dico_caractéristiques(élement_decision) & " -" & caractère_à_modifier)
                             Next
+                            jets_caractéristiques(effet_net(i)) = jet_par_défaut
                         Else
                             jet_par_défaut -= caractère_à_modifier
                         End If
