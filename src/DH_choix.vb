@@ -819,10 +819,15 @@ fin_trouble:
             Select Case tab_talents(0)
                 Case "comp"
 
-                    Dim mult As Integer = DH_perso.reverse_comps_achetables_perso.Item(tab_talents(1) & "-" & tab_talents(2))
+                    ' A free-choice line ("au choix") was stored under the skill chosen for it,
+                    ' so its own name is no key and it is passed over.
+                    If DH_perso.reverse_comps_achetables_perso.ContainsKey(tab_talents(1) & "-" & tab_talents(2)) Then
+                        Dim mult As Integer = DH_perso.reverse_comps_achetables_perso.Item(tab_talents(1) & "-" & tab_talents(2))
 
-                    ' Every skill and talent of the replaced base promotion becomes 50 XP dearer.
-                    DH_perso.comps_achetables_perso(mult).cout += 50
+                        ' Every skill and talent of the replaced base promotion becomes 50 XP
+                        ' dearer.
+                        DH_perso.comps_achetables_perso(mult).cout += 50
+                    End If
 
                 Case "talent"
 
