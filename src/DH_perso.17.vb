@@ -241,8 +241,9 @@ Partial Class DH_perso
                 bouton_cliqué = "corruption"
             End If
 
-            DH_choix.MdiParent = W40KCG
-            DH_choix.Show()
+            ' A window of its own, since the default one may already be open for 31.
+            Dim choix_seuil_61 As New DH_choix With {.MdiParent = W40KCG}
+            choix_seuil_61.Show()
         End If
 
         If CInt(TextBox_corruption.Text) >= 91 And actuel_corruption < 91 Then
@@ -251,8 +252,8 @@ Partial Class DH_perso
                 ajout_talent("incarnation de la ruine")
             Else
                 bouton_cliqué = "corruption"
-                DH_choix.MdiParent = W40KCG
-                DH_choix.Show()
+                Dim choix_seuil_91 As New DH_choix With {.MdiParent = W40KCG}
+                choix_seuil_91.Show()
             End If
         End If
 
