@@ -25,8 +25,8 @@ Partial Public Class DH_perso
                     Select Case effet
 
 
-                        ' Before any roll, poverty or wealth is only stored; it is applied the
-                        ' next time money is set, once there is an amount to halve or double.
+                        ' Before any roll, poverty or wealth is only stored; the first roll
+                        ' applies it, once there is an amount to halve or double.
                         Case "pauvreté"
                             modifier_revenus = "pauvreté"
                         Case "richesse"
@@ -72,6 +72,9 @@ Partial Public Class DH_perso
                             Next i
 
                             pecule_depart = pecule_depart + malus
+                            If modifier_revenus = "pauvreté" Then pecule_depart = pecule_depart / 2
+                            If modifier_revenus = "richesse" Then pecule_depart = pecule_depart * 2
+                            modifier_revenus = "-"
 
                             Textbox_Trones.Text = pecule_depart
                     End Select
@@ -85,8 +88,8 @@ Partial Public Class DH_perso
 
 
 
-                        ' Applies the halving or doubling stored before the first roll, then
-                        ' resets it to "-" so it is applied only once.
+                        ' Applies a halving or doubling still stored (the first roll applies
+                        ' and resets it), then resets it to "-" so it is applied only once.
                         Select Case modifier_revenus
                             Case "pauvreté"
                                 pecule_depart = pecule_depart / 2
