@@ -119,13 +119,15 @@ Public Class Outil_promos_alter
             ' clause.
             If liste(i).Contains("||") Then
                 Dim liste_2 As String() = Split(liste(i), "||")
-                ok = False
+                ' Kept apart from ok, so that a clause that failed before stays failed.
+                Dim ok_alternative As Boolean = False
                 For ii = 0 To liste_2.Count - 1
                     If Verif_condition_promo_alter(liste_2(ii), carrière_sélectionnée) Then
-                        ok = True
+                        ok_alternative = True
                         Exit For
                     End If
                 Next
+                If Not ok_alternative Then ok = False
             ElseIf liste(i).StartsWith("carrière;") Then
                 Dim condition_c As String() = Split(liste(i), ";")
                 If Not condition_c(1).Equals(carrière_sélectionnée) Then

@@ -182,4 +182,23 @@ Public Class ParametragesTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Les_promotions_alternatives_gardent_une_clause_fausse_malgré_une_alternative_vraie()
+        Choisir_jeu("RT")
+        ' RT careers are all from a human world, so the first clause fails for libre-marchand
+        Dim promo As New Global.W40KCG.promotions_roguetrader With {.nom = "promo xenos", .rang = "2", .condition = "type_monde_origine;xenos/carrière;libre-marchand||carrière;explorator"}
+        Principal().liste_promotions_roguetrader.Add(promo)
+        Try
+            Principal().VisualisationDesPromosAlterToolStripMenuItem.PerformClick()
+            Dim fenêtre = Principal().MdiChildren.OfType(Of Global.W40KCG.Outil_promos_alter).First
+            fenêtre.ComboBox_carrière.SelectedItem = "Libre-marchand"
+            Dim textes = fenêtre.GroupBox2.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control)).Select(Function(c) c.Text.ToLower)
+            Assert.Contains("négociant accompli", textes)
+            Assert.DoesNotContain("promo xenos", textes)
+        Finally
+            Principal().liste_promotions_roguetrader.Remove(promo)
+            Choisir_jeu("DH")
+        End Try
+    End Sub
+
 End Class
