@@ -195,6 +195,7 @@ Public Class ParametragesTests
             Dim textes = fenêtre.GroupBox2.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control)).Select(Function(c) c.Text.ToLower)
             Assert.Contains("négociant accompli", textes)
             Assert.DoesNotContain("promo xenos", textes)
+            fenêtre.Close()
         Finally
             Principal().liste_promotions_roguetrader.Remove(promo)
             Choisir_jeu("DH")
