@@ -304,7 +304,9 @@ Partial Public Class outils_cartes_et_arch
                 Next
 
                 For i = 0 To liste_tal_arch_suppl.Count - 1
-                    Choix.liste_choix.Add("talent" + ";" + liste_tal_arch_suppl(i))
+                    If liste_tal_arch.ContainsKey(liste_tal_arch_suppl(i)) = False Then
+                        Choix.liste_choix.Add("talent" + ";" + liste_tal_arch_suppl(i))
+                    End If
                 Next
                 Choix.liste_choix.Sort()
                 If Choix.liste_choix.Count > 0 Then
@@ -314,8 +316,8 @@ Partial Public Class outils_cartes_et_arch
                     If Choix.effet_choisi <> "annuler" Then
                         Dim choix_taltr() As String = Split(Choix.effet_choisi, ";")
                         If choix_taltr(1).Equals("talentueux") = False Then
-                            ' Dictionary.Add throws if the key is already present. Only the
-                            ' catalogue loop above filters out talents already taken.
+                            ' Dictionary.Add throws if the key is already present. Both loops
+                            ' above filter out talents already taken.
                             liste_tal_arch.Add(StrConv(choix_taltr(1), VbStrConv.Lowercase), 0)
                         Else 'Si le talent choisi est talentueux alors il faut choisir la compétence associée
                             Choix.liste_choix.Clear()

@@ -79,6 +79,29 @@ Public Class OutilsTests
     End Sub
 
     <Fact>
+    Public Sub Archétypes_un_talent_supplémentaire_déjà_pris_n_est_plus_offert()
+        Choisir_jeu("DH")
+        Principal().ArchétypesToolStripMenuItem.PerformClick()
+        Dim outil = Global.W40KCG.My.MyProject.Forms.outils_cartes_et_arch
+        ' the add buttons answer MouseClick, which PerformClick does not raise
+        Dim plus As Action = Sub() GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(outil.ajouter_talent, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Dim offres As String() = Nothing
+        Try
+            outil.bouton_nouveau.PerformClick()
+            Avec(plus, Choisir("puits de pouvoir"))
+            Avec(plus, Sub(f)
+                           offres = CType(f, Choix).ListBox_choix.Items.Cast(Of String).ToArray
+                           Bouton("Annuler")(f)
+                       End Sub)
+            Assert.DoesNotContain("Talent : Puits De Pouvoir", offres)
+            Assert.Contains("Talent : Puits De Pouvoir X3", offres)
+        Finally
+            outil.bouton_cancel.PerformClick()
+            outil.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Groupes_de_PJs_colorie_les_choix_des_persos_cochés()
         Choisir_jeu("RT")
         Dim fichiers As String() = {"Data/persos/test groupe a.perso", "Data/persos/test groupe b.perso"}
