@@ -196,6 +196,8 @@ Partial Module fonctions_v3
                             End If
                         Next
 
+                        ' Sheets saved before 3.2 have no container: it goes under the root, as saved.
+                        If doc_mise_à_niveau.SelectSingleNode("//plan_de_carrière") Is Nothing Then doc_mise_à_niveau.DocumentElement.AppendChild(doc_mise_à_niveau.CreateElement("plan_de_carrière"))
                         For Each promotion_i In promo
                             ' Ranks already in the plan keep their value; only missing ranks are
                             ' added.
