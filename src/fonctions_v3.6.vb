@@ -35,7 +35,8 @@ Partial Module fonctions_v3
         Next
         ' The thresholds below compare these decimals, so 3.11 comes before 3.2, and "3.10" reads
         ' the same as "3.1". A release string with no dot stays a whole number, e.g. "4" gives 4.
-        Dim numéro_version_double = CDbl(numéro_version)
+        ' The comma is read as the decimal mark whatever the system's culture.
+        Dim numéro_version_double = Double.Parse(numéro_version, Globalization.CultureInfo.GetCultureInfo("fr-FR"))
 
         Dim doc_mise_à_niveau As New XmlDocument
 

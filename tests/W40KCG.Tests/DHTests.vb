@@ -261,7 +261,6 @@ Public Class DHTests
 
     <Fact>
     Public Sub Un_perso_d_avant_3_2_sans_plan_de_carrière_reçoit_celui_de_sa_carrière_à_l_ouverture()
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
         Try
             Dim fiche = Nouvelle_fiche()
             Monde_et_carrière(fiche)
@@ -276,14 +275,11 @@ Public Class DHTests
             Next
             sauvé.SelectSingleNode("//version").Attributes("valeur").Value = "3.1.0.0"
             sauvé.Save(fichier)
-            ' the upgrade reads the version "3.1" as the French decimal "3,1"
-            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
             Avec_réponse(DialogResult.Yes, Sub() fiche = Rouvrir())
             Dim attendu = Principal().liste_promotions_darkheresy.Where(Function(p) p.condition.Contains("carrière;garde impérial") And Not p.alternative).Select(Function(p) p.promotion).Distinct()
             Assert.Equal(attendu.OrderBy(Function(k) k), Perso(fiche).plan_de_carrière.Keys.OrderBy(Function(k) k))
             Fermer()
         Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
             Nettoyer()
         End Try
     End Sub
