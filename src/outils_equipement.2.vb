@@ -131,6 +131,7 @@ Partial Public Class outils_equipement
             choix.effet_choisi = "annuler"
             choix.texte_choix = "Choisir un attribut à ajouter"
             choix.ShowDialog()
+            If choix.effet_choisi = "annuler" Then Exit Sub
 
             'Stat choisie
             Dim choix_fait As String() = Split(choix.effet_choisi, ";")

@@ -340,4 +340,16 @@ Public Class EquipementTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Equipement_RT_annuler_le_choix_d_un_attribut_n_ajoute_rien()
+        Sur_fichier_restauré("RT", Fichier_RT,
+            Sub()
+                Dim outil = Ouvrir_RT()
+                outil.bouton_nouveau_arme.PerformClick()
+                Avec(AddressOf outil.bouton_ajout_attribut.PerformClick, Bouton("Annuler"))
+                Assert.Empty(outil.ListBox_attributs_arme.Items)
+                outil.Close()
+            End Sub)
+    End Sub
+
 End Class
